@@ -1,0 +1,970 @@
+Imports System.Windows.Forms.ListView
+Imports System.Data.SqlClient
+Imports System.Data.SqlServerCe
+Imports Microsoft.VisualBasic
+Imports System.Windows.Forms
+Imports System.Data
+Imports System.Data.OleDb
+Imports System.Linq
+Imports System.Speech.Synthesis
+Imports System.Drawing
+Imports System.Drawing.Drawing2D
+
+''' <summary>
+''' A Module's members are shared: one copy for the whole process, reachable from every form in
+''' ObvaBex without qualification. A value written by one form stays until something overwrites it,
+''' so nothing here resets between dives, imports or print jobs. A field or local with the same name
+''' inside a form hides the one here within that form.
+''' </summary>
+Module DiveLogVariables
+    'Varibles for Resgistration puposes
+    Public aFirstName As String
+    ''' <summary>
+    ''' String fields start as Nothing. Len() returns 0 for them, but calling .Length or any other
+    ''' instance member throws NullReferenceException.
+    ''' </summary>
+    Public aLastName As String
+    Public aUserName As String
+    Public aSerialNumber As String
+    Public aNameLength As String
+    Public GeneratedSerialNumber As String
+    ''' <summary>
+    ''' Arrays declared with empty parentheses are Nothing until ReDim sizes them, and indexing
+    ''' before that throws NullReferenceException. ReDim without Preserve discards what they held.
+    ''' </summary>
+    Public TheCharacterIs() As String
+    Public NewCharacterIs() As String
+    Public CharacterNumberIs() As Integer
+    Public NewCharacterNumberIs() As Integer
+
+    Public IsRegistered As Boolean
+    Public aSettingsFileChanged As Boolean
+    Public aExplorerChoice As String
+    Public aExplorerName As String
+
+    'Varibles for DiveLog Form
+    Public aDiveID As Integer
+    Public aProgramIsFull As Boolean
+    Public aDataFileName As String
+    Public aPhotoFileName As String
+    Public aConnectingDatabaseName As String
+    Public aChosenMesurement As String
+    Public aChosenFlag As String
+    Public aDatabaseName As String
+    Public aPathToFile As String
+    ''' <summary>
+    ''' Division by a Single that is still 0 does not throw. It gives Infinity, or NaN for 0 / 0,
+    ''' and that result flows into any value computed from it.
+    ''' </summary>
+    Public aDevideBy As Single
+    Public aCount As Integer
+    Public aRowCount As Integer
+    Public aRowCount2 As Integer
+    Public aRowNumber As Integer
+    Public aRowNumber2 As Integer
+    Public aChosenPannelButton As Integer
+    Public ZeroLogExists As Boolean
+    Public aListLine As String
+    Public aNewCarageReturn As Integer
+    Public aDateAppend() As String
+    Public aLastDiveNumber As Integer
+    Public aNewDiveNumber As Integer
+    Public aDateString As String
+    ''' <summary>
+    ''' This stays Nothing until a form creates it. The synthesizer is IDisposable and shared, so
+    ''' disposing it from one form stops speech for every form.
+    ''' </summary>
+    Public aVoice As SpeechSynthesizer 'A new voice
+    Public aDatabaseHasChanged As Boolean
+    Public aLogHasBeenDeleted As Boolean
+    ''' <summary>
+    ''' Nothing for a Date is Date.MinValue, midnight on 1 January of year 1, so an unset time can
+    ''' only be told apart by comparing against that value. The explicit initializer gives the same
+    ''' value as leaving it out.
+    ''' </summary>
+    Public a24Houre001 As Date = Nothing
+    Public a24Houre002 As Date = Nothing
+
+    'Print Printing Fonts
+    Public aFont4 As Font '2020-04-01
+    Public aFont6 As Font '2020-04-01
+    Public aFont7R As Font '2020-04-01
+    Public aFont8 As Font '2020-04-01
+    Public aFont10 As Font '2020-04-01
+    Public aFont12 As Font '2020-04-01
+    Public aFont14b As Font '2020-04-01
+    Public aFont18 As Font
+    Public aFont18b As Font '2020-04-01
+    Public aFont20 As Font
+    Public aFont25b As Font
+    Public aFont50b As Font '2020-04-01
+    'Top Label Fonts
+    Public aBoxLabelFont As Font
+    Public aTinyLabelFont As Font
+    Public aBoxLabelFont8i As Font
+    Public aBoxLabelFontR As Font
+    Public aBoxFillFont As Font
+    Public aCoverFont As Font
+    ''' <summary>
+    ''' The StringFormat fields are Nothing until assigned. They are shared, so changing alignment
+    ''' on one changes the layout for every form that draws with it.
+    ''' </summary>
+    Public aStringFormat As StringFormat
+    Public FormatTextLeft As StringFormat
+    Public FormatTextCenter As StringFormat
+    ''' <summary>
+    ''' Pens, fonts, brushes and paths here are shared by every form, and all are IDisposable. If
+    ''' one form disposes one after a print job, every other user is left holding a disposed object,
+    ''' and drawing with it throws.
+    ''' </summary>
+    Public DarkBlueFelt As Pen
+    Public DarkBlueFelt06 As Pen
+    Public GrayShadow As Pen
+    Public GrayShadow06 As Pen
+    Public Black02 As Pen
+    Public aBlackPen As Pen
+    Public DarkBlue02 As Pen
+    Public DarkBlue01 As Pen
+    ''' <summary>
+    ''' This is the only object in the module created up front. It is made when the module is first
+    ''' touched, and every other reference-type field stays Nothing until some form assigns it.
+    ''' Setting its Color changes the colour for every later drawing that uses it, in any form.
+    ''' </summary>
+    Public aBrush As New SolidBrush(Color.Black)
+    ''' <summary>
+    ''' A GraphicsPath keeps every figure added to it. Building the same shape again without calling
+    ''' Reset first draws the old figures as well as the new ones.
+    ''' </summary>
+    Public Path1 As Drawing2D.GraphicsPath
+    Public Path2 As Drawing2D.GraphicsPath
+    Public Path3 As Drawing2D.GraphicsPath
+    Public Path4 As Drawing2D.GraphicsPath
+    Public Path1a As Drawing2D.GraphicsPath
+    Public Path2a As Drawing2D.GraphicsPath
+    Public Path3a As Drawing2D.GraphicsPath
+    Public Path4a As Drawing2D.GraphicsPath
+    Public SafetyStopPath As Drawing2D.GraphicsPath
+    Public PathTick As Drawing2D.GraphicsPath
+    Public aPageLayoutPath As Drawing2D.GraphicsPath
+    Public aPageRightEdgePath As Drawing2D.GraphicsPath
+    Public aPageBottomEdgePath As Drawing2D.GraphicsPath
+    Public aPunchHolePath As Drawing2D.GraphicsPath
+
+    'Varibles for Buddy Details Datatables
+    Public A_BuddyACCESSDatabaseDataSet As A_BuddyDetailsACCESSDatabaseDataSet
+    Public BuddyTabelAdapterManager As A_BuddyDetailsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public BuddyDetailsTableAdapter As A_BuddyDetailsACCESSDatabaseDataSetTableAdapters.BuddyDetailsTableAdapter
+    Public BuddyListBindingNavigator As BindingNavigator
+    ''' <summary>
+    ''' The binding sources, grids and navigators here point at whichever control a form last
+    ''' stored. After that form closes they still refer to its disposed controls until reassigned.
+    ''' </summary>
+    Public BuddyDetailsBindingSource As BindingSource
+    Public SiteBuddyDetailsBindingSource As BindingSource
+    Public BuddyDetailsDataGridView As DataGridView
+    Public aPathToBuddyFile As String
+    Public aBuddyFileName As String
+    Public aBuddyFileChanged As Boolean
+    Public aBuddyNameChanged As Boolean
+    Public aBuddyPannelActive As Boolean
+    Public aDiveBuddyID As Integer
+    Public aBuddyIDNumber As Integer
+    Public aBuddyIndex As Integer
+    Public aDiveBuddyIndexNumber As Integer
+    Public aBuddySelected As Boolean
+    Public aDiveBuddyRowCount As Integer
+
+    Public aBuddyFirstName As String
+    Public aBuddyLastName As String
+    Public aBuddyHouseNumber As String
+    Public aBuddyStreet As String
+    Public aBuddyTown As String
+    Public aBuddyCounty As String
+    Public aBuddyCountry As String
+    Public aBuddyPostCode As String
+    Public aBuddyAddress As String 'This is a database field generated from, number, street, town, county
+    Public aBuddyPhoneNumber As String
+    Public aBuddyMobileNumber As String
+    Public aBuddyEMail As String
+    Public aBuddyWebPage As String
+    Public aBuddyOrganization As String
+    Public aBuddyQualification As String
+    Public aBuddyQualification1 As Boolean
+    Public aBuddyQualification2 As Boolean
+    Public aBuddyQualification3 As Boolean
+    Public aBuddyQualification4 As Boolean
+    Public aBuddyCertificationNumber As String
+
+    Public aBuddyClubName As String 'replacing Town
+    Public aBuddyClubAddress As String 'This is a database field generated from, number, street, town, county
+    Public aBuddyClubPhoneNumber As String
+    Public aBuddyClubMobileNumber As String
+    Public aBuddyClubEMail As String
+    Public aBuddyClubWebPage As String
+
+
+    Public aBuddyNotes As String
+    Public aBuddyPhotoLink As String
+    Public aBuddyFitPhoto As Boolean
+
+    'Varibles for Club Details Datatables
+    Public A_ClubACCESSDatabaseDataSet As A_ClubsACCESSDatabaseDataSet
+    Public ClubTabelAdapterManager As A_ClubsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public ClubDetailsTableAdapter As A_ClubsACCESSDatabaseDataSetTableAdapters.ClubDetailsTableAdapter
+    Public ClubListBindingNavigator As BindingNavigator
+    Public ClubDetailsBindingSource As BindingSource
+    Public BuddyClubDetailsBindingSource As BindingSource
+    Public ClubDetailsDataGridView As DataGridView
+    Public aPathToClubFile As String
+    Public aClubFileName As String
+    Public aClubFileChanged As Boolean
+    Public aClubNameChanged As Boolean
+    Public aClubPannelActive As Boolean
+
+    Public aClubName As String ' - The name of the corresponding Terretorial Club
+    Public aClubHouseNumber As String
+    Public aClubStreet As String
+    Public aClubTown As String
+    Public aClubCounty As String
+    Public aClubCountry As String
+    Public aClubPostCode As String
+    Public aClubAddress As String
+    Public aClubPhoneNumber As String
+    Public aClubMobileNumber As String
+    Public aClubEMail As String
+    Public aClubWebPage As String
+    Public aClubNotes As String
+    Public aDiveClubIndexNumber As Integer
+    Public ZeroClubExists As Boolean
+
+    'Varibles for Site Details Datatables
+    Public A_SiteACCESSDatabaseDataSet As A_DiveSitesACCESSDataSet
+    Public SiteTabelAdapterManager As A_DiveSitesACCESSDataSetTableAdapters.TableAdapterManager
+    Public SiteDetailsTableAdapter As A_DiveSitesACCESSDataSetTableAdapters.SiteDetailsTableAdapter
+    Public SiteListBindingNavigator As BindingNavigator
+    Public SiteDetailsBindingSource As BindingSource
+    Public SiteSiteDetailsBindingSource As BindingSource
+    Public SiteDetailsDataGridView As DataGridView
+    Public aPathToSiteFile As String
+    Public aSiteFileName As String
+    Public aSiteFileChanged As Boolean
+    Public aSiteNameChanged As Boolean
+    Public aSitePannelActive As Boolean
+
+    Public aSiteName As String ' - The name of the corresponding Terretorial Site
+    Public aSiteHouseNumber As String
+    Public aSiteStreet As String
+    Public aSiteTown As String
+    Public aSiteCounty As String
+    Public aSiteCountry As String
+    Public aSitePostCode As String
+    Public aSiteAddress As String
+    Public aSitePhoneNumber As String
+    Public aSiteMobileNumber As String
+    Public aSiteEMail As String
+    Public aSiteWebPage As String
+    Public aSiteNotes As String
+    Public aSiteDetails As String
+    Public aEmergencyText001 As String
+    Public aEmergencyNumbers001 As String
+    Public aEmergencyText002 As String
+    Public aEmergencyNumbers002 As String
+    Public aEmergencyText003 As String
+    Public aEmergencyNumbers003 As String
+    Public aEmergencyText004 As String
+    Public aEmergencyNumbers004 As String
+    ''' <summary>
+    ''' Single holds about seven significant digits, so a coordinate like 123.456789 is kept as
+    ''' roughly 123.4568 and anything past that is lost.
+    ''' </summary>
+    Public aSiteNorth As Single
+    Public aSiteEast As Single
+    Public aSitAult As Single
+
+    Public aDiveSiteIndexNumber As Integer
+    Public ZeroSiteExists As Boolean
+
+    'Varibles for User details table
+    Public A_TrainingRecordACCESSDatabaseDataSet As A_TrainingACCESSDatabaseDataSet
+    Public A_TrainingRecordACCESSDatabaseTabelAdapterManager As A_TrainingACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public UserDetailsTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.UserDetailsTableAdapter
+    Public UserDetailsBindingSource As BindingSource
+    Public UserDetailsDataGridView As DataGridView
+
+    Public QualificationTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.BuddyQualTableAdapter
+    Public QualificationBindingSource As BindingSource
+    Public QualificationDataGridView As DataGridView
+
+    Public QualTypeTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.QualTypeTableAdapter
+    Public QualTypeBindingSource As BindingSource
+    Public QualTypeDataGridView As DataGridView
+    Public QualTypeBindingSourceProfile As BindingSource
+    Public QualTypeBindingSourceBuddy As BindingSource
+    Public QualTypeBindingSourceSite As BindingSource
+    Public QualificationBindingSourceSite As BindingSource
+
+    Public TrainingCheckBox_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_RecTableAdapter
+    Public TrainingCheckBox_RecBindingSource As BindingSource
+    Public TrainingCheckBox_RecDataGridView As DataGridView
+    Public TrainingCheckBox_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ProTableAdapter
+    Public TrainingCheckBox_ProBindingSource As BindingSource
+    Public TrainingCheckBox_ProDataGridView As DataGridView
+    Public TrainingCheckBox_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_TecTableAdapter
+    Public TrainingCheckBox_TecBindingSource As BindingSource
+    Public TrainingCheckBox_TecDataGridView As DataGridView
+    Public TrainingCheckBox_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_CavTableAdapter
+    Public TrainingCheckBox_CavBindingSource As BindingSource
+    Public TrainingCheckBox_CavDataGridView As DataGridView
+    Public TrainingCheckBox_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ComTableAdapter
+    Public TrainingCheckBox_ComBindingSource As BindingSource
+    Public TrainingCheckBox_ComDataGridView As DataGridView
+    Public TrainingCheckBox_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_SpecTableAdapter
+    Public TrainingCheckBox_SpecBindingSource As BindingSource
+    Public TrainingCheckBox_SpecDataGridView As DataGridView
+
+    Public TrainingCertificateNumber_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_RecTableAdapter
+    Public TrainingCertificateNumber_RecBindingSource As BindingSource
+    Public TrainingCertificateNumber_RecDataGridView As DataGridView
+    Public TrainingCertificateNumber_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ProTableAdapter
+    Public TrainingCertificateNumber_ProBindingSource As BindingSource
+    Public TrainingCertificateNumber_ProDataGridView As DataGridView
+    Public TrainingCertificateNumber_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_TecTableAdapter
+    Public TrainingCertificateNumber_TecBindingSource As BindingSource
+    Public TrainingCertificateNumber_TecDataGridView As DataGridView
+    Public TrainingCertificateNumber_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_CavTableAdapter
+    Public TrainingCertificateNumber_CavBindingSource As BindingSource
+    Public TrainingCertificateNumber_CavDataGridView As DataGridView
+    Public TrainingCertificateNumber_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ComTableAdapter
+    Public TrainingCertificateNumber_ComBindingSource As BindingSource
+    Public TrainingCertificateNumber_ComDataGridView As DataGridView
+    Public TrainingCertificateNumber_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_SpecTableAdapter
+    Public TrainingCertificateNumber_SpecBindingSource As BindingSource
+    Public TrainingCertificateNumber_SpecDataGridView As DataGridView
+
+    Public TrainingCheckBoxLabel_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_RecTableAdapter
+    Public TrainingCheckBoxLabel_RecBindingSource As BindingSource
+    Public TrainingCheckBoxLabel_RecDataGridView As DataGridView
+    Public TrainingCheckBoxLabel_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ProTableAdapter
+    Public TrainingCheckBoxLabel_ProBindingSource As BindingSource
+    Public TrainingCheckBoxLabel_ProDataGridView As DataGridView
+    Public TrainingCheckBoxLabel_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_TecTableAdapter
+    Public TrainingCheckBoxLabel_TecBindingSource As BindingSource
+    Public TrainingCheckBoxLabel_TecDataGridView As DataGridView
+    Public TrainingCheckBoxLabel_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_CavTableAdapter
+    Public TrainingCheckBoxLabel_CavBindingSource As BindingSource
+    Public TrainingCheckBoxLabel_CavDataGridView As DataGridView
+    Public TrainingCheckBoxLabel_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ComTableAdapter
+    Public TrainingCheckBoxLabel_ComBindingSource As BindingSource
+    Public TrainingCheckBoxLabel_ComDataGridView As DataGridView
+    Public TrainingCheckBoxLabel_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_SpecTableAdapter
+    Public TrainingCheckBoxLabel_SpecBindingSource As BindingSource
+    Public TrainingCheckBoxLabel_SpecDataGridView As DataGridView
+
+    Public TrainingDate_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_RecTableAdapter
+    Public TrainingDate_RecBindingSource As BindingSource
+    Public TrainingDate_RecDataGridView As DataGridView
+    Public TrainingDate_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ProTableAdapter
+    Public TrainingDate_ProBindingSource As BindingSource
+    Public TrainingDate_ProDataGridView As DataGridView
+    Public TrainingDate_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_TecTableAdapter
+    Public TrainingDate_TecBindingSource As BindingSource
+    Public TrainingDate_TecDataGridView As DataGridView
+    Public TrainingDate_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_CavTableAdapter
+    Public TrainingDate_CavBindingSource As BindingSource
+    Public TrainingDate_CavDataGridView As DataGridView
+    Public TrainingDate_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ComTableAdapter
+    Public TrainingDate_ComBindingSource As BindingSource
+    Public TrainingDate_ComDataGridView As DataGridView
+    Public TrainingDate_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_SpecTableAdapter
+    Public TrainingDate_SpecBindingSource As BindingSource
+    Public TrainingDate_SpecDataGridView As DataGridView
+
+    Public aPathToTrainingFile As String
+    Public aTrainingFileName As String
+    Public aOrganizationIndex As Integer
+    Public aOrganizationName As String
+    Public aTrainingPannelActive As Boolean
+    Public aQualificationFileChanged As Boolean
+
+    Public A_KitRecordACCESSDatabaseDataSet As A_DiveKitACCESSDataSet
+    Public A_KitRecordACCESSDatabaseTabelAdapterManager As A_DiveKitACCESSDataSetTableAdapters.TableAdapterManager
+    Public KitTypeTableAdapter As A_DiveKitACCESSDataSetTableAdapters.KitTypeTableAdapter
+    Public KitTypeBindingNavigator As BindingNavigator
+    Public KitTypeBindingSource As BindingSource
+    Public KitTypeDataGridView As DataGridView
+    Public KitDetailsTableAdapter As A_DiveKitACCESSDataSetTableAdapters.KitDetailsTableAdapter
+    Public KitDetailsBindingNavigator As BindingNavigator
+    Public KitDetailsBindingSource As BindingSource
+    Public KitDetailsDataGridView As DataGridView
+
+    Public aKitIDNumber As Integer
+    Public aKitType As String
+    Public aKitName As String
+    Public aSelectedKitRowIndex As Integer
+    Public aDiveKitSize1 As String
+    ''' <summary>
+    ''' For a TimeSpan, Hours is only the 0 to 23 part. 30 hours of use reads as Days = 1 and Hours
+    ''' = 6, while TotalHours gives 30, so running totals need the Total properties.
+    ''' </summary>
+    Public aKitTotalHours As TimeSpan
+    Public aKitTotalHoursAftVis As TimeSpan
+    Public aKitTotalHoursAftMec As TimeSpan
+    Public aKitTotalHoursAftSer As TimeSpan
+    Public aPathToKitFile As String
+    Public aKitFileName As String
+    Public aKitPannelActive As Boolean
+    Public aKitDetailsFileChanged As Boolean
+
+    'Varibles for  Settings Datatables
+    Public aSettingsPannelActive As Boolean
+
+    'Variables for Logook Datatable and DataAdapter
+    Public DiveComputerMakesTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveComputerMakesTableAdapter
+    Public DiveComputerMakesBindingSource As BindingSource
+    Public DiveComputerModelTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveComputerModelTableAdapter
+    Public DiveComputerModelBindingSource As BindingSource
+
+    Public A_LogACCESSDatabaseDataSet As A_DiveLogACCESSDatabaseDataSet
+    Public A_LogACCESSTabelAdapterManager As A_DiveLogACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public DiveSiteTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveSiteTableAdapter
+    Public DiveSiteBindingNavigator As BindingNavigator
+    Public DiveSiteBindingSource As BindingSource
+    Public DiveSiteDataGridView As DataGridView
+    Public aLogFileChanged As Boolean
+    Public aDiveNumberChanged As Boolean
+    Public aDiveDateChanged As Boolean
+    ''' <summary>
+    ''' These coordinates have the same Single precision limit as aSiteNorth.
+    ''' </summary>
+    Public aNorthDegre As Single
+    Public aEastDegre As Single
+    Public aAltitude As Single
+    Public aSatView As Boolean
+    Public aSatVeiwChosen As String
+    Public aDiveSiteID As Integer
+    Public aDiveLogSelected As Boolean
+    Public aDiveSiteRowCount As Integer
+    ''' <summary>
+    ''' Starts at Date.MinValue, and the dive number starts at 0, until a log row is read into them.
+    ''' </summary>
+    Public aDiveDate As Date
+    Public aDiveNumber As Integer
+    Public aDiveSiteName As String
+
+    Public aDiveSiteDiscription As String
+
+    Public aDiveSiteType1 As Boolean
+    Public aDiveSiteType2 As Boolean
+    Public aDiveSiteType3 As Boolean
+    Public aDiveSiteType4 As Boolean
+    Public aDiveSiteType5 As Boolean
+    Public aDiveSiteType6 As Boolean
+    Public aDiveSiteType7 As Boolean
+    Public aDiveSiteType8 As Boolean
+    Public aDiveSiteVisability1 As Boolean
+    Public aDiveSiteVisability2 As Boolean
+    Public aDiveSiteVisability3 As Boolean
+    Public aDiveSiteVisability4 As Boolean
+    Public aDiveSiteVisability5 As Boolean
+    Public aDiveSiteVisability6 As Boolean
+    Public aDiveSiteVisability7 As Boolean
+    Public aDiveSiteVisability8 As Boolean
+
+
+    Public aDiveSiteComents As String
+    Public aDiveSiteBuddyName As String '----- Site Buddy
+    Public aDiveSiteBuddyNumber As String '----- Site Buddy
+    Public aDiveSiteBuddyQualification1 As Boolean
+    Public aDiveSiteBuddyQualification2 As Boolean
+    Public aDiveSiteBuddyQualification3 As Boolean
+    Public aDiveSiteBuddyQualification4 As Boolean
+    ''' <summary>
+    ''' Air and surface temperatures are Integer but bottom temperature is Single. A reading such as
+    ''' 18.6 keeps its fraction only in aBottomTemperature, and the Integer fields round it to 19.
+    ''' </summary>
+    Public aAirTemperature As Integer
+    Public aSurfaceTemperature As Integer
+    Public aBottomTemperature As Single
+    Public DiveKitTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitTableAdapter
+    Public DiveKitBindingNavigator As BindingNavigator
+    Public DiveKitBindingSource As BindingSource
+    Public DiveKitDataGridView As DataGridView
+    Public DiveKitNumberTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitNumberTableAdapter
+    Public DiveKitNumberBindingNavigator As BindingNavigator
+    Public DiveKitNumberBindingSource As BindingSource
+    Public DiveKitNumberDataGridView As DataGridView
+    Public DiveKitLabelsTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitLabelsTableAdapter
+    Public DiveKitLabelsBindingNavigator As BindingNavigator
+    Public DiveKitLabelsBindingSource As BindingSource
+    Public DiveKitLabelsDataGridView As DataGridView
+
+
+    Public aLogPannelActive As Boolean
+    Public aDiveKitID As Integer
+    Public aDiveKitIndexNumber As Integer
+    Public aDiveKitIDNumber As Integer
+
+    Public aDiveKitHood As Boolean ' Standard Kit List
+    Public aDiveKitMask As Boolean
+    Public aDiveKitSnorkel As Boolean
+    Public aDiveKitSwimSuit As Boolean
+    Public aDiveKitHalfWetSuit As Boolean
+    Public aDiveKitFullWetSuit As Boolean
+    Public aDiveKitSemiDrySuit As Boolean
+    Public aDiveKitDrySuit As Boolean
+    Public aDiveKitThermals As Boolean
+    Public aDiveKitGloves As Boolean
+    Public aDiveKitMittens As Boolean
+    Public aDiveKitKnife As Boolean
+    Public aDiveKitBoots As Boolean
+    Public aDiveKitFins As Boolean
+    Public aDiveKitBCD As Boolean
+    Public aDiveKitSingleTank As Boolean
+    Public aDiveKitTwinTank As Boolean
+    Public aDiveKitPonyTank As Boolean
+    Public aDiveKitDeconTank1 As Boolean
+    Public aDiveKitDeconTank2 As Boolean
+    Public aDiveKitSingleTankSize As Integer
+    Public aDiveKitTwinTankSize As Integer
+    Public aDiveKitPonyTankSize As Integer
+    Public aDiveKitDeconTank1Size As Integer
+    Public aDiveKitDeconTank2Size As Integer
+    Public aDiveKitSingleTankWorkingPressure As Integer
+    Public aDiveKitTwinTankWorkingPressure As Integer
+    Public aDiveKitPonyTankWorkingPressure As Integer
+    Public aDiveKitDeconTank1WorkingPressure As Integer
+    Public aDiveKitDeconTank2WorkingPressure As Integer
+    Public aDiveKitWeights As Boolean
+    Public aDiveKitBelt As Boolean
+    Public aDiveKitIntergrated As Boolean
+    Public aDiveKitWeightValue As Integer
+    Public aDiveKitCompass As Boolean
+    Public aDiveKitComputer As Boolean
+    Public aDiveKitStrobe As Boolean
+    Public aDiveKitTorch1 As Boolean
+    Public aDiveKitTorch2 As Boolean
+    Public aDiveKitMarkerBuoy As Boolean
+    Public aDiveKitReelAndLine As Boolean
+    Public aDiveKitNet As Boolean
+    Public aDiveKitSlate As Boolean
+    Public aDiveKitCamera As Boolean
+    Public aDiveKitVideo As Boolean
+    Public aDiveKitSpearGun As Boolean
+    Public aDiveKitScooter As Boolean
+    Public aDiveKitBuddyLine As Boolean
+    Public aDiveKitFlag As Boolean
+    Public aDiveKitPocketMask As Boolean
+    Public aLogKitDataName As String
+    Public DiveProfileTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileTableAdapter
+    Public DiveProfileBindingNavigator As BindingNavigator
+    Public DiveProfileBindingSource As BindingSource
+    Public DiveProfileDataGridView As DataGridView
+    Public aNewDiveProfileComputerRow As A_DiveLogACCESSDatabaseDataSet.DiveProfileComputerRow
+    Public aDiveProfileNumber As Integer
+    Public aLastOrganizationUsed As String
+    Public aMousePositionX As Single
+    Public aMousePositionY As Single
+    Public aMouseDiveTime As Single
+    Public aMouseDiveDepth As Single
+    Public aMouseDiveTemp As Single
+    Public aMouseDiveN2 As Single
+    Public aMouseDiveO2 As Single
+    ''' <summary>
+    ''' These multipliers start at 0, so scaling before they are set turns every value into 0 rather
+    ''' than raising an error.
+    ''' </summary>
+    Public MultiplyTimeBy As Single
+    Public MultiplyDepthBy As Single
+    Public MultiplyTempBy As Single
+    Public MultiplyN2By As Single
+    Public MultiplyO2By As Single
+
+
+    Public aMainTankStartPressure As Single
+    Public aMainTankEndPressure As Single
+    Public aMainTankUsedPressure As Single
+    ''' <summary>
+    ''' The SAC fields are Integer while pressures are Single, so a fractional result is rounded on
+    ''' assignment using banker's rounding: 14.5 becomes 14 and 15.5 becomes 16.
+    ''' </summary>
+    Public aMainTankSAC As Integer
+    Public aSingleTankStartPressure As Single
+    Public aSingleTankEndPressure As Single
+    Public aSingleTankUsedPressure As Single
+    Public aSingleTankSAC As Integer
+    Public aTwinTankStartPressure As Single
+    Public aTwinTankEndPressure As Single
+    Public aTwinTankUsedPressure As Single
+    Public aTwinTankSAC As Integer
+    Public aPonyTankStartPressure As Single
+    Public aPonyTankEndPressure As Single
+    Public aPonyTankUsedPressure As Single
+    Public aPonyTankSAC As Integer
+    Public aDeCon1TankStartPressure As Single
+    Public aDeCon1TankEndPressure As Single
+    Public aDeCon1TankUsedPressure As Single
+    Public aDeCon1TankSAC As Integer
+    Public aDeCon2TankStartPressure As Single
+    Public aDeCon2TankEndPressure As Single
+    Public aDeCon2TankUsedPressure As Single
+    Public aDeCon2TankSAC As Integer
+    Public aSingleDepth As Boolean
+    Public aMultiDepth As Boolean
+    Public aLastUsedDiveInfo As Boolean
+    Public aLastDiveDatagridIndex As Integer
+    Public aLastDivePG As String
+    Public aLastDiveO2 As Integer
+    Public aLastDiveTimeOut As Date
+    Public aLastDiveMaxDepth As Single
+    Public aLastTotalHours As Integer
+    Public aLastTotalMinutes As Integer
+    Public aLastTotalDiveTimeInMinutes As Integer
+    Public aNewTotalDiveTimeInMinutes As Integer
+    Public aDiveCount As Integer
+    Public aDiveTimeIn As TimeSpan
+    Public aDiveDepth As Integer
+    Public aATA As Single
+    Public aVolumeOfAir As Single
+    Public aRateAirUsed As Single
+    Public aSAC As Single
+    Public aAvarageDepth As Single
+    Public aMaxDepth As Integer
+
+    ''' <summary>
+    ''' This interval is a TimeSpan, while aDiveSurfaceInterval2 and 3 are Date, so a value moves
+    ''' between them only through a conversion.
+    ''' </summary>
+    Public aDiveSurfaceInterval1 As TimeSpan
+    Public aDiveDateSurfaceInterval1 As Date
+    Public aDiveTimeIn1 As Date
+    Public aDiveDateTimeIn1 As Date
+    Public aDiveStartPG1 As String
+    Public aDiveStartO21 As Integer
+    Public aDiveDepth1 As Single
+    Public aDiveBottomTime1 As TimeSpan
+    ''' <summary>
+    ''' A Date can hold a duration only as a time of day, so anything of 24 hours or more spills
+    ''' into the date part. The TimeSpan fields beside it have no such limit.
+    ''' </summary>
+    Public aDiveBottomDateTime1 As Date
+    Public aDiveDateBottomTime1 As Date
+    Public aDiveBTMinutes1 As Integer
+    Public aEndDivePG1 As String
+    Public aEndDiveO21 As Integer
+    Public aDiveO2pp1 As Single
+    Public aDiveO2Exp1 As Single
+    Public aDiveSafetyStop1 As TimeSpan
+    Public aDiveTimeOut1 As TimeSpan
+    Public aDiveDateTimeOut1 As Date
+    Public aDiveRNT1 As Integer
+    Public aDiveNStopBTL1 As Integer
+    Public aDiveWStopBTL1 As Integer
+    Public aMaxDepth1 As Integer
+
+    Public aDiveSurfaceInterval2 As Date
+    Public aDiveTimeIn2 As Date
+    Public aDiveStartPG2 As String
+    Public aDiveStartO22 As Integer
+    Public aDiveDepth2 As Single
+    Public aDiveBottomTime2 As TimeSpan
+    Public aDiveBottomDateTime2 As Date
+    Public aDiveBTMinutes2 As Integer
+    Public aEndDivePG2 As String
+    Public aEndDiveO22 As Integer
+    Public aDiveO2pp2 As Single
+    Public aDiveO2Exp2 As Single
+    Public aDiveSafetyStop2 As TimeSpan
+    Public aDiveTimeOut2 As TimeSpan
+    Public aDiveDateTimeOut2 As Date
+    Public aDiveRNT2 As Integer
+    Public aDiveNStopBTL2 As Integer
+    Public aDiveWStopBTL2 As Integer
+    Public aMaxDepth2 As Integer
+
+    Public aDiveSurfaceInterval3 As Date
+    Public aDiveTimeIn3 As Date
+    Public aDiveStartPG3 As String
+    Public aDiveStartO23 As Integer
+    Public aDiveDepth3 As Single
+    Public aDiveBottomTime3 As TimeSpan
+    Public aDiveBottomDateTime3 As Date
+    Public aDiveBTMinutes3 As Integer
+    Public aEndDivePG3 As String
+    Public aEndDiveO23 As Integer
+    Public aDiveO2pp3 As Single
+    Public aDiveO2Exp3 As Single
+    Public aDiveSafetyStop3 As TimeSpan
+    Public aDiveSafetyStop9 As TimeSpan
+    Public aDiveTimeOut3 As TimeSpan
+    Public aDiveDateTimeOut3 As Date
+    Public aDiveRNT3 As Integer
+    Public aDiveNStopBTL3 As Integer
+    Public aDiveWStopBTL3 As Integer
+    Public aMaxDepth3 As Integer
+
+    Public aTablesUsed As String
+
+    Public aEndOfDiveLoadingsComputer As Boolean
+    Public aEndOfDiveLoadingsTables As Boolean
+
+    Public aTissueLoadingComputer As Integer
+    Public aTissueLoadingTables As Integer
+
+    Public aO2LoadingComputer As Integer
+    Public aO2LoadingTables As Integer
+
+    Public aTotalDiveTimeHoursBF As Integer
+    Public aTotalDiveTimeMinutesBF As Integer
+
+    ''' <summary>
+    ''' Hours and minutes are held as separate counts, so 130 minutes is 2 and 10. The minute field
+    ''' stays below 60 only if every update carries the excess into the hours.
+    ''' </summary>
+    Public aTotalDiveTimeHours As Integer
+    Public aTotalDiveTimeMinutes As Integer
+
+    Public aTotalDiveTimeHoursToDate As Integer
+    Public aTotalDiveTimeMinutesToDate As Integer
+
+    ''' <summary>
+    ''' TimeSpan.Minutes is only the 0 to 59 part. 95 minutes of bottom time reads as Minutes = 35,
+    ''' while TotalMinutes gives 95.
+    ''' </summary>
+    Public aTotalBottomTime As TimeSpan
+    Public aTotalBottomTimeMOne As TimeSpan
+    Public aTotalBottomDateTime As Date
+    Public aTotalBottomTimeMinutes As Integer
+
+    Public aProfileDepthLock As Boolean
+
+    Public DiveProfileComputerTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileComputerTableAdapter
+    Public DiveProfileComputerBindingNavigator As BindingNavigator
+    Public DiveProfileComputerBindingSource As BindingSource
+    Public DiveProfileComputerDataGridView As DataGridView
+    Public aDCRowNumber As Integer
+    Public aDiveComputerProfileRowCount As Integer
+    Public aDiveBottomTimeInMinutes1 As Integer
+    Public aDiveBottomTimeInMinutes2 As Integer
+    Public aDiveBottomTimeInMinutes3 As Integer
+
+    'Printing variables
+    Public aPageSetupDialog1 As PageSetupDialog
+    Public aPrintDialog1 As PrintDialog
+    Public aBarCount As Integer
+    Public X_Start As Integer
+    Public Y_Start As Integer
+    ''' <summary>
+    ''' Rectangle is a structure, so assigning aTickBox to a local makes a copy. Changes to that
+    ''' copy do not reach this field until the whole rectangle is assigned back.
+    ''' </summary>
+    Public aTickBox As Rectangle
+    Public aPrintVertBar As Integer
+    Public DocToPrint As System.Drawing.Printing.PrintDocument
+    Public aMaxPrintWidth As Integer
+    Public aMaxPrintHight As Integer
+    Public aLeftMargin As Integer '17 mm 50 HDPI
+    Public aRightMargin As Integer ' 17 mm 50 HDPI
+    Public aTopMargin As Integer '17 mm 50 HDPI
+    Public aBottomMargin As Integer '17 mm 50 HDPI
+    Public aPageScale As Single
+
+    Public aSILable As String
+    Public aPGLable As String
+
+
+    Public aTableUsed As String
+    Public aDiveNoStopLimit As Integer
+    Public aDiveWithStopLimit As Integer
+
+    'Dive Computer Varables
+    Public DivePG As String
+    Public DiveStartPG As String
+    Public DiveStartO2 As Integer
+    Public DiveStop As Integer
+    Public DiveStop9 As Integer
+    Public DiveWarning As Integer
+    Public DiveBT As TimeSpan
+    Public DiveBTMinutes As Integer
+    Public SerfaceTimeTotalMinutes As Integer
+    Public DiveRNT As Integer
+    Public DiveNStopBTL As Integer
+    Public DiveWStopBTL As Integer
+    Public DiveEAD As Single
+    Public DiveFO2 As Single
+    Public DiveO2pp As Single
+    Public DiveO2Exp As Single
+    Public aDiveMaxDepth As Integer
+    Public aNumberOfHalfLifes As Single
+
+    'Varibles for Computer Profile functions
+    Public MaxO2ppMinutes As Single
+    Public aImportFileName As String
+    Public aComputerMake As String
+    Public aComputerModel As String
+    Public aComputerModelID As String
+    Public aDatabaseUserName As String
+    Public aSuuntoUserID As String
+    Public aDatabasePressure As String
+    Public aDatabaseDepth As String
+    Public aDatabaseTemperature As String
+    Public aDiveProfileString As String
+    Public aDiveLogString As String
+    Public aDiveProfileStringLength As Integer
+    Public SampleLenth As Integer
+    Public aDiveSampleLength As Integer
+    Public aDiveSampleInterval As Integer
+    Public aDiveSampleExists As Boolean
+    ''' <summary>
+    ''' These flags keep their value from one import to the next, so each import has to set them
+    ''' before relying on them.
+    ''' </summary>
+    Public aDiveSampleFirstPass As Boolean
+    Public aFirstSampleMissed As Boolean
+    Public aComputerProfileFailed As Boolean
+    Public aComputerHasAir As Boolean
+    Public aComputerHasLPM As Boolean
+
+    Public aImportID As Integer
+    Public aImportIndex As Integer
+    Public aImportIndexNumber As Integer
+    Public aImportSelected As Boolean
+    Public aImportRowCount As Integer
+
+    Public aImportStartPressure As Single
+    Public aImportStartPressure1 As Single
+    Public aImportStartPressure2 As Single
+    Public aImportStartPressure3 As Single
+    Public aImportEndPressure As Single
+    Public aImportEndPressure1 As Single
+    Public aImportEndPressure2 As Single
+    Public aImportEndPressure3 As Single
+
+    Public aTempHexWord As String
+
+    ''' <summary>
+    ''' The profile arrays are Nothing until sized with ReDim. The upper bound is inclusive, so
+    ''' ReDim TimeArray(99) gives 100 slots, 0 to 99. They keep the last import's samples until
+    ''' resized.
+    ''' </summary>
+    Public TimeArray() As Double
+    Public TempArray() As Double
+    Public DepthArray() As Double
+    Public LPMArray() As Double
+    Public AirArray() As Double
+    Public ArrayDepth As Single
+    Public TotalProfileSampleCount As Integer
+    Public DiveComputerType As Integer
+    Public TempatureByteCount As Integer
+    Public UnCompressedByteArry As String
+    Public aTotalSISeconds As Integer
+    Public aSIMinutes As Integer
+    Public aSIHours As Integer
+    Public aTotalBottomTimeSeconds As Integer
+    Public aBottomTimeMinutes As Integer
+    Public aBottomTimeHours As Integer
+    Public aImportFO2 As Integer
+    Public RowNumber As Integer
+    Public DiveMinutes As Integer
+    ''' <summary>
+    ''' These divisors start at 0. A profile scaled before they are set gives the same Infinity or
+    ''' NaN result as aDevideBy.
+    ''' </summary>
+    Public DevideTimeBy As Single
+    Public DevideLpmBy As Single
+    Public DiveDepth As Single
+    Public DevideDepthBy As Single
+    Public DiveTimeArray1 As Single
+    Public DiveTimeArray2 As Single
+    Public DiveDepthArray1 As Single
+    Public DiveDepthArray2 As Single
+    Public LPMArray1 As Single
+    Public LPMArray2 As Single
+    Public DiveTempArray1 As Single
+    Public DiveTempArray2 As Single
+    Public SurfaceTemp As Single
+    Public TLBG1 As Single
+    Public TLBG2 As Single
+    Public aTLBGValue As Single
+    Public aTLValue As Single
+    Public O2BG1 As Single
+    Public O2BG2 As Single
+    Public aO2BGValue As Single
+    Public aO2Value As Single
+
+    Public aMainTankFO2 As Integer
+    Public aSingleTankFO2 As Integer
+    Public aTwinTankFO2 As Integer
+    Public aPonyTankFO2 As Integer
+    Public aDeCon1TankFO2 As Integer
+    Public aDeCon2TankFO2 As Integer
+
+    Public aImportAirTemp As Single
+    Public aImportSurfaceTemp As Single
+    Public aImportBottomTemp As Single
+    Public aImportMaxDepth As Single
+    Public aTotalDiveMinutes As Integer
+
+    Public aDiveHours As Integer
+    Public aDiveMinutes As Integer
+    ''' <summary>
+    ''' As with a24Houre001, these start at Date.MinValue. An import that doesn't set one leaves
+    ''' that value, or whatever the previous import wrote.
+    ''' </summary>
+    Public aDiveImpTimeIn As Date = Nothing
+    Public aDiveImpBottomTime As Date = Nothing
+    Public aDiveImpTimeOut As Date = Nothing
+    Public aDepthHexWord As String
+    Public ByteCount As Integer
+    Public ThisByteCount As Integer
+    Public aNewLine As String
+    Public FirstPartHexWord As String
+    Public SecondPartHexWord As String
+    Public ProfileSampleCount As Integer
+    Public aDiveSample As String
+    Public aDiveSampleCount As Integer
+
+    ''' <summary>
+    ''' The air and LPM streams each have their own counters and buffers, so parsing one leaves the
+    ''' depth counters above untouched.
+    ''' </summary>
+    Public ByteCountAir As Integer
+    Public ThisByteCountAir As Integer
+    Public aNewLineAir As String
+    Public FirstPartHexWordAir As String
+    Public SecondPartHexWordAir As String
+    Public ProfileSampleCountAir As Integer
+    Public aDiveSampleAir As String
+    Public aDiveSampleCountAir As Integer
+
+    Public ByteCountLPM As Integer
+    Public ThisByteCountLPM As Integer
+    Public aNewLineLPM As String
+    Public FirstPartHexWordLPM As String
+    Public SecondPartHexWordLPM As String
+    Public ProfileSampleCountLPM As Integer
+    Public aDiveSampleLPM As String
+    Public aDiveSampleCountLPM As Integer
+
+    Public DivePhotosTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DivePhotosTableAdapter
+    Public DivePhotosBindingNavigator As BindingNavigator
+    Public DivePhotosBindingSource As BindingSource
+    Public DivePhotosDataGridView As DataGridView
+    Public aPhotoLinksNumber As Integer
+    Public PhotoLinksRowNumber As Integer
+    Public aPhotoRowCount As Integer
+    Public aDivePhotoID As String
+    Public aDivePhotoNumber As Integer
+    Public aDivePhotoLink As String
+    Public aDivePhotoName As String
+    Public aDivePhotoNotes As String
+
+
+    Public aPDASyncFileName As String
+    Public aPDASyncFileCopy As String
+    ''' <summary>
+    ''' Starts at 0, so a progress figure divided by it before it is set comes out as Infinity or
+    ''' NaN.
+    ''' </summary>
+    Public aFileTransferDivision As Single
+    Public aFileTransferValue As Single
+End Module

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RecQualCheckBox07 As System.Windows.Forms.CheckBox
+    Friend WithEvents RecQualTextBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents RecQualDateTimePicker06 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RecQualLabel06 As System.Windows.Forms.Label
+    Friend WithEvents RecQualCheckBox06 As System.Windows.Forms.CheckBox
+    Friend WithEvents RecQualTextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents RecQualDateTimePicker15 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RecQualLabel15 As System.Windows.Forms.Label
+    Friend WithEvents RecQualCheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents RecQualTextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents RecQualDateTimePicker14 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RecQualLabel14 As System.Windows.Forms.Label
+    Friend WithEvents RecQualCheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents RecQualTextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents RecQualDateTimePicker13 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RecQualLabel13 As System.Windows.Forms.Label
+    Friend WithEvents RecQualCheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents RecQualTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents RecQualDateTimePicker12 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RecQualLabel12 As System.Windows.Forms.Label
+    Friend WithEvents RecQualCheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents RecQualTextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents RecQualDateTimePicker11 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RecQualLabel11 As System.Windows.Forms.Label
+    Friend WithEvents RecQualCheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents SpecDateTimePicker26 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SpecCheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents SpecDateTimePicker25 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SpecCheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker12 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel12 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker11 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel11 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker10 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel10 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox09 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker09 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel09 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox09 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox15 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProQualDateTimePicker15 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel15 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker14 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel14 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker13 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel13 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker15 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel15 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker14 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel14 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker13 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel13 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker12 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel12 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker11 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel11 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker10 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel10 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox09 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker09 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel09 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox09 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox08 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker08 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel08 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox08 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox07 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker07 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel07 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox07 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComTrainingPanelPanel As System.Windows.Forms.Panel
+    Friend WithEvents ComQualTextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker15 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel15 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker14 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel14 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker13 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel13 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker12 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel12 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker11 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel11 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker10 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel10 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox09 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker09 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel09 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox09 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox08 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker08 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel08 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox08 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox07 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker07 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel07 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox07 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker06 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel06 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox06 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker05 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComQualLabel05 As System.Windows.Forms.Label
+    Friend WithEvents ComQualCheckBox05 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComQualTextBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents ComQualDateTimePicker04 As System.Windows.Forms.DateTimePicker
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProQualLabel07 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox07 As System.Windows.Forms.CheckBox
+    Friend WithEvents ProQualTextBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents ProQualDateTimePicker06 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ProQualLabel06 As System.Windows.Forms.Label
+    Friend WithEvents ProQualCheckBox06 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecTrainingPanel As System.Windows.Forms.Panel
+    Friend WithEvents TecQualTextBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker06 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel06 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox06 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker05 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel05 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox05 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker04 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel04 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox04 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox03 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker03 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel03 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox03 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox02 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker02 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel02 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox02 As System.Windows.Forms.CheckBox
+    Friend WithEvents TecQualTextBox01 As System.Windows.Forms.TextBox
+    Friend WithEvents TecQualDateTimePicker01 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TecQualLabel01 As System.Windows.Forms.Label
+    Friend WithEvents TecQualCheckBox01 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents KitPurchasedDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents KitSerialaNumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents KitModelTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents KitMakeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents KitTypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents RemoveKitButton As System.Windows.Forms.Button
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents AddKitDetailsButton As System.Windows.Forms.Button
+    Friend WithEvents KitDetailsListBox As System.Windows.Forms.ListBox
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents KitServiceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KitInspectionPanel As System.Windows.Forms.Panel
+    Friend WithEvents KitHoursPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents KitTotalDivedHoursLabel As System.Windows.Forms.Label
+End Class
