@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 Imports System.Drawing.Printing
 
-Module Calcs
+Partial Module Calcs
 
 
 
@@ -90,7 +90,7 @@ Module Calcs
             .BCDCheckBox.Enabled = True
 
             .MainTankCheckBox1.Enabled = True
-            .MainTankCheckBox1.Enabled = True
+            .MainTankCheckBox2.Enabled = True
             .PonyTankCheckBox.Enabled = True
             .DeconTank1CheckBox.Enabled = True
             .DeconTank2CheckBox.Enabled = True
@@ -139,7 +139,7 @@ Module Calcs
             ' had.
             If .PonyTankCheckBox.Checked = True Then
                 .PonyTankFO2ComboBox.Enabled = True
-                .PonyTankFO2ComboBox.Enabled = True
+                .PonyTankStartPressureTextBox.Enabled = True
                 .PonyTankEndPressureTextBox.Enabled = True
                 .PonyTankUsedPressureLabel.Enabled = True
             End If

@@ -1,4 +1,4 @@
-Module Calcs
+Partial Module Calcs
 
     ''' <summary>
     ''' Re-applies the look of all fifteen commercial-qualification rows on the default Form1

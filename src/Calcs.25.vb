@@ -118,7 +118,7 @@ Partial Module Calcs
     Form1.ImportTimeInLabel.Text = "00:00"
     Form1.ImportBottomTimeLabel.Text = "00:00"
     Form1.ImportTimeOutLabel.Text = "00:00"
-    Form1.ImportDateLabel.Text = "09/03/1060"
+    Form1.ImportDateLabel.Text = "09/03/1960"
     Form1.ImportAirFTempLabel.Text = "0"
     Form1.ImportSurfaceFTempLabel.Text = "0"
     Form1.ImportBottomFTempLabel.Text = "0"

@@ -1,4 +1,4 @@
-Module Calcs
+Partial Module Calcs
 #Region "Connect To Database"
 
     ''' <summary>

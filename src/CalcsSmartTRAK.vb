@@ -65,7 +65,7 @@ Module CalcsSmartTRAK
         Form1.ImportBottomCTempLabel.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "MinWaterTemperature", True))
         Form1.ImportMaxDepthMLabel.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "MaxDepth", True))
         Form1.ImportStartBARLabel1.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "PStart", True))
-        Form1.ImportStartBARLabel2.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "PStart3", True))
+        Form1.ImportStartBARLabel2.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "PStart2", True))
         Form1.ImportStartBARLabel3.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "PStart3", True))
         Form1.ImportEndBARLabel1.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "PEnd", True))
         Form1.ImportEndBARLabel2.DataBindings.Add(New Binding("Text", SmartTRAKBindingSource, "PEnd2", True))
@@ -336,6 +336,8 @@ Module CalcsSmartTRAK
         Select Case DiveComputerType
             Case Is = 0
                 DiveComputer_0()
+            Case Is = 16
+                DiveComputer_16()
             Case Is = 18
                 DiveComputer_18()
             Case Is = 68

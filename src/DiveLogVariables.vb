@@ -109,22 +109,22 @@ Module DiveLogVariables
     ''' The StringFormat fields are Nothing until assigned. They are shared, so changing alignment
     ''' on one changes the layout for every form that draws with it.
     ''' </summary>
-    Public aStringFormat As StringFormat
-    Public FormatTextLeft As StringFormat
-    Public FormatTextCenter As StringFormat
+    Public aStringFormat As New StringFormat
+    Public FormatTextLeft As New StringFormat
+    Public FormatTextCenter As New StringFormat
     ''' <summary>
     ''' Pens, fonts, brushes and paths here are shared by every form, and all are IDisposable. If
     ''' one form disposes one after a print job, every other user is left holding a disposed object,
     ''' and drawing with it throws.
     ''' </summary>
-    Public DarkBlueFelt As Pen
+    Public DarkBlueFelt As New Pen(Color.DarkBlue, 15)
     Public DarkBlueFelt06 As Pen
-    Public GrayShadow As Pen
+    Public GrayShadow As New Pen(Color.LightGray, 15)
     Public GrayShadow06 As Pen
-    Public Black02 As Pen
+    Public Black02 As New Pen(Color.Black, 2)
     Public aBlackPen As Pen
-    Public DarkBlue02 As Pen
-    Public DarkBlue01 As Pen
+    Public DarkBlue02 As New Pen(Color.DarkBlue, 2)
+    Public DarkBlue01 As New Pen(Color.DarkBlue, 1)
     ''' <summary>
     ''' This is the only object in the module created up front. It is made when the module is first
     ''' touched, and every other reference-type field stays Nothing until some form assigns it.
@@ -135,33 +135,33 @@ Module DiveLogVariables
     ''' A GraphicsPath keeps every figure added to it. Building the same shape again without calling
     ''' Reset first draws the old figures as well as the new ones.
     ''' </summary>
-    Public Path1 As Drawing2D.GraphicsPath
-    Public Path2 As Drawing2D.GraphicsPath
-    Public Path3 As Drawing2D.GraphicsPath
-    Public Path4 As Drawing2D.GraphicsPath
-    Public Path1a As Drawing2D.GraphicsPath
-    Public Path2a As Drawing2D.GraphicsPath
-    Public Path3a As Drawing2D.GraphicsPath
-    Public Path4a As Drawing2D.GraphicsPath
-    Public SafetyStopPath As Drawing2D.GraphicsPath
-    Public PathTick As Drawing2D.GraphicsPath
-    Public aPageLayoutPath As Drawing2D.GraphicsPath
-    Public aPageRightEdgePath As Drawing2D.GraphicsPath
-    Public aPageBottomEdgePath As Drawing2D.GraphicsPath
-    Public aPunchHolePath As Drawing2D.GraphicsPath
+    Public Path1 As New Drawing2D.GraphicsPath
+    Public Path2 As New Drawing2D.GraphicsPath
+    Public Path3 As New Drawing2D.GraphicsPath
+    Public Path4 As New Drawing2D.GraphicsPath
+    Public Path1a As New Drawing2D.GraphicsPath
+    Public Path2a As New Drawing2D.GraphicsPath
+    Public Path3a As New Drawing2D.GraphicsPath
+    Public Path4a As New Drawing2D.GraphicsPath
+    Public SafetyStopPath As New Drawing2D.GraphicsPath
+    Public PathTick As New Drawing2D.GraphicsPath
+    Public aPageLayoutPath As New Drawing2D.GraphicsPath
+    Public aPageRightEdgePath As New Drawing2D.GraphicsPath
+    Public aPageBottomEdgePath As New Drawing2D.GraphicsPath
+    Public aPunchHolePath As New Drawing2D.GraphicsPath
 
     'Varibles for Buddy Details Datatables
-    Public A_BuddyACCESSDatabaseDataSet As A_BuddyDetailsACCESSDatabaseDataSet
-    Public BuddyTabelAdapterManager As A_BuddyDetailsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
-    Public BuddyDetailsTableAdapter As A_BuddyDetailsACCESSDatabaseDataSetTableAdapters.BuddyDetailsTableAdapter
-    Public BuddyListBindingNavigator As BindingNavigator
+    Public A_BuddyACCESSDatabaseDataSet As New A_BuddyDetailsACCESSDatabaseDataSet
+    Public BuddyTabelAdapterManager As New A_BuddyDetailsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public BuddyDetailsTableAdapter As New A_BuddyDetailsACCESSDatabaseDataSetTableAdapters.BuddyDetailsTableAdapter
+    Public BuddyListBindingNavigator As New BindingNavigator(True)
     ''' <summary>
     ''' The binding sources, grids and navigators here point at whichever control a form last
     ''' stored. After that form closes they still refer to its disposed controls until reassigned.
     ''' </summary>
-    Public BuddyDetailsBindingSource As BindingSource
+    Public BuddyDetailsBindingSource As New BindingSource
     Public SiteBuddyDetailsBindingSource As BindingSource
-    Public BuddyDetailsDataGridView As DataGridView
+    Public BuddyDetailsDataGridView As New DataGridView
     Public aPathToBuddyFile As String
     Public aBuddyFileName As String
     Public aBuddyFileChanged As Boolean
@@ -208,13 +208,13 @@ Module DiveLogVariables
     Public aBuddyFitPhoto As Boolean
 
     'Varibles for Club Details Datatables
-    Public A_ClubACCESSDatabaseDataSet As A_ClubsACCESSDatabaseDataSet
-    Public ClubTabelAdapterManager As A_ClubsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
-    Public ClubDetailsTableAdapter As A_ClubsACCESSDatabaseDataSetTableAdapters.ClubDetailsTableAdapter
-    Public ClubListBindingNavigator As BindingNavigator
-    Public ClubDetailsBindingSource As BindingSource
+    Public A_ClubACCESSDatabaseDataSet As New A_ClubsACCESSDatabaseDataSet
+    Public ClubTabelAdapterManager As New A_ClubsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public ClubDetailsTableAdapter As New A_ClubsACCESSDatabaseDataSetTableAdapters.ClubDetailsTableAdapter
+    Public ClubListBindingNavigator As New BindingNavigator(True)
+    Public ClubDetailsBindingSource As New BindingSource
     Public BuddyClubDetailsBindingSource As BindingSource
-    Public ClubDetailsDataGridView As DataGridView
+    Public ClubDetailsDataGridView As New DataGridView
     Public aPathToClubFile As String
     Public aClubFileName As String
     Public aClubFileChanged As Boolean
@@ -238,13 +238,13 @@ Module DiveLogVariables
     Public ZeroClubExists As Boolean
 
     'Varibles for Site Details Datatables
-    Public A_SiteACCESSDatabaseDataSet As A_DiveSitesACCESSDataSet
-    Public SiteTabelAdapterManager As A_DiveSitesACCESSDataSetTableAdapters.TableAdapterManager
-    Public SiteDetailsTableAdapter As A_DiveSitesACCESSDataSetTableAdapters.SiteDetailsTableAdapter
-    Public SiteListBindingNavigator As BindingNavigator
-    Public SiteDetailsBindingSource As BindingSource
+    Public A_SiteACCESSDatabaseDataSet As New A_DiveSitesACCESSDataSet
+    Public SiteTabelAdapterManager As New A_DiveSitesACCESSDataSetTableAdapters.TableAdapterManager
+    Public SiteDetailsTableAdapter As New A_DiveSitesACCESSDataSetTableAdapters.SiteDetailsTableAdapter
+    Public SiteListBindingNavigator As New BindingNavigator(True)
+    Public SiteDetailsBindingSource As New BindingSource
     Public SiteSiteDetailsBindingSource As BindingSource
-    Public SiteDetailsDataGridView As DataGridView
+    Public SiteDetailsDataGridView As New DataGridView
     Public aPathToSiteFile As String
     Public aSiteFileName As String
     Public aSiteFileChanged As Boolean
@@ -285,99 +285,99 @@ Module DiveLogVariables
     Public ZeroSiteExists As Boolean
 
     'Varibles for User details table
-    Public A_TrainingRecordACCESSDatabaseDataSet As A_TrainingACCESSDatabaseDataSet
-    Public A_TrainingRecordACCESSDatabaseTabelAdapterManager As A_TrainingACCESSDatabaseDataSetTableAdapters.TableAdapterManager
-    Public UserDetailsTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.UserDetailsTableAdapter
-    Public UserDetailsBindingSource As BindingSource
-    Public UserDetailsDataGridView As DataGridView
+    Public A_TrainingRecordACCESSDatabaseDataSet As New A_TrainingACCESSDatabaseDataSet
+    Public A_TrainingRecordACCESSDatabaseTabelAdapterManager As New A_TrainingACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public UserDetailsTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.UserDetailsTableAdapter
+    Public UserDetailsBindingSource As New BindingSource
+    Public UserDetailsDataGridView As New DataGridView
 
-    Public QualificationTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.BuddyQualTableAdapter
-    Public QualificationBindingSource As BindingSource
+    Public QualificationTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.BuddyQualTableAdapter
+    Public QualificationBindingSource As New BindingSource
     Public QualificationDataGridView As DataGridView
 
-    Public QualTypeTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.QualTypeTableAdapter
-    Public QualTypeBindingSource As BindingSource
-    Public QualTypeDataGridView As DataGridView
-    Public QualTypeBindingSourceProfile As BindingSource
-    Public QualTypeBindingSourceBuddy As BindingSource
-    Public QualTypeBindingSourceSite As BindingSource
-    Public QualificationBindingSourceSite As BindingSource
+    Public QualTypeTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.QualTypeTableAdapter
+    Public QualTypeBindingSource As New BindingSource
+    Public QualTypeDataGridView As New DataGridView
+    Public QualTypeBindingSourceProfile As New BindingSource
+    Public QualTypeBindingSourceBuddy As New BindingSource
+    Public QualTypeBindingSourceSite As New BindingSource
+    Public QualificationBindingSourceSite As New BindingSource
 
-    Public TrainingCheckBox_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_RecTableAdapter
-    Public TrainingCheckBox_RecBindingSource As BindingSource
-    Public TrainingCheckBox_RecDataGridView As DataGridView
-    Public TrainingCheckBox_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ProTableAdapter
-    Public TrainingCheckBox_ProBindingSource As BindingSource
-    Public TrainingCheckBox_ProDataGridView As DataGridView
-    Public TrainingCheckBox_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_TecTableAdapter
-    Public TrainingCheckBox_TecBindingSource As BindingSource
-    Public TrainingCheckBox_TecDataGridView As DataGridView
-    Public TrainingCheckBox_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_CavTableAdapter
-    Public TrainingCheckBox_CavBindingSource As BindingSource
-    Public TrainingCheckBox_CavDataGridView As DataGridView
-    Public TrainingCheckBox_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ComTableAdapter
-    Public TrainingCheckBox_ComBindingSource As BindingSource
-    Public TrainingCheckBox_ComDataGridView As DataGridView
-    Public TrainingCheckBox_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_SpecTableAdapter
-    Public TrainingCheckBox_SpecBindingSource As BindingSource
-    Public TrainingCheckBox_SpecDataGridView As DataGridView
+    Public TrainingCheckBox_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_RecTableAdapter
+    Public TrainingCheckBox_RecBindingSource As New BindingSource
+    Public TrainingCheckBox_RecDataGridView As New DataGridView
+    Public TrainingCheckBox_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ProTableAdapter
+    Public TrainingCheckBox_ProBindingSource As New BindingSource
+    Public TrainingCheckBox_ProDataGridView As New DataGridView
+    Public TrainingCheckBox_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_TecTableAdapter
+    Public TrainingCheckBox_TecBindingSource As New BindingSource
+    Public TrainingCheckBox_TecDataGridView As New DataGridView
+    Public TrainingCheckBox_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_CavTableAdapter
+    Public TrainingCheckBox_CavBindingSource As New BindingSource
+    Public TrainingCheckBox_CavDataGridView As New DataGridView
+    Public TrainingCheckBox_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ComTableAdapter
+    Public TrainingCheckBox_ComBindingSource As New BindingSource
+    Public TrainingCheckBox_ComDataGridView As New DataGridView
+    Public TrainingCheckBox_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_SpecTableAdapter
+    Public TrainingCheckBox_SpecBindingSource As New BindingSource
+    Public TrainingCheckBox_SpecDataGridView As New DataGridView
 
-    Public TrainingCertificateNumber_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_RecTableAdapter
-    Public TrainingCertificateNumber_RecBindingSource As BindingSource
-    Public TrainingCertificateNumber_RecDataGridView As DataGridView
-    Public TrainingCertificateNumber_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ProTableAdapter
-    Public TrainingCertificateNumber_ProBindingSource As BindingSource
-    Public TrainingCertificateNumber_ProDataGridView As DataGridView
-    Public TrainingCertificateNumber_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_TecTableAdapter
-    Public TrainingCertificateNumber_TecBindingSource As BindingSource
-    Public TrainingCertificateNumber_TecDataGridView As DataGridView
-    Public TrainingCertificateNumber_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_CavTableAdapter
-    Public TrainingCertificateNumber_CavBindingSource As BindingSource
-    Public TrainingCertificateNumber_CavDataGridView As DataGridView
-    Public TrainingCertificateNumber_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ComTableAdapter
-    Public TrainingCertificateNumber_ComBindingSource As BindingSource
-    Public TrainingCertificateNumber_ComDataGridView As DataGridView
-    Public TrainingCertificateNumber_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_SpecTableAdapter
-    Public TrainingCertificateNumber_SpecBindingSource As BindingSource
+    Public TrainingCertificateNumber_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_RecTableAdapter
+    Public TrainingCertificateNumber_RecBindingSource As New BindingSource
+    Public TrainingCertificateNumber_RecDataGridView As New DataGridView
+    Public TrainingCertificateNumber_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ProTableAdapter
+    Public TrainingCertificateNumber_ProBindingSource As New BindingSource
+    Public TrainingCertificateNumber_ProDataGridView As New DataGridView
+    Public TrainingCertificateNumber_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_TecTableAdapter
+    Public TrainingCertificateNumber_TecBindingSource As New BindingSource
+    Public TrainingCertificateNumber_TecDataGridView As New DataGridView
+    Public TrainingCertificateNumber_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_CavTableAdapter
+    Public TrainingCertificateNumber_CavBindingSource As New BindingSource
+    Public TrainingCertificateNumber_CavDataGridView As New DataGridView
+    Public TrainingCertificateNumber_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ComTableAdapter
+    Public TrainingCertificateNumber_ComBindingSource As New BindingSource
+    Public TrainingCertificateNumber_ComDataGridView As New DataGridView
+    Public TrainingCertificateNumber_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_SpecTableAdapter
+    Public TrainingCertificateNumber_SpecBindingSource As New BindingSource
     Public TrainingCertificateNumber_SpecDataGridView As DataGridView
 
-    Public TrainingCheckBoxLabel_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_RecTableAdapter
-    Public TrainingCheckBoxLabel_RecBindingSource As BindingSource
-    Public TrainingCheckBoxLabel_RecDataGridView As DataGridView
-    Public TrainingCheckBoxLabel_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ProTableAdapter
-    Public TrainingCheckBoxLabel_ProBindingSource As BindingSource
-    Public TrainingCheckBoxLabel_ProDataGridView As DataGridView
-    Public TrainingCheckBoxLabel_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_TecTableAdapter
-    Public TrainingCheckBoxLabel_TecBindingSource As BindingSource
-    Public TrainingCheckBoxLabel_TecDataGridView As DataGridView
-    Public TrainingCheckBoxLabel_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_CavTableAdapter
-    Public TrainingCheckBoxLabel_CavBindingSource As BindingSource
-    Public TrainingCheckBoxLabel_CavDataGridView As DataGridView
-    Public TrainingCheckBoxLabel_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ComTableAdapter
-    Public TrainingCheckBoxLabel_ComBindingSource As BindingSource
-    Public TrainingCheckBoxLabel_ComDataGridView As DataGridView
-    Public TrainingCheckBoxLabel_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_SpecTableAdapter
-    Public TrainingCheckBoxLabel_SpecBindingSource As BindingSource
-    Public TrainingCheckBoxLabel_SpecDataGridView As DataGridView
+    Public TrainingCheckBoxLabel_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_RecTableAdapter
+    Public TrainingCheckBoxLabel_RecBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_RecDataGridView As New DataGridView
+    Public TrainingCheckBoxLabel_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ProTableAdapter
+    Public TrainingCheckBoxLabel_ProBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_ProDataGridView As New DataGridView
+    Public TrainingCheckBoxLabel_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_TecTableAdapter
+    Public TrainingCheckBoxLabel_TecBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_TecDataGridView As New DataGridView
+    Public TrainingCheckBoxLabel_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_CavTableAdapter
+    Public TrainingCheckBoxLabel_CavBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_CavDataGridView As New DataGridView
+    Public TrainingCheckBoxLabel_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ComTableAdapter
+    Public TrainingCheckBoxLabel_ComBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_ComDataGridView As New DataGridView
+    Public TrainingCheckBoxLabel_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_SpecTableAdapter
+    Public TrainingCheckBoxLabel_SpecBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_SpecDataGridView As New DataGridView
 
-    Public TrainingDate_RecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_RecTableAdapter
-    Public TrainingDate_RecBindingSource As BindingSource
-    Public TrainingDate_RecDataGridView As DataGridView
-    Public TrainingDate_ProTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ProTableAdapter
-    Public TrainingDate_ProBindingSource As BindingSource
-    Public TrainingDate_ProDataGridView As DataGridView
-    Public TrainingDate_TecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_TecTableAdapter
-    Public TrainingDate_TecBindingSource As BindingSource
-    Public TrainingDate_TecDataGridView As DataGridView
-    Public TrainingDate_CavTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_CavTableAdapter
-    Public TrainingDate_CavBindingSource As BindingSource
-    Public TrainingDate_CavDataGridView As DataGridView
-    Public TrainingDate_ComTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ComTableAdapter
-    Public TrainingDate_ComBindingSource As BindingSource
-    Public TrainingDate_ComDataGridView As DataGridView
-    Public TrainingDate_SpecTableAdapter As A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_SpecTableAdapter
-    Public TrainingDate_SpecBindingSource As BindingSource
-    Public TrainingDate_SpecDataGridView As DataGridView
+    Public TrainingDate_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_RecTableAdapter
+    Public TrainingDate_RecBindingSource As New BindingSource
+    Public TrainingDate_RecDataGridView As New DataGridView
+    Public TrainingDate_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ProTableAdapter
+    Public TrainingDate_ProBindingSource As New BindingSource
+    Public TrainingDate_ProDataGridView As New DataGridView
+    Public TrainingDate_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_TecTableAdapter
+    Public TrainingDate_TecBindingSource As New BindingSource
+    Public TrainingDate_TecDataGridView As New DataGridView
+    Public TrainingDate_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_CavTableAdapter
+    Public TrainingDate_CavBindingSource As New BindingSource
+    Public TrainingDate_CavDataGridView As New DataGridView
+    Public TrainingDate_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ComTableAdapter
+    Public TrainingDate_ComBindingSource As New BindingSource
+    Public TrainingDate_ComDataGridView As New DataGridView
+    Public TrainingDate_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_SpecTableAdapter
+    Public TrainingDate_SpecBindingSource As New BindingSource
+    Public TrainingDate_SpecDataGridView As New DataGridView
 
     Public aPathToTrainingFile As String
     Public aTrainingFileName As String
@@ -386,16 +386,16 @@ Module DiveLogVariables
     Public aTrainingPannelActive As Boolean
     Public aQualificationFileChanged As Boolean
 
-    Public A_KitRecordACCESSDatabaseDataSet As A_DiveKitACCESSDataSet
-    Public A_KitRecordACCESSDatabaseTabelAdapterManager As A_DiveKitACCESSDataSetTableAdapters.TableAdapterManager
-    Public KitTypeTableAdapter As A_DiveKitACCESSDataSetTableAdapters.KitTypeTableAdapter
-    Public KitTypeBindingNavigator As BindingNavigator
-    Public KitTypeBindingSource As BindingSource
-    Public KitTypeDataGridView As DataGridView
-    Public KitDetailsTableAdapter As A_DiveKitACCESSDataSetTableAdapters.KitDetailsTableAdapter
-    Public KitDetailsBindingNavigator As BindingNavigator
-    Public KitDetailsBindingSource As BindingSource
-    Public KitDetailsDataGridView As DataGridView
+    Public A_KitRecordACCESSDatabaseDataSet As New A_DiveKitACCESSDataSet
+    Public A_KitRecordACCESSDatabaseTabelAdapterManager As New A_DiveKitACCESSDataSetTableAdapters.TableAdapterManager
+    Public KitTypeTableAdapter As New A_DiveKitACCESSDataSetTableAdapters.KitTypeTableAdapter
+    Public KitTypeBindingNavigator As New BindingNavigator(True)
+    Public KitTypeBindingSource As New BindingSource
+    Public KitTypeDataGridView As New DataGridView
+    Public KitDetailsTableAdapter As New A_DiveKitACCESSDataSetTableAdapters.KitDetailsTableAdapter
+    Public KitDetailsBindingNavigator As New BindingNavigator(True)
+    Public KitDetailsBindingSource As New BindingSource
+    Public KitDetailsDataGridView As New DataGridView
 
     Public aKitIDNumber As Integer
     Public aKitType As String
@@ -419,17 +419,17 @@ Module DiveLogVariables
     Public aSettingsPannelActive As Boolean
 
     'Variables for Logook Datatable and DataAdapter
-    Public DiveComputerMakesTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveComputerMakesTableAdapter
-    Public DiveComputerMakesBindingSource As BindingSource
-    Public DiveComputerModelTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveComputerModelTableAdapter
-    Public DiveComputerModelBindingSource As BindingSource
+    Public DiveComputerMakesTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveComputerMakesTableAdapter
+    Public DiveComputerMakesBindingSource As New BindingSource
+    Public DiveComputerModelTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveComputerModelTableAdapter
+    Public DiveComputerModelBindingSource As New BindingSource
 
-    Public A_LogACCESSDatabaseDataSet As A_DiveLogACCESSDatabaseDataSet
-    Public A_LogACCESSTabelAdapterManager As A_DiveLogACCESSDatabaseDataSetTableAdapters.TableAdapterManager
-    Public DiveSiteTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveSiteTableAdapter
-    Public DiveSiteBindingNavigator As BindingNavigator
-    Public DiveSiteBindingSource As BindingSource
-    Public DiveSiteDataGridView As DataGridView
+    Public A_LogACCESSDatabaseDataSet As New A_DiveLogACCESSDatabaseDataSet
+    Public A_LogACCESSTabelAdapterManager As New A_DiveLogACCESSDatabaseDataSetTableAdapters.TableAdapterManager
+    Public DiveSiteTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveSiteTableAdapter
+    Public DiveSiteBindingNavigator As New BindingNavigator(True)
+    Public DiveSiteBindingSource As New BindingSource
+    Public DiveSiteDataGridView As New DataGridView
     Public aLogFileChanged As Boolean
     Public aDiveNumberChanged As Boolean
     Public aDiveDateChanged As Boolean
@@ -485,18 +485,18 @@ Module DiveLogVariables
     Public aAirTemperature As Integer
     Public aSurfaceTemperature As Integer
     Public aBottomTemperature As Single
-    Public DiveKitTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitTableAdapter
-    Public DiveKitBindingNavigator As BindingNavigator
-    Public DiveKitBindingSource As BindingSource
-    Public DiveKitDataGridView As DataGridView
-    Public DiveKitNumberTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitNumberTableAdapter
-    Public DiveKitNumberBindingNavigator As BindingNavigator
-    Public DiveKitNumberBindingSource As BindingSource
-    Public DiveKitNumberDataGridView As DataGridView
-    Public DiveKitLabelsTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitLabelsTableAdapter
-    Public DiveKitLabelsBindingNavigator As BindingNavigator
-    Public DiveKitLabelsBindingSource As BindingSource
-    Public DiveKitLabelsDataGridView As DataGridView
+    Public DiveKitTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitTableAdapter
+    Public DiveKitBindingNavigator As New BindingNavigator(True)
+    Public DiveKitBindingSource As New BindingSource
+    Public DiveKitDataGridView As New DataGridView
+    Public DiveKitNumberTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitNumberTableAdapter
+    Public DiveKitNumberBindingNavigator As New BindingNavigator(True)
+    Public DiveKitNumberBindingSource As New BindingSource
+    Public DiveKitNumberDataGridView As New DataGridView
+    Public DiveKitLabelsTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitLabelsTableAdapter
+    Public DiveKitLabelsBindingNavigator As New BindingNavigator(True)
+    Public DiveKitLabelsBindingSource As New BindingSource
+    Public DiveKitLabelsDataGridView As New DataGridView
 
 
     Public aLogPannelActive As Boolean
@@ -555,10 +555,10 @@ Module DiveLogVariables
     Public aDiveKitFlag As Boolean
     Public aDiveKitPocketMask As Boolean
     Public aLogKitDataName As String
-    Public DiveProfileTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileTableAdapter
-    Public DiveProfileBindingNavigator As BindingNavigator
-    Public DiveProfileBindingSource As BindingSource
-    Public DiveProfileDataGridView As DataGridView
+    Public DiveProfileTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileTableAdapter
+    Public DiveProfileBindingNavigator As New BindingNavigator(True)
+    Public DiveProfileBindingSource As New BindingSource
+    Public DiveProfileDataGridView As New DataGridView
     Public aNewDiveProfileComputerRow As A_DiveLogACCESSDatabaseDataSet.DiveProfileComputerRow
     Public aDiveProfileNumber As Integer
     Public aLastOrganizationUsed As String
@@ -737,10 +737,10 @@ Module DiveLogVariables
 
     Public aProfileDepthLock As Boolean
 
-    Public DiveProfileComputerTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileComputerTableAdapter
-    Public DiveProfileComputerBindingNavigator As BindingNavigator
-    Public DiveProfileComputerBindingSource As BindingSource
-    Public DiveProfileComputerDataGridView As DataGridView
+    Public DiveProfileComputerTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileComputerTableAdapter
+    Public DiveProfileComputerBindingNavigator As New BindingNavigator(True)
+    Public DiveProfileComputerBindingSource As New BindingSource
+    Public DiveProfileComputerDataGridView As New DataGridView
     Public aDCRowNumber As Integer
     Public aDiveComputerProfileRowCount As Integer
     Public aDiveBottomTimeInMinutes1 As Integer
@@ -748,8 +748,8 @@ Module DiveLogVariables
     Public aDiveBottomTimeInMinutes3 As Integer
 
     'Printing variables
-    Public aPageSetupDialog1 As PageSetupDialog
-    Public aPrintDialog1 As PrintDialog
+    Public aPageSetupDialog1 As New PageSetupDialog
+    Public aPrintDialog1 As New PrintDialog
     Public aBarCount As Integer
     Public X_Start As Integer
     Public Y_Start As Integer
@@ -945,10 +945,10 @@ Module DiveLogVariables
     Public aDiveSampleLPM As String
     Public aDiveSampleCountLPM As Integer
 
-    Public DivePhotosTableAdapter As A_DiveLogACCESSDatabaseDataSetTableAdapters.DivePhotosTableAdapter
-    Public DivePhotosBindingNavigator As BindingNavigator
-    Public DivePhotosBindingSource As BindingSource
-    Public DivePhotosDataGridView As DataGridView
+    Public DivePhotosTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DivePhotosTableAdapter
+    Public DivePhotosBindingNavigator As New BindingNavigator(True)
+    Public DivePhotosBindingSource As New BindingSource
+    Public DivePhotosDataGridView As New DataGridView
     Public aPhotoLinksNumber As Integer
     Public PhotoLinksRowNumber As Integer
     Public aPhotoRowCount As Integer

@@ -973,7 +973,7 @@ Partial Public Class Form1
             End If
             e.Graphics.TranslateTransform(0, 24)
             If MittensCheckBox.Checked = True Then
-                e.Graphics.DrawString(Format(DiveLogVariables.DiveKitNumberDataGridView.CurrentRow.Cells.Item("DiveKitMittent").Value, "000"), DiveLogVariables.aBoxFillFont, Brushes.Blue, 120, -4)
+                e.Graphics.DrawString(Format(DiveLogVariables.DiveKitNumberDataGridView.CurrentRow.Cells.Item("DiveKitMittens").Value, "000"), DiveLogVariables.aBoxFillFont, Brushes.Blue, 120, -4)
                 e.Graphics.DrawPath(DiveLogVariables.DarkBlue02, DiveLogVariables.PathTick)
             End If
             e.Graphics.TranslateTransform(0, 24)

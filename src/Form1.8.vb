@@ -508,7 +508,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecCheckBox18_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SpecCheckBox18_CheckedChanged(sender As Object, e As EventArgs) Handles SpecCheckBox18.CheckedChanged
         If SpecCheckBox18.Focused Then
             Calcs.SpecQualChange()
             DiveLogVariables.aDatabaseHasChanged = True
@@ -516,7 +516,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecDateTimePicker18_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SpecDateTimePicker18_ValueChanged(sender As Object, e As EventArgs) Handles SpecDateTimePicker18.ValueChanged
         If SpecDateTimePicker18.Focused Then
             DiveLogVariables.aDatabaseHasChanged = True
             DiveLogVariables.aQualificationFileChanged = True
@@ -538,7 +538,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecCheckBox20_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SpecCheckBox20_CheckedChanged(sender As Object, e As EventArgs) Handles SpecCheckBox20.CheckedChanged
         If SpecCheckBox20.Focused Then
             Calcs.SpecQualChange()
             DiveLogVariables.aDatabaseHasChanged = True
@@ -546,7 +546,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecDateTimePicker20_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SpecDateTimePicker20_ValueChanged(sender As Object, e As EventArgs) Handles SpecDateTimePicker20.ValueChanged
         If SpecDateTimePicker20.Focused Then
             DiveLogVariables.aDatabaseHasChanged = True
             DiveLogVariables.aQualificationFileChanged = True
@@ -568,7 +568,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecCheckBox22_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SpecCheckBox22_CheckedChanged(sender As Object, e As EventArgs) Handles SpecCheckBox22.CheckedChanged
         If SpecCheckBox22.Focused Then
             Calcs.SpecQualChange()
             DiveLogVariables.aDatabaseHasChanged = True
@@ -576,7 +576,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecDateTimePicker22_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SpecDateTimePicker22_ValueChanged(sender As Object, e As EventArgs) Handles SpecDateTimePicker22.ValueChanged
         If SpecDateTimePicker22.Focused Then
             DiveLogVariables.aDatabaseHasChanged = True
             DiveLogVariables.aQualificationFileChanged = True
@@ -598,7 +598,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecCheckBox24_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SpecCheckBox24_CheckedChanged(sender As Object, e As EventArgs) Handles SpecCheckBox24.CheckedChanged
         If SpecCheckBox24.Focused Then
             Calcs.SpecQualChange()
             DiveLogVariables.aDatabaseHasChanged = True
@@ -606,7 +606,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SpecDateTimePicker24_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SpecDateTimePicker24_ValueChanged(sender As Object, e As EventArgs) Handles SpecDateTimePicker24.ValueChanged
         If SpecDateTimePicker24.Focused Then
             DiveLogVariables.aDatabaseHasChanged = True
             DiveLogVariables.aQualificationFileChanged = True

@@ -1,0 +1,75 @@
+Imports ObvaBex
+Imports Xunit
+
+Public Class AddressBookDataTests
+
+    ''' <summary>
+    ''' A buddy added the way the list navigator adds one is written by DoSaveDatabase and read
+    ''' back by a fresh DoConnectDatabase; editing it afterwards updates that stored row.
+    ''' </summary>
+    <Fact>
+    Public Sub NewBuddyIsSavedAndAnEditUpdatesItAfterReconnect()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim buddy = CType(BuddyDetailsBindingSource.AddNew(), DataRowView)
+            buddy("BuddyFirstName") = "Ann"
+            buddy("BuddyLastName") = "Diver"
+            buddy("BuddyFirstAndLastName") = "Ann Diver"
+            buddy("BuddyNorthan") = 51.25!
+            TestHost.MessageBoxTexts.Clear()
+
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+
+            Assert.Empty(TestHost.MessageBoxTexts)
+            Dim saved = A_BuddyACCESSDatabaseDataSet.BuddyDetails.Select("BuddyFirstAndLastName = 'Ann Diver'")
+            Assert.Single(saved)
+            Dim row = CType(saved(0), A_BuddyDetailsACCESSDatabaseDataSet.BuddyDetailsRow)
+            Assert.Equal("Diver", row.BuddyLastName)
+            Assert.Equal(51.25!, row.BuddyNorthan)
+
+            ' The update command finds the stored row by every original value, dates and
+            ' numbers included, so a value that does not survive the round trip fails the save.
+            row.BuddyLastName = "Deep"
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+
+            Dim edited = A_BuddyACCESSDatabaseDataSet.BuddyDetails.Select("BuddyFirstAndLastName = 'Ann Diver'")
+            Assert.Single(edited)
+            Assert.Equal("Deep", CType(edited(0), A_BuddyDetailsACCESSDatabaseDataSet.BuddyDetailsRow).BuddyLastName)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A kit item added under the kit type the kit panel selects by name is saved and read back
+    ''' under that type through FK_KitType_KitDetails.
+    ''' </summary>
+    <Fact>
+    Public Sub NewKitItemIsSavedUnderItsKitType()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.KitTypeComboBox.Text = "Mask"
+            Dim item = CType(KitDetailsBindingSource.AddNew(), DataRowView)
+            item("KitIDNumber") = 7
+            item("KitMake") = "Acme"
+            item("KitTypeAndNumber") = "Mask  007"
+            TestHost.MessageBoxTexts.Clear()
+
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+
+            Assert.Empty(TestHost.MessageBoxTexts)
+            Dim saved = A_KitRecordACCESSDatabaseDataSet.KitDetails.Select("KitMake = 'Acme'")
+            Assert.Single(saved)
+            Dim row = CType(saved(0), A_DiveKitACCESSDataSet.KitDetailsRow)
+            Assert.Equal(7, row.KitIDNumber)
+            Assert.Equal("Mask", row.KitTypeRow.DiveKitType)
+            Assert.True(row.KitTypeRow.EquipmentTypeLocked)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+End Class
