@@ -219,10 +219,11 @@ Partial Module Calcs
     End Sub
 
     ''' <summary>
-    ''' The choice of letter depends only on the aSatView flag.
+    ''' The choice of letter depends only on the aSatView flag, taken from SataliteViewCheckBox.
     ''' </summary>
     Public Sub DoDiveSiteTab()
 
+        aSatView = Form1.SataliteViewCheckBox.Checked
         If aSatView = True Then
             aSatVeiwChosen = "k"
         Else

@@ -615,6 +615,8 @@ Module CalcsIRIS
         ' partial sample.
         DepthArray = New Double((aDiveProfileString.Length / (aDiveSampleLength))) {}
         TempArray = New Double((aDiveProfileString.Length / (aDiveSampleLength))) {}
+        TimeArray = New Double((aDiveProfileString.Length / (aDiveSampleLength))) {}
+        LPMArray = New Double((aDiveProfileString.Length / (aDiveSampleLength))) {}
 
         aDiveSampleFirstPass = True
         aFirstSampleMissed = False

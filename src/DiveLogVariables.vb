@@ -32,10 +32,10 @@ Module DiveLogVariables
     ''' Arrays declared with empty parentheses are Nothing until ReDim sizes them, and indexing
     ''' before that throws NullReferenceException. ReDim without Preserve discards what they held.
     ''' </summary>
-    Public TheCharacterIs() As String
-    Public NewCharacterIs() As String
-    Public CharacterNumberIs() As Integer
-    Public NewCharacterNumberIs() As Integer
+    Public TheCharacterIs(510) As String 'two 255 character name fields and a space
+    Public NewCharacterIs(510) As String
+    Public CharacterNumberIs(510) As Integer
+    Public NewCharacterNumberIs(510) As Integer
 
     Public IsRegistered As Boolean
     Public aSettingsFileChanged As Boolean
@@ -66,7 +66,7 @@ Module DiveLogVariables
     Public ZeroLogExists As Boolean
     Public aListLine As String
     Public aNewCarageReturn As Integer
-    Public aDateAppend() As String
+    Public aDateAppend(32) As String
     Public aLastDiveNumber As Integer
     Public aNewDiveNumber As Integer
     Public aDateString As String
@@ -760,13 +760,13 @@ Module DiveLogVariables
     Public aTickBox As Rectangle
     Public aPrintVertBar As Integer
     Public DocToPrint As System.Drawing.Printing.PrintDocument
-    Public aMaxPrintWidth As Integer
-    Public aMaxPrintHight As Integer
-    Public aLeftMargin As Integer '17 mm 50 HDPI
-    Public aRightMargin As Integer ' 17 mm 50 HDPI
-    Public aTopMargin As Integer '17 mm 50 HDPI
-    Public aBottomMargin As Integer '17 mm 50 HDPI
-    Public aPageScale As Single
+    Public aMaxPrintWidth As Integer = 501 '551 less the left margin, as aPageRightEdgePath
+    Public aMaxPrintHight As Integer = 777 '827 less the top margin, as aPageBottomEdgePath
+    Public aLeftMargin As Integer = 50 '17 mm 50 HDPI
+    Public aRightMargin As Integer = 50 ' 17 mm 50 HDPI
+    Public aTopMargin As Integer = 50 '17 mm 50 HDPI
+    Public aBottomMargin As Integer = 50 '17 mm 50 HDPI
+    Public aPageScale As Single = 0.6 'the 800 by 1130 log page drawn within 501 by 777
 
     Public aSILable As String
     Public aPGLable As String
@@ -846,16 +846,16 @@ Module DiveLogVariables
     ''' ReDim TimeArray(99) gives 100 slots, 0 to 99. They keep the last import's samples until
     ''' resized.
     ''' </summary>
-    Public TimeArray() As Double
-    Public TempArray() As Double
-    Public DepthArray() As Double
-    Public LPMArray() As Double
+    Public TimeArray(99) As Double
+    Public TempArray(99) As Double
+    Public DepthArray(99) As Double
+    Public LPMArray(99) As Double
     Public AirArray() As Double
     Public ArrayDepth As Single
     Public TotalProfileSampleCount As Integer
     Public DiveComputerType As Integer
     Public TempatureByteCount As Integer
-    Public UnCompressedByteArry As String
+    Public UnCompressedByteArry As String = ""
     Public aTotalSISeconds As Integer
     Public aSIMinutes As Integer
     Public aSIHours As Integer
@@ -916,7 +916,7 @@ Module DiveLogVariables
     Public aDepthHexWord As String
     Public ByteCount As Integer
     Public ThisByteCount As Integer
-    Public aNewLine As String
+    Public aNewLine As String = Environment.NewLine
     Public FirstPartHexWord As String
     Public SecondPartHexWord As String
     Public ProfileSampleCount As Integer

@@ -170,7 +170,10 @@ Namespace SqliteStandIn
                         v = CDate(v).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
                     Case TypeCode.Byte, TypeCode.SByte, TypeCode.Int16, TypeCode.UInt16, TypeCode.Int32, TypeCode.UInt32
                         v = Convert.ToInt64(v)
-                    Case TypeCode.Single, TypeCode.Decimal
+                    Case TypeCode.Single
+                        ' by its shortest text, so 21.3! is stored (and compared) as 21.3, as a template writes it
+                        v = Double.Parse(CSng(v).ToString("R", CultureInfo.InvariantCulture), CultureInfo.InvariantCulture)
+                    Case TypeCode.Decimal
                         v = Convert.ToDouble(v)
                 End Select
             End If

@@ -11,7 +11,7 @@ Public Class AddressBookDataTests
     Public Sub NewBuddyIsSavedAndAnEditUpdatesItAfterReconnect()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            Dim buddy = CType(BuddyDetailsBindingSource.AddNew(), DataRowView)
+            Dim buddy = CType(BuddyDetailsBindingSource.AddNew(), System.Data.DataRowView)
             buddy("BuddyFirstName") = "Ann"
             buddy("BuddyLastName") = "Diver"
             buddy("BuddyFirstAndLastName") = "Ann Diver"
@@ -51,7 +51,7 @@ Public Class AddressBookDataTests
         Dim f As Form1 = TestHost.StartForm()
         Try
             f.KitTypeComboBox.Text = "Mask"
-            Dim item = CType(KitDetailsBindingSource.AddNew(), DataRowView)
+            Dim item = CType(KitDetailsBindingSource.AddNew(), System.Data.DataRowView)
             item("KitIDNumber") = 7
             item("KitMake") = "Acme"
             item("KitTypeAndNumber") = "Mask  007"

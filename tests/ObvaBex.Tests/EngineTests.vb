@@ -35,9 +35,9 @@ Public Class EngineTests
         manager.UpdateAll(log)
     End Sub
 
-    Private Shared Function NewLogWithOneSite() As String
-        Dim file = NewLogFile()
-        Dim log As New A_DiveLogACCESSDatabaseDataSet()
+    ' A site added as the program adds one: to the rows filled from the file, then saved.
+    Private Shared Function AddSite(file As String) As Integer
+        Dim log = Load(file)
         Dim site = log.DiveSite.NewDiveSiteRow()
         site.DiveNumber = 7
         site.DiveDate = #6/15/2010 9:30:00 AM#
@@ -46,16 +46,16 @@ Public Class EngineTests
         site.DiveSiteAirTemp = 21.3!
         log.DiveSite.AddDiveSiteRow(site)
         Save(file, log)
-        Return file
+        Return site.ID
     End Function
 
     <Fact>
     Public Sub LogSiteIsAddedChangedAndDeletedInTheFile()
-        Dim file = NewLogWithOneSite()
+        Dim file = NewLogFile()
+        Dim id = AddSite(file)
 
         Dim log = Load(file)
-        Assert.Equal(1, log.DiveSite.Count)
-        Dim site = log.DiveSite(0)
+        Dim site = log.DiveSite.FindByID(id)
         Assert.Equal(7, site.DiveNumber)
         Assert.Equal(#6/15/2010 9:30:00 AM#, site.DiveDate)
         Assert.Equal("Stoney Cove", site.DiveSiteName)
@@ -65,26 +65,27 @@ Public Class EngineTests
         site.DiveSiteName = "Stoney Cove North"
         site.DiveSiteType01 = False
         Save(file, log)
-        Dim changed = Load(file).DiveSite(0)
+        Dim changed = Load(file).DiveSite.FindByID(id)
         Assert.Equal("Stoney Cove North", changed.DiveSiteName)
         Assert.False(changed.DiveSiteType01)
 
-        log.DiveSite(0).Delete()
+        site.Delete()
         Save(file, log)
-        Assert.Equal(0, Load(file).DiveSite.Count)
+        Assert.Null(Load(file).DiveSite.FindByID(id))
     End Sub
 
     <Fact>
     Public Sub ChangeToASiteSavedMeanwhileIsRefused()
-        Dim file = NewLogWithOneSite()
+        Dim file = NewLogFile()
+        Dim id = AddSite(file)
         Dim mine = Load(file)
         Dim theirs = Load(file)
-        theirs.DiveSite(0).DiveSiteName = "Theirs"
+        theirs.DiveSite.FindByID(id).DiveSiteName = "Theirs"
         Save(file, theirs)
 
-        mine.DiveSite(0).DiveSiteName = "Mine"
+        mine.DiveSite.FindByID(id).DiveSiteName = "Mine"
         Assert.Throws(Of DBConcurrencyException)(Sub() Save(file, mine))
-        Assert.Equal("Theirs", Load(file).DiveSite(0).DiveSiteName)
+        Assert.Equal("Theirs", Load(file).DiveSite.FindByID(id).DiveSiteName)
     End Sub
 
     <Fact>

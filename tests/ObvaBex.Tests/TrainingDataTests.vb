@@ -1,0 +1,59 @@
+Imports ObvaBex
+Imports Xunit
+
+Public Class TrainingDataTests
+
+    ''' <summary>
+    ''' A tick on a training check box of the organisation chosen in the training combo is written
+    ''' by DoSaveDatabase and read back by a fresh DoConnectDatabase, on that organisation's row only.
+    ''' </summary>
+    <Fact>
+    Public Sub TrainingTickIsSavedForTheChosenOrganisation()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.SetOrganizationTrainingComboBox.SelectedIndex = f.SetOrganizationTrainingComboBox.FindStringExact("PADI")
+            f.RecQualCheckBox07.Checked = True
+            TestHost.MessageBoxTexts.Clear()
+
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+
+            Assert.Empty(TestHost.MessageBoxTexts)
+            Dim ticked = A_TrainingRecordACCESSDatabaseDataSet.TrainingCheckBox_Rec.Where(Function(r) r.Rec007).Select(Function(r) r.Organization)
+            Assert.Equal({"PADI"}, ticked)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The template's QualType rows fill the organisation combo; the index DoLoadSettings takes from
+    ''' the default settings selects one of them, and DoDiveOrganization offers the categories ticked
+    ''' on that organisation's row.
+    ''' </summary>
+    <Fact>
+    Public Sub TemplateOrganisationsFillTheOrganisationCombo()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim combo = f.SetOrganizationTrainingComboBox
+            Dim names = Enumerable.Range(0, combo.Items.Count).Select(Function(i) combo.GetItemText(combo.Items(i))).ToList()
+            Assert.Equal(A_TrainingRecordACCESSDatabaseDataSet.QualType.Count, names.Count)
+            Assert.Subset(New HashSet(Of String)(names), New HashSet(Of String)({"PADI", "BSAC", "SSI", "NAUI", "None"}))
+
+            Assert.Equal(ObvaBex.My.MySettings.Default.Organization, combo.SelectedIndex)
+            Dim row = A_TrainingRecordACCESSDatabaseDataSet.QualType.Single(Function(q) q.Organization = combo.Text)
+            Dim expected As New List(Of String)
+            If row.Commercial Then expected.Add("Commercial")
+            If row.Recreational Then expected.Add("Recreational")
+            If row.Profesional Then expected.Add("Profesional")
+            If row.Tecnical Then expected.Add("Tecnical")
+            If row.Cave Then expected.Add("Cave")
+            If row.Specialities Then expected.Add("Specialities")
+            Assert.NotEmpty(expected)
+            Assert.Equal(expected, f.SetCategoryTrainingComboBox.Items.Cast(Of String)())
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+End Class
