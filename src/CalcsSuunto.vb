@@ -31,12 +31,12 @@ Module CalcsSuunto
         SuuntoUserNamesBindingSource.Filter = "Type ='0'"
         ItemsBindingSource.DataSource = SuuntoDataSet
         ItemsBindingSource.DataMember = "Items"
-        ' Only Type 33 rows of the chosen aSuuntoUserID are listed.
-        ItemsBindingSource.Filter = "Type = '33' And UserID = '" & aSuuntoUserID & "'"
         ' Chained through the ItemsTrackPoints relation, this source shows only the points of the
         ' dive currently selected in ItemsBindingSource.
         TrackPointsBindingSource.DataSource = ItemsBindingSource
         TrackPointsBindingSource.DataMember = "ItemsTrackPoints"
+        ' Only Type 33 rows of the chosen aSuuntoUserID are listed.
+        ItemsBindingSource.Filter = "Type = '33' And UserID = '" & aSuuntoUserID & "'"
         Form1.ImportListBox.DataSource = ItemsBindingSource
         Form1.ImportListBox.DisplayMember = "i_custom11"
         Form1.ImportListBox.Refresh()

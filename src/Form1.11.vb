@@ -132,7 +132,7 @@ Partial Public Class Form1
 #Region "PDA I/O Sync"
 
 
-    Private Sub PDADatabaseLocationButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PDADatabaseLocationButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PDADatabaseLocationButton.Click
 
         OpenFileDialog.FileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog.Filter = "All Files (*.*) | *.*"

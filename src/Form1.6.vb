@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' lands inside the form's boxes. HasMorePages is never set, so the document prints a single
     ''' page.
     ''' </summary>
-    Private Sub LogPrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub LogPrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles LogPrintDocument.PrintPage
 
         e.Graphics.Transform.Reset()
         Calcs.DoResetFonts()

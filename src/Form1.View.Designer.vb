@@ -1538,7 +1538,36 @@ Partial Class Form1
         '
         'ClubPannel
         '
+        Me.ClubPannel.Controls.Add(Me.ClubCountyLabel)
+        Me.ClubPannel.Controls.Add(Me.ClubCountyTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubPostCodeLabel)
+        Me.ClubPannel.Controls.Add(Me.ClubPostCodeTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubTownLabel)
+        Me.ClubPannel.Controls.Add(Me.ClubTownTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubCountryTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubDescriptionTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubEMailTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubHouseNumberTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubMobileNumberTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubNameTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubNotesTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubPhoneNumberTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubStreetTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubWebPageTextBox)
+        Me.ClubPannel.Controls.Add(Me.ClubListPreviewButton)
+        Me.ClubPannel.Controls.Add(Me.ClubMailToButton)
+        Me.ClubPannel.Controls.Add(Me.ClubMapButton)
+        Me.ClubPannel.Controls.Add(Me.ClubPreviewButton)
+        Me.ClubPannel.Controls.Add(Me.ClubScetchPreviewButton)
+        Me.ClubPannel.Controls.Add(Me.ClubWebLinkButton)
+        Me.ClubPannel.Controls.Add(Me.LinkToClubSketchButton)
+        Me.ClubPannel.Controls.Add(Me.PrintClubDetailsButton)
+        Me.ClubPannel.Controls.Add(Me.PrintClubListButton)
+        Me.ClubPannel.Controls.Add(Me.PrintClubSketchButton)
+        Me.ClubPannel.Controls.Add(Me.RemoveLinkToClubSketchButton)
         Me.ClubPannel.Controls.Add(Me.PictureBox5)
+        Me.ClubPannel.Controls.Add(Me.ClubSketchPictureBox)
+        Me.ClubPannel.Controls.Add(Me.Panel15)
         Me.ClubPannel.Controls.Add(Me.Label40)
         Me.ClubPannel.Controls.Add(Me.Label41)
         Me.ClubPannel.Controls.Add(Me.Label42)
@@ -1551,404 +1580,279 @@ Partial Class Form1
         Me.ClubPannel.Controls.Add(Me.Label109)
         Me.ClubPannel.Controls.Add(Me.Label116)
         Me.ClubPannel.Controls.Add(Me.Label122)
-        Me.ClubPannel.Controls.Add(Me.ClubCountryTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubCountyLabel)
-        Me.ClubPannel.Controls.Add(Me.ClubCountyTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubDescriptionTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubEMailTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubHouseNumberTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubListPreviewButton)
-        Me.ClubPannel.Controls.Add(Me.ClubMailToButton)
-        Me.ClubPannel.Controls.Add(Me.ClubMapButton)
-        Me.ClubPannel.Controls.Add(Me.ClubMobileNumberTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubNameTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubNotesTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubPhoneNumberTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubPostCodeLabel)
-        Me.ClubPannel.Controls.Add(Me.ClubPostCodeTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubPreviewButton)
-        Me.ClubPannel.Controls.Add(Me.ClubScetchPreviewButton)
-        Me.ClubPannel.Controls.Add(Me.ClubSketchPictureBox)
-        Me.ClubPannel.Controls.Add(Me.ClubStreetTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubTownLabel)
-        Me.ClubPannel.Controls.Add(Me.ClubTownTextBox)
-        Me.ClubPannel.Controls.Add(Me.ClubWebLinkButton)
-        Me.ClubPannel.Controls.Add(Me.ClubWebPageTextBox)
-        Me.ClubPannel.Controls.Add(Me.LinkToClubSketchButton)
-        Me.ClubPannel.Controls.Add(Me.PrintClubDetailsButton)
-        Me.ClubPannel.Controls.Add(Me.PrintClubListButton)
-        Me.ClubPannel.Controls.Add(Me.PrintClubSketchButton)
-        Me.ClubPannel.Controls.Add(Me.RemoveLinkToClubSketchButton)
-        Me.ClubPannel.Controls.Add(Me.Panel15)
         Me.ClubPannel.AutoScroll = True
         Me.ClubPannel.Location = New System.Drawing.Point(4, 57)
         Me.ClubPannel.Name = "ClubPannel"
         Me.ClubPannel.Size = New System.Drawing.Size(762, 493)
         Me.ClubPannel.TabIndex = 1
         '
-        'PictureBox5
-        '
-        Me.PictureBox5.Location = New System.Drawing.Point(3, 3)
-        Me.PictureBox5.Name = "PictureBox5"
-        Me.PictureBox5.Size = New System.Drawing.Size(50, 50)
-        Me.PictureBox5.TabIndex = 0
-        Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox5.TabStop = False
-        '
-        'Label40
-        '
-        Me.Label40.Location = New System.Drawing.Point(59, 3)
-        Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(20, 20)
-        Me.Label40.TabIndex = 1
-        Me.Label40.Text = ""
-        '
-        'Label41
-        '
-        Me.Label41.Location = New System.Drawing.Point(85, 3)
-        Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(20, 20)
-        Me.Label41.TabIndex = 2
-        Me.Label41.Text = ""
-        '
-        'Label42
-        '
-        Me.Label42.Location = New System.Drawing.Point(111, 3)
-        Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(20, 20)
-        Me.Label42.TabIndex = 3
-        Me.Label42.Text = ""
-        '
-        'Label45
-        '
-        Me.Label45.Location = New System.Drawing.Point(137, 3)
-        Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(20, 20)
-        Me.Label45.TabIndex = 4
-        Me.Label45.Text = ""
-        '
-        'Label57
-        '
-        Me.Label57.Location = New System.Drawing.Point(163, 3)
-        Me.Label57.Name = "Label57"
-        Me.Label57.Size = New System.Drawing.Size(20, 20)
-        Me.Label57.TabIndex = 5
-        Me.Label57.Text = ""
-        '
-        'Label59
-        '
-        Me.Label59.Location = New System.Drawing.Point(189, 3)
-        Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(20, 20)
-        Me.Label59.TabIndex = 6
-        Me.Label59.Text = ""
-        '
-        'Label61
-        '
-        Me.Label61.Location = New System.Drawing.Point(215, 3)
-        Me.Label61.Name = "Label61"
-        Me.Label61.Size = New System.Drawing.Size(20, 20)
-        Me.Label61.TabIndex = 7
-        Me.Label61.Text = ""
-        '
-        'Label62
-        '
-        Me.Label62.Location = New System.Drawing.Point(241, 3)
-        Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(20, 20)
-        Me.Label62.TabIndex = 8
-        Me.Label62.Text = ""
-        '
-        'Label78
-        '
-        Me.Label78.Location = New System.Drawing.Point(267, 3)
-        Me.Label78.Name = "Label78"
-        Me.Label78.Size = New System.Drawing.Size(20, 20)
-        Me.Label78.TabIndex = 9
-        Me.Label78.Text = ""
-        '
-        'Label109
-        '
-        Me.Label109.Location = New System.Drawing.Point(293, 3)
-        Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(20, 20)
-        Me.Label109.TabIndex = 10
-        Me.Label109.Text = ""
-        '
-        'Label116
-        '
-        Me.Label116.Location = New System.Drawing.Point(319, 3)
-        Me.Label116.Name = "Label116"
-        Me.Label116.Size = New System.Drawing.Size(20, 20)
-        Me.Label116.TabIndex = 11
-        Me.Label116.Text = ""
-        '
-        'Label122
-        '
-        Me.Label122.Location = New System.Drawing.Point(345, 3)
-        Me.Label122.Name = "Label122"
-        Me.Label122.Size = New System.Drawing.Size(20, 20)
-        Me.Label122.TabIndex = 12
-        Me.Label122.Text = ""
-        '
-        'ClubCountryTextBox
-        '
-        Me.ClubCountryTextBox.Location = New System.Drawing.Point(3, 59)
-        Me.ClubCountryTextBox.Name = "ClubCountryTextBox"
-        Me.ClubCountryTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubCountryTextBox.TabIndex = 13
-        '
         'ClubCountyLabel
         '
-        Me.ClubCountyLabel.Location = New System.Drawing.Point(139, 59)
+        Me.ClubCountyLabel.Location = New System.Drawing.Point(3, 3)
         Me.ClubCountyLabel.Name = "ClubCountyLabel"
         Me.ClubCountyLabel.Size = New System.Drawing.Size(57, 20)
-        Me.ClubCountyLabel.TabIndex = 14
+        Me.ClubCountyLabel.TabIndex = 0
         Me.ClubCountyLabel.Text = "County:"
         '
         'ClubCountyTextBox
         '
-        Me.ClubCountyTextBox.Location = New System.Drawing.Point(202, 59)
+        Me.ClubCountyTextBox.Location = New System.Drawing.Point(66, 3)
         Me.ClubCountyTextBox.Name = "ClubCountyTextBox"
         Me.ClubCountyTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubCountyTextBox.TabIndex = 15
+        Me.ClubCountyTextBox.TabIndex = 1
+        '
+        'ClubPostCodeLabel
+        '
+        Me.ClubPostCodeLabel.Location = New System.Drawing.Point(202, 3)
+        Me.ClubPostCodeLabel.Name = "ClubPostCodeLabel"
+        Me.ClubPostCodeLabel.Size = New System.Drawing.Size(71, 20)
+        Me.ClubPostCodeLabel.TabIndex = 2
+        Me.ClubPostCodeLabel.Text = "Post Code"
+        '
+        'ClubPostCodeTextBox
+        '
+        Me.ClubPostCodeTextBox.Location = New System.Drawing.Point(279, 3)
+        Me.ClubPostCodeTextBox.Name = "ClubPostCodeTextBox"
+        Me.ClubPostCodeTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.ClubPostCodeTextBox.TabIndex = 3
+        '
+        'ClubTownLabel
+        '
+        Me.ClubTownLabel.Location = New System.Drawing.Point(415, 3)
+        Me.ClubTownLabel.Name = "ClubTownLabel"
+        Me.ClubTownLabel.Size = New System.Drawing.Size(43, 20)
+        Me.ClubTownLabel.TabIndex = 4
+        Me.ClubTownLabel.Text = "Town:"
+        '
+        'ClubTownTextBox
+        '
+        Me.ClubTownTextBox.Location = New System.Drawing.Point(464, 3)
+        Me.ClubTownTextBox.Name = "ClubTownTextBox"
+        Me.ClubTownTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.ClubTownTextBox.TabIndex = 5
+        '
+        'ClubCountryTextBox
+        '
+        Me.ClubCountryTextBox.Location = New System.Drawing.Point(3, 29)
+        Me.ClubCountryTextBox.Name = "ClubCountryTextBox"
+        Me.ClubCountryTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.ClubCountryTextBox.TabIndex = 6
         '
         'ClubDescriptionTextBox
         '
-        Me.ClubDescriptionTextBox.Location = New System.Drawing.Point(338, 59)
+        Me.ClubDescriptionTextBox.Location = New System.Drawing.Point(139, 29)
         Me.ClubDescriptionTextBox.Name = "ClubDescriptionTextBox"
         Me.ClubDescriptionTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.ClubDescriptionTextBox.TabIndex = 16
+        Me.ClubDescriptionTextBox.TabIndex = 7
         Me.ClubDescriptionTextBox.Multiline = True
         Me.ClubDescriptionTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'ClubEMailTextBox
         '
-        Me.ClubEMailTextBox.Location = New System.Drawing.Point(604, 59)
+        Me.ClubEMailTextBox.Location = New System.Drawing.Point(405, 29)
         Me.ClubEMailTextBox.Name = "ClubEMailTextBox"
         Me.ClubEMailTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubEMailTextBox.TabIndex = 17
+        Me.ClubEMailTextBox.TabIndex = 8
         '
         'ClubHouseNumberTextBox
         '
-        Me.ClubHouseNumberTextBox.Location = New System.Drawing.Point(3, 125)
+        Me.ClubHouseNumberTextBox.Location = New System.Drawing.Point(541, 29)
         Me.ClubHouseNumberTextBox.Name = "ClubHouseNumberTextBox"
         Me.ClubHouseNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubHouseNumberTextBox.TabIndex = 18
-        '
-        'ClubListPreviewButton
-        '
-        Me.ClubListPreviewButton.Location = New System.Drawing.Point(139, 125)
-        Me.ClubListPreviewButton.Name = "ClubListPreviewButton"
-        Me.ClubListPreviewButton.Size = New System.Drawing.Size(139, 25)
-        Me.ClubListPreviewButton.TabIndex = 19
-        Me.ClubListPreviewButton.Text = "Club List Preview"
-        Me.ClubListPreviewButton.UseVisualStyleBackColor = True
-        '
-        'ClubMailToButton
-        '
-        Me.ClubMailToButton.Location = New System.Drawing.Point(284, 125)
-        Me.ClubMailToButton.Name = "ClubMailToButton"
-        Me.ClubMailToButton.Size = New System.Drawing.Size(104, 25)
-        Me.ClubMailToButton.TabIndex = 20
-        Me.ClubMailToButton.Text = "Club Mail To"
-        Me.ClubMailToButton.UseVisualStyleBackColor = True
-        '
-        'ClubMapButton
-        '
-        Me.ClubMapButton.Location = New System.Drawing.Point(394, 125)
-        Me.ClubMapButton.Name = "ClubMapButton"
-        Me.ClubMapButton.Size = New System.Drawing.Size(76, 25)
-        Me.ClubMapButton.TabIndex = 21
-        Me.ClubMapButton.Text = "Club Map"
-        Me.ClubMapButton.UseVisualStyleBackColor = True
+        Me.ClubHouseNumberTextBox.TabIndex = 9
         '
         'ClubMobileNumberTextBox
         '
-        Me.ClubMobileNumberTextBox.Location = New System.Drawing.Point(476, 125)
+        Me.ClubMobileNumberTextBox.Location = New System.Drawing.Point(3, 95)
         Me.ClubMobileNumberTextBox.Name = "ClubMobileNumberTextBox"
         Me.ClubMobileNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubMobileNumberTextBox.TabIndex = 22
+        Me.ClubMobileNumberTextBox.TabIndex = 10
         '
         'ClubNameTextBox
         '
-        Me.ClubNameTextBox.Location = New System.Drawing.Point(3, 156)
+        Me.ClubNameTextBox.Location = New System.Drawing.Point(139, 95)
         Me.ClubNameTextBox.Name = "ClubNameTextBox"
         Me.ClubNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubNameTextBox.TabIndex = 23
+        Me.ClubNameTextBox.TabIndex = 11
         '
         'ClubNotesTextBox
         '
-        Me.ClubNotesTextBox.Location = New System.Drawing.Point(139, 156)
+        Me.ClubNotesTextBox.Location = New System.Drawing.Point(275, 95)
         Me.ClubNotesTextBox.Name = "ClubNotesTextBox"
         Me.ClubNotesTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.ClubNotesTextBox.TabIndex = 24
+        Me.ClubNotesTextBox.TabIndex = 12
         Me.ClubNotesTextBox.Multiline = True
         Me.ClubNotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'ClubPhoneNumberTextBox
         '
-        Me.ClubPhoneNumberTextBox.Location = New System.Drawing.Point(405, 156)
+        Me.ClubPhoneNumberTextBox.Location = New System.Drawing.Point(541, 95)
         Me.ClubPhoneNumberTextBox.Name = "ClubPhoneNumberTextBox"
         Me.ClubPhoneNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubPhoneNumberTextBox.TabIndex = 25
+        Me.ClubPhoneNumberTextBox.TabIndex = 13
         '
-        'ClubPostCodeLabel
+        'ClubStreetTextBox
         '
-        Me.ClubPostCodeLabel.Location = New System.Drawing.Point(3, 222)
-        Me.ClubPostCodeLabel.Name = "ClubPostCodeLabel"
-        Me.ClubPostCodeLabel.Size = New System.Drawing.Size(71, 20)
-        Me.ClubPostCodeLabel.TabIndex = 26
-        Me.ClubPostCodeLabel.Text = "Post Code"
+        Me.ClubStreetTextBox.Location = New System.Drawing.Point(3, 161)
+        Me.ClubStreetTextBox.Name = "ClubStreetTextBox"
+        Me.ClubStreetTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.ClubStreetTextBox.TabIndex = 14
         '
-        'ClubPostCodeTextBox
+        'ClubWebPageTextBox
         '
-        Me.ClubPostCodeTextBox.Location = New System.Drawing.Point(80, 222)
-        Me.ClubPostCodeTextBox.Name = "ClubPostCodeTextBox"
-        Me.ClubPostCodeTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubPostCodeTextBox.TabIndex = 27
+        Me.ClubWebPageTextBox.Location = New System.Drawing.Point(139, 161)
+        Me.ClubWebPageTextBox.Name = "ClubWebPageTextBox"
+        Me.ClubWebPageTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.ClubWebPageTextBox.TabIndex = 15
+        '
+        'ClubListPreviewButton
+        '
+        Me.ClubListPreviewButton.Location = New System.Drawing.Point(3, 187)
+        Me.ClubListPreviewButton.Name = "ClubListPreviewButton"
+        Me.ClubListPreviewButton.Size = New System.Drawing.Size(139, 25)
+        Me.ClubListPreviewButton.TabIndex = 16
+        Me.ClubListPreviewButton.Text = "Club List Preview"
+        Me.ClubListPreviewButton.UseVisualStyleBackColor = True
+        '
+        'ClubMailToButton
+        '
+        Me.ClubMailToButton.Location = New System.Drawing.Point(148, 187)
+        Me.ClubMailToButton.Name = "ClubMailToButton"
+        Me.ClubMailToButton.Size = New System.Drawing.Size(104, 25)
+        Me.ClubMailToButton.TabIndex = 17
+        Me.ClubMailToButton.Text = "Club Mail To"
+        Me.ClubMailToButton.UseVisualStyleBackColor = True
+        '
+        'ClubMapButton
+        '
+        Me.ClubMapButton.Location = New System.Drawing.Point(258, 187)
+        Me.ClubMapButton.Name = "ClubMapButton"
+        Me.ClubMapButton.Size = New System.Drawing.Size(76, 25)
+        Me.ClubMapButton.TabIndex = 18
+        Me.ClubMapButton.Text = "Club Map"
+        Me.ClubMapButton.UseVisualStyleBackColor = True
         '
         'ClubPreviewButton
         '
-        Me.ClubPreviewButton.Location = New System.Drawing.Point(216, 222)
+        Me.ClubPreviewButton.Location = New System.Drawing.Point(340, 187)
         Me.ClubPreviewButton.Name = "ClubPreviewButton"
         Me.ClubPreviewButton.Size = New System.Drawing.Size(104, 25)
-        Me.ClubPreviewButton.TabIndex = 28
+        Me.ClubPreviewButton.TabIndex = 19
         Me.ClubPreviewButton.Text = "Club Preview"
         Me.ClubPreviewButton.UseVisualStyleBackColor = True
         '
         'ClubScetchPreviewButton
         '
-        Me.ClubScetchPreviewButton.Location = New System.Drawing.Point(326, 222)
+        Me.ClubScetchPreviewButton.Location = New System.Drawing.Point(450, 187)
         Me.ClubScetchPreviewButton.Name = "ClubScetchPreviewButton"
         Me.ClubScetchPreviewButton.Size = New System.Drawing.Size(153, 25)
-        Me.ClubScetchPreviewButton.TabIndex = 29
+        Me.ClubScetchPreviewButton.TabIndex = 20
         Me.ClubScetchPreviewButton.Text = "Club Scetch Preview"
         Me.ClubScetchPreviewButton.UseVisualStyleBackColor = True
         '
-        'ClubSketchPictureBox
-        '
-        Me.ClubSketchPictureBox.Location = New System.Drawing.Point(485, 222)
-        Me.ClubSketchPictureBox.Name = "ClubSketchPictureBox"
-        Me.ClubSketchPictureBox.Size = New System.Drawing.Size(200, 150)
-        Me.ClubSketchPictureBox.TabIndex = 30
-        Me.ClubSketchPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.ClubSketchPictureBox.TabStop = False
-        '
-        'ClubStreetTextBox
-        '
-        Me.ClubStreetTextBox.Location = New System.Drawing.Point(3, 378)
-        Me.ClubStreetTextBox.Name = "ClubStreetTextBox"
-        Me.ClubStreetTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubStreetTextBox.TabIndex = 31
-        '
-        'ClubTownLabel
-        '
-        Me.ClubTownLabel.Location = New System.Drawing.Point(139, 378)
-        Me.ClubTownLabel.Name = "ClubTownLabel"
-        Me.ClubTownLabel.Size = New System.Drawing.Size(43, 20)
-        Me.ClubTownLabel.TabIndex = 32
-        Me.ClubTownLabel.Text = "Town:"
-        '
-        'ClubTownTextBox
-        '
-        Me.ClubTownTextBox.Location = New System.Drawing.Point(188, 378)
-        Me.ClubTownTextBox.Name = "ClubTownTextBox"
-        Me.ClubTownTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubTownTextBox.TabIndex = 33
-        '
         'ClubWebLinkButton
         '
-        Me.ClubWebLinkButton.Location = New System.Drawing.Point(324, 378)
+        Me.ClubWebLinkButton.Location = New System.Drawing.Point(609, 187)
         Me.ClubWebLinkButton.Name = "ClubWebLinkButton"
         Me.ClubWebLinkButton.Size = New System.Drawing.Size(111, 25)
-        Me.ClubWebLinkButton.TabIndex = 34
+        Me.ClubWebLinkButton.TabIndex = 21
         Me.ClubWebLinkButton.Text = "Club Web Link"
         Me.ClubWebLinkButton.UseVisualStyleBackColor = True
         '
-        'ClubWebPageTextBox
-        '
-        Me.ClubWebPageTextBox.Location = New System.Drawing.Point(441, 378)
-        Me.ClubWebPageTextBox.Name = "ClubWebPageTextBox"
-        Me.ClubWebPageTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.ClubWebPageTextBox.TabIndex = 35
-        '
         'LinkToClubSketchButton
         '
-        Me.LinkToClubSketchButton.Location = New System.Drawing.Point(577, 378)
+        Me.LinkToClubSketchButton.Location = New System.Drawing.Point(3, 218)
         Me.LinkToClubSketchButton.Name = "LinkToClubSketchButton"
         Me.LinkToClubSketchButton.Size = New System.Drawing.Size(153, 25)
-        Me.LinkToClubSketchButton.TabIndex = 36
+        Me.LinkToClubSketchButton.TabIndex = 22
         Me.LinkToClubSketchButton.Text = "Link To Club Sketch"
         Me.LinkToClubSketchButton.UseVisualStyleBackColor = True
         '
         'PrintClubDetailsButton
         '
-        Me.PrintClubDetailsButton.Location = New System.Drawing.Point(3, 409)
+        Me.PrintClubDetailsButton.Location = New System.Drawing.Point(162, 218)
         Me.PrintClubDetailsButton.Name = "PrintClubDetailsButton"
         Me.PrintClubDetailsButton.Size = New System.Drawing.Size(146, 25)
-        Me.PrintClubDetailsButton.TabIndex = 37
+        Me.PrintClubDetailsButton.TabIndex = 23
         Me.PrintClubDetailsButton.Text = "Print Club Details"
         Me.PrintClubDetailsButton.UseVisualStyleBackColor = True
         '
         'PrintClubListButton
         '
-        Me.PrintClubListButton.Location = New System.Drawing.Point(155, 409)
+        Me.PrintClubListButton.Location = New System.Drawing.Point(314, 218)
         Me.PrintClubListButton.Name = "PrintClubListButton"
         Me.PrintClubListButton.Size = New System.Drawing.Size(125, 25)
-        Me.PrintClubListButton.TabIndex = 38
+        Me.PrintClubListButton.TabIndex = 24
         Me.PrintClubListButton.Text = "Print Club List"
         Me.PrintClubListButton.UseVisualStyleBackColor = True
         '
         'PrintClubSketchButton
         '
-        Me.PrintClubSketchButton.Location = New System.Drawing.Point(286, 409)
+        Me.PrintClubSketchButton.Location = New System.Drawing.Point(445, 218)
         Me.PrintClubSketchButton.Name = "PrintClubSketchButton"
         Me.PrintClubSketchButton.Size = New System.Drawing.Size(139, 25)
-        Me.PrintClubSketchButton.TabIndex = 39
+        Me.PrintClubSketchButton.TabIndex = 25
         Me.PrintClubSketchButton.Text = "Print Club Sketch"
         Me.PrintClubSketchButton.UseVisualStyleBackColor = True
         '
         'RemoveLinkToClubSketchButton
         '
-        Me.RemoveLinkToClubSketchButton.Location = New System.Drawing.Point(431, 409)
+        Me.RemoveLinkToClubSketchButton.Location = New System.Drawing.Point(3, 249)
         Me.RemoveLinkToClubSketchButton.Name = "RemoveLinkToClubSketchButton"
         Me.RemoveLinkToClubSketchButton.Size = New System.Drawing.Size(200, 25)
-        Me.RemoveLinkToClubSketchButton.TabIndex = 40
+        Me.RemoveLinkToClubSketchButton.TabIndex = 26
         Me.RemoveLinkToClubSketchButton.Text = "Remove Link To Club Sketch"
         Me.RemoveLinkToClubSketchButton.UseVisualStyleBackColor = True
         '
+        'PictureBox5
+        '
+        Me.PictureBox5.Location = New System.Drawing.Point(3, 280)
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Size = New System.Drawing.Size(50, 50)
+        Me.PictureBox5.TabIndex = 27
+        Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox5.TabStop = False
+        '
+        'ClubSketchPictureBox
+        '
+        Me.ClubSketchPictureBox.Location = New System.Drawing.Point(3, 336)
+        Me.ClubSketchPictureBox.Name = "ClubSketchPictureBox"
+        Me.ClubSketchPictureBox.Size = New System.Drawing.Size(200, 150)
+        Me.ClubSketchPictureBox.TabIndex = 28
+        Me.ClubSketchPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.ClubSketchPictureBox.TabStop = False
+        '
         'Panel15
         '
-        Me.Panel15.Controls.Add(Me.ClubListBox)
         Me.Panel15.Controls.Add(Me.ClubListLabel)
+        Me.Panel15.Controls.Add(Me.ClubListBox)
         Me.Panel15.Controls.Add(Me.NewClubButton)
         Me.Panel15.Controls.Add(Me.RemoveClubButton)
         Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Location = New System.Drawing.Point(3, 440)
+        Me.Panel15.Location = New System.Drawing.Point(3, 492)
         Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(421, 166)
-        Me.Panel15.TabIndex = 41
-        '
-        'ClubListBox
-        '
-        Me.ClubListBox.Location = New System.Drawing.Point(3, 3)
-        Me.ClubListBox.Name = "ClubListBox"
-        Me.ClubListBox.Size = New System.Drawing.Size(150, 160)
-        Me.ClubListBox.TabIndex = 0
-        Me.ClubListBox.FormattingEnabled = True
+        Me.Panel15.Size = New System.Drawing.Size(188, 223)
+        Me.Panel15.TabIndex = 29
         '
         'ClubListLabel
         '
-        Me.ClubListLabel.Location = New System.Drawing.Point(159, 3)
+        Me.ClubListLabel.Location = New System.Drawing.Point(3, 3)
         Me.ClubListLabel.Name = "ClubListLabel"
         Me.ClubListLabel.Size = New System.Drawing.Size(71, 20)
-        Me.ClubListLabel.TabIndex = 1
+        Me.ClubListLabel.TabIndex = 0
         Me.ClubListLabel.Text = "Club List"
+        '
+        'ClubListBox
+        '
+        Me.ClubListBox.Location = New System.Drawing.Point(3, 29)
+        Me.ClubListBox.Name = "ClubListBox"
+        Me.ClubListBox.Size = New System.Drawing.Size(150, 160)
+        Me.ClubListBox.TabIndex = 1
+        Me.ClubListBox.FormattingEnabled = True
         '
         'NewClubButton
         '
-        Me.NewClubButton.Location = New System.Drawing.Point(236, 3)
+        Me.NewClubButton.Location = New System.Drawing.Point(3, 195)
         Me.NewClubButton.Name = "NewClubButton"
         Me.NewClubButton.Size = New System.Drawing.Size(76, 25)
         Me.NewClubButton.TabIndex = 2
@@ -1957,16 +1861,146 @@ Partial Class Form1
         '
         'RemoveClubButton
         '
-        Me.RemoveClubButton.Location = New System.Drawing.Point(318, 3)
+        Me.RemoveClubButton.Location = New System.Drawing.Point(85, 195)
         Me.RemoveClubButton.Name = "RemoveClubButton"
         Me.RemoveClubButton.Size = New System.Drawing.Size(97, 25)
         Me.RemoveClubButton.TabIndex = 3
         Me.RemoveClubButton.Text = "Remove Club"
         Me.RemoveClubButton.UseVisualStyleBackColor = True
         '
+        'Label40
+        '
+        Me.Label40.Location = New System.Drawing.Point(3, 721)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(20, 20)
+        Me.Label40.TabIndex = 30
+        Me.Label40.Text = ""
+        '
+        'Label41
+        '
+        Me.Label41.Location = New System.Drawing.Point(29, 721)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(20, 20)
+        Me.Label41.TabIndex = 31
+        Me.Label41.Text = ""
+        '
+        'Label42
+        '
+        Me.Label42.Location = New System.Drawing.Point(55, 721)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(20, 20)
+        Me.Label42.TabIndex = 32
+        Me.Label42.Text = ""
+        '
+        'Label45
+        '
+        Me.Label45.Location = New System.Drawing.Point(81, 721)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(20, 20)
+        Me.Label45.TabIndex = 33
+        Me.Label45.Text = ""
+        '
+        'Label57
+        '
+        Me.Label57.Location = New System.Drawing.Point(107, 721)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(20, 20)
+        Me.Label57.TabIndex = 34
+        Me.Label57.Text = ""
+        '
+        'Label59
+        '
+        Me.Label59.Location = New System.Drawing.Point(133, 721)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(20, 20)
+        Me.Label59.TabIndex = 35
+        Me.Label59.Text = ""
+        '
+        'Label61
+        '
+        Me.Label61.Location = New System.Drawing.Point(159, 721)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(20, 20)
+        Me.Label61.TabIndex = 36
+        Me.Label61.Text = ""
+        '
+        'Label62
+        '
+        Me.Label62.Location = New System.Drawing.Point(185, 721)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(20, 20)
+        Me.Label62.TabIndex = 37
+        Me.Label62.Text = ""
+        '
+        'Label78
+        '
+        Me.Label78.Location = New System.Drawing.Point(211, 721)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(20, 20)
+        Me.Label78.TabIndex = 38
+        Me.Label78.Text = ""
+        '
+        'Label109
+        '
+        Me.Label109.Location = New System.Drawing.Point(237, 721)
+        Me.Label109.Name = "Label109"
+        Me.Label109.Size = New System.Drawing.Size(20, 20)
+        Me.Label109.TabIndex = 39
+        Me.Label109.Text = ""
+        '
+        'Label116
+        '
+        Me.Label116.Location = New System.Drawing.Point(263, 721)
+        Me.Label116.Name = "Label116"
+        Me.Label116.Size = New System.Drawing.Size(20, 20)
+        Me.Label116.TabIndex = 40
+        Me.Label116.Text = ""
+        '
+        'Label122
+        '
+        Me.Label122.Location = New System.Drawing.Point(289, 721)
+        Me.Label122.Name = "Label122"
+        Me.Label122.Size = New System.Drawing.Size(20, 20)
+        Me.Label122.TabIndex = 41
+        Me.Label122.Text = ""
+        '
         'SitePannel
         '
+        Me.SitePannel.Controls.Add(Me.SiteCountyLabel)
+        Me.SitePannel.Controls.Add(Me.SiteCountyTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteHouseNumberLabel)
+        Me.SitePannel.Controls.Add(Me.SiteHouseNumberTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteNameLabel)
+        Me.SitePannel.Controls.Add(Me.SiteNameTextBox)
+        Me.SitePannel.Controls.Add(Me.SitePostCodeLabel)
+        Me.SitePannel.Controls.Add(Me.SitePostCodeTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteStreetLabel)
+        Me.SitePannel.Controls.Add(Me.SiteStreetTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteTownLabel)
+        Me.SitePannel.Controls.Add(Me.SiteTownTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteCountryTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteDescriptionTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteEMailTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteMobileNumberTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteNotesTextBox)
+        Me.SitePannel.Controls.Add(Me.SitePhoneNumberTextBox)
+        Me.SitePannel.Controls.Add(Me.SiteWebPageTextBox)
+        Me.SitePannel.Controls.Add(Me.LinkToSiteSketchButton)
+        Me.SitePannel.Controls.Add(Me.PrintSiteDetailsButton)
+        Me.SitePannel.Controls.Add(Me.PrintSiteListButton)
+        Me.SitePannel.Controls.Add(Me.PrintSiteSketchButton)
+        Me.SitePannel.Controls.Add(Me.RemoveLinkToSiteSketchButton)
+        Me.SitePannel.Controls.Add(Me.SiteListPreviewButton)
+        Me.SitePannel.Controls.Add(Me.SiteMailToButton)
+        Me.SitePannel.Controls.Add(Me.SiteMapButton1)
+        Me.SitePannel.Controls.Add(Me.SitePreviewButton)
+        Me.SitePannel.Controls.Add(Me.SiteScetchPreviewButton)
+        Me.SitePannel.Controls.Add(Me.SiteWebLinkButton)
         Me.SitePannel.Controls.Add(Me.PictureBox6)
+        Me.SitePannel.Controls.Add(Me.SiteSketchPictureBox)
+        Me.SitePannel.Controls.Add(Me.SiteCoordinatePanel)
+        Me.SitePannel.Controls.Add(Me.SiteEmergencyNumbersPanel)
+        Me.SitePannel.Controls.Add(Me.SiteListPanel)
         Me.SitePannel.Controls.Add(Me.Label33)
         Me.SitePannel.Controls.Add(Me.Label64)
         Me.SitePannel.Controls.Add(Me.Label66)
@@ -1974,443 +2008,352 @@ Partial Class Form1
         Me.SitePannel.Controls.Add(Me.Label133)
         Me.SitePannel.Controls.Add(Me.Label134)
         Me.SitePannel.Controls.Add(Me.Label135)
-        Me.SitePannel.Controls.Add(Me.LinkToSiteSketchButton)
-        Me.SitePannel.Controls.Add(Me.PrintSiteDetailsButton)
-        Me.SitePannel.Controls.Add(Me.PrintSiteListButton)
-        Me.SitePannel.Controls.Add(Me.PrintSiteSketchButton)
-        Me.SitePannel.Controls.Add(Me.RemoveLinkToSiteSketchButton)
-        Me.SitePannel.Controls.Add(Me.SiteCountryTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteCountyLabel)
-        Me.SitePannel.Controls.Add(Me.SiteCountyTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteDescriptionTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteEMailTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteHouseNumberLabel)
-        Me.SitePannel.Controls.Add(Me.SiteHouseNumberTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteListPreviewButton)
-        Me.SitePannel.Controls.Add(Me.SiteMailToButton)
-        Me.SitePannel.Controls.Add(Me.SiteMapButton1)
-        Me.SitePannel.Controls.Add(Me.SiteMobileNumberTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteNameLabel)
-        Me.SitePannel.Controls.Add(Me.SiteNameTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteNotesTextBox)
-        Me.SitePannel.Controls.Add(Me.SitePhoneNumberTextBox)
-        Me.SitePannel.Controls.Add(Me.SitePostCodeLabel)
-        Me.SitePannel.Controls.Add(Me.SitePostCodeTextBox)
-        Me.SitePannel.Controls.Add(Me.SitePreviewButton)
-        Me.SitePannel.Controls.Add(Me.SiteScetchPreviewButton)
-        Me.SitePannel.Controls.Add(Me.SiteSketchPictureBox)
-        Me.SitePannel.Controls.Add(Me.SiteStreetLabel)
-        Me.SitePannel.Controls.Add(Me.SiteStreetTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteTownLabel)
-        Me.SitePannel.Controls.Add(Me.SiteTownTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteWebLinkButton)
-        Me.SitePannel.Controls.Add(Me.SiteWebPageTextBox)
-        Me.SitePannel.Controls.Add(Me.SiteCoordinatePanel)
-        Me.SitePannel.Controls.Add(Me.SiteEmergencyNumbersPanel)
-        Me.SitePannel.Controls.Add(Me.SiteListPanel)
         Me.SitePannel.AutoScroll = True
         Me.SitePannel.Location = New System.Drawing.Point(4, 57)
         Me.SitePannel.Name = "SitePannel"
         Me.SitePannel.Size = New System.Drawing.Size(762, 493)
         Me.SitePannel.TabIndex = 2
         '
-        'PictureBox6
-        '
-        Me.PictureBox6.Location = New System.Drawing.Point(3, 3)
-        Me.PictureBox6.Name = "PictureBox6"
-        Me.PictureBox6.Size = New System.Drawing.Size(50, 50)
-        Me.PictureBox6.TabIndex = 0
-        Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox6.TabStop = False
-        '
-        'Label33
-        '
-        Me.Label33.Location = New System.Drawing.Point(59, 3)
-        Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(20, 20)
-        Me.Label33.TabIndex = 1
-        Me.Label33.Text = ""
-        '
-        'Label64
-        '
-        Me.Label64.Location = New System.Drawing.Point(85, 3)
-        Me.Label64.Name = "Label64"
-        Me.Label64.Size = New System.Drawing.Size(20, 20)
-        Me.Label64.TabIndex = 2
-        Me.Label64.Text = ""
-        '
-        'Label66
-        '
-        Me.Label66.Location = New System.Drawing.Point(111, 3)
-        Me.Label66.Name = "Label66"
-        Me.Label66.Size = New System.Drawing.Size(20, 20)
-        Me.Label66.TabIndex = 3
-        Me.Label66.Text = ""
-        '
-        'Label127
-        '
-        Me.Label127.Location = New System.Drawing.Point(137, 3)
-        Me.Label127.Name = "Label127"
-        Me.Label127.Size = New System.Drawing.Size(20, 20)
-        Me.Label127.TabIndex = 4
-        Me.Label127.Text = ""
-        '
-        'Label133
-        '
-        Me.Label133.Location = New System.Drawing.Point(163, 3)
-        Me.Label133.Name = "Label133"
-        Me.Label133.Size = New System.Drawing.Size(20, 20)
-        Me.Label133.TabIndex = 5
-        Me.Label133.Text = ""
-        '
-        'Label134
-        '
-        Me.Label134.Location = New System.Drawing.Point(189, 3)
-        Me.Label134.Name = "Label134"
-        Me.Label134.Size = New System.Drawing.Size(20, 20)
-        Me.Label134.TabIndex = 6
-        Me.Label134.Text = ""
-        '
-        'Label135
-        '
-        Me.Label135.Location = New System.Drawing.Point(215, 3)
-        Me.Label135.Name = "Label135"
-        Me.Label135.Size = New System.Drawing.Size(20, 20)
-        Me.Label135.TabIndex = 7
-        Me.Label135.Text = ""
-        '
-        'LinkToSiteSketchButton
-        '
-        Me.LinkToSiteSketchButton.Location = New System.Drawing.Point(3, 59)
-        Me.LinkToSiteSketchButton.Name = "LinkToSiteSketchButton"
-        Me.LinkToSiteSketchButton.Size = New System.Drawing.Size(153, 25)
-        Me.LinkToSiteSketchButton.TabIndex = 8
-        Me.LinkToSiteSketchButton.Text = "Link To Site Sketch"
-        Me.LinkToSiteSketchButton.UseVisualStyleBackColor = True
-        '
-        'PrintSiteDetailsButton
-        '
-        Me.PrintSiteDetailsButton.Location = New System.Drawing.Point(162, 59)
-        Me.PrintSiteDetailsButton.Name = "PrintSiteDetailsButton"
-        Me.PrintSiteDetailsButton.Size = New System.Drawing.Size(146, 25)
-        Me.PrintSiteDetailsButton.TabIndex = 9
-        Me.PrintSiteDetailsButton.Text = "Print Site Details"
-        Me.PrintSiteDetailsButton.UseVisualStyleBackColor = True
-        '
-        'PrintSiteListButton
-        '
-        Me.PrintSiteListButton.Location = New System.Drawing.Point(314, 59)
-        Me.PrintSiteListButton.Name = "PrintSiteListButton"
-        Me.PrintSiteListButton.Size = New System.Drawing.Size(125, 25)
-        Me.PrintSiteListButton.TabIndex = 10
-        Me.PrintSiteListButton.Text = "Print Site List"
-        Me.PrintSiteListButton.UseVisualStyleBackColor = True
-        '
-        'PrintSiteSketchButton
-        '
-        Me.PrintSiteSketchButton.Location = New System.Drawing.Point(445, 59)
-        Me.PrintSiteSketchButton.Name = "PrintSiteSketchButton"
-        Me.PrintSiteSketchButton.Size = New System.Drawing.Size(139, 25)
-        Me.PrintSiteSketchButton.TabIndex = 11
-        Me.PrintSiteSketchButton.Text = "Print Site Sketch"
-        Me.PrintSiteSketchButton.UseVisualStyleBackColor = True
-        '
-        'RemoveLinkToSiteSketchButton
-        '
-        Me.RemoveLinkToSiteSketchButton.Location = New System.Drawing.Point(3, 90)
-        Me.RemoveLinkToSiteSketchButton.Name = "RemoveLinkToSiteSketchButton"
-        Me.RemoveLinkToSiteSketchButton.Size = New System.Drawing.Size(200, 25)
-        Me.RemoveLinkToSiteSketchButton.TabIndex = 12
-        Me.RemoveLinkToSiteSketchButton.Text = "Remove Link To Site Sketch"
-        Me.RemoveLinkToSiteSketchButton.UseVisualStyleBackColor = True
-        '
-        'SiteCountryTextBox
-        '
-        Me.SiteCountryTextBox.Location = New System.Drawing.Point(209, 90)
-        Me.SiteCountryTextBox.Name = "SiteCountryTextBox"
-        Me.SiteCountryTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteCountryTextBox.TabIndex = 13
-        '
         'SiteCountyLabel
         '
-        Me.SiteCountyLabel.Location = New System.Drawing.Point(345, 90)
+        Me.SiteCountyLabel.Location = New System.Drawing.Point(3, 3)
         Me.SiteCountyLabel.Name = "SiteCountyLabel"
         Me.SiteCountyLabel.Size = New System.Drawing.Size(57, 20)
-        Me.SiteCountyLabel.TabIndex = 14
+        Me.SiteCountyLabel.TabIndex = 0
         Me.SiteCountyLabel.Text = "County:"
         '
         'SiteCountyTextBox
         '
-        Me.SiteCountyTextBox.Location = New System.Drawing.Point(408, 90)
+        Me.SiteCountyTextBox.Location = New System.Drawing.Point(66, 3)
         Me.SiteCountyTextBox.Name = "SiteCountyTextBox"
         Me.SiteCountyTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteCountyTextBox.TabIndex = 15
+        Me.SiteCountyTextBox.TabIndex = 1
+        '
+        'SiteHouseNumberLabel
+        '
+        Me.SiteHouseNumberLabel.Location = New System.Drawing.Point(202, 3)
+        Me.SiteHouseNumberLabel.Name = "SiteHouseNumberLabel"
+        Me.SiteHouseNumberLabel.Size = New System.Drawing.Size(127, 20)
+        Me.SiteHouseNumberLabel.TabIndex = 2
+        Me.SiteHouseNumberLabel.Text = "Site House Number"
+        '
+        'SiteHouseNumberTextBox
+        '
+        Me.SiteHouseNumberTextBox.Location = New System.Drawing.Point(335, 3)
+        Me.SiteHouseNumberTextBox.Name = "SiteHouseNumberTextBox"
+        Me.SiteHouseNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteHouseNumberTextBox.TabIndex = 3
+        '
+        'SiteNameLabel
+        '
+        Me.SiteNameLabel.Location = New System.Drawing.Point(471, 3)
+        Me.SiteNameLabel.Name = "SiteNameLabel"
+        Me.SiteNameLabel.Size = New System.Drawing.Size(71, 20)
+        Me.SiteNameLabel.TabIndex = 4
+        Me.SiteNameLabel.Text = "Site Name"
+        '
+        'SiteNameTextBox
+        '
+        Me.SiteNameTextBox.Location = New System.Drawing.Point(548, 3)
+        Me.SiteNameTextBox.Name = "SiteNameTextBox"
+        Me.SiteNameTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteNameTextBox.TabIndex = 5
+        '
+        'SitePostCodeLabel
+        '
+        Me.SitePostCodeLabel.Location = New System.Drawing.Point(3, 29)
+        Me.SitePostCodeLabel.Name = "SitePostCodeLabel"
+        Me.SitePostCodeLabel.Size = New System.Drawing.Size(71, 20)
+        Me.SitePostCodeLabel.TabIndex = 6
+        Me.SitePostCodeLabel.Text = "Post Code"
+        '
+        'SitePostCodeTextBox
+        '
+        Me.SitePostCodeTextBox.Location = New System.Drawing.Point(80, 29)
+        Me.SitePostCodeTextBox.Name = "SitePostCodeTextBox"
+        Me.SitePostCodeTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SitePostCodeTextBox.TabIndex = 7
+        '
+        'SiteStreetLabel
+        '
+        Me.SiteStreetLabel.Location = New System.Drawing.Point(216, 29)
+        Me.SiteStreetLabel.Name = "SiteStreetLabel"
+        Me.SiteStreetLabel.Size = New System.Drawing.Size(85, 20)
+        Me.SiteStreetLabel.TabIndex = 8
+        Me.SiteStreetLabel.Text = "Site Street"
+        '
+        'SiteStreetTextBox
+        '
+        Me.SiteStreetTextBox.Location = New System.Drawing.Point(307, 29)
+        Me.SiteStreetTextBox.Name = "SiteStreetTextBox"
+        Me.SiteStreetTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteStreetTextBox.TabIndex = 9
+        '
+        'SiteTownLabel
+        '
+        Me.SiteTownLabel.Location = New System.Drawing.Point(443, 29)
+        Me.SiteTownLabel.Name = "SiteTownLabel"
+        Me.SiteTownLabel.Size = New System.Drawing.Size(43, 20)
+        Me.SiteTownLabel.TabIndex = 10
+        Me.SiteTownLabel.Text = "Town:"
+        '
+        'SiteTownTextBox
+        '
+        Me.SiteTownTextBox.Location = New System.Drawing.Point(492, 29)
+        Me.SiteTownTextBox.Name = "SiteTownTextBox"
+        Me.SiteTownTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteTownTextBox.TabIndex = 11
+        '
+        'SiteCountryTextBox
+        '
+        Me.SiteCountryTextBox.Location = New System.Drawing.Point(3, 55)
+        Me.SiteCountryTextBox.Name = "SiteCountryTextBox"
+        Me.SiteCountryTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteCountryTextBox.TabIndex = 12
         '
         'SiteDescriptionTextBox
         '
-        Me.SiteDescriptionTextBox.Location = New System.Drawing.Point(3, 121)
+        Me.SiteDescriptionTextBox.Location = New System.Drawing.Point(139, 55)
         Me.SiteDescriptionTextBox.Name = "SiteDescriptionTextBox"
         Me.SiteDescriptionTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.SiteDescriptionTextBox.TabIndex = 16
+        Me.SiteDescriptionTextBox.TabIndex = 13
         Me.SiteDescriptionTextBox.Multiline = True
         Me.SiteDescriptionTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'SiteEMailTextBox
         '
-        Me.SiteEMailTextBox.Location = New System.Drawing.Point(269, 121)
+        Me.SiteEMailTextBox.Location = New System.Drawing.Point(405, 55)
         Me.SiteEMailTextBox.Name = "SiteEMailTextBox"
         Me.SiteEMailTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteEMailTextBox.TabIndex = 17
-        '
-        'SiteHouseNumberLabel
-        '
-        Me.SiteHouseNumberLabel.Location = New System.Drawing.Point(405, 121)
-        Me.SiteHouseNumberLabel.Name = "SiteHouseNumberLabel"
-        Me.SiteHouseNumberLabel.Size = New System.Drawing.Size(127, 20)
-        Me.SiteHouseNumberLabel.TabIndex = 18
-        Me.SiteHouseNumberLabel.Text = "Site House Number"
-        '
-        'SiteHouseNumberTextBox
-        '
-        Me.SiteHouseNumberTextBox.Location = New System.Drawing.Point(538, 121)
-        Me.SiteHouseNumberTextBox.Name = "SiteHouseNumberTextBox"
-        Me.SiteHouseNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteHouseNumberTextBox.TabIndex = 19
-        '
-        'SiteListPreviewButton
-        '
-        Me.SiteListPreviewButton.Location = New System.Drawing.Point(3, 187)
-        Me.SiteListPreviewButton.Name = "SiteListPreviewButton"
-        Me.SiteListPreviewButton.Size = New System.Drawing.Size(139, 25)
-        Me.SiteListPreviewButton.TabIndex = 20
-        Me.SiteListPreviewButton.Text = "Site List Preview"
-        Me.SiteListPreviewButton.UseVisualStyleBackColor = True
-        '
-        'SiteMailToButton
-        '
-        Me.SiteMailToButton.Location = New System.Drawing.Point(148, 187)
-        Me.SiteMailToButton.Name = "SiteMailToButton"
-        Me.SiteMailToButton.Size = New System.Drawing.Size(104, 25)
-        Me.SiteMailToButton.TabIndex = 21
-        Me.SiteMailToButton.Text = "Site Mail To"
-        Me.SiteMailToButton.UseVisualStyleBackColor = True
-        '
-        'SiteMapButton1
-        '
-        Me.SiteMapButton1.Location = New System.Drawing.Point(3, 218)
-        Me.SiteMapButton1.Name = "SiteMapButton1"
-        Me.SiteMapButton1.Size = New System.Drawing.Size(90, 25)
-        Me.SiteMapButton1.TabIndex = 22
-        Me.SiteMapButton1.Text = "Site Map 1"
-        Me.SiteMapButton1.UseVisualStyleBackColor = True
+        Me.SiteEMailTextBox.TabIndex = 14
         '
         'SiteMobileNumberTextBox
         '
-        Me.SiteMobileNumberTextBox.Location = New System.Drawing.Point(3, 249)
+        Me.SiteMobileNumberTextBox.Location = New System.Drawing.Point(541, 55)
         Me.SiteMobileNumberTextBox.Name = "SiteMobileNumberTextBox"
         Me.SiteMobileNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteMobileNumberTextBox.TabIndex = 23
-        '
-        'SiteNameLabel
-        '
-        Me.SiteNameLabel.Location = New System.Drawing.Point(139, 249)
-        Me.SiteNameLabel.Name = "SiteNameLabel"
-        Me.SiteNameLabel.Size = New System.Drawing.Size(71, 20)
-        Me.SiteNameLabel.TabIndex = 24
-        Me.SiteNameLabel.Text = "Site Name"
-        '
-        'SiteNameTextBox
-        '
-        Me.SiteNameTextBox.Location = New System.Drawing.Point(216, 249)
-        Me.SiteNameTextBox.Name = "SiteNameTextBox"
-        Me.SiteNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteNameTextBox.TabIndex = 25
+        Me.SiteMobileNumberTextBox.TabIndex = 15
         '
         'SiteNotesTextBox
         '
-        Me.SiteNotesTextBox.Location = New System.Drawing.Point(352, 249)
+        Me.SiteNotesTextBox.Location = New System.Drawing.Point(3, 121)
         Me.SiteNotesTextBox.Name = "SiteNotesTextBox"
         Me.SiteNotesTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.SiteNotesTextBox.TabIndex = 26
+        Me.SiteNotesTextBox.TabIndex = 16
         Me.SiteNotesTextBox.Multiline = True
         Me.SiteNotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'SitePhoneNumberTextBox
         '
-        Me.SitePhoneNumberTextBox.Location = New System.Drawing.Point(3, 315)
+        Me.SitePhoneNumberTextBox.Location = New System.Drawing.Point(269, 121)
         Me.SitePhoneNumberTextBox.Name = "SitePhoneNumberTextBox"
         Me.SitePhoneNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SitePhoneNumberTextBox.TabIndex = 27
+        Me.SitePhoneNumberTextBox.TabIndex = 17
         '
-        'SitePostCodeLabel
+        'SiteWebPageTextBox
         '
-        Me.SitePostCodeLabel.Location = New System.Drawing.Point(139, 315)
-        Me.SitePostCodeLabel.Name = "SitePostCodeLabel"
-        Me.SitePostCodeLabel.Size = New System.Drawing.Size(71, 20)
-        Me.SitePostCodeLabel.TabIndex = 28
-        Me.SitePostCodeLabel.Text = "Post Code"
+        Me.SiteWebPageTextBox.Location = New System.Drawing.Point(405, 121)
+        Me.SiteWebPageTextBox.Name = "SiteWebPageTextBox"
+        Me.SiteWebPageTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteWebPageTextBox.TabIndex = 18
         '
-        'SitePostCodeTextBox
+        'LinkToSiteSketchButton
         '
-        Me.SitePostCodeTextBox.Location = New System.Drawing.Point(216, 315)
-        Me.SitePostCodeTextBox.Name = "SitePostCodeTextBox"
-        Me.SitePostCodeTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SitePostCodeTextBox.TabIndex = 29
+        Me.LinkToSiteSketchButton.Location = New System.Drawing.Point(3, 187)
+        Me.LinkToSiteSketchButton.Name = "LinkToSiteSketchButton"
+        Me.LinkToSiteSketchButton.Size = New System.Drawing.Size(153, 25)
+        Me.LinkToSiteSketchButton.TabIndex = 19
+        Me.LinkToSiteSketchButton.Text = "Link To Site Sketch"
+        Me.LinkToSiteSketchButton.UseVisualStyleBackColor = True
+        '
+        'PrintSiteDetailsButton
+        '
+        Me.PrintSiteDetailsButton.Location = New System.Drawing.Point(162, 187)
+        Me.PrintSiteDetailsButton.Name = "PrintSiteDetailsButton"
+        Me.PrintSiteDetailsButton.Size = New System.Drawing.Size(146, 25)
+        Me.PrintSiteDetailsButton.TabIndex = 20
+        Me.PrintSiteDetailsButton.Text = "Print Site Details"
+        Me.PrintSiteDetailsButton.UseVisualStyleBackColor = True
+        '
+        'PrintSiteListButton
+        '
+        Me.PrintSiteListButton.Location = New System.Drawing.Point(314, 187)
+        Me.PrintSiteListButton.Name = "PrintSiteListButton"
+        Me.PrintSiteListButton.Size = New System.Drawing.Size(125, 25)
+        Me.PrintSiteListButton.TabIndex = 21
+        Me.PrintSiteListButton.Text = "Print Site List"
+        Me.PrintSiteListButton.UseVisualStyleBackColor = True
+        '
+        'PrintSiteSketchButton
+        '
+        Me.PrintSiteSketchButton.Location = New System.Drawing.Point(445, 187)
+        Me.PrintSiteSketchButton.Name = "PrintSiteSketchButton"
+        Me.PrintSiteSketchButton.Size = New System.Drawing.Size(139, 25)
+        Me.PrintSiteSketchButton.TabIndex = 22
+        Me.PrintSiteSketchButton.Text = "Print Site Sketch"
+        Me.PrintSiteSketchButton.UseVisualStyleBackColor = True
+        '
+        'RemoveLinkToSiteSketchButton
+        '
+        Me.RemoveLinkToSiteSketchButton.Location = New System.Drawing.Point(3, 218)
+        Me.RemoveLinkToSiteSketchButton.Name = "RemoveLinkToSiteSketchButton"
+        Me.RemoveLinkToSiteSketchButton.Size = New System.Drawing.Size(200, 25)
+        Me.RemoveLinkToSiteSketchButton.TabIndex = 23
+        Me.RemoveLinkToSiteSketchButton.Text = "Remove Link To Site Sketch"
+        Me.RemoveLinkToSiteSketchButton.UseVisualStyleBackColor = True
+        '
+        'SiteListPreviewButton
+        '
+        Me.SiteListPreviewButton.Location = New System.Drawing.Point(209, 218)
+        Me.SiteListPreviewButton.Name = "SiteListPreviewButton"
+        Me.SiteListPreviewButton.Size = New System.Drawing.Size(139, 25)
+        Me.SiteListPreviewButton.TabIndex = 24
+        Me.SiteListPreviewButton.Text = "Site List Preview"
+        Me.SiteListPreviewButton.UseVisualStyleBackColor = True
+        '
+        'SiteMailToButton
+        '
+        Me.SiteMailToButton.Location = New System.Drawing.Point(354, 218)
+        Me.SiteMailToButton.Name = "SiteMailToButton"
+        Me.SiteMailToButton.Size = New System.Drawing.Size(104, 25)
+        Me.SiteMailToButton.TabIndex = 25
+        Me.SiteMailToButton.Text = "Site Mail To"
+        Me.SiteMailToButton.UseVisualStyleBackColor = True
+        '
+        'SiteMapButton1
+        '
+        Me.SiteMapButton1.Location = New System.Drawing.Point(3, 249)
+        Me.SiteMapButton1.Name = "SiteMapButton1"
+        Me.SiteMapButton1.Size = New System.Drawing.Size(90, 25)
+        Me.SiteMapButton1.TabIndex = 26
+        Me.SiteMapButton1.Text = "Site Map 1"
+        Me.SiteMapButton1.UseVisualStyleBackColor = True
         '
         'SitePreviewButton
         '
-        Me.SitePreviewButton.Location = New System.Drawing.Point(352, 315)
+        Me.SitePreviewButton.Location = New System.Drawing.Point(3, 280)
         Me.SitePreviewButton.Name = "SitePreviewButton"
         Me.SitePreviewButton.Size = New System.Drawing.Size(104, 25)
-        Me.SitePreviewButton.TabIndex = 30
+        Me.SitePreviewButton.TabIndex = 27
         Me.SitePreviewButton.Text = "Site Preview"
         Me.SitePreviewButton.UseVisualStyleBackColor = True
         '
         'SiteScetchPreviewButton
         '
-        Me.SiteScetchPreviewButton.Location = New System.Drawing.Point(462, 315)
+        Me.SiteScetchPreviewButton.Location = New System.Drawing.Point(113, 280)
         Me.SiteScetchPreviewButton.Name = "SiteScetchPreviewButton"
         Me.SiteScetchPreviewButton.Size = New System.Drawing.Size(153, 25)
-        Me.SiteScetchPreviewButton.TabIndex = 31
+        Me.SiteScetchPreviewButton.TabIndex = 28
         Me.SiteScetchPreviewButton.Text = "Site Scetch Preview"
         Me.SiteScetchPreviewButton.UseVisualStyleBackColor = True
         '
-        'SiteSketchPictureBox
-        '
-        Me.SiteSketchPictureBox.Location = New System.Drawing.Point(3, 346)
-        Me.SiteSketchPictureBox.Name = "SiteSketchPictureBox"
-        Me.SiteSketchPictureBox.Size = New System.Drawing.Size(200, 150)
-        Me.SiteSketchPictureBox.TabIndex = 32
-        Me.SiteSketchPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.SiteSketchPictureBox.TabStop = False
-        '
-        'SiteStreetLabel
-        '
-        Me.SiteStreetLabel.Location = New System.Drawing.Point(209, 346)
-        Me.SiteStreetLabel.Name = "SiteStreetLabel"
-        Me.SiteStreetLabel.Size = New System.Drawing.Size(85, 20)
-        Me.SiteStreetLabel.TabIndex = 33
-        Me.SiteStreetLabel.Text = "Site Street"
-        '
-        'SiteStreetTextBox
-        '
-        Me.SiteStreetTextBox.Location = New System.Drawing.Point(300, 346)
-        Me.SiteStreetTextBox.Name = "SiteStreetTextBox"
-        Me.SiteStreetTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteStreetTextBox.TabIndex = 34
-        '
-        'SiteTownLabel
-        '
-        Me.SiteTownLabel.Location = New System.Drawing.Point(436, 346)
-        Me.SiteTownLabel.Name = "SiteTownLabel"
-        Me.SiteTownLabel.Size = New System.Drawing.Size(43, 20)
-        Me.SiteTownLabel.TabIndex = 35
-        Me.SiteTownLabel.Text = "Town:"
-        '
-        'SiteTownTextBox
-        '
-        Me.SiteTownTextBox.Location = New System.Drawing.Point(485, 346)
-        Me.SiteTownTextBox.Name = "SiteTownTextBox"
-        Me.SiteTownTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteTownTextBox.TabIndex = 36
-        '
         'SiteWebLinkButton
         '
-        Me.SiteWebLinkButton.Location = New System.Drawing.Point(621, 346)
+        Me.SiteWebLinkButton.Location = New System.Drawing.Point(272, 280)
         Me.SiteWebLinkButton.Name = "SiteWebLinkButton"
         Me.SiteWebLinkButton.Size = New System.Drawing.Size(111, 25)
-        Me.SiteWebLinkButton.TabIndex = 37
+        Me.SiteWebLinkButton.TabIndex = 29
         Me.SiteWebLinkButton.Text = "Site Web Link"
         Me.SiteWebLinkButton.UseVisualStyleBackColor = True
         '
-        'SiteWebPageTextBox
+        'PictureBox6
         '
-        Me.SiteWebPageTextBox.Location = New System.Drawing.Point(3, 502)
-        Me.SiteWebPageTextBox.Name = "SiteWebPageTextBox"
-        Me.SiteWebPageTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteWebPageTextBox.TabIndex = 38
+        Me.PictureBox6.Location = New System.Drawing.Point(3, 311)
+        Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Size = New System.Drawing.Size(50, 50)
+        Me.PictureBox6.TabIndex = 30
+        Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox6.TabStop = False
+        '
+        'SiteSketchPictureBox
+        '
+        Me.SiteSketchPictureBox.Location = New System.Drawing.Point(3, 367)
+        Me.SiteSketchPictureBox.Name = "SiteSketchPictureBox"
+        Me.SiteSketchPictureBox.Size = New System.Drawing.Size(200, 150)
+        Me.SiteSketchPictureBox.TabIndex = 31
+        Me.SiteSketchPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.SiteSketchPictureBox.TabStop = False
         '
         'SiteCoordinatePanel
         '
+        Me.SiteCoordinatePanel.Controls.Add(Me.SiteAltTextBox)
+        Me.SiteCoordinatePanel.Controls.Add(Me.SiteEastTextBox)
+        Me.SiteCoordinatePanel.Controls.Add(Me.SiteNorthTextBox)
+        Me.SiteCoordinatePanel.Controls.Add(Me.SiteMapButton2)
         Me.SiteCoordinatePanel.Controls.Add(Me.Label15)
         Me.SiteCoordinatePanel.Controls.Add(Me.Label16)
         Me.SiteCoordinatePanel.Controls.Add(Me.Label17)
         Me.SiteCoordinatePanel.Controls.Add(Me.Label18)
-        Me.SiteCoordinatePanel.Controls.Add(Me.SiteAltTextBox)
-        Me.SiteCoordinatePanel.Controls.Add(Me.SiteEastTextBox)
-        Me.SiteCoordinatePanel.Controls.Add(Me.SiteMapButton2)
-        Me.SiteCoordinatePanel.Controls.Add(Me.SiteNorthTextBox)
         Me.SiteCoordinatePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SiteCoordinatePanel.Location = New System.Drawing.Point(139, 502)
+        Me.SiteCoordinatePanel.Location = New System.Drawing.Point(209, 367)
         Me.SiteCoordinatePanel.Name = "SiteCoordinatePanel"
-        Me.SiteCoordinatePanel.Size = New System.Drawing.Size(275, 109)
-        Me.SiteCoordinatePanel.TabIndex = 39
+        Me.SiteCoordinatePanel.Size = New System.Drawing.Size(411, 83)
+        Me.SiteCoordinatePanel.TabIndex = 32
+        '
+        'SiteAltTextBox
+        '
+        Me.SiteAltTextBox.Location = New System.Drawing.Point(3, 3)
+        Me.SiteAltTextBox.Name = "SiteAltTextBox"
+        Me.SiteAltTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteAltTextBox.TabIndex = 0
+        '
+        'SiteEastTextBox
+        '
+        Me.SiteEastTextBox.Location = New System.Drawing.Point(139, 3)
+        Me.SiteEastTextBox.Name = "SiteEastTextBox"
+        Me.SiteEastTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteEastTextBox.TabIndex = 1
+        '
+        'SiteNorthTextBox
+        '
+        Me.SiteNorthTextBox.Location = New System.Drawing.Point(275, 3)
+        Me.SiteNorthTextBox.Name = "SiteNorthTextBox"
+        Me.SiteNorthTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SiteNorthTextBox.TabIndex = 2
+        '
+        'SiteMapButton2
+        '
+        Me.SiteMapButton2.Location = New System.Drawing.Point(3, 29)
+        Me.SiteMapButton2.Name = "SiteMapButton2"
+        Me.SiteMapButton2.Size = New System.Drawing.Size(90, 25)
+        Me.SiteMapButton2.TabIndex = 3
+        Me.SiteMapButton2.Text = "Site Map 2"
+        Me.SiteMapButton2.UseVisualStyleBackColor = True
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(3, 3)
+        Me.Label15.Location = New System.Drawing.Point(3, 60)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(20, 20)
-        Me.Label15.TabIndex = 0
+        Me.Label15.TabIndex = 4
         Me.Label15.Text = ""
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(29, 3)
+        Me.Label16.Location = New System.Drawing.Point(29, 60)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(20, 20)
-        Me.Label16.TabIndex = 1
+        Me.Label16.TabIndex = 5
         Me.Label16.Text = ""
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(55, 3)
+        Me.Label17.Location = New System.Drawing.Point(55, 60)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(20, 20)
-        Me.Label17.TabIndex = 2
+        Me.Label17.TabIndex = 6
         Me.Label17.Text = ""
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(81, 3)
+        Me.Label18.Location = New System.Drawing.Point(81, 60)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(20, 20)
-        Me.Label18.TabIndex = 3
+        Me.Label18.TabIndex = 7
         Me.Label18.Text = ""
-        '
-        'SiteAltTextBox
-        '
-        Me.SiteAltTextBox.Location = New System.Drawing.Point(3, 29)
-        Me.SiteAltTextBox.Name = "SiteAltTextBox"
-        Me.SiteAltTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteAltTextBox.TabIndex = 4
-        '
-        'SiteEastTextBox
-        '
-        Me.SiteEastTextBox.Location = New System.Drawing.Point(139, 29)
-        Me.SiteEastTextBox.Name = "SiteEastTextBox"
-        Me.SiteEastTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteEastTextBox.TabIndex = 5
-        '
-        'SiteMapButton2
-        '
-        Me.SiteMapButton2.Location = New System.Drawing.Point(3, 55)
-        Me.SiteMapButton2.Name = "SiteMapButton2"
-        Me.SiteMapButton2.Size = New System.Drawing.Size(90, 25)
-        Me.SiteMapButton2.TabIndex = 6
-        Me.SiteMapButton2.Text = "Site Map 2"
-        Me.SiteMapButton2.UseVisualStyleBackColor = True
-        '
-        'SiteNorthTextBox
-        '
-        Me.SiteNorthTextBox.Location = New System.Drawing.Point(3, 86)
-        Me.SiteNorthTextBox.Name = "SiteNorthTextBox"
-        Me.SiteNorthTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SiteNorthTextBox.TabIndex = 7
         '
         'SiteEmergencyNumbersPanel
         '
-        Me.SiteEmergencyNumbersPanel.Controls.Add(Me.Label19)
         Me.SiteEmergencyNumbersPanel.Controls.Add(Me.ENumberTextBox01)
         Me.SiteEmergencyNumbersPanel.Controls.Add(Me.ENumberTextBox02)
         Me.SiteEmergencyNumbersPanel.Controls.Add(Me.ENumberTextBox03)
@@ -2419,99 +2362,100 @@ Partial Class Form1
         Me.SiteEmergencyNumbersPanel.Controls.Add(Me.ENumberTextTextBox02)
         Me.SiteEmergencyNumbersPanel.Controls.Add(Me.ENumberTextTextBox03)
         Me.SiteEmergencyNumbersPanel.Controls.Add(Me.ENumberTextTextBox04)
+        Me.SiteEmergencyNumbersPanel.Controls.Add(Me.Label19)
         Me.SiteEmergencyNumbersPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SiteEmergencyNumbersPanel.Location = New System.Drawing.Point(3, 617)
+        Me.SiteEmergencyNumbersPanel.Location = New System.Drawing.Point(3, 523)
         Me.SiteEmergencyNumbersPanel.Name = "SiteEmergencyNumbersPanel"
-        Me.SiteEmergencyNumbersPanel.Size = New System.Drawing.Size(709, 52)
-        Me.SiteEmergencyNumbersPanel.TabIndex = 40
-        '
-        'Label19
-        '
-        Me.Label19.Location = New System.Drawing.Point(3, 3)
-        Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(20, 20)
-        Me.Label19.TabIndex = 0
-        Me.Label19.Text = ""
+        Me.SiteEmergencyNumbersPanel.Size = New System.Drawing.Size(683, 78)
+        Me.SiteEmergencyNumbersPanel.TabIndex = 33
         '
         'ENumberTextBox01
         '
-        Me.ENumberTextBox01.Location = New System.Drawing.Point(29, 3)
+        Me.ENumberTextBox01.Location = New System.Drawing.Point(3, 3)
         Me.ENumberTextBox01.Name = "ENumberTextBox01"
         Me.ENumberTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextBox01.TabIndex = 1
+        Me.ENumberTextBox01.TabIndex = 0
         '
         'ENumberTextBox02
         '
-        Me.ENumberTextBox02.Location = New System.Drawing.Point(165, 3)
+        Me.ENumberTextBox02.Location = New System.Drawing.Point(139, 3)
         Me.ENumberTextBox02.Name = "ENumberTextBox02"
         Me.ENumberTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextBox02.TabIndex = 2
+        Me.ENumberTextBox02.TabIndex = 1
         '
         'ENumberTextBox03
         '
-        Me.ENumberTextBox03.Location = New System.Drawing.Point(301, 3)
+        Me.ENumberTextBox03.Location = New System.Drawing.Point(275, 3)
         Me.ENumberTextBox03.Name = "ENumberTextBox03"
         Me.ENumberTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextBox03.TabIndex = 3
+        Me.ENumberTextBox03.TabIndex = 2
         '
         'ENumberTextBox04
         '
-        Me.ENumberTextBox04.Location = New System.Drawing.Point(437, 3)
+        Me.ENumberTextBox04.Location = New System.Drawing.Point(411, 3)
         Me.ENumberTextBox04.Name = "ENumberTextBox04"
         Me.ENumberTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextBox04.TabIndex = 4
+        Me.ENumberTextBox04.TabIndex = 3
         '
         'ENumberTextTextBox01
         '
-        Me.ENumberTextTextBox01.Location = New System.Drawing.Point(573, 3)
+        Me.ENumberTextTextBox01.Location = New System.Drawing.Point(547, 3)
         Me.ENumberTextTextBox01.Name = "ENumberTextTextBox01"
         Me.ENumberTextTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextTextBox01.TabIndex = 5
+        Me.ENumberTextTextBox01.TabIndex = 4
         '
         'ENumberTextTextBox02
         '
         Me.ENumberTextTextBox02.Location = New System.Drawing.Point(3, 29)
         Me.ENumberTextTextBox02.Name = "ENumberTextTextBox02"
         Me.ENumberTextTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextTextBox02.TabIndex = 6
+        Me.ENumberTextTextBox02.TabIndex = 5
         '
         'ENumberTextTextBox03
         '
         Me.ENumberTextTextBox03.Location = New System.Drawing.Point(139, 29)
         Me.ENumberTextTextBox03.Name = "ENumberTextTextBox03"
         Me.ENumberTextTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextTextBox03.TabIndex = 7
+        Me.ENumberTextTextBox03.TabIndex = 6
         '
         'ENumberTextTextBox04
         '
         Me.ENumberTextTextBox04.Location = New System.Drawing.Point(275, 29)
         Me.ENumberTextTextBox04.Name = "ENumberTextTextBox04"
         Me.ENumberTextTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.ENumberTextTextBox04.TabIndex = 8
+        Me.ENumberTextTextBox04.TabIndex = 7
+        '
+        'Label19
+        '
+        Me.Label19.Location = New System.Drawing.Point(3, 55)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(20, 20)
+        Me.Label19.TabIndex = 8
+        Me.Label19.Text = ""
         '
         'SiteListPanel
         '
-        Me.SiteListPanel.Controls.Add(Me.Label126)
+        Me.SiteListPanel.Controls.Add(Me.SiteListBox)
         Me.SiteListPanel.Controls.Add(Me.NewSiteButton)
         Me.SiteListPanel.Controls.Add(Me.RemoveSiteButton)
-        Me.SiteListPanel.Controls.Add(Me.SiteListBox)
+        Me.SiteListPanel.Controls.Add(Me.Label126)
         Me.SiteListPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SiteListPanel.Location = New System.Drawing.Point(3, 675)
+        Me.SiteListPanel.Location = New System.Drawing.Point(3, 607)
         Me.SiteListPanel.Name = "SiteListPanel"
-        Me.SiteListPanel.Size = New System.Drawing.Size(344, 192)
-        Me.SiteListPanel.TabIndex = 41
+        Me.SiteListPanel.Size = New System.Drawing.Size(188, 223)
+        Me.SiteListPanel.TabIndex = 34
         '
-        'Label126
+        'SiteListBox
         '
-        Me.Label126.Location = New System.Drawing.Point(3, 3)
-        Me.Label126.Name = "Label126"
-        Me.Label126.Size = New System.Drawing.Size(20, 20)
-        Me.Label126.TabIndex = 0
-        Me.Label126.Text = ""
+        Me.SiteListBox.Location = New System.Drawing.Point(3, 3)
+        Me.SiteListBox.Name = "SiteListBox"
+        Me.SiteListBox.Size = New System.Drawing.Size(150, 160)
+        Me.SiteListBox.TabIndex = 0
+        Me.SiteListBox.FormattingEnabled = True
         '
         'NewSiteButton
         '
-        Me.NewSiteButton.Location = New System.Drawing.Point(3, 29)
+        Me.NewSiteButton.Location = New System.Drawing.Point(3, 169)
         Me.NewSiteButton.Name = "NewSiteButton"
         Me.NewSiteButton.Size = New System.Drawing.Size(76, 25)
         Me.NewSiteButton.TabIndex = 1
@@ -2520,20 +2464,76 @@ Partial Class Form1
         '
         'RemoveSiteButton
         '
-        Me.RemoveSiteButton.Location = New System.Drawing.Point(85, 29)
+        Me.RemoveSiteButton.Location = New System.Drawing.Point(85, 169)
         Me.RemoveSiteButton.Name = "RemoveSiteButton"
         Me.RemoveSiteButton.Size = New System.Drawing.Size(97, 25)
         Me.RemoveSiteButton.TabIndex = 2
         Me.RemoveSiteButton.Text = "Remove Site"
         Me.RemoveSiteButton.UseVisualStyleBackColor = True
         '
-        'SiteListBox
+        'Label126
         '
-        Me.SiteListBox.Location = New System.Drawing.Point(188, 29)
-        Me.SiteListBox.Name = "SiteListBox"
-        Me.SiteListBox.Size = New System.Drawing.Size(150, 160)
-        Me.SiteListBox.TabIndex = 3
-        Me.SiteListBox.FormattingEnabled = True
+        Me.Label126.Location = New System.Drawing.Point(3, 200)
+        Me.Label126.Name = "Label126"
+        Me.Label126.Size = New System.Drawing.Size(20, 20)
+        Me.Label126.TabIndex = 3
+        Me.Label126.Text = ""
+        '
+        'Label33
+        '
+        Me.Label33.Location = New System.Drawing.Point(3, 836)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(20, 20)
+        Me.Label33.TabIndex = 35
+        Me.Label33.Text = ""
+        '
+        'Label64
+        '
+        Me.Label64.Location = New System.Drawing.Point(29, 836)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(20, 20)
+        Me.Label64.TabIndex = 36
+        Me.Label64.Text = ""
+        '
+        'Label66
+        '
+        Me.Label66.Location = New System.Drawing.Point(55, 836)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(20, 20)
+        Me.Label66.TabIndex = 37
+        Me.Label66.Text = ""
+        '
+        'Label127
+        '
+        Me.Label127.Location = New System.Drawing.Point(81, 836)
+        Me.Label127.Name = "Label127"
+        Me.Label127.Size = New System.Drawing.Size(20, 20)
+        Me.Label127.TabIndex = 38
+        Me.Label127.Text = ""
+        '
+        'Label133
+        '
+        Me.Label133.Location = New System.Drawing.Point(107, 836)
+        Me.Label133.Name = "Label133"
+        Me.Label133.Size = New System.Drawing.Size(20, 20)
+        Me.Label133.TabIndex = 39
+        Me.Label133.Text = ""
+        '
+        'Label134
+        '
+        Me.Label134.Location = New System.Drawing.Point(133, 836)
+        Me.Label134.Name = "Label134"
+        Me.Label134.Size = New System.Drawing.Size(20, 20)
+        Me.Label134.TabIndex = 40
+        Me.Label134.Text = ""
+        '
+        'Label135
+        '
+        Me.Label135.Location = New System.Drawing.Point(159, 836)
+        Me.Label135.Name = "Label135"
+        Me.Label135.Size = New System.Drawing.Size(20, 20)
+        Me.Label135.TabIndex = 41
+        Me.Label135.Text = ""
         '
         'TrainingPanel
         '
@@ -2610,68 +2610,68 @@ Partial Class Form1
         '
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel01)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox01)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker01)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox01)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel02)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox02)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker02)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox02)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker01)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel03)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox03)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker03)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox03)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox01)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel04)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox04)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker04)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox04)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox02)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel05)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox05)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker05)
-        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox05)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker02)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel06)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox02)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox06)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker06)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox06)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel07)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox03)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox07)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker07)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox07)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel08)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker03)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox08)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker08)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox08)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel09)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox03)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox09)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker09)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox09)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel10)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox04)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox10)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker10)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox10)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel11)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker04)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox11)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker11)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox11)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel12)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox04)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox12)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker12)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox12)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel13)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox05)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox13)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker13)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox13)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel14)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker05)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox14)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker14)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox14)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualLabel15)
+        Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox05)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualCheckBox15)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualDateTimePicker15)
         Me.ComTrainingPanelPanel.Controls.Add(Me.ComQualTextBox15)
         Me.ComTrainingPanelPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ComTrainingPanelPanel.Location = New System.Drawing.Point(10, 30)
         Me.ComTrainingPanelPanel.Name = "ComTrainingPanelPanel"
-        Me.ComTrainingPanelPanel.Size = New System.Drawing.Size(742, 420)
+        Me.ComTrainingPanelPanel.Size = New System.Drawing.Size(742, 380)
         Me.ComTrainingPanelPanel.TabIndex = 6
         Me.ComTrainingPanelPanel.Visible = False
         '
@@ -2692,448 +2692,448 @@ Partial Class Form1
         Me.ComQualCheckBox01.Text = "Com Qual 1"
         Me.ComQualCheckBox01.UseVisualStyleBackColor = True
         '
+        'ComQualLabel02
+        '
+        Me.ComQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.ComQualLabel02.Name = "ComQualLabel02"
+        Me.ComQualLabel02.Size = New System.Drawing.Size(78, 20)
+        Me.ComQualLabel02.TabIndex = 2
+        Me.ComQualLabel02.Text = "Com Qual 2"
+        '
         'ComQualDateTimePicker01
         '
-        Me.ComQualDateTimePicker01.Location = New System.Drawing.Point(189, 3)
+        Me.ComQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
         Me.ComQualDateTimePicker01.Name = "ComQualDateTimePicker01"
         Me.ComQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker01.TabIndex = 2
+        Me.ComQualDateTimePicker01.TabIndex = 3
         Me.ComQualDateTimePicker01.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
+        'ComQualLabel03
+        '
+        Me.ComQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.ComQualLabel03.Name = "ComQualLabel03"
+        Me.ComQualLabel03.Size = New System.Drawing.Size(78, 20)
+        Me.ComQualLabel03.TabIndex = 4
+        Me.ComQualLabel03.Text = "Com Qual 3"
         '
         'ComQualTextBox01
         '
-        Me.ComQualTextBox01.Location = New System.Drawing.Point(345, 3)
+        Me.ComQualTextBox01.Location = New System.Drawing.Point(513, 3)
         Me.ComQualTextBox01.Name = "ComQualTextBox01"
         Me.ComQualTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox01.TabIndex = 3
+        Me.ComQualTextBox01.TabIndex = 5
         '
-        'ComQualLabel02
+        'ComQualLabel04
         '
-        Me.ComQualLabel02.Location = New System.Drawing.Point(3, 31)
-        Me.ComQualLabel02.Name = "ComQualLabel02"
-        Me.ComQualLabel02.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel02.TabIndex = 4
-        Me.ComQualLabel02.Text = "Com Qual 2"
+        Me.ComQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.ComQualLabel04.Name = "ComQualLabel04"
+        Me.ComQualLabel04.Size = New System.Drawing.Size(78, 20)
+        Me.ComQualLabel04.TabIndex = 6
+        Me.ComQualLabel04.Text = "Com Qual 4"
         '
         'ComQualCheckBox02
         '
         Me.ComQualCheckBox02.Location = New System.Drawing.Point(87, 31)
         Me.ComQualCheckBox02.Name = "ComQualCheckBox02"
         Me.ComQualCheckBox02.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox02.TabIndex = 5
+        Me.ComQualCheckBox02.TabIndex = 7
         Me.ComQualCheckBox02.Text = "Com Qual 2"
         Me.ComQualCheckBox02.UseVisualStyleBackColor = True
         '
-        'ComQualDateTimePicker02
-        '
-        Me.ComQualDateTimePicker02.Location = New System.Drawing.Point(189, 31)
-        Me.ComQualDateTimePicker02.Name = "ComQualDateTimePicker02"
-        Me.ComQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker02.TabIndex = 6
-        Me.ComQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ComQualTextBox02
-        '
-        Me.ComQualTextBox02.Location = New System.Drawing.Point(345, 31)
-        Me.ComQualTextBox02.Name = "ComQualTextBox02"
-        Me.ComQualTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox02.TabIndex = 7
-        '
-        'ComQualLabel03
-        '
-        Me.ComQualLabel03.Location = New System.Drawing.Point(3, 59)
-        Me.ComQualLabel03.Name = "ComQualLabel03"
-        Me.ComQualLabel03.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel03.TabIndex = 8
-        Me.ComQualLabel03.Text = "Com Qual 3"
-        '
-        'ComQualCheckBox03
-        '
-        Me.ComQualCheckBox03.Location = New System.Drawing.Point(87, 59)
-        Me.ComQualCheckBox03.Name = "ComQualCheckBox03"
-        Me.ComQualCheckBox03.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox03.TabIndex = 9
-        Me.ComQualCheckBox03.Text = "Com Qual 3"
-        Me.ComQualCheckBox03.UseVisualStyleBackColor = True
-        '
-        'ComQualDateTimePicker03
-        '
-        Me.ComQualDateTimePicker03.Location = New System.Drawing.Point(189, 59)
-        Me.ComQualDateTimePicker03.Name = "ComQualDateTimePicker03"
-        Me.ComQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker03.TabIndex = 10
-        Me.ComQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ComQualTextBox03
-        '
-        Me.ComQualTextBox03.Location = New System.Drawing.Point(345, 59)
-        Me.ComQualTextBox03.Name = "ComQualTextBox03"
-        Me.ComQualTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox03.TabIndex = 11
-        '
-        'ComQualLabel04
-        '
-        Me.ComQualLabel04.Location = New System.Drawing.Point(3, 87)
-        Me.ComQualLabel04.Name = "ComQualLabel04"
-        Me.ComQualLabel04.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel04.TabIndex = 12
-        Me.ComQualLabel04.Text = "Com Qual 4"
-        '
-        'ComQualCheckBox04
-        '
-        Me.ComQualCheckBox04.Location = New System.Drawing.Point(87, 87)
-        Me.ComQualCheckBox04.Name = "ComQualCheckBox04"
-        Me.ComQualCheckBox04.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox04.TabIndex = 13
-        Me.ComQualCheckBox04.Text = "Com Qual 4"
-        Me.ComQualCheckBox04.UseVisualStyleBackColor = True
-        '
-        'ComQualDateTimePicker04
-        '
-        Me.ComQualDateTimePicker04.Location = New System.Drawing.Point(189, 87)
-        Me.ComQualDateTimePicker04.Name = "ComQualDateTimePicker04"
-        Me.ComQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker04.TabIndex = 14
-        Me.ComQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ComQualTextBox04
-        '
-        Me.ComQualTextBox04.Location = New System.Drawing.Point(345, 87)
-        Me.ComQualTextBox04.Name = "ComQualTextBox04"
-        Me.ComQualTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox04.TabIndex = 15
-        '
         'ComQualLabel05
         '
-        Me.ComQualLabel05.Location = New System.Drawing.Point(3, 115)
+        Me.ComQualLabel05.Location = New System.Drawing.Point(189, 31)
         Me.ComQualLabel05.Name = "ComQualLabel05"
         Me.ComQualLabel05.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel05.TabIndex = 16
+        Me.ComQualLabel05.TabIndex = 8
         Me.ComQualLabel05.Text = "Com Qual 5"
         '
-        'ComQualCheckBox05
+        'ComQualDateTimePicker02
         '
-        Me.ComQualCheckBox05.Location = New System.Drawing.Point(87, 115)
-        Me.ComQualCheckBox05.Name = "ComQualCheckBox05"
-        Me.ComQualCheckBox05.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox05.TabIndex = 17
-        Me.ComQualCheckBox05.Text = "Com Qual 5"
-        Me.ComQualCheckBox05.UseVisualStyleBackColor = True
-        '
-        'ComQualDateTimePicker05
-        '
-        Me.ComQualDateTimePicker05.Location = New System.Drawing.Point(189, 115)
-        Me.ComQualDateTimePicker05.Name = "ComQualDateTimePicker05"
-        Me.ComQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker05.TabIndex = 18
-        Me.ComQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ComQualTextBox05
-        '
-        Me.ComQualTextBox05.Location = New System.Drawing.Point(345, 115)
-        Me.ComQualTextBox05.Name = "ComQualTextBox05"
-        Me.ComQualTextBox05.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox05.TabIndex = 19
+        Me.ComQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.ComQualDateTimePicker02.Name = "ComQualDateTimePicker02"
+        Me.ComQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
+        Me.ComQualDateTimePicker02.TabIndex = 9
+        Me.ComQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualLabel06
         '
-        Me.ComQualLabel06.Location = New System.Drawing.Point(3, 143)
+        Me.ComQualLabel06.Location = New System.Drawing.Point(3, 59)
         Me.ComQualLabel06.Name = "ComQualLabel06"
         Me.ComQualLabel06.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel06.TabIndex = 20
+        Me.ComQualLabel06.TabIndex = 10
         Me.ComQualLabel06.Text = "Com Qual 6"
+        '
+        'ComQualTextBox02
+        '
+        Me.ComQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.ComQualTextBox02.Name = "ComQualTextBox02"
+        Me.ComQualTextBox02.Size = New System.Drawing.Size(130, 20)
+        Me.ComQualTextBox02.TabIndex = 11
         '
         'ComQualCheckBox06
         '
-        Me.ComQualCheckBox06.Location = New System.Drawing.Point(87, 143)
+        Me.ComQualCheckBox06.Location = New System.Drawing.Point(223, 59)
         Me.ComQualCheckBox06.Name = "ComQualCheckBox06"
         Me.ComQualCheckBox06.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox06.TabIndex = 21
+        Me.ComQualCheckBox06.TabIndex = 12
         Me.ComQualCheckBox06.Text = "Com Qual 6"
         Me.ComQualCheckBox06.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker06
         '
-        Me.ComQualDateTimePicker06.Location = New System.Drawing.Point(189, 143)
+        Me.ComQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
         Me.ComQualDateTimePicker06.Name = "ComQualDateTimePicker06"
         Me.ComQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker06.TabIndex = 22
+        Me.ComQualDateTimePicker06.TabIndex = 13
         Me.ComQualDateTimePicker06.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox06
         '
-        Me.ComQualTextBox06.Location = New System.Drawing.Point(345, 143)
+        Me.ComQualTextBox06.Location = New System.Drawing.Point(481, 59)
         Me.ComQualTextBox06.Name = "ComQualTextBox06"
         Me.ComQualTextBox06.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox06.TabIndex = 23
+        Me.ComQualTextBox06.TabIndex = 14
         '
         'ComQualLabel07
         '
-        Me.ComQualLabel07.Location = New System.Drawing.Point(3, 171)
+        Me.ComQualLabel07.Location = New System.Drawing.Point(3, 87)
         Me.ComQualLabel07.Name = "ComQualLabel07"
         Me.ComQualLabel07.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel07.TabIndex = 24
+        Me.ComQualLabel07.TabIndex = 15
         Me.ComQualLabel07.Text = "Com Qual 7"
+        '
+        'ComQualCheckBox03
+        '
+        Me.ComQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.ComQualCheckBox03.Name = "ComQualCheckBox03"
+        Me.ComQualCheckBox03.Size = New System.Drawing.Size(96, 22)
+        Me.ComQualCheckBox03.TabIndex = 16
+        Me.ComQualCheckBox03.Text = "Com Qual 3"
+        Me.ComQualCheckBox03.UseVisualStyleBackColor = True
         '
         'ComQualCheckBox07
         '
-        Me.ComQualCheckBox07.Location = New System.Drawing.Point(87, 171)
+        Me.ComQualCheckBox07.Location = New System.Drawing.Point(189, 87)
         Me.ComQualCheckBox07.Name = "ComQualCheckBox07"
         Me.ComQualCheckBox07.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox07.TabIndex = 25
+        Me.ComQualCheckBox07.TabIndex = 17
         Me.ComQualCheckBox07.Text = "Com Qual 7"
         Me.ComQualCheckBox07.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker07
         '
-        Me.ComQualDateTimePicker07.Location = New System.Drawing.Point(189, 171)
+        Me.ComQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
         Me.ComQualDateTimePicker07.Name = "ComQualDateTimePicker07"
         Me.ComQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker07.TabIndex = 26
+        Me.ComQualDateTimePicker07.TabIndex = 18
         Me.ComQualDateTimePicker07.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox07
         '
-        Me.ComQualTextBox07.Location = New System.Drawing.Point(345, 171)
+        Me.ComQualTextBox07.Location = New System.Drawing.Point(447, 87)
         Me.ComQualTextBox07.Name = "ComQualTextBox07"
         Me.ComQualTextBox07.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox07.TabIndex = 27
+        Me.ComQualTextBox07.TabIndex = 19
         '
         'ComQualLabel08
         '
-        Me.ComQualLabel08.Location = New System.Drawing.Point(3, 199)
+        Me.ComQualLabel08.Location = New System.Drawing.Point(3, 115)
         Me.ComQualLabel08.Name = "ComQualLabel08"
         Me.ComQualLabel08.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel08.TabIndex = 28
+        Me.ComQualLabel08.TabIndex = 20
         Me.ComQualLabel08.Text = "Com Qual 8"
+        '
+        'ComQualDateTimePicker03
+        '
+        Me.ComQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.ComQualDateTimePicker03.Name = "ComQualDateTimePicker03"
+        Me.ComQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
+        Me.ComQualDateTimePicker03.TabIndex = 21
+        Me.ComQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualCheckBox08
         '
-        Me.ComQualCheckBox08.Location = New System.Drawing.Point(87, 199)
+        Me.ComQualCheckBox08.Location = New System.Drawing.Point(243, 115)
         Me.ComQualCheckBox08.Name = "ComQualCheckBox08"
         Me.ComQualCheckBox08.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox08.TabIndex = 29
+        Me.ComQualCheckBox08.TabIndex = 22
         Me.ComQualCheckBox08.Text = "Com Qual 8"
         Me.ComQualCheckBox08.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker08
         '
-        Me.ComQualDateTimePicker08.Location = New System.Drawing.Point(189, 199)
+        Me.ComQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
         Me.ComQualDateTimePicker08.Name = "ComQualDateTimePicker08"
         Me.ComQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker08.TabIndex = 30
+        Me.ComQualDateTimePicker08.TabIndex = 23
         Me.ComQualDateTimePicker08.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox08
         '
-        Me.ComQualTextBox08.Location = New System.Drawing.Point(345, 199)
+        Me.ComQualTextBox08.Location = New System.Drawing.Point(501, 115)
         Me.ComQualTextBox08.Name = "ComQualTextBox08"
         Me.ComQualTextBox08.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox08.TabIndex = 31
+        Me.ComQualTextBox08.TabIndex = 24
         '
         'ComQualLabel09
         '
-        Me.ComQualLabel09.Location = New System.Drawing.Point(3, 227)
+        Me.ComQualLabel09.Location = New System.Drawing.Point(3, 143)
         Me.ComQualLabel09.Name = "ComQualLabel09"
         Me.ComQualLabel09.Size = New System.Drawing.Size(78, 20)
-        Me.ComQualLabel09.TabIndex = 32
+        Me.ComQualLabel09.TabIndex = 25
         Me.ComQualLabel09.Text = "Com Qual 9"
+        '
+        'ComQualTextBox03
+        '
+        Me.ComQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.ComQualTextBox03.Name = "ComQualTextBox03"
+        Me.ComQualTextBox03.Size = New System.Drawing.Size(130, 20)
+        Me.ComQualTextBox03.TabIndex = 26
         '
         'ComQualCheckBox09
         '
-        Me.ComQualCheckBox09.Location = New System.Drawing.Point(87, 227)
+        Me.ComQualCheckBox09.Location = New System.Drawing.Point(223, 143)
         Me.ComQualCheckBox09.Name = "ComQualCheckBox09"
         Me.ComQualCheckBox09.Size = New System.Drawing.Size(96, 22)
-        Me.ComQualCheckBox09.TabIndex = 33
+        Me.ComQualCheckBox09.TabIndex = 27
         Me.ComQualCheckBox09.Text = "Com Qual 9"
         Me.ComQualCheckBox09.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker09
         '
-        Me.ComQualDateTimePicker09.Location = New System.Drawing.Point(189, 227)
+        Me.ComQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
         Me.ComQualDateTimePicker09.Name = "ComQualDateTimePicker09"
         Me.ComQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker09.TabIndex = 34
+        Me.ComQualDateTimePicker09.TabIndex = 28
         Me.ComQualDateTimePicker09.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox09
         '
-        Me.ComQualTextBox09.Location = New System.Drawing.Point(345, 227)
+        Me.ComQualTextBox09.Location = New System.Drawing.Point(481, 143)
         Me.ComQualTextBox09.Name = "ComQualTextBox09"
         Me.ComQualTextBox09.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox09.TabIndex = 35
+        Me.ComQualTextBox09.TabIndex = 29
         '
         'ComQualLabel10
         '
-        Me.ComQualLabel10.Location = New System.Drawing.Point(3, 255)
+        Me.ComQualLabel10.Location = New System.Drawing.Point(3, 171)
         Me.ComQualLabel10.Name = "ComQualLabel10"
         Me.ComQualLabel10.Size = New System.Drawing.Size(85, 20)
-        Me.ComQualLabel10.TabIndex = 36
+        Me.ComQualLabel10.TabIndex = 30
         Me.ComQualLabel10.Text = "Com Qual 10"
+        '
+        'ComQualCheckBox04
+        '
+        Me.ComQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.ComQualCheckBox04.Name = "ComQualCheckBox04"
+        Me.ComQualCheckBox04.Size = New System.Drawing.Size(96, 22)
+        Me.ComQualCheckBox04.TabIndex = 31
+        Me.ComQualCheckBox04.Text = "Com Qual 4"
+        Me.ComQualCheckBox04.UseVisualStyleBackColor = True
         '
         'ComQualCheckBox10
         '
-        Me.ComQualCheckBox10.Location = New System.Drawing.Point(94, 255)
+        Me.ComQualCheckBox10.Location = New System.Drawing.Point(196, 171)
         Me.ComQualCheckBox10.Name = "ComQualCheckBox10"
         Me.ComQualCheckBox10.Size = New System.Drawing.Size(103, 22)
-        Me.ComQualCheckBox10.TabIndex = 37
+        Me.ComQualCheckBox10.TabIndex = 32
         Me.ComQualCheckBox10.Text = "Com Qual 10"
         Me.ComQualCheckBox10.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker10
         '
-        Me.ComQualDateTimePicker10.Location = New System.Drawing.Point(203, 255)
+        Me.ComQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
         Me.ComQualDateTimePicker10.Name = "ComQualDateTimePicker10"
         Me.ComQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker10.TabIndex = 38
+        Me.ComQualDateTimePicker10.TabIndex = 33
         Me.ComQualDateTimePicker10.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox10
         '
-        Me.ComQualTextBox10.Location = New System.Drawing.Point(359, 255)
+        Me.ComQualTextBox10.Location = New System.Drawing.Point(461, 171)
         Me.ComQualTextBox10.Name = "ComQualTextBox10"
         Me.ComQualTextBox10.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox10.TabIndex = 39
+        Me.ComQualTextBox10.TabIndex = 34
         '
         'ComQualLabel11
         '
-        Me.ComQualLabel11.Location = New System.Drawing.Point(3, 283)
+        Me.ComQualLabel11.Location = New System.Drawing.Point(3, 199)
         Me.ComQualLabel11.Name = "ComQualLabel11"
         Me.ComQualLabel11.Size = New System.Drawing.Size(85, 20)
-        Me.ComQualLabel11.TabIndex = 40
+        Me.ComQualLabel11.TabIndex = 35
         Me.ComQualLabel11.Text = "Com Qual 11"
+        '
+        'ComQualDateTimePicker04
+        '
+        Me.ComQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.ComQualDateTimePicker04.Name = "ComQualDateTimePicker04"
+        Me.ComQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
+        Me.ComQualDateTimePicker04.TabIndex = 36
+        Me.ComQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualCheckBox11
         '
-        Me.ComQualCheckBox11.Location = New System.Drawing.Point(94, 283)
+        Me.ComQualCheckBox11.Location = New System.Drawing.Point(250, 199)
         Me.ComQualCheckBox11.Name = "ComQualCheckBox11"
         Me.ComQualCheckBox11.Size = New System.Drawing.Size(103, 22)
-        Me.ComQualCheckBox11.TabIndex = 41
+        Me.ComQualCheckBox11.TabIndex = 37
         Me.ComQualCheckBox11.Text = "Com Qual 11"
         Me.ComQualCheckBox11.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker11
         '
-        Me.ComQualDateTimePicker11.Location = New System.Drawing.Point(203, 283)
+        Me.ComQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
         Me.ComQualDateTimePicker11.Name = "ComQualDateTimePicker11"
         Me.ComQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker11.TabIndex = 42
+        Me.ComQualDateTimePicker11.TabIndex = 38
         Me.ComQualDateTimePicker11.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox11
         '
-        Me.ComQualTextBox11.Location = New System.Drawing.Point(359, 283)
+        Me.ComQualTextBox11.Location = New System.Drawing.Point(515, 199)
         Me.ComQualTextBox11.Name = "ComQualTextBox11"
         Me.ComQualTextBox11.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox11.TabIndex = 43
+        Me.ComQualTextBox11.TabIndex = 39
         '
         'ComQualLabel12
         '
-        Me.ComQualLabel12.Location = New System.Drawing.Point(3, 311)
+        Me.ComQualLabel12.Location = New System.Drawing.Point(3, 227)
         Me.ComQualLabel12.Name = "ComQualLabel12"
         Me.ComQualLabel12.Size = New System.Drawing.Size(85, 20)
-        Me.ComQualLabel12.TabIndex = 44
+        Me.ComQualLabel12.TabIndex = 40
         Me.ComQualLabel12.Text = "Com Qual 12"
+        '
+        'ComQualTextBox04
+        '
+        Me.ComQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.ComQualTextBox04.Name = "ComQualTextBox04"
+        Me.ComQualTextBox04.Size = New System.Drawing.Size(130, 20)
+        Me.ComQualTextBox04.TabIndex = 41
         '
         'ComQualCheckBox12
         '
-        Me.ComQualCheckBox12.Location = New System.Drawing.Point(94, 311)
+        Me.ComQualCheckBox12.Location = New System.Drawing.Point(230, 227)
         Me.ComQualCheckBox12.Name = "ComQualCheckBox12"
         Me.ComQualCheckBox12.Size = New System.Drawing.Size(103, 22)
-        Me.ComQualCheckBox12.TabIndex = 45
+        Me.ComQualCheckBox12.TabIndex = 42
         Me.ComQualCheckBox12.Text = "Com Qual 12"
         Me.ComQualCheckBox12.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker12
         '
-        Me.ComQualDateTimePicker12.Location = New System.Drawing.Point(203, 311)
+        Me.ComQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
         Me.ComQualDateTimePicker12.Name = "ComQualDateTimePicker12"
         Me.ComQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker12.TabIndex = 46
+        Me.ComQualDateTimePicker12.TabIndex = 43
         Me.ComQualDateTimePicker12.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox12
         '
-        Me.ComQualTextBox12.Location = New System.Drawing.Point(359, 311)
+        Me.ComQualTextBox12.Location = New System.Drawing.Point(495, 227)
         Me.ComQualTextBox12.Name = "ComQualTextBox12"
         Me.ComQualTextBox12.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox12.TabIndex = 47
+        Me.ComQualTextBox12.TabIndex = 44
         '
         'ComQualLabel13
         '
-        Me.ComQualLabel13.Location = New System.Drawing.Point(3, 339)
+        Me.ComQualLabel13.Location = New System.Drawing.Point(3, 255)
         Me.ComQualLabel13.Name = "ComQualLabel13"
         Me.ComQualLabel13.Size = New System.Drawing.Size(85, 20)
-        Me.ComQualLabel13.TabIndex = 48
+        Me.ComQualLabel13.TabIndex = 45
         Me.ComQualLabel13.Text = "Com Qual 13"
+        '
+        'ComQualCheckBox05
+        '
+        Me.ComQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.ComQualCheckBox05.Name = "ComQualCheckBox05"
+        Me.ComQualCheckBox05.Size = New System.Drawing.Size(96, 22)
+        Me.ComQualCheckBox05.TabIndex = 46
+        Me.ComQualCheckBox05.Text = "Com Qual 5"
+        Me.ComQualCheckBox05.UseVisualStyleBackColor = True
         '
         'ComQualCheckBox13
         '
-        Me.ComQualCheckBox13.Location = New System.Drawing.Point(94, 339)
+        Me.ComQualCheckBox13.Location = New System.Drawing.Point(196, 255)
         Me.ComQualCheckBox13.Name = "ComQualCheckBox13"
         Me.ComQualCheckBox13.Size = New System.Drawing.Size(103, 22)
-        Me.ComQualCheckBox13.TabIndex = 49
+        Me.ComQualCheckBox13.TabIndex = 47
         Me.ComQualCheckBox13.Text = "Com Qual 13"
         Me.ComQualCheckBox13.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker13
         '
-        Me.ComQualDateTimePicker13.Location = New System.Drawing.Point(203, 339)
+        Me.ComQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
         Me.ComQualDateTimePicker13.Name = "ComQualDateTimePicker13"
         Me.ComQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker13.TabIndex = 50
+        Me.ComQualDateTimePicker13.TabIndex = 48
         Me.ComQualDateTimePicker13.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox13
         '
-        Me.ComQualTextBox13.Location = New System.Drawing.Point(359, 339)
+        Me.ComQualTextBox13.Location = New System.Drawing.Point(461, 255)
         Me.ComQualTextBox13.Name = "ComQualTextBox13"
         Me.ComQualTextBox13.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox13.TabIndex = 51
+        Me.ComQualTextBox13.TabIndex = 49
         '
         'ComQualLabel14
         '
-        Me.ComQualLabel14.Location = New System.Drawing.Point(3, 367)
+        Me.ComQualLabel14.Location = New System.Drawing.Point(3, 283)
         Me.ComQualLabel14.Name = "ComQualLabel14"
         Me.ComQualLabel14.Size = New System.Drawing.Size(85, 20)
-        Me.ComQualLabel14.TabIndex = 52
+        Me.ComQualLabel14.TabIndex = 50
         Me.ComQualLabel14.Text = "Com Qual 14"
+        '
+        'ComQualDateTimePicker05
+        '
+        Me.ComQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.ComQualDateTimePicker05.Name = "ComQualDateTimePicker05"
+        Me.ComQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
+        Me.ComQualDateTimePicker05.TabIndex = 51
+        Me.ComQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualCheckBox14
         '
-        Me.ComQualCheckBox14.Location = New System.Drawing.Point(94, 367)
+        Me.ComQualCheckBox14.Location = New System.Drawing.Point(250, 283)
         Me.ComQualCheckBox14.Name = "ComQualCheckBox14"
         Me.ComQualCheckBox14.Size = New System.Drawing.Size(103, 22)
-        Me.ComQualCheckBox14.TabIndex = 53
+        Me.ComQualCheckBox14.TabIndex = 52
         Me.ComQualCheckBox14.Text = "Com Qual 14"
         Me.ComQualCheckBox14.UseVisualStyleBackColor = True
         '
         'ComQualDateTimePicker14
         '
-        Me.ComQualDateTimePicker14.Location = New System.Drawing.Point(203, 367)
+        Me.ComQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
         Me.ComQualDateTimePicker14.Name = "ComQualDateTimePicker14"
         Me.ComQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
-        Me.ComQualDateTimePicker14.TabIndex = 54
+        Me.ComQualDateTimePicker14.TabIndex = 53
         Me.ComQualDateTimePicker14.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ComQualTextBox14
         '
-        Me.ComQualTextBox14.Location = New System.Drawing.Point(359, 367)
+        Me.ComQualTextBox14.Location = New System.Drawing.Point(515, 283)
         Me.ComQualTextBox14.Name = "ComQualTextBox14"
         Me.ComQualTextBox14.Size = New System.Drawing.Size(130, 20)
-        Me.ComQualTextBox14.TabIndex = 55
+        Me.ComQualTextBox14.TabIndex = 54
         '
         'ComQualLabel15
         '
-        Me.ComQualLabel15.Location = New System.Drawing.Point(3, 395)
+        Me.ComQualLabel15.Location = New System.Drawing.Point(3, 311)
         Me.ComQualLabel15.Name = "ComQualLabel15"
         Me.ComQualLabel15.Size = New System.Drawing.Size(85, 20)
-        Me.ComQualLabel15.TabIndex = 56
+        Me.ComQualLabel15.TabIndex = 55
         Me.ComQualLabel15.Text = "Com Qual 15"
+        '
+        'ComQualTextBox05
+        '
+        Me.ComQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.ComQualTextBox05.Name = "ComQualTextBox05"
+        Me.ComQualTextBox05.Size = New System.Drawing.Size(130, 20)
+        Me.ComQualTextBox05.TabIndex = 56
         '
         'ComQualCheckBox15
         '
-        Me.ComQualCheckBox15.Location = New System.Drawing.Point(94, 395)
+        Me.ComQualCheckBox15.Location = New System.Drawing.Point(230, 311)
         Me.ComQualCheckBox15.Name = "ComQualCheckBox15"
         Me.ComQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox15.TabIndex = 57
@@ -3142,7 +3142,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker15
         '
-        Me.ComQualDateTimePicker15.Location = New System.Drawing.Point(203, 395)
+        Me.ComQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
         Me.ComQualDateTimePicker15.Name = "ComQualDateTimePicker15"
         Me.ComQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker15.TabIndex = 58
@@ -3150,7 +3150,7 @@ Partial Class Form1
         '
         'ComQualTextBox15
         '
-        Me.ComQualTextBox15.Location = New System.Drawing.Point(359, 395)
+        Me.ComQualTextBox15.Location = New System.Drawing.Point(495, 311)
         Me.ComQualTextBox15.Name = "ComQualTextBox15"
         Me.ComQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox15.TabIndex = 59
@@ -3159,68 +3159,68 @@ Partial Class Form1
         '
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel01)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox01)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker01)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox01)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel02)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox02)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker02)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox02)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker01)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel03)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox03)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker03)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox03)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox01)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel04)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox04)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker04)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox04)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox02)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel05)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox05)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker05)
-        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox05)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker02)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel06)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox02)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox06)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker06)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox06)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel07)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox03)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox07)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker07)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox07)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel08)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker03)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox08)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker08)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox08)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel09)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox03)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox09)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker09)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox09)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel10)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox04)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox10)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker10)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox10)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel11)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker04)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox11)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker11)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox11)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel12)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox04)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox12)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker12)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox12)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel13)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox05)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox13)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker13)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox13)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel14)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker05)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox14)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker14)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox14)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualLabel15)
+        Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox05)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualCheckBox15)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualDateTimePicker15)
         Me.CavTrainingPanel.Controls.Add(Me.CavQualTextBox15)
         Me.CavTrainingPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CavTrainingPanel.Location = New System.Drawing.Point(10, 30)
         Me.CavTrainingPanel.Name = "CavTrainingPanel"
-        Me.CavTrainingPanel.Size = New System.Drawing.Size(742, 420)
+        Me.CavTrainingPanel.Size = New System.Drawing.Size(742, 380)
         Me.CavTrainingPanel.TabIndex = 7
         Me.CavTrainingPanel.Visible = False
         '
@@ -3241,448 +3241,448 @@ Partial Class Form1
         Me.CavQualCheckBox01.Text = "Cav Qual 1"
         Me.CavQualCheckBox01.UseVisualStyleBackColor = True
         '
+        'CavQualLabel02
+        '
+        Me.CavQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.CavQualLabel02.Name = "CavQualLabel02"
+        Me.CavQualLabel02.Size = New System.Drawing.Size(78, 20)
+        Me.CavQualLabel02.TabIndex = 2
+        Me.CavQualLabel02.Text = "Cav Qual 2"
+        '
         'CavQualDateTimePicker01
         '
-        Me.CavQualDateTimePicker01.Location = New System.Drawing.Point(189, 3)
+        Me.CavQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
         Me.CavQualDateTimePicker01.Name = "CavQualDateTimePicker01"
         Me.CavQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker01.TabIndex = 2
+        Me.CavQualDateTimePicker01.TabIndex = 3
         Me.CavQualDateTimePicker01.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
+        'CavQualLabel03
+        '
+        Me.CavQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.CavQualLabel03.Name = "CavQualLabel03"
+        Me.CavQualLabel03.Size = New System.Drawing.Size(78, 20)
+        Me.CavQualLabel03.TabIndex = 4
+        Me.CavQualLabel03.Text = "Cav Qual 3"
         '
         'CavQualTextBox01
         '
-        Me.CavQualTextBox01.Location = New System.Drawing.Point(345, 3)
+        Me.CavQualTextBox01.Location = New System.Drawing.Point(513, 3)
         Me.CavQualTextBox01.Name = "CavQualTextBox01"
         Me.CavQualTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox01.TabIndex = 3
+        Me.CavQualTextBox01.TabIndex = 5
         '
-        'CavQualLabel02
+        'CavQualLabel04
         '
-        Me.CavQualLabel02.Location = New System.Drawing.Point(3, 31)
-        Me.CavQualLabel02.Name = "CavQualLabel02"
-        Me.CavQualLabel02.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel02.TabIndex = 4
-        Me.CavQualLabel02.Text = "Cav Qual 2"
+        Me.CavQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.CavQualLabel04.Name = "CavQualLabel04"
+        Me.CavQualLabel04.Size = New System.Drawing.Size(78, 20)
+        Me.CavQualLabel04.TabIndex = 6
+        Me.CavQualLabel04.Text = "Cav Qual 4"
         '
         'CavQualCheckBox02
         '
         Me.CavQualCheckBox02.Location = New System.Drawing.Point(87, 31)
         Me.CavQualCheckBox02.Name = "CavQualCheckBox02"
         Me.CavQualCheckBox02.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox02.TabIndex = 5
+        Me.CavQualCheckBox02.TabIndex = 7
         Me.CavQualCheckBox02.Text = "Cav Qual 2"
         Me.CavQualCheckBox02.UseVisualStyleBackColor = True
         '
-        'CavQualDateTimePicker02
-        '
-        Me.CavQualDateTimePicker02.Location = New System.Drawing.Point(189, 31)
-        Me.CavQualDateTimePicker02.Name = "CavQualDateTimePicker02"
-        Me.CavQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker02.TabIndex = 6
-        Me.CavQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'CavQualTextBox02
-        '
-        Me.CavQualTextBox02.Location = New System.Drawing.Point(345, 31)
-        Me.CavQualTextBox02.Name = "CavQualTextBox02"
-        Me.CavQualTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox02.TabIndex = 7
-        '
-        'CavQualLabel03
-        '
-        Me.CavQualLabel03.Location = New System.Drawing.Point(3, 59)
-        Me.CavQualLabel03.Name = "CavQualLabel03"
-        Me.CavQualLabel03.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel03.TabIndex = 8
-        Me.CavQualLabel03.Text = "Cav Qual 3"
-        '
-        'CavQualCheckBox03
-        '
-        Me.CavQualCheckBox03.Location = New System.Drawing.Point(87, 59)
-        Me.CavQualCheckBox03.Name = "CavQualCheckBox03"
-        Me.CavQualCheckBox03.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox03.TabIndex = 9
-        Me.CavQualCheckBox03.Text = "Cav Qual 3"
-        Me.CavQualCheckBox03.UseVisualStyleBackColor = True
-        '
-        'CavQualDateTimePicker03
-        '
-        Me.CavQualDateTimePicker03.Location = New System.Drawing.Point(189, 59)
-        Me.CavQualDateTimePicker03.Name = "CavQualDateTimePicker03"
-        Me.CavQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker03.TabIndex = 10
-        Me.CavQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'CavQualTextBox03
-        '
-        Me.CavQualTextBox03.Location = New System.Drawing.Point(345, 59)
-        Me.CavQualTextBox03.Name = "CavQualTextBox03"
-        Me.CavQualTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox03.TabIndex = 11
-        '
-        'CavQualLabel04
-        '
-        Me.CavQualLabel04.Location = New System.Drawing.Point(3, 87)
-        Me.CavQualLabel04.Name = "CavQualLabel04"
-        Me.CavQualLabel04.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel04.TabIndex = 12
-        Me.CavQualLabel04.Text = "Cav Qual 4"
-        '
-        'CavQualCheckBox04
-        '
-        Me.CavQualCheckBox04.Location = New System.Drawing.Point(87, 87)
-        Me.CavQualCheckBox04.Name = "CavQualCheckBox04"
-        Me.CavQualCheckBox04.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox04.TabIndex = 13
-        Me.CavQualCheckBox04.Text = "Cav Qual 4"
-        Me.CavQualCheckBox04.UseVisualStyleBackColor = True
-        '
-        'CavQualDateTimePicker04
-        '
-        Me.CavQualDateTimePicker04.Location = New System.Drawing.Point(189, 87)
-        Me.CavQualDateTimePicker04.Name = "CavQualDateTimePicker04"
-        Me.CavQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker04.TabIndex = 14
-        Me.CavQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'CavQualTextBox04
-        '
-        Me.CavQualTextBox04.Location = New System.Drawing.Point(345, 87)
-        Me.CavQualTextBox04.Name = "CavQualTextBox04"
-        Me.CavQualTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox04.TabIndex = 15
-        '
         'CavQualLabel05
         '
-        Me.CavQualLabel05.Location = New System.Drawing.Point(3, 115)
+        Me.CavQualLabel05.Location = New System.Drawing.Point(189, 31)
         Me.CavQualLabel05.Name = "CavQualLabel05"
         Me.CavQualLabel05.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel05.TabIndex = 16
+        Me.CavQualLabel05.TabIndex = 8
         Me.CavQualLabel05.Text = "Cav Qual 5"
         '
-        'CavQualCheckBox05
+        'CavQualDateTimePicker02
         '
-        Me.CavQualCheckBox05.Location = New System.Drawing.Point(87, 115)
-        Me.CavQualCheckBox05.Name = "CavQualCheckBox05"
-        Me.CavQualCheckBox05.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox05.TabIndex = 17
-        Me.CavQualCheckBox05.Text = "Cav Qual 5"
-        Me.CavQualCheckBox05.UseVisualStyleBackColor = True
-        '
-        'CavQualDateTimePicker05
-        '
-        Me.CavQualDateTimePicker05.Location = New System.Drawing.Point(189, 115)
-        Me.CavQualDateTimePicker05.Name = "CavQualDateTimePicker05"
-        Me.CavQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker05.TabIndex = 18
-        Me.CavQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'CavQualTextBox05
-        '
-        Me.CavQualTextBox05.Location = New System.Drawing.Point(345, 115)
-        Me.CavQualTextBox05.Name = "CavQualTextBox05"
-        Me.CavQualTextBox05.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox05.TabIndex = 19
+        Me.CavQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.CavQualDateTimePicker02.Name = "CavQualDateTimePicker02"
+        Me.CavQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
+        Me.CavQualDateTimePicker02.TabIndex = 9
+        Me.CavQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualLabel06
         '
-        Me.CavQualLabel06.Location = New System.Drawing.Point(3, 143)
+        Me.CavQualLabel06.Location = New System.Drawing.Point(3, 59)
         Me.CavQualLabel06.Name = "CavQualLabel06"
         Me.CavQualLabel06.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel06.TabIndex = 20
+        Me.CavQualLabel06.TabIndex = 10
         Me.CavQualLabel06.Text = "Cav Qual 6"
+        '
+        'CavQualTextBox02
+        '
+        Me.CavQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.CavQualTextBox02.Name = "CavQualTextBox02"
+        Me.CavQualTextBox02.Size = New System.Drawing.Size(130, 20)
+        Me.CavQualTextBox02.TabIndex = 11
         '
         'CavQualCheckBox06
         '
-        Me.CavQualCheckBox06.Location = New System.Drawing.Point(87, 143)
+        Me.CavQualCheckBox06.Location = New System.Drawing.Point(223, 59)
         Me.CavQualCheckBox06.Name = "CavQualCheckBox06"
         Me.CavQualCheckBox06.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox06.TabIndex = 21
+        Me.CavQualCheckBox06.TabIndex = 12
         Me.CavQualCheckBox06.Text = "Cav Qual 6"
         Me.CavQualCheckBox06.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker06
         '
-        Me.CavQualDateTimePicker06.Location = New System.Drawing.Point(189, 143)
+        Me.CavQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
         Me.CavQualDateTimePicker06.Name = "CavQualDateTimePicker06"
         Me.CavQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker06.TabIndex = 22
+        Me.CavQualDateTimePicker06.TabIndex = 13
         Me.CavQualDateTimePicker06.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox06
         '
-        Me.CavQualTextBox06.Location = New System.Drawing.Point(345, 143)
+        Me.CavQualTextBox06.Location = New System.Drawing.Point(481, 59)
         Me.CavQualTextBox06.Name = "CavQualTextBox06"
         Me.CavQualTextBox06.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox06.TabIndex = 23
+        Me.CavQualTextBox06.TabIndex = 14
         '
         'CavQualLabel07
         '
-        Me.CavQualLabel07.Location = New System.Drawing.Point(3, 171)
+        Me.CavQualLabel07.Location = New System.Drawing.Point(3, 87)
         Me.CavQualLabel07.Name = "CavQualLabel07"
         Me.CavQualLabel07.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel07.TabIndex = 24
+        Me.CavQualLabel07.TabIndex = 15
         Me.CavQualLabel07.Text = "Cav Qual 7"
+        '
+        'CavQualCheckBox03
+        '
+        Me.CavQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.CavQualCheckBox03.Name = "CavQualCheckBox03"
+        Me.CavQualCheckBox03.Size = New System.Drawing.Size(96, 22)
+        Me.CavQualCheckBox03.TabIndex = 16
+        Me.CavQualCheckBox03.Text = "Cav Qual 3"
+        Me.CavQualCheckBox03.UseVisualStyleBackColor = True
         '
         'CavQualCheckBox07
         '
-        Me.CavQualCheckBox07.Location = New System.Drawing.Point(87, 171)
+        Me.CavQualCheckBox07.Location = New System.Drawing.Point(189, 87)
         Me.CavQualCheckBox07.Name = "CavQualCheckBox07"
         Me.CavQualCheckBox07.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox07.TabIndex = 25
+        Me.CavQualCheckBox07.TabIndex = 17
         Me.CavQualCheckBox07.Text = "Cav Qual 7"
         Me.CavQualCheckBox07.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker07
         '
-        Me.CavQualDateTimePicker07.Location = New System.Drawing.Point(189, 171)
+        Me.CavQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
         Me.CavQualDateTimePicker07.Name = "CavQualDateTimePicker07"
         Me.CavQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker07.TabIndex = 26
+        Me.CavQualDateTimePicker07.TabIndex = 18
         Me.CavQualDateTimePicker07.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox07
         '
-        Me.CavQualTextBox07.Location = New System.Drawing.Point(345, 171)
+        Me.CavQualTextBox07.Location = New System.Drawing.Point(447, 87)
         Me.CavQualTextBox07.Name = "CavQualTextBox07"
         Me.CavQualTextBox07.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox07.TabIndex = 27
+        Me.CavQualTextBox07.TabIndex = 19
         '
         'CavQualLabel08
         '
-        Me.CavQualLabel08.Location = New System.Drawing.Point(3, 199)
+        Me.CavQualLabel08.Location = New System.Drawing.Point(3, 115)
         Me.CavQualLabel08.Name = "CavQualLabel08"
         Me.CavQualLabel08.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel08.TabIndex = 28
+        Me.CavQualLabel08.TabIndex = 20
         Me.CavQualLabel08.Text = "Cav Qual 8"
+        '
+        'CavQualDateTimePicker03
+        '
+        Me.CavQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.CavQualDateTimePicker03.Name = "CavQualDateTimePicker03"
+        Me.CavQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
+        Me.CavQualDateTimePicker03.TabIndex = 21
+        Me.CavQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualCheckBox08
         '
-        Me.CavQualCheckBox08.Location = New System.Drawing.Point(87, 199)
+        Me.CavQualCheckBox08.Location = New System.Drawing.Point(243, 115)
         Me.CavQualCheckBox08.Name = "CavQualCheckBox08"
         Me.CavQualCheckBox08.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox08.TabIndex = 29
+        Me.CavQualCheckBox08.TabIndex = 22
         Me.CavQualCheckBox08.Text = "Cav Qual 8"
         Me.CavQualCheckBox08.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker08
         '
-        Me.CavQualDateTimePicker08.Location = New System.Drawing.Point(189, 199)
+        Me.CavQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
         Me.CavQualDateTimePicker08.Name = "CavQualDateTimePicker08"
         Me.CavQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker08.TabIndex = 30
+        Me.CavQualDateTimePicker08.TabIndex = 23
         Me.CavQualDateTimePicker08.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox08
         '
-        Me.CavQualTextBox08.Location = New System.Drawing.Point(345, 199)
+        Me.CavQualTextBox08.Location = New System.Drawing.Point(501, 115)
         Me.CavQualTextBox08.Name = "CavQualTextBox08"
         Me.CavQualTextBox08.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox08.TabIndex = 31
+        Me.CavQualTextBox08.TabIndex = 24
         '
         'CavQualLabel09
         '
-        Me.CavQualLabel09.Location = New System.Drawing.Point(3, 227)
+        Me.CavQualLabel09.Location = New System.Drawing.Point(3, 143)
         Me.CavQualLabel09.Name = "CavQualLabel09"
         Me.CavQualLabel09.Size = New System.Drawing.Size(78, 20)
-        Me.CavQualLabel09.TabIndex = 32
+        Me.CavQualLabel09.TabIndex = 25
         Me.CavQualLabel09.Text = "Cav Qual 9"
+        '
+        'CavQualTextBox03
+        '
+        Me.CavQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.CavQualTextBox03.Name = "CavQualTextBox03"
+        Me.CavQualTextBox03.Size = New System.Drawing.Size(130, 20)
+        Me.CavQualTextBox03.TabIndex = 26
         '
         'CavQualCheckBox09
         '
-        Me.CavQualCheckBox09.Location = New System.Drawing.Point(87, 227)
+        Me.CavQualCheckBox09.Location = New System.Drawing.Point(223, 143)
         Me.CavQualCheckBox09.Name = "CavQualCheckBox09"
         Me.CavQualCheckBox09.Size = New System.Drawing.Size(96, 22)
-        Me.CavQualCheckBox09.TabIndex = 33
+        Me.CavQualCheckBox09.TabIndex = 27
         Me.CavQualCheckBox09.Text = "Cav Qual 9"
         Me.CavQualCheckBox09.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker09
         '
-        Me.CavQualDateTimePicker09.Location = New System.Drawing.Point(189, 227)
+        Me.CavQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
         Me.CavQualDateTimePicker09.Name = "CavQualDateTimePicker09"
         Me.CavQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker09.TabIndex = 34
+        Me.CavQualDateTimePicker09.TabIndex = 28
         Me.CavQualDateTimePicker09.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox09
         '
-        Me.CavQualTextBox09.Location = New System.Drawing.Point(345, 227)
+        Me.CavQualTextBox09.Location = New System.Drawing.Point(481, 143)
         Me.CavQualTextBox09.Name = "CavQualTextBox09"
         Me.CavQualTextBox09.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox09.TabIndex = 35
+        Me.CavQualTextBox09.TabIndex = 29
         '
         'CavQualLabel10
         '
-        Me.CavQualLabel10.Location = New System.Drawing.Point(3, 255)
+        Me.CavQualLabel10.Location = New System.Drawing.Point(3, 171)
         Me.CavQualLabel10.Name = "CavQualLabel10"
         Me.CavQualLabel10.Size = New System.Drawing.Size(85, 20)
-        Me.CavQualLabel10.TabIndex = 36
+        Me.CavQualLabel10.TabIndex = 30
         Me.CavQualLabel10.Text = "Cav Qual 10"
+        '
+        'CavQualCheckBox04
+        '
+        Me.CavQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.CavQualCheckBox04.Name = "CavQualCheckBox04"
+        Me.CavQualCheckBox04.Size = New System.Drawing.Size(96, 22)
+        Me.CavQualCheckBox04.TabIndex = 31
+        Me.CavQualCheckBox04.Text = "Cav Qual 4"
+        Me.CavQualCheckBox04.UseVisualStyleBackColor = True
         '
         'CavQualCheckBox10
         '
-        Me.CavQualCheckBox10.Location = New System.Drawing.Point(94, 255)
+        Me.CavQualCheckBox10.Location = New System.Drawing.Point(196, 171)
         Me.CavQualCheckBox10.Name = "CavQualCheckBox10"
         Me.CavQualCheckBox10.Size = New System.Drawing.Size(103, 22)
-        Me.CavQualCheckBox10.TabIndex = 37
+        Me.CavQualCheckBox10.TabIndex = 32
         Me.CavQualCheckBox10.Text = "Cav Qual 10"
         Me.CavQualCheckBox10.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker10
         '
-        Me.CavQualDateTimePicker10.Location = New System.Drawing.Point(203, 255)
+        Me.CavQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
         Me.CavQualDateTimePicker10.Name = "CavQualDateTimePicker10"
         Me.CavQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker10.TabIndex = 38
+        Me.CavQualDateTimePicker10.TabIndex = 33
         Me.CavQualDateTimePicker10.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox10
         '
-        Me.CavQualTextBox10.Location = New System.Drawing.Point(359, 255)
+        Me.CavQualTextBox10.Location = New System.Drawing.Point(461, 171)
         Me.CavQualTextBox10.Name = "CavQualTextBox10"
         Me.CavQualTextBox10.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox10.TabIndex = 39
+        Me.CavQualTextBox10.TabIndex = 34
         '
         'CavQualLabel11
         '
-        Me.CavQualLabel11.Location = New System.Drawing.Point(3, 283)
+        Me.CavQualLabel11.Location = New System.Drawing.Point(3, 199)
         Me.CavQualLabel11.Name = "CavQualLabel11"
         Me.CavQualLabel11.Size = New System.Drawing.Size(85, 20)
-        Me.CavQualLabel11.TabIndex = 40
+        Me.CavQualLabel11.TabIndex = 35
         Me.CavQualLabel11.Text = "Cav Qual 11"
+        '
+        'CavQualDateTimePicker04
+        '
+        Me.CavQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.CavQualDateTimePicker04.Name = "CavQualDateTimePicker04"
+        Me.CavQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
+        Me.CavQualDateTimePicker04.TabIndex = 36
+        Me.CavQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualCheckBox11
         '
-        Me.CavQualCheckBox11.Location = New System.Drawing.Point(94, 283)
+        Me.CavQualCheckBox11.Location = New System.Drawing.Point(250, 199)
         Me.CavQualCheckBox11.Name = "CavQualCheckBox11"
         Me.CavQualCheckBox11.Size = New System.Drawing.Size(103, 22)
-        Me.CavQualCheckBox11.TabIndex = 41
+        Me.CavQualCheckBox11.TabIndex = 37
         Me.CavQualCheckBox11.Text = "Cav Qual 11"
         Me.CavQualCheckBox11.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker11
         '
-        Me.CavQualDateTimePicker11.Location = New System.Drawing.Point(203, 283)
+        Me.CavQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
         Me.CavQualDateTimePicker11.Name = "CavQualDateTimePicker11"
         Me.CavQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker11.TabIndex = 42
+        Me.CavQualDateTimePicker11.TabIndex = 38
         Me.CavQualDateTimePicker11.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox11
         '
-        Me.CavQualTextBox11.Location = New System.Drawing.Point(359, 283)
+        Me.CavQualTextBox11.Location = New System.Drawing.Point(515, 199)
         Me.CavQualTextBox11.Name = "CavQualTextBox11"
         Me.CavQualTextBox11.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox11.TabIndex = 43
+        Me.CavQualTextBox11.TabIndex = 39
         '
         'CavQualLabel12
         '
-        Me.CavQualLabel12.Location = New System.Drawing.Point(3, 311)
+        Me.CavQualLabel12.Location = New System.Drawing.Point(3, 227)
         Me.CavQualLabel12.Name = "CavQualLabel12"
         Me.CavQualLabel12.Size = New System.Drawing.Size(85, 20)
-        Me.CavQualLabel12.TabIndex = 44
+        Me.CavQualLabel12.TabIndex = 40
         Me.CavQualLabel12.Text = "Cav Qual 12"
+        '
+        'CavQualTextBox04
+        '
+        Me.CavQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.CavQualTextBox04.Name = "CavQualTextBox04"
+        Me.CavQualTextBox04.Size = New System.Drawing.Size(130, 20)
+        Me.CavQualTextBox04.TabIndex = 41
         '
         'CavQualCheckBox12
         '
-        Me.CavQualCheckBox12.Location = New System.Drawing.Point(94, 311)
+        Me.CavQualCheckBox12.Location = New System.Drawing.Point(230, 227)
         Me.CavQualCheckBox12.Name = "CavQualCheckBox12"
         Me.CavQualCheckBox12.Size = New System.Drawing.Size(103, 22)
-        Me.CavQualCheckBox12.TabIndex = 45
+        Me.CavQualCheckBox12.TabIndex = 42
         Me.CavQualCheckBox12.Text = "Cav Qual 12"
         Me.CavQualCheckBox12.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker12
         '
-        Me.CavQualDateTimePicker12.Location = New System.Drawing.Point(203, 311)
+        Me.CavQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
         Me.CavQualDateTimePicker12.Name = "CavQualDateTimePicker12"
         Me.CavQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker12.TabIndex = 46
+        Me.CavQualDateTimePicker12.TabIndex = 43
         Me.CavQualDateTimePicker12.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox12
         '
-        Me.CavQualTextBox12.Location = New System.Drawing.Point(359, 311)
+        Me.CavQualTextBox12.Location = New System.Drawing.Point(495, 227)
         Me.CavQualTextBox12.Name = "CavQualTextBox12"
         Me.CavQualTextBox12.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox12.TabIndex = 47
+        Me.CavQualTextBox12.TabIndex = 44
         '
         'CavQualLabel13
         '
-        Me.CavQualLabel13.Location = New System.Drawing.Point(3, 339)
+        Me.CavQualLabel13.Location = New System.Drawing.Point(3, 255)
         Me.CavQualLabel13.Name = "CavQualLabel13"
         Me.CavQualLabel13.Size = New System.Drawing.Size(85, 20)
-        Me.CavQualLabel13.TabIndex = 48
+        Me.CavQualLabel13.TabIndex = 45
         Me.CavQualLabel13.Text = "Cav Qual 13"
+        '
+        'CavQualCheckBox05
+        '
+        Me.CavQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.CavQualCheckBox05.Name = "CavQualCheckBox05"
+        Me.CavQualCheckBox05.Size = New System.Drawing.Size(96, 22)
+        Me.CavQualCheckBox05.TabIndex = 46
+        Me.CavQualCheckBox05.Text = "Cav Qual 5"
+        Me.CavQualCheckBox05.UseVisualStyleBackColor = True
         '
         'CavQualCheckBox13
         '
-        Me.CavQualCheckBox13.Location = New System.Drawing.Point(94, 339)
+        Me.CavQualCheckBox13.Location = New System.Drawing.Point(196, 255)
         Me.CavQualCheckBox13.Name = "CavQualCheckBox13"
         Me.CavQualCheckBox13.Size = New System.Drawing.Size(103, 22)
-        Me.CavQualCheckBox13.TabIndex = 49
+        Me.CavQualCheckBox13.TabIndex = 47
         Me.CavQualCheckBox13.Text = "Cav Qual 13"
         Me.CavQualCheckBox13.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker13
         '
-        Me.CavQualDateTimePicker13.Location = New System.Drawing.Point(203, 339)
+        Me.CavQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
         Me.CavQualDateTimePicker13.Name = "CavQualDateTimePicker13"
         Me.CavQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker13.TabIndex = 50
+        Me.CavQualDateTimePicker13.TabIndex = 48
         Me.CavQualDateTimePicker13.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox13
         '
-        Me.CavQualTextBox13.Location = New System.Drawing.Point(359, 339)
+        Me.CavQualTextBox13.Location = New System.Drawing.Point(461, 255)
         Me.CavQualTextBox13.Name = "CavQualTextBox13"
         Me.CavQualTextBox13.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox13.TabIndex = 51
+        Me.CavQualTextBox13.TabIndex = 49
         '
         'CavQualLabel14
         '
-        Me.CavQualLabel14.Location = New System.Drawing.Point(3, 367)
+        Me.CavQualLabel14.Location = New System.Drawing.Point(3, 283)
         Me.CavQualLabel14.Name = "CavQualLabel14"
         Me.CavQualLabel14.Size = New System.Drawing.Size(85, 20)
-        Me.CavQualLabel14.TabIndex = 52
+        Me.CavQualLabel14.TabIndex = 50
         Me.CavQualLabel14.Text = "Cav Qual 14"
+        '
+        'CavQualDateTimePicker05
+        '
+        Me.CavQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.CavQualDateTimePicker05.Name = "CavQualDateTimePicker05"
+        Me.CavQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
+        Me.CavQualDateTimePicker05.TabIndex = 51
+        Me.CavQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualCheckBox14
         '
-        Me.CavQualCheckBox14.Location = New System.Drawing.Point(94, 367)
+        Me.CavQualCheckBox14.Location = New System.Drawing.Point(250, 283)
         Me.CavQualCheckBox14.Name = "CavQualCheckBox14"
         Me.CavQualCheckBox14.Size = New System.Drawing.Size(103, 22)
-        Me.CavQualCheckBox14.TabIndex = 53
+        Me.CavQualCheckBox14.TabIndex = 52
         Me.CavQualCheckBox14.Text = "Cav Qual 14"
         Me.CavQualCheckBox14.UseVisualStyleBackColor = True
         '
         'CavQualDateTimePicker14
         '
-        Me.CavQualDateTimePicker14.Location = New System.Drawing.Point(203, 367)
+        Me.CavQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
         Me.CavQualDateTimePicker14.Name = "CavQualDateTimePicker14"
         Me.CavQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
-        Me.CavQualDateTimePicker14.TabIndex = 54
+        Me.CavQualDateTimePicker14.TabIndex = 53
         Me.CavQualDateTimePicker14.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'CavQualTextBox14
         '
-        Me.CavQualTextBox14.Location = New System.Drawing.Point(359, 367)
+        Me.CavQualTextBox14.Location = New System.Drawing.Point(515, 283)
         Me.CavQualTextBox14.Name = "CavQualTextBox14"
         Me.CavQualTextBox14.Size = New System.Drawing.Size(130, 20)
-        Me.CavQualTextBox14.TabIndex = 55
+        Me.CavQualTextBox14.TabIndex = 54
         '
         'CavQualLabel15
         '
-        Me.CavQualLabel15.Location = New System.Drawing.Point(3, 395)
+        Me.CavQualLabel15.Location = New System.Drawing.Point(3, 311)
         Me.CavQualLabel15.Name = "CavQualLabel15"
         Me.CavQualLabel15.Size = New System.Drawing.Size(85, 20)
-        Me.CavQualLabel15.TabIndex = 56
+        Me.CavQualLabel15.TabIndex = 55
         Me.CavQualLabel15.Text = "Cav Qual 15"
+        '
+        'CavQualTextBox05
+        '
+        Me.CavQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.CavQualTextBox05.Name = "CavQualTextBox05"
+        Me.CavQualTextBox05.Size = New System.Drawing.Size(130, 20)
+        Me.CavQualTextBox05.TabIndex = 56
         '
         'CavQualCheckBox15
         '
-        Me.CavQualCheckBox15.Location = New System.Drawing.Point(94, 395)
+        Me.CavQualCheckBox15.Location = New System.Drawing.Point(230, 311)
         Me.CavQualCheckBox15.Name = "CavQualCheckBox15"
         Me.CavQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox15.TabIndex = 57
@@ -3691,7 +3691,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker15
         '
-        Me.CavQualDateTimePicker15.Location = New System.Drawing.Point(203, 395)
+        Me.CavQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
         Me.CavQualDateTimePicker15.Name = "CavQualDateTimePicker15"
         Me.CavQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker15.TabIndex = 58
@@ -3699,7 +3699,7 @@ Partial Class Form1
         '
         'CavQualTextBox15
         '
-        Me.CavQualTextBox15.Location = New System.Drawing.Point(359, 395)
+        Me.CavQualTextBox15.Location = New System.Drawing.Point(495, 311)
         Me.CavQualTextBox15.Name = "CavQualTextBox15"
         Me.CavQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox15.TabIndex = 59
@@ -3708,68 +3708,68 @@ Partial Class Form1
         '
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel01)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox01)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker01)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox01)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel02)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox02)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker02)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox02)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker01)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel03)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox03)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker03)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox03)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox01)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel04)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox04)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker04)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox04)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox02)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel05)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox05)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker05)
-        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox05)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker02)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel06)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox02)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox06)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker06)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox06)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel07)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox03)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox07)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker07)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox07)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel08)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker03)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox08)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker08)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox08)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel09)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox03)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox09)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker09)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox09)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel10)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox04)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox10)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker10)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox10)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel11)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker04)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox11)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker11)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox11)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel12)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox04)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox12)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker12)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox12)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel13)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox05)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox13)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker13)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox13)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel14)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker05)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox14)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker14)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox14)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualLabel15)
+        Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox05)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualCheckBox15)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualDateTimePicker15)
         Me.TecTrainingPanel.Controls.Add(Me.TecQualTextBox15)
         Me.TecTrainingPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TecTrainingPanel.Location = New System.Drawing.Point(10, 30)
         Me.TecTrainingPanel.Name = "TecTrainingPanel"
-        Me.TecTrainingPanel.Size = New System.Drawing.Size(742, 420)
+        Me.TecTrainingPanel.Size = New System.Drawing.Size(742, 380)
         Me.TecTrainingPanel.TabIndex = 8
         Me.TecTrainingPanel.Visible = False
         '
@@ -3790,448 +3790,448 @@ Partial Class Form1
         Me.TecQualCheckBox01.Text = "Tec Qual 1"
         Me.TecQualCheckBox01.UseVisualStyleBackColor = True
         '
+        'TecQualLabel02
+        '
+        Me.TecQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.TecQualLabel02.Name = "TecQualLabel02"
+        Me.TecQualLabel02.Size = New System.Drawing.Size(78, 20)
+        Me.TecQualLabel02.TabIndex = 2
+        Me.TecQualLabel02.Text = "Tec Qual 2"
+        '
         'TecQualDateTimePicker01
         '
-        Me.TecQualDateTimePicker01.Location = New System.Drawing.Point(189, 3)
+        Me.TecQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
         Me.TecQualDateTimePicker01.Name = "TecQualDateTimePicker01"
         Me.TecQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker01.TabIndex = 2
+        Me.TecQualDateTimePicker01.TabIndex = 3
         Me.TecQualDateTimePicker01.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
+        'TecQualLabel03
+        '
+        Me.TecQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.TecQualLabel03.Name = "TecQualLabel03"
+        Me.TecQualLabel03.Size = New System.Drawing.Size(78, 20)
+        Me.TecQualLabel03.TabIndex = 4
+        Me.TecQualLabel03.Text = "Tec Qual 3"
         '
         'TecQualTextBox01
         '
-        Me.TecQualTextBox01.Location = New System.Drawing.Point(345, 3)
+        Me.TecQualTextBox01.Location = New System.Drawing.Point(513, 3)
         Me.TecQualTextBox01.Name = "TecQualTextBox01"
         Me.TecQualTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox01.TabIndex = 3
+        Me.TecQualTextBox01.TabIndex = 5
         '
-        'TecQualLabel02
+        'TecQualLabel04
         '
-        Me.TecQualLabel02.Location = New System.Drawing.Point(3, 31)
-        Me.TecQualLabel02.Name = "TecQualLabel02"
-        Me.TecQualLabel02.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel02.TabIndex = 4
-        Me.TecQualLabel02.Text = "Tec Qual 2"
+        Me.TecQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.TecQualLabel04.Name = "TecQualLabel04"
+        Me.TecQualLabel04.Size = New System.Drawing.Size(78, 20)
+        Me.TecQualLabel04.TabIndex = 6
+        Me.TecQualLabel04.Text = "Tec Qual 4"
         '
         'TecQualCheckBox02
         '
         Me.TecQualCheckBox02.Location = New System.Drawing.Point(87, 31)
         Me.TecQualCheckBox02.Name = "TecQualCheckBox02"
         Me.TecQualCheckBox02.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox02.TabIndex = 5
+        Me.TecQualCheckBox02.TabIndex = 7
         Me.TecQualCheckBox02.Text = "Tec Qual 2"
         Me.TecQualCheckBox02.UseVisualStyleBackColor = True
         '
-        'TecQualDateTimePicker02
-        '
-        Me.TecQualDateTimePicker02.Location = New System.Drawing.Point(189, 31)
-        Me.TecQualDateTimePicker02.Name = "TecQualDateTimePicker02"
-        Me.TecQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker02.TabIndex = 6
-        Me.TecQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'TecQualTextBox02
-        '
-        Me.TecQualTextBox02.Location = New System.Drawing.Point(345, 31)
-        Me.TecQualTextBox02.Name = "TecQualTextBox02"
-        Me.TecQualTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox02.TabIndex = 7
-        '
-        'TecQualLabel03
-        '
-        Me.TecQualLabel03.Location = New System.Drawing.Point(3, 59)
-        Me.TecQualLabel03.Name = "TecQualLabel03"
-        Me.TecQualLabel03.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel03.TabIndex = 8
-        Me.TecQualLabel03.Text = "Tec Qual 3"
-        '
-        'TecQualCheckBox03
-        '
-        Me.TecQualCheckBox03.Location = New System.Drawing.Point(87, 59)
-        Me.TecQualCheckBox03.Name = "TecQualCheckBox03"
-        Me.TecQualCheckBox03.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox03.TabIndex = 9
-        Me.TecQualCheckBox03.Text = "Tec Qual 3"
-        Me.TecQualCheckBox03.UseVisualStyleBackColor = True
-        '
-        'TecQualDateTimePicker03
-        '
-        Me.TecQualDateTimePicker03.Location = New System.Drawing.Point(189, 59)
-        Me.TecQualDateTimePicker03.Name = "TecQualDateTimePicker03"
-        Me.TecQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker03.TabIndex = 10
-        Me.TecQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'TecQualTextBox03
-        '
-        Me.TecQualTextBox03.Location = New System.Drawing.Point(345, 59)
-        Me.TecQualTextBox03.Name = "TecQualTextBox03"
-        Me.TecQualTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox03.TabIndex = 11
-        '
-        'TecQualLabel04
-        '
-        Me.TecQualLabel04.Location = New System.Drawing.Point(3, 87)
-        Me.TecQualLabel04.Name = "TecQualLabel04"
-        Me.TecQualLabel04.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel04.TabIndex = 12
-        Me.TecQualLabel04.Text = "Tec Qual 4"
-        '
-        'TecQualCheckBox04
-        '
-        Me.TecQualCheckBox04.Location = New System.Drawing.Point(87, 87)
-        Me.TecQualCheckBox04.Name = "TecQualCheckBox04"
-        Me.TecQualCheckBox04.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox04.TabIndex = 13
-        Me.TecQualCheckBox04.Text = "Tec Qual 4"
-        Me.TecQualCheckBox04.UseVisualStyleBackColor = True
-        '
-        'TecQualDateTimePicker04
-        '
-        Me.TecQualDateTimePicker04.Location = New System.Drawing.Point(189, 87)
-        Me.TecQualDateTimePicker04.Name = "TecQualDateTimePicker04"
-        Me.TecQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker04.TabIndex = 14
-        Me.TecQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'TecQualTextBox04
-        '
-        Me.TecQualTextBox04.Location = New System.Drawing.Point(345, 87)
-        Me.TecQualTextBox04.Name = "TecQualTextBox04"
-        Me.TecQualTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox04.TabIndex = 15
-        '
         'TecQualLabel05
         '
-        Me.TecQualLabel05.Location = New System.Drawing.Point(3, 115)
+        Me.TecQualLabel05.Location = New System.Drawing.Point(189, 31)
         Me.TecQualLabel05.Name = "TecQualLabel05"
         Me.TecQualLabel05.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel05.TabIndex = 16
+        Me.TecQualLabel05.TabIndex = 8
         Me.TecQualLabel05.Text = "Tec Qual 5"
         '
-        'TecQualCheckBox05
+        'TecQualDateTimePicker02
         '
-        Me.TecQualCheckBox05.Location = New System.Drawing.Point(87, 115)
-        Me.TecQualCheckBox05.Name = "TecQualCheckBox05"
-        Me.TecQualCheckBox05.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox05.TabIndex = 17
-        Me.TecQualCheckBox05.Text = "Tec Qual 5"
-        Me.TecQualCheckBox05.UseVisualStyleBackColor = True
-        '
-        'TecQualDateTimePicker05
-        '
-        Me.TecQualDateTimePicker05.Location = New System.Drawing.Point(189, 115)
-        Me.TecQualDateTimePicker05.Name = "TecQualDateTimePicker05"
-        Me.TecQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker05.TabIndex = 18
-        Me.TecQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'TecQualTextBox05
-        '
-        Me.TecQualTextBox05.Location = New System.Drawing.Point(345, 115)
-        Me.TecQualTextBox05.Name = "TecQualTextBox05"
-        Me.TecQualTextBox05.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox05.TabIndex = 19
+        Me.TecQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.TecQualDateTimePicker02.Name = "TecQualDateTimePicker02"
+        Me.TecQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
+        Me.TecQualDateTimePicker02.TabIndex = 9
+        Me.TecQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualLabel06
         '
-        Me.TecQualLabel06.Location = New System.Drawing.Point(3, 143)
+        Me.TecQualLabel06.Location = New System.Drawing.Point(3, 59)
         Me.TecQualLabel06.Name = "TecQualLabel06"
         Me.TecQualLabel06.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel06.TabIndex = 20
+        Me.TecQualLabel06.TabIndex = 10
         Me.TecQualLabel06.Text = "Tec Qual 6"
+        '
+        'TecQualTextBox02
+        '
+        Me.TecQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.TecQualTextBox02.Name = "TecQualTextBox02"
+        Me.TecQualTextBox02.Size = New System.Drawing.Size(130, 20)
+        Me.TecQualTextBox02.TabIndex = 11
         '
         'TecQualCheckBox06
         '
-        Me.TecQualCheckBox06.Location = New System.Drawing.Point(87, 143)
+        Me.TecQualCheckBox06.Location = New System.Drawing.Point(223, 59)
         Me.TecQualCheckBox06.Name = "TecQualCheckBox06"
         Me.TecQualCheckBox06.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox06.TabIndex = 21
+        Me.TecQualCheckBox06.TabIndex = 12
         Me.TecQualCheckBox06.Text = "Tec Qual 6"
         Me.TecQualCheckBox06.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker06
         '
-        Me.TecQualDateTimePicker06.Location = New System.Drawing.Point(189, 143)
+        Me.TecQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
         Me.TecQualDateTimePicker06.Name = "TecQualDateTimePicker06"
         Me.TecQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker06.TabIndex = 22
+        Me.TecQualDateTimePicker06.TabIndex = 13
         Me.TecQualDateTimePicker06.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox06
         '
-        Me.TecQualTextBox06.Location = New System.Drawing.Point(345, 143)
+        Me.TecQualTextBox06.Location = New System.Drawing.Point(481, 59)
         Me.TecQualTextBox06.Name = "TecQualTextBox06"
         Me.TecQualTextBox06.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox06.TabIndex = 23
+        Me.TecQualTextBox06.TabIndex = 14
         '
         'TecQualLabel07
         '
-        Me.TecQualLabel07.Location = New System.Drawing.Point(3, 171)
+        Me.TecQualLabel07.Location = New System.Drawing.Point(3, 87)
         Me.TecQualLabel07.Name = "TecQualLabel07"
         Me.TecQualLabel07.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel07.TabIndex = 24
+        Me.TecQualLabel07.TabIndex = 15
         Me.TecQualLabel07.Text = "Tec Qual 7"
+        '
+        'TecQualCheckBox03
+        '
+        Me.TecQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.TecQualCheckBox03.Name = "TecQualCheckBox03"
+        Me.TecQualCheckBox03.Size = New System.Drawing.Size(96, 22)
+        Me.TecQualCheckBox03.TabIndex = 16
+        Me.TecQualCheckBox03.Text = "Tec Qual 3"
+        Me.TecQualCheckBox03.UseVisualStyleBackColor = True
         '
         'TecQualCheckBox07
         '
-        Me.TecQualCheckBox07.Location = New System.Drawing.Point(87, 171)
+        Me.TecQualCheckBox07.Location = New System.Drawing.Point(189, 87)
         Me.TecQualCheckBox07.Name = "TecQualCheckBox07"
         Me.TecQualCheckBox07.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox07.TabIndex = 25
+        Me.TecQualCheckBox07.TabIndex = 17
         Me.TecQualCheckBox07.Text = "Tec Qual 7"
         Me.TecQualCheckBox07.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker07
         '
-        Me.TecQualDateTimePicker07.Location = New System.Drawing.Point(189, 171)
+        Me.TecQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
         Me.TecQualDateTimePicker07.Name = "TecQualDateTimePicker07"
         Me.TecQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker07.TabIndex = 26
+        Me.TecQualDateTimePicker07.TabIndex = 18
         Me.TecQualDateTimePicker07.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox07
         '
-        Me.TecQualTextBox07.Location = New System.Drawing.Point(345, 171)
+        Me.TecQualTextBox07.Location = New System.Drawing.Point(447, 87)
         Me.TecQualTextBox07.Name = "TecQualTextBox07"
         Me.TecQualTextBox07.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox07.TabIndex = 27
+        Me.TecQualTextBox07.TabIndex = 19
         '
         'TecQualLabel08
         '
-        Me.TecQualLabel08.Location = New System.Drawing.Point(3, 199)
+        Me.TecQualLabel08.Location = New System.Drawing.Point(3, 115)
         Me.TecQualLabel08.Name = "TecQualLabel08"
         Me.TecQualLabel08.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel08.TabIndex = 28
+        Me.TecQualLabel08.TabIndex = 20
         Me.TecQualLabel08.Text = "Tec Qual 8"
+        '
+        'TecQualDateTimePicker03
+        '
+        Me.TecQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.TecQualDateTimePicker03.Name = "TecQualDateTimePicker03"
+        Me.TecQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
+        Me.TecQualDateTimePicker03.TabIndex = 21
+        Me.TecQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualCheckBox08
         '
-        Me.TecQualCheckBox08.Location = New System.Drawing.Point(87, 199)
+        Me.TecQualCheckBox08.Location = New System.Drawing.Point(243, 115)
         Me.TecQualCheckBox08.Name = "TecQualCheckBox08"
         Me.TecQualCheckBox08.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox08.TabIndex = 29
+        Me.TecQualCheckBox08.TabIndex = 22
         Me.TecQualCheckBox08.Text = "Tec Qual 8"
         Me.TecQualCheckBox08.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker08
         '
-        Me.TecQualDateTimePicker08.Location = New System.Drawing.Point(189, 199)
+        Me.TecQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
         Me.TecQualDateTimePicker08.Name = "TecQualDateTimePicker08"
         Me.TecQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker08.TabIndex = 30
+        Me.TecQualDateTimePicker08.TabIndex = 23
         Me.TecQualDateTimePicker08.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox08
         '
-        Me.TecQualTextBox08.Location = New System.Drawing.Point(345, 199)
+        Me.TecQualTextBox08.Location = New System.Drawing.Point(501, 115)
         Me.TecQualTextBox08.Name = "TecQualTextBox08"
         Me.TecQualTextBox08.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox08.TabIndex = 31
+        Me.TecQualTextBox08.TabIndex = 24
         '
         'TecQualLabel09
         '
-        Me.TecQualLabel09.Location = New System.Drawing.Point(3, 227)
+        Me.TecQualLabel09.Location = New System.Drawing.Point(3, 143)
         Me.TecQualLabel09.Name = "TecQualLabel09"
         Me.TecQualLabel09.Size = New System.Drawing.Size(78, 20)
-        Me.TecQualLabel09.TabIndex = 32
+        Me.TecQualLabel09.TabIndex = 25
         Me.TecQualLabel09.Text = "Tec Qual 9"
+        '
+        'TecQualTextBox03
+        '
+        Me.TecQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.TecQualTextBox03.Name = "TecQualTextBox03"
+        Me.TecQualTextBox03.Size = New System.Drawing.Size(130, 20)
+        Me.TecQualTextBox03.TabIndex = 26
         '
         'TecQualCheckBox09
         '
-        Me.TecQualCheckBox09.Location = New System.Drawing.Point(87, 227)
+        Me.TecQualCheckBox09.Location = New System.Drawing.Point(223, 143)
         Me.TecQualCheckBox09.Name = "TecQualCheckBox09"
         Me.TecQualCheckBox09.Size = New System.Drawing.Size(96, 22)
-        Me.TecQualCheckBox09.TabIndex = 33
+        Me.TecQualCheckBox09.TabIndex = 27
         Me.TecQualCheckBox09.Text = "Tec Qual 9"
         Me.TecQualCheckBox09.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker09
         '
-        Me.TecQualDateTimePicker09.Location = New System.Drawing.Point(189, 227)
+        Me.TecQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
         Me.TecQualDateTimePicker09.Name = "TecQualDateTimePicker09"
         Me.TecQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker09.TabIndex = 34
+        Me.TecQualDateTimePicker09.TabIndex = 28
         Me.TecQualDateTimePicker09.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox09
         '
-        Me.TecQualTextBox09.Location = New System.Drawing.Point(345, 227)
+        Me.TecQualTextBox09.Location = New System.Drawing.Point(481, 143)
         Me.TecQualTextBox09.Name = "TecQualTextBox09"
         Me.TecQualTextBox09.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox09.TabIndex = 35
+        Me.TecQualTextBox09.TabIndex = 29
         '
         'TecQualLabel10
         '
-        Me.TecQualLabel10.Location = New System.Drawing.Point(3, 255)
+        Me.TecQualLabel10.Location = New System.Drawing.Point(3, 171)
         Me.TecQualLabel10.Name = "TecQualLabel10"
         Me.TecQualLabel10.Size = New System.Drawing.Size(85, 20)
-        Me.TecQualLabel10.TabIndex = 36
+        Me.TecQualLabel10.TabIndex = 30
         Me.TecQualLabel10.Text = "Tec Qual 10"
+        '
+        'TecQualCheckBox04
+        '
+        Me.TecQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.TecQualCheckBox04.Name = "TecQualCheckBox04"
+        Me.TecQualCheckBox04.Size = New System.Drawing.Size(96, 22)
+        Me.TecQualCheckBox04.TabIndex = 31
+        Me.TecQualCheckBox04.Text = "Tec Qual 4"
+        Me.TecQualCheckBox04.UseVisualStyleBackColor = True
         '
         'TecQualCheckBox10
         '
-        Me.TecQualCheckBox10.Location = New System.Drawing.Point(94, 255)
+        Me.TecQualCheckBox10.Location = New System.Drawing.Point(196, 171)
         Me.TecQualCheckBox10.Name = "TecQualCheckBox10"
         Me.TecQualCheckBox10.Size = New System.Drawing.Size(103, 22)
-        Me.TecQualCheckBox10.TabIndex = 37
+        Me.TecQualCheckBox10.TabIndex = 32
         Me.TecQualCheckBox10.Text = "Tec Qual 10"
         Me.TecQualCheckBox10.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker10
         '
-        Me.TecQualDateTimePicker10.Location = New System.Drawing.Point(203, 255)
+        Me.TecQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
         Me.TecQualDateTimePicker10.Name = "TecQualDateTimePicker10"
         Me.TecQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker10.TabIndex = 38
+        Me.TecQualDateTimePicker10.TabIndex = 33
         Me.TecQualDateTimePicker10.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox10
         '
-        Me.TecQualTextBox10.Location = New System.Drawing.Point(359, 255)
+        Me.TecQualTextBox10.Location = New System.Drawing.Point(461, 171)
         Me.TecQualTextBox10.Name = "TecQualTextBox10"
         Me.TecQualTextBox10.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox10.TabIndex = 39
+        Me.TecQualTextBox10.TabIndex = 34
         '
         'TecQualLabel11
         '
-        Me.TecQualLabel11.Location = New System.Drawing.Point(3, 283)
+        Me.TecQualLabel11.Location = New System.Drawing.Point(3, 199)
         Me.TecQualLabel11.Name = "TecQualLabel11"
         Me.TecQualLabel11.Size = New System.Drawing.Size(85, 20)
-        Me.TecQualLabel11.TabIndex = 40
+        Me.TecQualLabel11.TabIndex = 35
         Me.TecQualLabel11.Text = "Tec Qual 11"
+        '
+        'TecQualDateTimePicker04
+        '
+        Me.TecQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.TecQualDateTimePicker04.Name = "TecQualDateTimePicker04"
+        Me.TecQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
+        Me.TecQualDateTimePicker04.TabIndex = 36
+        Me.TecQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualCheckBox11
         '
-        Me.TecQualCheckBox11.Location = New System.Drawing.Point(94, 283)
+        Me.TecQualCheckBox11.Location = New System.Drawing.Point(250, 199)
         Me.TecQualCheckBox11.Name = "TecQualCheckBox11"
         Me.TecQualCheckBox11.Size = New System.Drawing.Size(103, 22)
-        Me.TecQualCheckBox11.TabIndex = 41
+        Me.TecQualCheckBox11.TabIndex = 37
         Me.TecQualCheckBox11.Text = "Tec Qual 11"
         Me.TecQualCheckBox11.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker11
         '
-        Me.TecQualDateTimePicker11.Location = New System.Drawing.Point(203, 283)
+        Me.TecQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
         Me.TecQualDateTimePicker11.Name = "TecQualDateTimePicker11"
         Me.TecQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker11.TabIndex = 42
+        Me.TecQualDateTimePicker11.TabIndex = 38
         Me.TecQualDateTimePicker11.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox11
         '
-        Me.TecQualTextBox11.Location = New System.Drawing.Point(359, 283)
+        Me.TecQualTextBox11.Location = New System.Drawing.Point(515, 199)
         Me.TecQualTextBox11.Name = "TecQualTextBox11"
         Me.TecQualTextBox11.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox11.TabIndex = 43
+        Me.TecQualTextBox11.TabIndex = 39
         '
         'TecQualLabel12
         '
-        Me.TecQualLabel12.Location = New System.Drawing.Point(3, 311)
+        Me.TecQualLabel12.Location = New System.Drawing.Point(3, 227)
         Me.TecQualLabel12.Name = "TecQualLabel12"
         Me.TecQualLabel12.Size = New System.Drawing.Size(85, 20)
-        Me.TecQualLabel12.TabIndex = 44
+        Me.TecQualLabel12.TabIndex = 40
         Me.TecQualLabel12.Text = "Tec Qual 12"
+        '
+        'TecQualTextBox04
+        '
+        Me.TecQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.TecQualTextBox04.Name = "TecQualTextBox04"
+        Me.TecQualTextBox04.Size = New System.Drawing.Size(130, 20)
+        Me.TecQualTextBox04.TabIndex = 41
         '
         'TecQualCheckBox12
         '
-        Me.TecQualCheckBox12.Location = New System.Drawing.Point(94, 311)
+        Me.TecQualCheckBox12.Location = New System.Drawing.Point(230, 227)
         Me.TecQualCheckBox12.Name = "TecQualCheckBox12"
         Me.TecQualCheckBox12.Size = New System.Drawing.Size(103, 22)
-        Me.TecQualCheckBox12.TabIndex = 45
+        Me.TecQualCheckBox12.TabIndex = 42
         Me.TecQualCheckBox12.Text = "Tec Qual 12"
         Me.TecQualCheckBox12.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker12
         '
-        Me.TecQualDateTimePicker12.Location = New System.Drawing.Point(203, 311)
+        Me.TecQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
         Me.TecQualDateTimePicker12.Name = "TecQualDateTimePicker12"
         Me.TecQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker12.TabIndex = 46
+        Me.TecQualDateTimePicker12.TabIndex = 43
         Me.TecQualDateTimePicker12.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox12
         '
-        Me.TecQualTextBox12.Location = New System.Drawing.Point(359, 311)
+        Me.TecQualTextBox12.Location = New System.Drawing.Point(495, 227)
         Me.TecQualTextBox12.Name = "TecQualTextBox12"
         Me.TecQualTextBox12.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox12.TabIndex = 47
+        Me.TecQualTextBox12.TabIndex = 44
         '
         'TecQualLabel13
         '
-        Me.TecQualLabel13.Location = New System.Drawing.Point(3, 339)
+        Me.TecQualLabel13.Location = New System.Drawing.Point(3, 255)
         Me.TecQualLabel13.Name = "TecQualLabel13"
         Me.TecQualLabel13.Size = New System.Drawing.Size(85, 20)
-        Me.TecQualLabel13.TabIndex = 48
+        Me.TecQualLabel13.TabIndex = 45
         Me.TecQualLabel13.Text = "Tec Qual 13"
+        '
+        'TecQualCheckBox05
+        '
+        Me.TecQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.TecQualCheckBox05.Name = "TecQualCheckBox05"
+        Me.TecQualCheckBox05.Size = New System.Drawing.Size(96, 22)
+        Me.TecQualCheckBox05.TabIndex = 46
+        Me.TecQualCheckBox05.Text = "Tec Qual 5"
+        Me.TecQualCheckBox05.UseVisualStyleBackColor = True
         '
         'TecQualCheckBox13
         '
-        Me.TecQualCheckBox13.Location = New System.Drawing.Point(94, 339)
+        Me.TecQualCheckBox13.Location = New System.Drawing.Point(196, 255)
         Me.TecQualCheckBox13.Name = "TecQualCheckBox13"
         Me.TecQualCheckBox13.Size = New System.Drawing.Size(103, 22)
-        Me.TecQualCheckBox13.TabIndex = 49
+        Me.TecQualCheckBox13.TabIndex = 47
         Me.TecQualCheckBox13.Text = "Tec Qual 13"
         Me.TecQualCheckBox13.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker13
         '
-        Me.TecQualDateTimePicker13.Location = New System.Drawing.Point(203, 339)
+        Me.TecQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
         Me.TecQualDateTimePicker13.Name = "TecQualDateTimePicker13"
         Me.TecQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker13.TabIndex = 50
+        Me.TecQualDateTimePicker13.TabIndex = 48
         Me.TecQualDateTimePicker13.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox13
         '
-        Me.TecQualTextBox13.Location = New System.Drawing.Point(359, 339)
+        Me.TecQualTextBox13.Location = New System.Drawing.Point(461, 255)
         Me.TecQualTextBox13.Name = "TecQualTextBox13"
         Me.TecQualTextBox13.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox13.TabIndex = 51
+        Me.TecQualTextBox13.TabIndex = 49
         '
         'TecQualLabel14
         '
-        Me.TecQualLabel14.Location = New System.Drawing.Point(3, 367)
+        Me.TecQualLabel14.Location = New System.Drawing.Point(3, 283)
         Me.TecQualLabel14.Name = "TecQualLabel14"
         Me.TecQualLabel14.Size = New System.Drawing.Size(85, 20)
-        Me.TecQualLabel14.TabIndex = 52
+        Me.TecQualLabel14.TabIndex = 50
         Me.TecQualLabel14.Text = "Tec Qual 14"
+        '
+        'TecQualDateTimePicker05
+        '
+        Me.TecQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.TecQualDateTimePicker05.Name = "TecQualDateTimePicker05"
+        Me.TecQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
+        Me.TecQualDateTimePicker05.TabIndex = 51
+        Me.TecQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualCheckBox14
         '
-        Me.TecQualCheckBox14.Location = New System.Drawing.Point(94, 367)
+        Me.TecQualCheckBox14.Location = New System.Drawing.Point(250, 283)
         Me.TecQualCheckBox14.Name = "TecQualCheckBox14"
         Me.TecQualCheckBox14.Size = New System.Drawing.Size(103, 22)
-        Me.TecQualCheckBox14.TabIndex = 53
+        Me.TecQualCheckBox14.TabIndex = 52
         Me.TecQualCheckBox14.Text = "Tec Qual 14"
         Me.TecQualCheckBox14.UseVisualStyleBackColor = True
         '
         'TecQualDateTimePicker14
         '
-        Me.TecQualDateTimePicker14.Location = New System.Drawing.Point(203, 367)
+        Me.TecQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
         Me.TecQualDateTimePicker14.Name = "TecQualDateTimePicker14"
         Me.TecQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
-        Me.TecQualDateTimePicker14.TabIndex = 54
+        Me.TecQualDateTimePicker14.TabIndex = 53
         Me.TecQualDateTimePicker14.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'TecQualTextBox14
         '
-        Me.TecQualTextBox14.Location = New System.Drawing.Point(359, 367)
+        Me.TecQualTextBox14.Location = New System.Drawing.Point(515, 283)
         Me.TecQualTextBox14.Name = "TecQualTextBox14"
         Me.TecQualTextBox14.Size = New System.Drawing.Size(130, 20)
-        Me.TecQualTextBox14.TabIndex = 55
+        Me.TecQualTextBox14.TabIndex = 54
         '
         'TecQualLabel15
         '
-        Me.TecQualLabel15.Location = New System.Drawing.Point(3, 395)
+        Me.TecQualLabel15.Location = New System.Drawing.Point(3, 311)
         Me.TecQualLabel15.Name = "TecQualLabel15"
         Me.TecQualLabel15.Size = New System.Drawing.Size(85, 20)
-        Me.TecQualLabel15.TabIndex = 56
+        Me.TecQualLabel15.TabIndex = 55
         Me.TecQualLabel15.Text = "Tec Qual 15"
+        '
+        'TecQualTextBox05
+        '
+        Me.TecQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.TecQualTextBox05.Name = "TecQualTextBox05"
+        Me.TecQualTextBox05.Size = New System.Drawing.Size(130, 20)
+        Me.TecQualTextBox05.TabIndex = 56
         '
         'TecQualCheckBox15
         '
-        Me.TecQualCheckBox15.Location = New System.Drawing.Point(94, 395)
+        Me.TecQualCheckBox15.Location = New System.Drawing.Point(230, 311)
         Me.TecQualCheckBox15.Name = "TecQualCheckBox15"
         Me.TecQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox15.TabIndex = 57
@@ -4240,7 +4240,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker15
         '
-        Me.TecQualDateTimePicker15.Location = New System.Drawing.Point(203, 395)
+        Me.TecQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
         Me.TecQualDateTimePicker15.Name = "TecQualDateTimePicker15"
         Me.TecQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker15.TabIndex = 58
@@ -4248,7 +4248,7 @@ Partial Class Form1
         '
         'TecQualTextBox15
         '
-        Me.TecQualTextBox15.Location = New System.Drawing.Point(359, 395)
+        Me.TecQualTextBox15.Location = New System.Drawing.Point(495, 311)
         Me.TecQualTextBox15.Name = "TecQualTextBox15"
         Me.TecQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox15.TabIndex = 59
@@ -4257,68 +4257,68 @@ Partial Class Form1
         '
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel01)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox01)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker01)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox01)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel02)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox02)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker02)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox02)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker01)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel03)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox03)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker03)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox03)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox01)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel04)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox04)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker04)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox04)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox02)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel05)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox05)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker05)
-        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox05)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker02)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel06)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox02)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox06)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker06)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox06)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel07)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox03)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox07)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker07)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox07)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel08)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker03)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox08)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker08)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox08)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel09)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox03)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox09)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker09)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox09)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel10)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox04)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox10)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker10)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox10)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel11)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker04)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox11)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker11)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox11)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel12)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox04)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox12)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker12)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox12)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel13)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox05)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox13)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker13)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox13)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel14)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker05)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox14)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker14)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox14)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualLabel15)
+        Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox05)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualCheckBox15)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualDateTimePicker15)
         Me.RecTrainingPanelPanel.Controls.Add(Me.RecQualTextBox15)
         Me.RecTrainingPanelPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.RecTrainingPanelPanel.Location = New System.Drawing.Point(10, 30)
         Me.RecTrainingPanelPanel.Name = "RecTrainingPanelPanel"
-        Me.RecTrainingPanelPanel.Size = New System.Drawing.Size(742, 420)
+        Me.RecTrainingPanelPanel.Size = New System.Drawing.Size(742, 380)
         Me.RecTrainingPanelPanel.TabIndex = 9
         Me.RecTrainingPanelPanel.Visible = False
         '
@@ -4339,448 +4339,448 @@ Partial Class Form1
         Me.RecQualCheckBox01.Text = "Rec Qual 1"
         Me.RecQualCheckBox01.UseVisualStyleBackColor = True
         '
+        'RecQualLabel02
+        '
+        Me.RecQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.RecQualLabel02.Name = "RecQualLabel02"
+        Me.RecQualLabel02.Size = New System.Drawing.Size(78, 20)
+        Me.RecQualLabel02.TabIndex = 2
+        Me.RecQualLabel02.Text = "Rec Qual 2"
+        '
         'RecQualDateTimePicker01
         '
-        Me.RecQualDateTimePicker01.Location = New System.Drawing.Point(189, 3)
+        Me.RecQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
         Me.RecQualDateTimePicker01.Name = "RecQualDateTimePicker01"
         Me.RecQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker01.TabIndex = 2
+        Me.RecQualDateTimePicker01.TabIndex = 3
         Me.RecQualDateTimePicker01.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
+        'RecQualLabel03
+        '
+        Me.RecQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.RecQualLabel03.Name = "RecQualLabel03"
+        Me.RecQualLabel03.Size = New System.Drawing.Size(78, 20)
+        Me.RecQualLabel03.TabIndex = 4
+        Me.RecQualLabel03.Text = "Rec Qual 3"
         '
         'RecQualTextBox01
         '
-        Me.RecQualTextBox01.Location = New System.Drawing.Point(345, 3)
+        Me.RecQualTextBox01.Location = New System.Drawing.Point(513, 3)
         Me.RecQualTextBox01.Name = "RecQualTextBox01"
         Me.RecQualTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox01.TabIndex = 3
+        Me.RecQualTextBox01.TabIndex = 5
         '
-        'RecQualLabel02
+        'RecQualLabel04
         '
-        Me.RecQualLabel02.Location = New System.Drawing.Point(3, 31)
-        Me.RecQualLabel02.Name = "RecQualLabel02"
-        Me.RecQualLabel02.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel02.TabIndex = 4
-        Me.RecQualLabel02.Text = "Rec Qual 2"
+        Me.RecQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.RecQualLabel04.Name = "RecQualLabel04"
+        Me.RecQualLabel04.Size = New System.Drawing.Size(78, 20)
+        Me.RecQualLabel04.TabIndex = 6
+        Me.RecQualLabel04.Text = "Rec Qual 4"
         '
         'RecQualCheckBox02
         '
         Me.RecQualCheckBox02.Location = New System.Drawing.Point(87, 31)
         Me.RecQualCheckBox02.Name = "RecQualCheckBox02"
         Me.RecQualCheckBox02.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox02.TabIndex = 5
+        Me.RecQualCheckBox02.TabIndex = 7
         Me.RecQualCheckBox02.Text = "Rec Qual 2"
         Me.RecQualCheckBox02.UseVisualStyleBackColor = True
         '
-        'RecQualDateTimePicker02
-        '
-        Me.RecQualDateTimePicker02.Location = New System.Drawing.Point(189, 31)
-        Me.RecQualDateTimePicker02.Name = "RecQualDateTimePicker02"
-        Me.RecQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker02.TabIndex = 6
-        Me.RecQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'RecQualTextBox02
-        '
-        Me.RecQualTextBox02.Location = New System.Drawing.Point(345, 31)
-        Me.RecQualTextBox02.Name = "RecQualTextBox02"
-        Me.RecQualTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox02.TabIndex = 7
-        '
-        'RecQualLabel03
-        '
-        Me.RecQualLabel03.Location = New System.Drawing.Point(3, 59)
-        Me.RecQualLabel03.Name = "RecQualLabel03"
-        Me.RecQualLabel03.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel03.TabIndex = 8
-        Me.RecQualLabel03.Text = "Rec Qual 3"
-        '
-        'RecQualCheckBox03
-        '
-        Me.RecQualCheckBox03.Location = New System.Drawing.Point(87, 59)
-        Me.RecQualCheckBox03.Name = "RecQualCheckBox03"
-        Me.RecQualCheckBox03.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox03.TabIndex = 9
-        Me.RecQualCheckBox03.Text = "Rec Qual 3"
-        Me.RecQualCheckBox03.UseVisualStyleBackColor = True
-        '
-        'RecQualDateTimePicker03
-        '
-        Me.RecQualDateTimePicker03.Location = New System.Drawing.Point(189, 59)
-        Me.RecQualDateTimePicker03.Name = "RecQualDateTimePicker03"
-        Me.RecQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker03.TabIndex = 10
-        Me.RecQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'RecQualTextBox03
-        '
-        Me.RecQualTextBox03.Location = New System.Drawing.Point(345, 59)
-        Me.RecQualTextBox03.Name = "RecQualTextBox03"
-        Me.RecQualTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox03.TabIndex = 11
-        '
-        'RecQualLabel04
-        '
-        Me.RecQualLabel04.Location = New System.Drawing.Point(3, 87)
-        Me.RecQualLabel04.Name = "RecQualLabel04"
-        Me.RecQualLabel04.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel04.TabIndex = 12
-        Me.RecQualLabel04.Text = "Rec Qual 4"
-        '
-        'RecQualCheckBox04
-        '
-        Me.RecQualCheckBox04.Location = New System.Drawing.Point(87, 87)
-        Me.RecQualCheckBox04.Name = "RecQualCheckBox04"
-        Me.RecQualCheckBox04.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox04.TabIndex = 13
-        Me.RecQualCheckBox04.Text = "Rec Qual 4"
-        Me.RecQualCheckBox04.UseVisualStyleBackColor = True
-        '
-        'RecQualDateTimePicker04
-        '
-        Me.RecQualDateTimePicker04.Location = New System.Drawing.Point(189, 87)
-        Me.RecQualDateTimePicker04.Name = "RecQualDateTimePicker04"
-        Me.RecQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker04.TabIndex = 14
-        Me.RecQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'RecQualTextBox04
-        '
-        Me.RecQualTextBox04.Location = New System.Drawing.Point(345, 87)
-        Me.RecQualTextBox04.Name = "RecQualTextBox04"
-        Me.RecQualTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox04.TabIndex = 15
-        '
         'RecQualLabel05
         '
-        Me.RecQualLabel05.Location = New System.Drawing.Point(3, 115)
+        Me.RecQualLabel05.Location = New System.Drawing.Point(189, 31)
         Me.RecQualLabel05.Name = "RecQualLabel05"
         Me.RecQualLabel05.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel05.TabIndex = 16
+        Me.RecQualLabel05.TabIndex = 8
         Me.RecQualLabel05.Text = "Rec Qual 5"
         '
-        'RecQualCheckBox05
+        'RecQualDateTimePicker02
         '
-        Me.RecQualCheckBox05.Location = New System.Drawing.Point(87, 115)
-        Me.RecQualCheckBox05.Name = "RecQualCheckBox05"
-        Me.RecQualCheckBox05.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox05.TabIndex = 17
-        Me.RecQualCheckBox05.Text = "Rec Qual 5"
-        Me.RecQualCheckBox05.UseVisualStyleBackColor = True
-        '
-        'RecQualDateTimePicker05
-        '
-        Me.RecQualDateTimePicker05.Location = New System.Drawing.Point(189, 115)
-        Me.RecQualDateTimePicker05.Name = "RecQualDateTimePicker05"
-        Me.RecQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker05.TabIndex = 18
-        Me.RecQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'RecQualTextBox05
-        '
-        Me.RecQualTextBox05.Location = New System.Drawing.Point(345, 115)
-        Me.RecQualTextBox05.Name = "RecQualTextBox05"
-        Me.RecQualTextBox05.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox05.TabIndex = 19
+        Me.RecQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.RecQualDateTimePicker02.Name = "RecQualDateTimePicker02"
+        Me.RecQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
+        Me.RecQualDateTimePicker02.TabIndex = 9
+        Me.RecQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualLabel06
         '
-        Me.RecQualLabel06.Location = New System.Drawing.Point(3, 143)
+        Me.RecQualLabel06.Location = New System.Drawing.Point(3, 59)
         Me.RecQualLabel06.Name = "RecQualLabel06"
         Me.RecQualLabel06.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel06.TabIndex = 20
+        Me.RecQualLabel06.TabIndex = 10
         Me.RecQualLabel06.Text = "Rec Qual 6"
+        '
+        'RecQualTextBox02
+        '
+        Me.RecQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.RecQualTextBox02.Name = "RecQualTextBox02"
+        Me.RecQualTextBox02.Size = New System.Drawing.Size(130, 20)
+        Me.RecQualTextBox02.TabIndex = 11
         '
         'RecQualCheckBox06
         '
-        Me.RecQualCheckBox06.Location = New System.Drawing.Point(87, 143)
+        Me.RecQualCheckBox06.Location = New System.Drawing.Point(223, 59)
         Me.RecQualCheckBox06.Name = "RecQualCheckBox06"
         Me.RecQualCheckBox06.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox06.TabIndex = 21
+        Me.RecQualCheckBox06.TabIndex = 12
         Me.RecQualCheckBox06.Text = "Rec Qual 6"
         Me.RecQualCheckBox06.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker06
         '
-        Me.RecQualDateTimePicker06.Location = New System.Drawing.Point(189, 143)
+        Me.RecQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
         Me.RecQualDateTimePicker06.Name = "RecQualDateTimePicker06"
         Me.RecQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker06.TabIndex = 22
+        Me.RecQualDateTimePicker06.TabIndex = 13
         Me.RecQualDateTimePicker06.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox06
         '
-        Me.RecQualTextBox06.Location = New System.Drawing.Point(345, 143)
+        Me.RecQualTextBox06.Location = New System.Drawing.Point(481, 59)
         Me.RecQualTextBox06.Name = "RecQualTextBox06"
         Me.RecQualTextBox06.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox06.TabIndex = 23
+        Me.RecQualTextBox06.TabIndex = 14
         '
         'RecQualLabel07
         '
-        Me.RecQualLabel07.Location = New System.Drawing.Point(3, 171)
+        Me.RecQualLabel07.Location = New System.Drawing.Point(3, 87)
         Me.RecQualLabel07.Name = "RecQualLabel07"
         Me.RecQualLabel07.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel07.TabIndex = 24
+        Me.RecQualLabel07.TabIndex = 15
         Me.RecQualLabel07.Text = "Rec Qual 7"
+        '
+        'RecQualCheckBox03
+        '
+        Me.RecQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.RecQualCheckBox03.Name = "RecQualCheckBox03"
+        Me.RecQualCheckBox03.Size = New System.Drawing.Size(96, 22)
+        Me.RecQualCheckBox03.TabIndex = 16
+        Me.RecQualCheckBox03.Text = "Rec Qual 3"
+        Me.RecQualCheckBox03.UseVisualStyleBackColor = True
         '
         'RecQualCheckBox07
         '
-        Me.RecQualCheckBox07.Location = New System.Drawing.Point(87, 171)
+        Me.RecQualCheckBox07.Location = New System.Drawing.Point(189, 87)
         Me.RecQualCheckBox07.Name = "RecQualCheckBox07"
         Me.RecQualCheckBox07.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox07.TabIndex = 25
+        Me.RecQualCheckBox07.TabIndex = 17
         Me.RecQualCheckBox07.Text = "Rec Qual 7"
         Me.RecQualCheckBox07.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker07
         '
-        Me.RecQualDateTimePicker07.Location = New System.Drawing.Point(189, 171)
+        Me.RecQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
         Me.RecQualDateTimePicker07.Name = "RecQualDateTimePicker07"
         Me.RecQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker07.TabIndex = 26
+        Me.RecQualDateTimePicker07.TabIndex = 18
         Me.RecQualDateTimePicker07.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox07
         '
-        Me.RecQualTextBox07.Location = New System.Drawing.Point(345, 171)
+        Me.RecQualTextBox07.Location = New System.Drawing.Point(447, 87)
         Me.RecQualTextBox07.Name = "RecQualTextBox07"
         Me.RecQualTextBox07.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox07.TabIndex = 27
+        Me.RecQualTextBox07.TabIndex = 19
         '
         'RecQualLabel08
         '
-        Me.RecQualLabel08.Location = New System.Drawing.Point(3, 199)
+        Me.RecQualLabel08.Location = New System.Drawing.Point(3, 115)
         Me.RecQualLabel08.Name = "RecQualLabel08"
         Me.RecQualLabel08.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel08.TabIndex = 28
+        Me.RecQualLabel08.TabIndex = 20
         Me.RecQualLabel08.Text = "Rec Qual 8"
+        '
+        'RecQualDateTimePicker03
+        '
+        Me.RecQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.RecQualDateTimePicker03.Name = "RecQualDateTimePicker03"
+        Me.RecQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
+        Me.RecQualDateTimePicker03.TabIndex = 21
+        Me.RecQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualCheckBox08
         '
-        Me.RecQualCheckBox08.Location = New System.Drawing.Point(87, 199)
+        Me.RecQualCheckBox08.Location = New System.Drawing.Point(243, 115)
         Me.RecQualCheckBox08.Name = "RecQualCheckBox08"
         Me.RecQualCheckBox08.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox08.TabIndex = 29
+        Me.RecQualCheckBox08.TabIndex = 22
         Me.RecQualCheckBox08.Text = "Rec Qual 8"
         Me.RecQualCheckBox08.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker08
         '
-        Me.RecQualDateTimePicker08.Location = New System.Drawing.Point(189, 199)
+        Me.RecQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
         Me.RecQualDateTimePicker08.Name = "RecQualDateTimePicker08"
         Me.RecQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker08.TabIndex = 30
+        Me.RecQualDateTimePicker08.TabIndex = 23
         Me.RecQualDateTimePicker08.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox08
         '
-        Me.RecQualTextBox08.Location = New System.Drawing.Point(345, 199)
+        Me.RecQualTextBox08.Location = New System.Drawing.Point(501, 115)
         Me.RecQualTextBox08.Name = "RecQualTextBox08"
         Me.RecQualTextBox08.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox08.TabIndex = 31
+        Me.RecQualTextBox08.TabIndex = 24
         '
         'RecQualLabel09
         '
-        Me.RecQualLabel09.Location = New System.Drawing.Point(3, 227)
+        Me.RecQualLabel09.Location = New System.Drawing.Point(3, 143)
         Me.RecQualLabel09.Name = "RecQualLabel09"
         Me.RecQualLabel09.Size = New System.Drawing.Size(78, 20)
-        Me.RecQualLabel09.TabIndex = 32
+        Me.RecQualLabel09.TabIndex = 25
         Me.RecQualLabel09.Text = "Rec Qual 9"
+        '
+        'RecQualTextBox03
+        '
+        Me.RecQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.RecQualTextBox03.Name = "RecQualTextBox03"
+        Me.RecQualTextBox03.Size = New System.Drawing.Size(130, 20)
+        Me.RecQualTextBox03.TabIndex = 26
         '
         'RecQualCheckBox09
         '
-        Me.RecQualCheckBox09.Location = New System.Drawing.Point(87, 227)
+        Me.RecQualCheckBox09.Location = New System.Drawing.Point(223, 143)
         Me.RecQualCheckBox09.Name = "RecQualCheckBox09"
         Me.RecQualCheckBox09.Size = New System.Drawing.Size(96, 22)
-        Me.RecQualCheckBox09.TabIndex = 33
+        Me.RecQualCheckBox09.TabIndex = 27
         Me.RecQualCheckBox09.Text = "Rec Qual 9"
         Me.RecQualCheckBox09.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker09
         '
-        Me.RecQualDateTimePicker09.Location = New System.Drawing.Point(189, 227)
+        Me.RecQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
         Me.RecQualDateTimePicker09.Name = "RecQualDateTimePicker09"
         Me.RecQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker09.TabIndex = 34
+        Me.RecQualDateTimePicker09.TabIndex = 28
         Me.RecQualDateTimePicker09.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox09
         '
-        Me.RecQualTextBox09.Location = New System.Drawing.Point(345, 227)
+        Me.RecQualTextBox09.Location = New System.Drawing.Point(481, 143)
         Me.RecQualTextBox09.Name = "RecQualTextBox09"
         Me.RecQualTextBox09.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox09.TabIndex = 35
+        Me.RecQualTextBox09.TabIndex = 29
         '
         'RecQualLabel10
         '
-        Me.RecQualLabel10.Location = New System.Drawing.Point(3, 255)
+        Me.RecQualLabel10.Location = New System.Drawing.Point(3, 171)
         Me.RecQualLabel10.Name = "RecQualLabel10"
         Me.RecQualLabel10.Size = New System.Drawing.Size(85, 20)
-        Me.RecQualLabel10.TabIndex = 36
+        Me.RecQualLabel10.TabIndex = 30
         Me.RecQualLabel10.Text = "Rec Qual 10"
+        '
+        'RecQualCheckBox04
+        '
+        Me.RecQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.RecQualCheckBox04.Name = "RecQualCheckBox04"
+        Me.RecQualCheckBox04.Size = New System.Drawing.Size(96, 22)
+        Me.RecQualCheckBox04.TabIndex = 31
+        Me.RecQualCheckBox04.Text = "Rec Qual 4"
+        Me.RecQualCheckBox04.UseVisualStyleBackColor = True
         '
         'RecQualCheckBox10
         '
-        Me.RecQualCheckBox10.Location = New System.Drawing.Point(94, 255)
+        Me.RecQualCheckBox10.Location = New System.Drawing.Point(196, 171)
         Me.RecQualCheckBox10.Name = "RecQualCheckBox10"
         Me.RecQualCheckBox10.Size = New System.Drawing.Size(103, 22)
-        Me.RecQualCheckBox10.TabIndex = 37
+        Me.RecQualCheckBox10.TabIndex = 32
         Me.RecQualCheckBox10.Text = "Rec Qual 10"
         Me.RecQualCheckBox10.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker10
         '
-        Me.RecQualDateTimePicker10.Location = New System.Drawing.Point(203, 255)
+        Me.RecQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
         Me.RecQualDateTimePicker10.Name = "RecQualDateTimePicker10"
         Me.RecQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker10.TabIndex = 38
+        Me.RecQualDateTimePicker10.TabIndex = 33
         Me.RecQualDateTimePicker10.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox10
         '
-        Me.RecQualTextBox10.Location = New System.Drawing.Point(359, 255)
+        Me.RecQualTextBox10.Location = New System.Drawing.Point(461, 171)
         Me.RecQualTextBox10.Name = "RecQualTextBox10"
         Me.RecQualTextBox10.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox10.TabIndex = 39
+        Me.RecQualTextBox10.TabIndex = 34
         '
         'RecQualLabel11
         '
-        Me.RecQualLabel11.Location = New System.Drawing.Point(3, 283)
+        Me.RecQualLabel11.Location = New System.Drawing.Point(3, 199)
         Me.RecQualLabel11.Name = "RecQualLabel11"
         Me.RecQualLabel11.Size = New System.Drawing.Size(85, 20)
-        Me.RecQualLabel11.TabIndex = 40
+        Me.RecQualLabel11.TabIndex = 35
         Me.RecQualLabel11.Text = "Rec Qual 11"
+        '
+        'RecQualDateTimePicker04
+        '
+        Me.RecQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.RecQualDateTimePicker04.Name = "RecQualDateTimePicker04"
+        Me.RecQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
+        Me.RecQualDateTimePicker04.TabIndex = 36
+        Me.RecQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualCheckBox11
         '
-        Me.RecQualCheckBox11.Location = New System.Drawing.Point(94, 283)
+        Me.RecQualCheckBox11.Location = New System.Drawing.Point(250, 199)
         Me.RecQualCheckBox11.Name = "RecQualCheckBox11"
         Me.RecQualCheckBox11.Size = New System.Drawing.Size(103, 22)
-        Me.RecQualCheckBox11.TabIndex = 41
+        Me.RecQualCheckBox11.TabIndex = 37
         Me.RecQualCheckBox11.Text = "Rec Qual 11"
         Me.RecQualCheckBox11.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker11
         '
-        Me.RecQualDateTimePicker11.Location = New System.Drawing.Point(203, 283)
+        Me.RecQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
         Me.RecQualDateTimePicker11.Name = "RecQualDateTimePicker11"
         Me.RecQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker11.TabIndex = 42
+        Me.RecQualDateTimePicker11.TabIndex = 38
         Me.RecQualDateTimePicker11.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox11
         '
-        Me.RecQualTextBox11.Location = New System.Drawing.Point(359, 283)
+        Me.RecQualTextBox11.Location = New System.Drawing.Point(515, 199)
         Me.RecQualTextBox11.Name = "RecQualTextBox11"
         Me.RecQualTextBox11.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox11.TabIndex = 43
+        Me.RecQualTextBox11.TabIndex = 39
         '
         'RecQualLabel12
         '
-        Me.RecQualLabel12.Location = New System.Drawing.Point(3, 311)
+        Me.RecQualLabel12.Location = New System.Drawing.Point(3, 227)
         Me.RecQualLabel12.Name = "RecQualLabel12"
         Me.RecQualLabel12.Size = New System.Drawing.Size(85, 20)
-        Me.RecQualLabel12.TabIndex = 44
+        Me.RecQualLabel12.TabIndex = 40
         Me.RecQualLabel12.Text = "Rec Qual 12"
+        '
+        'RecQualTextBox04
+        '
+        Me.RecQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.RecQualTextBox04.Name = "RecQualTextBox04"
+        Me.RecQualTextBox04.Size = New System.Drawing.Size(130, 20)
+        Me.RecQualTextBox04.TabIndex = 41
         '
         'RecQualCheckBox12
         '
-        Me.RecQualCheckBox12.Location = New System.Drawing.Point(94, 311)
+        Me.RecQualCheckBox12.Location = New System.Drawing.Point(230, 227)
         Me.RecQualCheckBox12.Name = "RecQualCheckBox12"
         Me.RecQualCheckBox12.Size = New System.Drawing.Size(103, 22)
-        Me.RecQualCheckBox12.TabIndex = 45
+        Me.RecQualCheckBox12.TabIndex = 42
         Me.RecQualCheckBox12.Text = "Rec Qual 12"
         Me.RecQualCheckBox12.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker12
         '
-        Me.RecQualDateTimePicker12.Location = New System.Drawing.Point(203, 311)
+        Me.RecQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
         Me.RecQualDateTimePicker12.Name = "RecQualDateTimePicker12"
         Me.RecQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker12.TabIndex = 46
+        Me.RecQualDateTimePicker12.TabIndex = 43
         Me.RecQualDateTimePicker12.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox12
         '
-        Me.RecQualTextBox12.Location = New System.Drawing.Point(359, 311)
+        Me.RecQualTextBox12.Location = New System.Drawing.Point(495, 227)
         Me.RecQualTextBox12.Name = "RecQualTextBox12"
         Me.RecQualTextBox12.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox12.TabIndex = 47
+        Me.RecQualTextBox12.TabIndex = 44
         '
         'RecQualLabel13
         '
-        Me.RecQualLabel13.Location = New System.Drawing.Point(3, 339)
+        Me.RecQualLabel13.Location = New System.Drawing.Point(3, 255)
         Me.RecQualLabel13.Name = "RecQualLabel13"
         Me.RecQualLabel13.Size = New System.Drawing.Size(85, 20)
-        Me.RecQualLabel13.TabIndex = 48
+        Me.RecQualLabel13.TabIndex = 45
         Me.RecQualLabel13.Text = "Rec Qual 13"
+        '
+        'RecQualCheckBox05
+        '
+        Me.RecQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.RecQualCheckBox05.Name = "RecQualCheckBox05"
+        Me.RecQualCheckBox05.Size = New System.Drawing.Size(96, 22)
+        Me.RecQualCheckBox05.TabIndex = 46
+        Me.RecQualCheckBox05.Text = "Rec Qual 5"
+        Me.RecQualCheckBox05.UseVisualStyleBackColor = True
         '
         'RecQualCheckBox13
         '
-        Me.RecQualCheckBox13.Location = New System.Drawing.Point(94, 339)
+        Me.RecQualCheckBox13.Location = New System.Drawing.Point(196, 255)
         Me.RecQualCheckBox13.Name = "RecQualCheckBox13"
         Me.RecQualCheckBox13.Size = New System.Drawing.Size(103, 22)
-        Me.RecQualCheckBox13.TabIndex = 49
+        Me.RecQualCheckBox13.TabIndex = 47
         Me.RecQualCheckBox13.Text = "Rec Qual 13"
         Me.RecQualCheckBox13.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker13
         '
-        Me.RecQualDateTimePicker13.Location = New System.Drawing.Point(203, 339)
+        Me.RecQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
         Me.RecQualDateTimePicker13.Name = "RecQualDateTimePicker13"
         Me.RecQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker13.TabIndex = 50
+        Me.RecQualDateTimePicker13.TabIndex = 48
         Me.RecQualDateTimePicker13.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox13
         '
-        Me.RecQualTextBox13.Location = New System.Drawing.Point(359, 339)
+        Me.RecQualTextBox13.Location = New System.Drawing.Point(461, 255)
         Me.RecQualTextBox13.Name = "RecQualTextBox13"
         Me.RecQualTextBox13.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox13.TabIndex = 51
+        Me.RecQualTextBox13.TabIndex = 49
         '
         'RecQualLabel14
         '
-        Me.RecQualLabel14.Location = New System.Drawing.Point(3, 367)
+        Me.RecQualLabel14.Location = New System.Drawing.Point(3, 283)
         Me.RecQualLabel14.Name = "RecQualLabel14"
         Me.RecQualLabel14.Size = New System.Drawing.Size(85, 20)
-        Me.RecQualLabel14.TabIndex = 52
+        Me.RecQualLabel14.TabIndex = 50
         Me.RecQualLabel14.Text = "Rec Qual 14"
+        '
+        'RecQualDateTimePicker05
+        '
+        Me.RecQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.RecQualDateTimePicker05.Name = "RecQualDateTimePicker05"
+        Me.RecQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
+        Me.RecQualDateTimePicker05.TabIndex = 51
+        Me.RecQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualCheckBox14
         '
-        Me.RecQualCheckBox14.Location = New System.Drawing.Point(94, 367)
+        Me.RecQualCheckBox14.Location = New System.Drawing.Point(250, 283)
         Me.RecQualCheckBox14.Name = "RecQualCheckBox14"
         Me.RecQualCheckBox14.Size = New System.Drawing.Size(103, 22)
-        Me.RecQualCheckBox14.TabIndex = 53
+        Me.RecQualCheckBox14.TabIndex = 52
         Me.RecQualCheckBox14.Text = "Rec Qual 14"
         Me.RecQualCheckBox14.UseVisualStyleBackColor = True
         '
         'RecQualDateTimePicker14
         '
-        Me.RecQualDateTimePicker14.Location = New System.Drawing.Point(203, 367)
+        Me.RecQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
         Me.RecQualDateTimePicker14.Name = "RecQualDateTimePicker14"
         Me.RecQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
-        Me.RecQualDateTimePicker14.TabIndex = 54
+        Me.RecQualDateTimePicker14.TabIndex = 53
         Me.RecQualDateTimePicker14.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'RecQualTextBox14
         '
-        Me.RecQualTextBox14.Location = New System.Drawing.Point(359, 367)
+        Me.RecQualTextBox14.Location = New System.Drawing.Point(515, 283)
         Me.RecQualTextBox14.Name = "RecQualTextBox14"
         Me.RecQualTextBox14.Size = New System.Drawing.Size(130, 20)
-        Me.RecQualTextBox14.TabIndex = 55
+        Me.RecQualTextBox14.TabIndex = 54
         '
         'RecQualLabel15
         '
-        Me.RecQualLabel15.Location = New System.Drawing.Point(3, 395)
+        Me.RecQualLabel15.Location = New System.Drawing.Point(3, 311)
         Me.RecQualLabel15.Name = "RecQualLabel15"
         Me.RecQualLabel15.Size = New System.Drawing.Size(85, 20)
-        Me.RecQualLabel15.TabIndex = 56
+        Me.RecQualLabel15.TabIndex = 55
         Me.RecQualLabel15.Text = "Rec Qual 15"
+        '
+        'RecQualTextBox05
+        '
+        Me.RecQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.RecQualTextBox05.Name = "RecQualTextBox05"
+        Me.RecQualTextBox05.Size = New System.Drawing.Size(130, 20)
+        Me.RecQualTextBox05.TabIndex = 56
         '
         'RecQualCheckBox15
         '
-        Me.RecQualCheckBox15.Location = New System.Drawing.Point(94, 395)
+        Me.RecQualCheckBox15.Location = New System.Drawing.Point(230, 311)
         Me.RecQualCheckBox15.Name = "RecQualCheckBox15"
         Me.RecQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox15.TabIndex = 57
@@ -4789,7 +4789,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker15
         '
-        Me.RecQualDateTimePicker15.Location = New System.Drawing.Point(203, 395)
+        Me.RecQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
         Me.RecQualDateTimePicker15.Name = "RecQualDateTimePicker15"
         Me.RecQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker15.TabIndex = 58
@@ -4797,7 +4797,7 @@ Partial Class Form1
         '
         'RecQualTextBox15
         '
-        Me.RecQualTextBox15.Location = New System.Drawing.Point(359, 395)
+        Me.RecQualTextBox15.Location = New System.Drawing.Point(495, 311)
         Me.RecQualTextBox15.Name = "RecQualTextBox15"
         Me.RecQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox15.TabIndex = 59
@@ -4806,68 +4806,68 @@ Partial Class Form1
         '
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel01)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox01)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker01)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox01)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel02)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox02)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker02)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox02)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker01)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel03)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox03)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker03)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox03)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox01)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel04)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox04)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker04)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox04)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox02)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel05)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox05)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker05)
-        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox05)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker02)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel06)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox02)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox06)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker06)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox06)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel07)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox03)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox07)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker07)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox07)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel08)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker03)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox08)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker08)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox08)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel09)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox03)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox09)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker09)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox09)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel10)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox04)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox10)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker10)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox10)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel11)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker04)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox11)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker11)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox11)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel12)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox04)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox12)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker12)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox12)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel13)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox05)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox13)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker13)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox13)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel14)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker05)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox14)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker14)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox14)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualLabel15)
+        Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox05)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualCheckBox15)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualDateTimePicker15)
         Me.ProTrainingPanel.Controls.Add(Me.ProQualTextBox15)
         Me.ProTrainingPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProTrainingPanel.Location = New System.Drawing.Point(10, 30)
         Me.ProTrainingPanel.Name = "ProTrainingPanel"
-        Me.ProTrainingPanel.Size = New System.Drawing.Size(742, 420)
+        Me.ProTrainingPanel.Size = New System.Drawing.Size(742, 380)
         Me.ProTrainingPanel.TabIndex = 10
         Me.ProTrainingPanel.Visible = False
         '
@@ -4888,448 +4888,448 @@ Partial Class Form1
         Me.ProQualCheckBox01.Text = "Pro Qual 1"
         Me.ProQualCheckBox01.UseVisualStyleBackColor = True
         '
+        'ProQualLabel02
+        '
+        Me.ProQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.ProQualLabel02.Name = "ProQualLabel02"
+        Me.ProQualLabel02.Size = New System.Drawing.Size(78, 20)
+        Me.ProQualLabel02.TabIndex = 2
+        Me.ProQualLabel02.Text = "Pro Qual 2"
+        '
         'ProQualDateTimePicker01
         '
-        Me.ProQualDateTimePicker01.Location = New System.Drawing.Point(189, 3)
+        Me.ProQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
         Me.ProQualDateTimePicker01.Name = "ProQualDateTimePicker01"
         Me.ProQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker01.TabIndex = 2
+        Me.ProQualDateTimePicker01.TabIndex = 3
         Me.ProQualDateTimePicker01.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
+        'ProQualLabel03
+        '
+        Me.ProQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.ProQualLabel03.Name = "ProQualLabel03"
+        Me.ProQualLabel03.Size = New System.Drawing.Size(78, 20)
+        Me.ProQualLabel03.TabIndex = 4
+        Me.ProQualLabel03.Text = "Pro Qual 3"
         '
         'ProQualTextBox01
         '
-        Me.ProQualTextBox01.Location = New System.Drawing.Point(345, 3)
+        Me.ProQualTextBox01.Location = New System.Drawing.Point(513, 3)
         Me.ProQualTextBox01.Name = "ProQualTextBox01"
         Me.ProQualTextBox01.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox01.TabIndex = 3
+        Me.ProQualTextBox01.TabIndex = 5
         '
-        'ProQualLabel02
+        'ProQualLabel04
         '
-        Me.ProQualLabel02.Location = New System.Drawing.Point(3, 31)
-        Me.ProQualLabel02.Name = "ProQualLabel02"
-        Me.ProQualLabel02.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel02.TabIndex = 4
-        Me.ProQualLabel02.Text = "Pro Qual 2"
+        Me.ProQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.ProQualLabel04.Name = "ProQualLabel04"
+        Me.ProQualLabel04.Size = New System.Drawing.Size(78, 20)
+        Me.ProQualLabel04.TabIndex = 6
+        Me.ProQualLabel04.Text = "Pro Qual 4"
         '
         'ProQualCheckBox02
         '
         Me.ProQualCheckBox02.Location = New System.Drawing.Point(87, 31)
         Me.ProQualCheckBox02.Name = "ProQualCheckBox02"
         Me.ProQualCheckBox02.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox02.TabIndex = 5
+        Me.ProQualCheckBox02.TabIndex = 7
         Me.ProQualCheckBox02.Text = "Pro Qual 2"
         Me.ProQualCheckBox02.UseVisualStyleBackColor = True
         '
-        'ProQualDateTimePicker02
-        '
-        Me.ProQualDateTimePicker02.Location = New System.Drawing.Point(189, 31)
-        Me.ProQualDateTimePicker02.Name = "ProQualDateTimePicker02"
-        Me.ProQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker02.TabIndex = 6
-        Me.ProQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ProQualTextBox02
-        '
-        Me.ProQualTextBox02.Location = New System.Drawing.Point(345, 31)
-        Me.ProQualTextBox02.Name = "ProQualTextBox02"
-        Me.ProQualTextBox02.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox02.TabIndex = 7
-        '
-        'ProQualLabel03
-        '
-        Me.ProQualLabel03.Location = New System.Drawing.Point(3, 59)
-        Me.ProQualLabel03.Name = "ProQualLabel03"
-        Me.ProQualLabel03.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel03.TabIndex = 8
-        Me.ProQualLabel03.Text = "Pro Qual 3"
-        '
-        'ProQualCheckBox03
-        '
-        Me.ProQualCheckBox03.Location = New System.Drawing.Point(87, 59)
-        Me.ProQualCheckBox03.Name = "ProQualCheckBox03"
-        Me.ProQualCheckBox03.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox03.TabIndex = 9
-        Me.ProQualCheckBox03.Text = "Pro Qual 3"
-        Me.ProQualCheckBox03.UseVisualStyleBackColor = True
-        '
-        'ProQualDateTimePicker03
-        '
-        Me.ProQualDateTimePicker03.Location = New System.Drawing.Point(189, 59)
-        Me.ProQualDateTimePicker03.Name = "ProQualDateTimePicker03"
-        Me.ProQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker03.TabIndex = 10
-        Me.ProQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ProQualTextBox03
-        '
-        Me.ProQualTextBox03.Location = New System.Drawing.Point(345, 59)
-        Me.ProQualTextBox03.Name = "ProQualTextBox03"
-        Me.ProQualTextBox03.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox03.TabIndex = 11
-        '
-        'ProQualLabel04
-        '
-        Me.ProQualLabel04.Location = New System.Drawing.Point(3, 87)
-        Me.ProQualLabel04.Name = "ProQualLabel04"
-        Me.ProQualLabel04.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel04.TabIndex = 12
-        Me.ProQualLabel04.Text = "Pro Qual 4"
-        '
-        'ProQualCheckBox04
-        '
-        Me.ProQualCheckBox04.Location = New System.Drawing.Point(87, 87)
-        Me.ProQualCheckBox04.Name = "ProQualCheckBox04"
-        Me.ProQualCheckBox04.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox04.TabIndex = 13
-        Me.ProQualCheckBox04.Text = "Pro Qual 4"
-        Me.ProQualCheckBox04.UseVisualStyleBackColor = True
-        '
-        'ProQualDateTimePicker04
-        '
-        Me.ProQualDateTimePicker04.Location = New System.Drawing.Point(189, 87)
-        Me.ProQualDateTimePicker04.Name = "ProQualDateTimePicker04"
-        Me.ProQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker04.TabIndex = 14
-        Me.ProQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ProQualTextBox04
-        '
-        Me.ProQualTextBox04.Location = New System.Drawing.Point(345, 87)
-        Me.ProQualTextBox04.Name = "ProQualTextBox04"
-        Me.ProQualTextBox04.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox04.TabIndex = 15
-        '
         'ProQualLabel05
         '
-        Me.ProQualLabel05.Location = New System.Drawing.Point(3, 115)
+        Me.ProQualLabel05.Location = New System.Drawing.Point(189, 31)
         Me.ProQualLabel05.Name = "ProQualLabel05"
         Me.ProQualLabel05.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel05.TabIndex = 16
+        Me.ProQualLabel05.TabIndex = 8
         Me.ProQualLabel05.Text = "Pro Qual 5"
         '
-        'ProQualCheckBox05
+        'ProQualDateTimePicker02
         '
-        Me.ProQualCheckBox05.Location = New System.Drawing.Point(87, 115)
-        Me.ProQualCheckBox05.Name = "ProQualCheckBox05"
-        Me.ProQualCheckBox05.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox05.TabIndex = 17
-        Me.ProQualCheckBox05.Text = "Pro Qual 5"
-        Me.ProQualCheckBox05.UseVisualStyleBackColor = True
-        '
-        'ProQualDateTimePicker05
-        '
-        Me.ProQualDateTimePicker05.Location = New System.Drawing.Point(189, 115)
-        Me.ProQualDateTimePicker05.Name = "ProQualDateTimePicker05"
-        Me.ProQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker05.TabIndex = 18
-        Me.ProQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'ProQualTextBox05
-        '
-        Me.ProQualTextBox05.Location = New System.Drawing.Point(345, 115)
-        Me.ProQualTextBox05.Name = "ProQualTextBox05"
-        Me.ProQualTextBox05.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox05.TabIndex = 19
+        Me.ProQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.ProQualDateTimePicker02.Name = "ProQualDateTimePicker02"
+        Me.ProQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
+        Me.ProQualDateTimePicker02.TabIndex = 9
+        Me.ProQualDateTimePicker02.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualLabel06
         '
-        Me.ProQualLabel06.Location = New System.Drawing.Point(3, 143)
+        Me.ProQualLabel06.Location = New System.Drawing.Point(3, 59)
         Me.ProQualLabel06.Name = "ProQualLabel06"
         Me.ProQualLabel06.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel06.TabIndex = 20
+        Me.ProQualLabel06.TabIndex = 10
         Me.ProQualLabel06.Text = "Pro Qual 6"
+        '
+        'ProQualTextBox02
+        '
+        Me.ProQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.ProQualTextBox02.Name = "ProQualTextBox02"
+        Me.ProQualTextBox02.Size = New System.Drawing.Size(130, 20)
+        Me.ProQualTextBox02.TabIndex = 11
         '
         'ProQualCheckBox06
         '
-        Me.ProQualCheckBox06.Location = New System.Drawing.Point(87, 143)
+        Me.ProQualCheckBox06.Location = New System.Drawing.Point(223, 59)
         Me.ProQualCheckBox06.Name = "ProQualCheckBox06"
         Me.ProQualCheckBox06.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox06.TabIndex = 21
+        Me.ProQualCheckBox06.TabIndex = 12
         Me.ProQualCheckBox06.Text = "Pro Qual 6"
         Me.ProQualCheckBox06.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker06
         '
-        Me.ProQualDateTimePicker06.Location = New System.Drawing.Point(189, 143)
+        Me.ProQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
         Me.ProQualDateTimePicker06.Name = "ProQualDateTimePicker06"
         Me.ProQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker06.TabIndex = 22
+        Me.ProQualDateTimePicker06.TabIndex = 13
         Me.ProQualDateTimePicker06.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox06
         '
-        Me.ProQualTextBox06.Location = New System.Drawing.Point(345, 143)
+        Me.ProQualTextBox06.Location = New System.Drawing.Point(481, 59)
         Me.ProQualTextBox06.Name = "ProQualTextBox06"
         Me.ProQualTextBox06.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox06.TabIndex = 23
+        Me.ProQualTextBox06.TabIndex = 14
         '
         'ProQualLabel07
         '
-        Me.ProQualLabel07.Location = New System.Drawing.Point(3, 171)
+        Me.ProQualLabel07.Location = New System.Drawing.Point(3, 87)
         Me.ProQualLabel07.Name = "ProQualLabel07"
         Me.ProQualLabel07.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel07.TabIndex = 24
+        Me.ProQualLabel07.TabIndex = 15
         Me.ProQualLabel07.Text = "Pro Qual 7"
+        '
+        'ProQualCheckBox03
+        '
+        Me.ProQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.ProQualCheckBox03.Name = "ProQualCheckBox03"
+        Me.ProQualCheckBox03.Size = New System.Drawing.Size(96, 22)
+        Me.ProQualCheckBox03.TabIndex = 16
+        Me.ProQualCheckBox03.Text = "Pro Qual 3"
+        Me.ProQualCheckBox03.UseVisualStyleBackColor = True
         '
         'ProQualCheckBox07
         '
-        Me.ProQualCheckBox07.Location = New System.Drawing.Point(87, 171)
+        Me.ProQualCheckBox07.Location = New System.Drawing.Point(189, 87)
         Me.ProQualCheckBox07.Name = "ProQualCheckBox07"
         Me.ProQualCheckBox07.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox07.TabIndex = 25
+        Me.ProQualCheckBox07.TabIndex = 17
         Me.ProQualCheckBox07.Text = "Pro Qual 7"
         Me.ProQualCheckBox07.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker07
         '
-        Me.ProQualDateTimePicker07.Location = New System.Drawing.Point(189, 171)
+        Me.ProQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
         Me.ProQualDateTimePicker07.Name = "ProQualDateTimePicker07"
         Me.ProQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker07.TabIndex = 26
+        Me.ProQualDateTimePicker07.TabIndex = 18
         Me.ProQualDateTimePicker07.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox07
         '
-        Me.ProQualTextBox07.Location = New System.Drawing.Point(345, 171)
+        Me.ProQualTextBox07.Location = New System.Drawing.Point(447, 87)
         Me.ProQualTextBox07.Name = "ProQualTextBox07"
         Me.ProQualTextBox07.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox07.TabIndex = 27
+        Me.ProQualTextBox07.TabIndex = 19
         '
         'ProQualLabel08
         '
-        Me.ProQualLabel08.Location = New System.Drawing.Point(3, 199)
+        Me.ProQualLabel08.Location = New System.Drawing.Point(3, 115)
         Me.ProQualLabel08.Name = "ProQualLabel08"
         Me.ProQualLabel08.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel08.TabIndex = 28
+        Me.ProQualLabel08.TabIndex = 20
         Me.ProQualLabel08.Text = "Pro Qual 8"
+        '
+        'ProQualDateTimePicker03
+        '
+        Me.ProQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.ProQualDateTimePicker03.Name = "ProQualDateTimePicker03"
+        Me.ProQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
+        Me.ProQualDateTimePicker03.TabIndex = 21
+        Me.ProQualDateTimePicker03.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualCheckBox08
         '
-        Me.ProQualCheckBox08.Location = New System.Drawing.Point(87, 199)
+        Me.ProQualCheckBox08.Location = New System.Drawing.Point(243, 115)
         Me.ProQualCheckBox08.Name = "ProQualCheckBox08"
         Me.ProQualCheckBox08.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox08.TabIndex = 29
+        Me.ProQualCheckBox08.TabIndex = 22
         Me.ProQualCheckBox08.Text = "Pro Qual 8"
         Me.ProQualCheckBox08.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker08
         '
-        Me.ProQualDateTimePicker08.Location = New System.Drawing.Point(189, 199)
+        Me.ProQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
         Me.ProQualDateTimePicker08.Name = "ProQualDateTimePicker08"
         Me.ProQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker08.TabIndex = 30
+        Me.ProQualDateTimePicker08.TabIndex = 23
         Me.ProQualDateTimePicker08.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox08
         '
-        Me.ProQualTextBox08.Location = New System.Drawing.Point(345, 199)
+        Me.ProQualTextBox08.Location = New System.Drawing.Point(501, 115)
         Me.ProQualTextBox08.Name = "ProQualTextBox08"
         Me.ProQualTextBox08.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox08.TabIndex = 31
+        Me.ProQualTextBox08.TabIndex = 24
         '
         'ProQualLabel09
         '
-        Me.ProQualLabel09.Location = New System.Drawing.Point(3, 227)
+        Me.ProQualLabel09.Location = New System.Drawing.Point(3, 143)
         Me.ProQualLabel09.Name = "ProQualLabel09"
         Me.ProQualLabel09.Size = New System.Drawing.Size(78, 20)
-        Me.ProQualLabel09.TabIndex = 32
+        Me.ProQualLabel09.TabIndex = 25
         Me.ProQualLabel09.Text = "Pro Qual 9"
+        '
+        'ProQualTextBox03
+        '
+        Me.ProQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.ProQualTextBox03.Name = "ProQualTextBox03"
+        Me.ProQualTextBox03.Size = New System.Drawing.Size(130, 20)
+        Me.ProQualTextBox03.TabIndex = 26
         '
         'ProQualCheckBox09
         '
-        Me.ProQualCheckBox09.Location = New System.Drawing.Point(87, 227)
+        Me.ProQualCheckBox09.Location = New System.Drawing.Point(223, 143)
         Me.ProQualCheckBox09.Name = "ProQualCheckBox09"
         Me.ProQualCheckBox09.Size = New System.Drawing.Size(96, 22)
-        Me.ProQualCheckBox09.TabIndex = 33
+        Me.ProQualCheckBox09.TabIndex = 27
         Me.ProQualCheckBox09.Text = "Pro Qual 9"
         Me.ProQualCheckBox09.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker09
         '
-        Me.ProQualDateTimePicker09.Location = New System.Drawing.Point(189, 227)
+        Me.ProQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
         Me.ProQualDateTimePicker09.Name = "ProQualDateTimePicker09"
         Me.ProQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker09.TabIndex = 34
+        Me.ProQualDateTimePicker09.TabIndex = 28
         Me.ProQualDateTimePicker09.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox09
         '
-        Me.ProQualTextBox09.Location = New System.Drawing.Point(345, 227)
+        Me.ProQualTextBox09.Location = New System.Drawing.Point(481, 143)
         Me.ProQualTextBox09.Name = "ProQualTextBox09"
         Me.ProQualTextBox09.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox09.TabIndex = 35
+        Me.ProQualTextBox09.TabIndex = 29
         '
         'ProQualLabel10
         '
-        Me.ProQualLabel10.Location = New System.Drawing.Point(3, 255)
+        Me.ProQualLabel10.Location = New System.Drawing.Point(3, 171)
         Me.ProQualLabel10.Name = "ProQualLabel10"
         Me.ProQualLabel10.Size = New System.Drawing.Size(85, 20)
-        Me.ProQualLabel10.TabIndex = 36
+        Me.ProQualLabel10.TabIndex = 30
         Me.ProQualLabel10.Text = "Pro Qual 10"
+        '
+        'ProQualCheckBox04
+        '
+        Me.ProQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.ProQualCheckBox04.Name = "ProQualCheckBox04"
+        Me.ProQualCheckBox04.Size = New System.Drawing.Size(96, 22)
+        Me.ProQualCheckBox04.TabIndex = 31
+        Me.ProQualCheckBox04.Text = "Pro Qual 4"
+        Me.ProQualCheckBox04.UseVisualStyleBackColor = True
         '
         'ProQualCheckBox10
         '
-        Me.ProQualCheckBox10.Location = New System.Drawing.Point(94, 255)
+        Me.ProQualCheckBox10.Location = New System.Drawing.Point(196, 171)
         Me.ProQualCheckBox10.Name = "ProQualCheckBox10"
         Me.ProQualCheckBox10.Size = New System.Drawing.Size(103, 22)
-        Me.ProQualCheckBox10.TabIndex = 37
+        Me.ProQualCheckBox10.TabIndex = 32
         Me.ProQualCheckBox10.Text = "Pro Qual 10"
         Me.ProQualCheckBox10.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker10
         '
-        Me.ProQualDateTimePicker10.Location = New System.Drawing.Point(203, 255)
+        Me.ProQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
         Me.ProQualDateTimePicker10.Name = "ProQualDateTimePicker10"
         Me.ProQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker10.TabIndex = 38
+        Me.ProQualDateTimePicker10.TabIndex = 33
         Me.ProQualDateTimePicker10.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox10
         '
-        Me.ProQualTextBox10.Location = New System.Drawing.Point(359, 255)
+        Me.ProQualTextBox10.Location = New System.Drawing.Point(461, 171)
         Me.ProQualTextBox10.Name = "ProQualTextBox10"
         Me.ProQualTextBox10.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox10.TabIndex = 39
+        Me.ProQualTextBox10.TabIndex = 34
         '
         'ProQualLabel11
         '
-        Me.ProQualLabel11.Location = New System.Drawing.Point(3, 283)
+        Me.ProQualLabel11.Location = New System.Drawing.Point(3, 199)
         Me.ProQualLabel11.Name = "ProQualLabel11"
         Me.ProQualLabel11.Size = New System.Drawing.Size(85, 20)
-        Me.ProQualLabel11.TabIndex = 40
+        Me.ProQualLabel11.TabIndex = 35
         Me.ProQualLabel11.Text = "Pro Qual 11"
+        '
+        'ProQualDateTimePicker04
+        '
+        Me.ProQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.ProQualDateTimePicker04.Name = "ProQualDateTimePicker04"
+        Me.ProQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
+        Me.ProQualDateTimePicker04.TabIndex = 36
+        Me.ProQualDateTimePicker04.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualCheckBox11
         '
-        Me.ProQualCheckBox11.Location = New System.Drawing.Point(94, 283)
+        Me.ProQualCheckBox11.Location = New System.Drawing.Point(250, 199)
         Me.ProQualCheckBox11.Name = "ProQualCheckBox11"
         Me.ProQualCheckBox11.Size = New System.Drawing.Size(103, 22)
-        Me.ProQualCheckBox11.TabIndex = 41
+        Me.ProQualCheckBox11.TabIndex = 37
         Me.ProQualCheckBox11.Text = "Pro Qual 11"
         Me.ProQualCheckBox11.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker11
         '
-        Me.ProQualDateTimePicker11.Location = New System.Drawing.Point(203, 283)
+        Me.ProQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
         Me.ProQualDateTimePicker11.Name = "ProQualDateTimePicker11"
         Me.ProQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker11.TabIndex = 42
+        Me.ProQualDateTimePicker11.TabIndex = 38
         Me.ProQualDateTimePicker11.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox11
         '
-        Me.ProQualTextBox11.Location = New System.Drawing.Point(359, 283)
+        Me.ProQualTextBox11.Location = New System.Drawing.Point(515, 199)
         Me.ProQualTextBox11.Name = "ProQualTextBox11"
         Me.ProQualTextBox11.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox11.TabIndex = 43
+        Me.ProQualTextBox11.TabIndex = 39
         '
         'ProQualLabel12
         '
-        Me.ProQualLabel12.Location = New System.Drawing.Point(3, 311)
+        Me.ProQualLabel12.Location = New System.Drawing.Point(3, 227)
         Me.ProQualLabel12.Name = "ProQualLabel12"
         Me.ProQualLabel12.Size = New System.Drawing.Size(85, 20)
-        Me.ProQualLabel12.TabIndex = 44
+        Me.ProQualLabel12.TabIndex = 40
         Me.ProQualLabel12.Text = "Pro Qual 12"
+        '
+        'ProQualTextBox04
+        '
+        Me.ProQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.ProQualTextBox04.Name = "ProQualTextBox04"
+        Me.ProQualTextBox04.Size = New System.Drawing.Size(130, 20)
+        Me.ProQualTextBox04.TabIndex = 41
         '
         'ProQualCheckBox12
         '
-        Me.ProQualCheckBox12.Location = New System.Drawing.Point(94, 311)
+        Me.ProQualCheckBox12.Location = New System.Drawing.Point(230, 227)
         Me.ProQualCheckBox12.Name = "ProQualCheckBox12"
         Me.ProQualCheckBox12.Size = New System.Drawing.Size(103, 22)
-        Me.ProQualCheckBox12.TabIndex = 45
+        Me.ProQualCheckBox12.TabIndex = 42
         Me.ProQualCheckBox12.Text = "Pro Qual 12"
         Me.ProQualCheckBox12.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker12
         '
-        Me.ProQualDateTimePicker12.Location = New System.Drawing.Point(203, 311)
+        Me.ProQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
         Me.ProQualDateTimePicker12.Name = "ProQualDateTimePicker12"
         Me.ProQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker12.TabIndex = 46
+        Me.ProQualDateTimePicker12.TabIndex = 43
         Me.ProQualDateTimePicker12.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox12
         '
-        Me.ProQualTextBox12.Location = New System.Drawing.Point(359, 311)
+        Me.ProQualTextBox12.Location = New System.Drawing.Point(495, 227)
         Me.ProQualTextBox12.Name = "ProQualTextBox12"
         Me.ProQualTextBox12.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox12.TabIndex = 47
+        Me.ProQualTextBox12.TabIndex = 44
         '
         'ProQualLabel13
         '
-        Me.ProQualLabel13.Location = New System.Drawing.Point(3, 339)
+        Me.ProQualLabel13.Location = New System.Drawing.Point(3, 255)
         Me.ProQualLabel13.Name = "ProQualLabel13"
         Me.ProQualLabel13.Size = New System.Drawing.Size(85, 20)
-        Me.ProQualLabel13.TabIndex = 48
+        Me.ProQualLabel13.TabIndex = 45
         Me.ProQualLabel13.Text = "Pro Qual 13"
+        '
+        'ProQualCheckBox05
+        '
+        Me.ProQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.ProQualCheckBox05.Name = "ProQualCheckBox05"
+        Me.ProQualCheckBox05.Size = New System.Drawing.Size(96, 22)
+        Me.ProQualCheckBox05.TabIndex = 46
+        Me.ProQualCheckBox05.Text = "Pro Qual 5"
+        Me.ProQualCheckBox05.UseVisualStyleBackColor = True
         '
         'ProQualCheckBox13
         '
-        Me.ProQualCheckBox13.Location = New System.Drawing.Point(94, 339)
+        Me.ProQualCheckBox13.Location = New System.Drawing.Point(196, 255)
         Me.ProQualCheckBox13.Name = "ProQualCheckBox13"
         Me.ProQualCheckBox13.Size = New System.Drawing.Size(103, 22)
-        Me.ProQualCheckBox13.TabIndex = 49
+        Me.ProQualCheckBox13.TabIndex = 47
         Me.ProQualCheckBox13.Text = "Pro Qual 13"
         Me.ProQualCheckBox13.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker13
         '
-        Me.ProQualDateTimePicker13.Location = New System.Drawing.Point(203, 339)
+        Me.ProQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
         Me.ProQualDateTimePicker13.Name = "ProQualDateTimePicker13"
         Me.ProQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker13.TabIndex = 50
+        Me.ProQualDateTimePicker13.TabIndex = 48
         Me.ProQualDateTimePicker13.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox13
         '
-        Me.ProQualTextBox13.Location = New System.Drawing.Point(359, 339)
+        Me.ProQualTextBox13.Location = New System.Drawing.Point(461, 255)
         Me.ProQualTextBox13.Name = "ProQualTextBox13"
         Me.ProQualTextBox13.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox13.TabIndex = 51
+        Me.ProQualTextBox13.TabIndex = 49
         '
         'ProQualLabel14
         '
-        Me.ProQualLabel14.Location = New System.Drawing.Point(3, 367)
+        Me.ProQualLabel14.Location = New System.Drawing.Point(3, 283)
         Me.ProQualLabel14.Name = "ProQualLabel14"
         Me.ProQualLabel14.Size = New System.Drawing.Size(85, 20)
-        Me.ProQualLabel14.TabIndex = 52
+        Me.ProQualLabel14.TabIndex = 50
         Me.ProQualLabel14.Text = "Pro Qual 14"
+        '
+        'ProQualDateTimePicker05
+        '
+        Me.ProQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.ProQualDateTimePicker05.Name = "ProQualDateTimePicker05"
+        Me.ProQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
+        Me.ProQualDateTimePicker05.TabIndex = 51
+        Me.ProQualDateTimePicker05.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualCheckBox14
         '
-        Me.ProQualCheckBox14.Location = New System.Drawing.Point(94, 367)
+        Me.ProQualCheckBox14.Location = New System.Drawing.Point(250, 283)
         Me.ProQualCheckBox14.Name = "ProQualCheckBox14"
         Me.ProQualCheckBox14.Size = New System.Drawing.Size(103, 22)
-        Me.ProQualCheckBox14.TabIndex = 53
+        Me.ProQualCheckBox14.TabIndex = 52
         Me.ProQualCheckBox14.Text = "Pro Qual 14"
         Me.ProQualCheckBox14.UseVisualStyleBackColor = True
         '
         'ProQualDateTimePicker14
         '
-        Me.ProQualDateTimePicker14.Location = New System.Drawing.Point(203, 367)
+        Me.ProQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
         Me.ProQualDateTimePicker14.Name = "ProQualDateTimePicker14"
         Me.ProQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
-        Me.ProQualDateTimePicker14.TabIndex = 54
+        Me.ProQualDateTimePicker14.TabIndex = 53
         Me.ProQualDateTimePicker14.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'ProQualTextBox14
         '
-        Me.ProQualTextBox14.Location = New System.Drawing.Point(359, 367)
+        Me.ProQualTextBox14.Location = New System.Drawing.Point(515, 283)
         Me.ProQualTextBox14.Name = "ProQualTextBox14"
         Me.ProQualTextBox14.Size = New System.Drawing.Size(130, 20)
-        Me.ProQualTextBox14.TabIndex = 55
+        Me.ProQualTextBox14.TabIndex = 54
         '
         'ProQualLabel15
         '
-        Me.ProQualLabel15.Location = New System.Drawing.Point(3, 395)
+        Me.ProQualLabel15.Location = New System.Drawing.Point(3, 311)
         Me.ProQualLabel15.Name = "ProQualLabel15"
         Me.ProQualLabel15.Size = New System.Drawing.Size(85, 20)
-        Me.ProQualLabel15.TabIndex = 56
+        Me.ProQualLabel15.TabIndex = 55
         Me.ProQualLabel15.Text = "Pro Qual 15"
+        '
+        'ProQualTextBox05
+        '
+        Me.ProQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.ProQualTextBox05.Name = "ProQualTextBox05"
+        Me.ProQualTextBox05.Size = New System.Drawing.Size(130, 20)
+        Me.ProQualTextBox05.TabIndex = 56
         '
         'ProQualCheckBox15
         '
-        Me.ProQualCheckBox15.Location = New System.Drawing.Point(94, 395)
+        Me.ProQualCheckBox15.Location = New System.Drawing.Point(230, 311)
         Me.ProQualCheckBox15.Name = "ProQualCheckBox15"
         Me.ProQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox15.TabIndex = 57
@@ -5338,7 +5338,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker15
         '
-        Me.ProQualDateTimePicker15.Location = New System.Drawing.Point(203, 395)
+        Me.ProQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
         Me.ProQualDateTimePicker15.Name = "ProQualDateTimePicker15"
         Me.ProQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker15.TabIndex = 58
@@ -5346,7 +5346,7 @@ Partial Class Form1
         '
         'ProQualTextBox15
         '
-        Me.ProQualTextBox15.Location = New System.Drawing.Point(359, 395)
+        Me.ProQualTextBox15.Location = New System.Drawing.Point(495, 311)
         Me.ProQualTextBox15.Name = "ProQualTextBox15"
         Me.ProQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox15.TabIndex = 59
@@ -5900,36 +5900,26 @@ Partial Class Form1
         '
         'EquipmentPanel
         '
-        Me.EquipmentPanel.Controls.Add(Me.Label114)
-        Me.EquipmentPanel.Controls.Add(Me.Label117)
-        Me.EquipmentPanel.Controls.Add(Me.Label119)
-        Me.EquipmentPanel.Controls.Add(Me.Label120)
-        Me.EquipmentPanel.Controls.Add(Me.Label123)
-        Me.EquipmentPanel.Controls.Add(Me.Label136)
-        Me.EquipmentPanel.Controls.Add(Me.Label138)
-        Me.EquipmentPanel.Controls.Add(Me.Label152)
-        Me.EquipmentPanel.Controls.Add(Me.Label158)
-        Me.EquipmentPanel.Controls.Add(Me.Label161)
-        Me.EquipmentPanel.Controls.Add(Me.KitAllListPreviewButton)
-        Me.EquipmentPanel.Controls.Add(Me.KitDefaultListPreviewButton)
-        Me.EquipmentPanel.Controls.Add(Me.KitIDLabel)
-        Me.EquipmentPanel.Controls.Add(Me.KitMakeTextBox)
-        Me.EquipmentPanel.Controls.Add(Me.KitModelTextBox)
-        Me.EquipmentPanel.Controls.Add(Me.KitNotesTextBox)
-        Me.EquipmentPanel.Controls.Add(Me.KitPreviewButton)
-        Me.EquipmentPanel.Controls.Add(Me.KitPurchasedDateTimePicker)
-        Me.EquipmentPanel.Controls.Add(Me.KitPurchasedFromTextBox)
-        Me.EquipmentPanel.Controls.Add(Me.KitSerialaNumberTextBox)
-        Me.EquipmentPanel.Controls.Add(Me.KitServiceTextBox)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeLabel1)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeTextBox1)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeLabel2)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeTextBox2)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeLabel3)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeNumericUpDown3)
+        Me.EquipmentPanel.Controls.Add(Me.KitIDLabel)
         Me.EquipmentPanel.Controls.Add(Me.KitSizeLabel4)
-        Me.EquipmentPanel.Controls.Add(Me.KitTypeTextBox)
         Me.EquipmentPanel.Controls.Add(Me.KitTypeAndIDLabel)
+        Me.EquipmentPanel.Controls.Add(Me.KitMakeTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitModelTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitNotesTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitPurchasedDateTimePicker)
+        Me.EquipmentPanel.Controls.Add(Me.KitPurchasedFromTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitSerialaNumberTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitServiceTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitTypeTextBox)
+        Me.EquipmentPanel.Controls.Add(Me.KitAllListPreviewButton)
+        Me.EquipmentPanel.Controls.Add(Me.KitDefaultListPreviewButton)
+        Me.EquipmentPanel.Controls.Add(Me.KitPreviewButton)
         Me.EquipmentPanel.Controls.Add(Me.PrintDefaultKitListButton)
         Me.EquipmentPanel.Controls.Add(Me.PrintKitCheckListButton)
         Me.EquipmentPanel.Controls.Add(Me.PrintKitCheckListPreviewButton)
@@ -5940,473 +5930,395 @@ Partial Class Form1
         Me.EquipmentPanel.Controls.Add(Me.KitHoursPanel)
         Me.EquipmentPanel.Controls.Add(Me.KitInspectionPanel)
         Me.EquipmentPanel.Controls.Add(Me.KitOptionsPanel)
+        Me.EquipmentPanel.Controls.Add(Me.Label114)
+        Me.EquipmentPanel.Controls.Add(Me.Label117)
+        Me.EquipmentPanel.Controls.Add(Me.Label119)
+        Me.EquipmentPanel.Controls.Add(Me.Label120)
+        Me.EquipmentPanel.Controls.Add(Me.Label123)
+        Me.EquipmentPanel.Controls.Add(Me.Label136)
+        Me.EquipmentPanel.Controls.Add(Me.Label138)
+        Me.EquipmentPanel.Controls.Add(Me.Label152)
+        Me.EquipmentPanel.Controls.Add(Me.Label158)
+        Me.EquipmentPanel.Controls.Add(Me.Label161)
         Me.EquipmentPanel.AutoScroll = True
         Me.EquipmentPanel.Location = New System.Drawing.Point(4, 57)
         Me.EquipmentPanel.Name = "EquipmentPanel"
         Me.EquipmentPanel.Size = New System.Drawing.Size(762, 493)
         Me.EquipmentPanel.TabIndex = 4
         '
-        'Label114
+        'KitSizeLabel1
         '
-        Me.Label114.Location = New System.Drawing.Point(3, 3)
-        Me.Label114.Name = "Label114"
-        Me.Label114.Size = New System.Drawing.Size(20, 20)
-        Me.Label114.TabIndex = 0
-        Me.Label114.Text = ""
+        Me.KitSizeLabel1.Location = New System.Drawing.Point(3, 3)
+        Me.KitSizeLabel1.Name = "KitSizeLabel1"
+        Me.KitSizeLabel1.Size = New System.Drawing.Size(78, 20)
+        Me.KitSizeLabel1.TabIndex = 0
+        Me.KitSizeLabel1.Text = "Kit Size 1"
         '
-        'Label117
+        'KitSizeTextBox1
         '
-        Me.Label117.Location = New System.Drawing.Point(29, 3)
-        Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(20, 20)
-        Me.Label117.TabIndex = 1
-        Me.Label117.Text = ""
+        Me.KitSizeTextBox1.Location = New System.Drawing.Point(87, 3)
+        Me.KitSizeTextBox1.Name = "KitSizeTextBox1"
+        Me.KitSizeTextBox1.Size = New System.Drawing.Size(130, 20)
+        Me.KitSizeTextBox1.TabIndex = 1
         '
-        'Label119
+        'KitSizeLabel2
         '
-        Me.Label119.Location = New System.Drawing.Point(55, 3)
-        Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(20, 20)
-        Me.Label119.TabIndex = 2
-        Me.Label119.Text = ""
+        Me.KitSizeLabel2.Location = New System.Drawing.Point(223, 3)
+        Me.KitSizeLabel2.Name = "KitSizeLabel2"
+        Me.KitSizeLabel2.Size = New System.Drawing.Size(78, 20)
+        Me.KitSizeLabel2.TabIndex = 2
+        Me.KitSizeLabel2.Text = "Kit Size 2"
         '
-        'Label120
+        'KitSizeTextBox2
         '
-        Me.Label120.Location = New System.Drawing.Point(81, 3)
-        Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(20, 20)
-        Me.Label120.TabIndex = 3
-        Me.Label120.Text = ""
+        Me.KitSizeTextBox2.Location = New System.Drawing.Point(307, 3)
+        Me.KitSizeTextBox2.Name = "KitSizeTextBox2"
+        Me.KitSizeTextBox2.Size = New System.Drawing.Size(130, 20)
+        Me.KitSizeTextBox2.TabIndex = 3
         '
-        'Label123
+        'KitSizeLabel3
         '
-        Me.Label123.Location = New System.Drawing.Point(107, 3)
-        Me.Label123.Name = "Label123"
-        Me.Label123.Size = New System.Drawing.Size(20, 20)
-        Me.Label123.TabIndex = 4
-        Me.Label123.Text = ""
+        Me.KitSizeLabel3.Location = New System.Drawing.Point(443, 3)
+        Me.KitSizeLabel3.Name = "KitSizeLabel3"
+        Me.KitSizeLabel3.Size = New System.Drawing.Size(78, 20)
+        Me.KitSizeLabel3.TabIndex = 4
+        Me.KitSizeLabel3.Text = "Kit Size 3"
         '
-        'Label136
+        'KitSizeNumericUpDown3
         '
-        Me.Label136.Location = New System.Drawing.Point(133, 3)
-        Me.Label136.Name = "Label136"
-        Me.Label136.Size = New System.Drawing.Size(20, 20)
-        Me.Label136.TabIndex = 5
-        Me.Label136.Text = ""
+        Me.KitSizeNumericUpDown3.Location = New System.Drawing.Point(527, 3)
+        Me.KitSizeNumericUpDown3.Name = "KitSizeNumericUpDown3"
+        Me.KitSizeNumericUpDown3.Size = New System.Drawing.Size(60, 20)
+        Me.KitSizeNumericUpDown3.TabIndex = 5
+        Me.KitSizeNumericUpDown3.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         '
-        'Label138
+        'KitIDLabel
         '
-        Me.Label138.Location = New System.Drawing.Point(159, 3)
-        Me.Label138.Name = "Label138"
-        Me.Label138.Size = New System.Drawing.Size(20, 20)
-        Me.Label138.TabIndex = 6
-        Me.Label138.Text = ""
+        Me.KitIDLabel.Location = New System.Drawing.Point(3, 29)
+        Me.KitIDLabel.Name = "KitIDLabel"
+        Me.KitIDLabel.Size = New System.Drawing.Size(50, 20)
+        Me.KitIDLabel.TabIndex = 6
+        Me.KitIDLabel.Text = "Kit ID"
         '
-        'Label152
+        'KitSizeLabel4
         '
-        Me.Label152.Location = New System.Drawing.Point(185, 3)
-        Me.Label152.Name = "Label152"
-        Me.Label152.Size = New System.Drawing.Size(20, 20)
-        Me.Label152.TabIndex = 7
-        Me.Label152.Text = ""
+        Me.KitSizeLabel4.Location = New System.Drawing.Point(3, 55)
+        Me.KitSizeLabel4.Name = "KitSizeLabel4"
+        Me.KitSizeLabel4.Size = New System.Drawing.Size(30, 20)
+        Me.KitSizeLabel4.TabIndex = 7
+        Me.KitSizeLabel4.Text = "Kg"
         '
-        'Label158
+        'KitTypeAndIDLabel
         '
-        Me.Label158.Location = New System.Drawing.Point(211, 3)
-        Me.Label158.Name = "Label158"
-        Me.Label158.Size = New System.Drawing.Size(20, 20)
-        Me.Label158.TabIndex = 8
-        Me.Label158.Text = ""
+        Me.KitTypeAndIDLabel.Location = New System.Drawing.Point(3, 81)
+        Me.KitTypeAndIDLabel.Name = "KitTypeAndIDLabel"
+        Me.KitTypeAndIDLabel.Size = New System.Drawing.Size(113, 20)
+        Me.KitTypeAndIDLabel.TabIndex = 8
+        Me.KitTypeAndIDLabel.Text = "Kit Type And ID"
         '
-        'Label161
+        'KitMakeTextBox
         '
-        Me.Label161.Location = New System.Drawing.Point(237, 3)
-        Me.Label161.Name = "Label161"
-        Me.Label161.Size = New System.Drawing.Size(20, 20)
-        Me.Label161.TabIndex = 9
-        Me.Label161.Text = ""
+        Me.KitMakeTextBox.Location = New System.Drawing.Point(3, 107)
+        Me.KitMakeTextBox.Name = "KitMakeTextBox"
+        Me.KitMakeTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.KitMakeTextBox.TabIndex = 9
+        '
+        'KitModelTextBox
+        '
+        Me.KitModelTextBox.Location = New System.Drawing.Point(139, 107)
+        Me.KitModelTextBox.Name = "KitModelTextBox"
+        Me.KitModelTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.KitModelTextBox.TabIndex = 10
+        '
+        'KitNotesTextBox
+        '
+        Me.KitNotesTextBox.Location = New System.Drawing.Point(275, 107)
+        Me.KitNotesTextBox.Name = "KitNotesTextBox"
+        Me.KitNotesTextBox.Size = New System.Drawing.Size(260, 60)
+        Me.KitNotesTextBox.TabIndex = 11
+        Me.KitNotesTextBox.Multiline = True
+        Me.KitNotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        '
+        'KitPurchasedDateTimePicker
+        '
+        Me.KitPurchasedDateTimePicker.Location = New System.Drawing.Point(541, 107)
+        Me.KitPurchasedDateTimePicker.Name = "KitPurchasedDateTimePicker"
+        Me.KitPurchasedDateTimePicker.Size = New System.Drawing.Size(150, 20)
+        Me.KitPurchasedDateTimePicker.TabIndex = 12
+        Me.KitPurchasedDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
+        'KitPurchasedFromTextBox
+        '
+        Me.KitPurchasedFromTextBox.Location = New System.Drawing.Point(3, 173)
+        Me.KitPurchasedFromTextBox.Name = "KitPurchasedFromTextBox"
+        Me.KitPurchasedFromTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.KitPurchasedFromTextBox.TabIndex = 13
+        '
+        'KitSerialaNumberTextBox
+        '
+        Me.KitSerialaNumberTextBox.Location = New System.Drawing.Point(139, 173)
+        Me.KitSerialaNumberTextBox.Name = "KitSerialaNumberTextBox"
+        Me.KitSerialaNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.KitSerialaNumberTextBox.TabIndex = 14
+        '
+        'KitServiceTextBox
+        '
+        Me.KitServiceTextBox.Location = New System.Drawing.Point(275, 173)
+        Me.KitServiceTextBox.Name = "KitServiceTextBox"
+        Me.KitServiceTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.KitServiceTextBox.TabIndex = 15
+        '
+        'KitTypeTextBox
+        '
+        Me.KitTypeTextBox.Location = New System.Drawing.Point(411, 173)
+        Me.KitTypeTextBox.Name = "KitTypeTextBox"
+        Me.KitTypeTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.KitTypeTextBox.TabIndex = 16
         '
         'KitAllListPreviewButton
         '
-        Me.KitAllListPreviewButton.Location = New System.Drawing.Point(3, 29)
+        Me.KitAllListPreviewButton.Location = New System.Drawing.Point(3, 199)
         Me.KitAllListPreviewButton.Name = "KitAllListPreviewButton"
         Me.KitAllListPreviewButton.Size = New System.Drawing.Size(160, 25)
-        Me.KitAllListPreviewButton.TabIndex = 10
+        Me.KitAllListPreviewButton.TabIndex = 17
         Me.KitAllListPreviewButton.Text = "Kit All List Preview"
         Me.KitAllListPreviewButton.UseVisualStyleBackColor = True
         '
         'KitDefaultListPreviewButton
         '
-        Me.KitDefaultListPreviewButton.Location = New System.Drawing.Point(169, 29)
+        Me.KitDefaultListPreviewButton.Location = New System.Drawing.Point(169, 199)
         Me.KitDefaultListPreviewButton.Name = "KitDefaultListPreviewButton"
         Me.KitDefaultListPreviewButton.Size = New System.Drawing.Size(188, 25)
-        Me.KitDefaultListPreviewButton.TabIndex = 11
+        Me.KitDefaultListPreviewButton.TabIndex = 18
         Me.KitDefaultListPreviewButton.Text = "Kit Default List Preview"
         Me.KitDefaultListPreviewButton.UseVisualStyleBackColor = True
         '
-        'KitIDLabel
-        '
-        Me.KitIDLabel.Location = New System.Drawing.Point(363, 29)
-        Me.KitIDLabel.Name = "KitIDLabel"
-        Me.KitIDLabel.Size = New System.Drawing.Size(50, 20)
-        Me.KitIDLabel.TabIndex = 12
-        Me.KitIDLabel.Text = "Kit ID"
-        '
-        'KitMakeTextBox
-        '
-        Me.KitMakeTextBox.Location = New System.Drawing.Point(419, 29)
-        Me.KitMakeTextBox.Name = "KitMakeTextBox"
-        Me.KitMakeTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.KitMakeTextBox.TabIndex = 13
-        '
-        'KitModelTextBox
-        '
-        Me.KitModelTextBox.Location = New System.Drawing.Point(555, 29)
-        Me.KitModelTextBox.Name = "KitModelTextBox"
-        Me.KitModelTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.KitModelTextBox.TabIndex = 14
-        '
-        'KitNotesTextBox
-        '
-        Me.KitNotesTextBox.Location = New System.Drawing.Point(3, 60)
-        Me.KitNotesTextBox.Name = "KitNotesTextBox"
-        Me.KitNotesTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.KitNotesTextBox.TabIndex = 15
-        Me.KitNotesTextBox.Multiline = True
-        Me.KitNotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        '
         'KitPreviewButton
         '
-        Me.KitPreviewButton.Location = New System.Drawing.Point(269, 60)
+        Me.KitPreviewButton.Location = New System.Drawing.Point(363, 199)
         Me.KitPreviewButton.Name = "KitPreviewButton"
         Me.KitPreviewButton.Size = New System.Drawing.Size(97, 25)
-        Me.KitPreviewButton.TabIndex = 16
+        Me.KitPreviewButton.TabIndex = 19
         Me.KitPreviewButton.Text = "Kit Preview"
         Me.KitPreviewButton.UseVisualStyleBackColor = True
         '
-        'KitPurchasedDateTimePicker
-        '
-        Me.KitPurchasedDateTimePicker.Location = New System.Drawing.Point(372, 60)
-        Me.KitPurchasedDateTimePicker.Name = "KitPurchasedDateTimePicker"
-        Me.KitPurchasedDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitPurchasedDateTimePicker.TabIndex = 17
-        Me.KitPurchasedDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'KitPurchasedFromTextBox
-        '
-        Me.KitPurchasedFromTextBox.Location = New System.Drawing.Point(528, 60)
-        Me.KitPurchasedFromTextBox.Name = "KitPurchasedFromTextBox"
-        Me.KitPurchasedFromTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.KitPurchasedFromTextBox.TabIndex = 18
-        '
-        'KitSerialaNumberTextBox
-        '
-        Me.KitSerialaNumberTextBox.Location = New System.Drawing.Point(3, 126)
-        Me.KitSerialaNumberTextBox.Name = "KitSerialaNumberTextBox"
-        Me.KitSerialaNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.KitSerialaNumberTextBox.TabIndex = 19
-        '
-        'KitServiceTextBox
-        '
-        Me.KitServiceTextBox.Location = New System.Drawing.Point(139, 126)
-        Me.KitServiceTextBox.Name = "KitServiceTextBox"
-        Me.KitServiceTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.KitServiceTextBox.TabIndex = 20
-        '
-        'KitSizeLabel1
-        '
-        Me.KitSizeLabel1.Location = New System.Drawing.Point(3, 152)
-        Me.KitSizeLabel1.Name = "KitSizeLabel1"
-        Me.KitSizeLabel1.Size = New System.Drawing.Size(78, 20)
-        Me.KitSizeLabel1.TabIndex = 21
-        Me.KitSizeLabel1.Text = "Kit Size 1"
-        '
-        'KitSizeTextBox1
-        '
-        Me.KitSizeTextBox1.Location = New System.Drawing.Point(87, 152)
-        Me.KitSizeTextBox1.Name = "KitSizeTextBox1"
-        Me.KitSizeTextBox1.Size = New System.Drawing.Size(130, 20)
-        Me.KitSizeTextBox1.TabIndex = 22
-        '
-        'KitSizeLabel2
-        '
-        Me.KitSizeLabel2.Location = New System.Drawing.Point(223, 152)
-        Me.KitSizeLabel2.Name = "KitSizeLabel2"
-        Me.KitSizeLabel2.Size = New System.Drawing.Size(78, 20)
-        Me.KitSizeLabel2.TabIndex = 23
-        Me.KitSizeLabel2.Text = "Kit Size 2"
-        '
-        'KitSizeTextBox2
-        '
-        Me.KitSizeTextBox2.Location = New System.Drawing.Point(307, 152)
-        Me.KitSizeTextBox2.Name = "KitSizeTextBox2"
-        Me.KitSizeTextBox2.Size = New System.Drawing.Size(130, 20)
-        Me.KitSizeTextBox2.TabIndex = 24
-        '
-        'KitSizeLabel3
-        '
-        Me.KitSizeLabel3.Location = New System.Drawing.Point(443, 152)
-        Me.KitSizeLabel3.Name = "KitSizeLabel3"
-        Me.KitSizeLabel3.Size = New System.Drawing.Size(78, 20)
-        Me.KitSizeLabel3.TabIndex = 25
-        Me.KitSizeLabel3.Text = "Kit Size 3"
-        '
-        'KitSizeNumericUpDown3
-        '
-        Me.KitSizeNumericUpDown3.Location = New System.Drawing.Point(527, 152)
-        Me.KitSizeNumericUpDown3.Name = "KitSizeNumericUpDown3"
-        Me.KitSizeNumericUpDown3.Size = New System.Drawing.Size(60, 20)
-        Me.KitSizeNumericUpDown3.TabIndex = 26
-        Me.KitSizeNumericUpDown3.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        '
-        'KitSizeLabel4
-        '
-        Me.KitSizeLabel4.Location = New System.Drawing.Point(593, 152)
-        Me.KitSizeLabel4.Name = "KitSizeLabel4"
-        Me.KitSizeLabel4.Size = New System.Drawing.Size(30, 20)
-        Me.KitSizeLabel4.TabIndex = 27
-        Me.KitSizeLabel4.Text = "Kg"
-        '
-        'KitTypeTextBox
-        '
-        Me.KitTypeTextBox.Location = New System.Drawing.Point(3, 178)
-        Me.KitTypeTextBox.Name = "KitTypeTextBox"
-        Me.KitTypeTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.KitTypeTextBox.TabIndex = 28
-        '
-        'KitTypeAndIDLabel
-        '
-        Me.KitTypeAndIDLabel.Location = New System.Drawing.Point(139, 178)
-        Me.KitTypeAndIDLabel.Name = "KitTypeAndIDLabel"
-        Me.KitTypeAndIDLabel.Size = New System.Drawing.Size(113, 20)
-        Me.KitTypeAndIDLabel.TabIndex = 29
-        Me.KitTypeAndIDLabel.Text = "Kit Type And ID"
-        '
         'PrintDefaultKitListButton
         '
-        Me.PrintDefaultKitListButton.Location = New System.Drawing.Point(258, 178)
+        Me.PrintDefaultKitListButton.Location = New System.Drawing.Point(466, 199)
         Me.PrintDefaultKitListButton.Name = "PrintDefaultKitListButton"
         Me.PrintDefaultKitListButton.Size = New System.Drawing.Size(174, 25)
-        Me.PrintDefaultKitListButton.TabIndex = 30
+        Me.PrintDefaultKitListButton.TabIndex = 20
         Me.PrintDefaultKitListButton.Text = "Print Default Kit List"
         Me.PrintDefaultKitListButton.UseVisualStyleBackColor = True
         '
         'PrintKitCheckListButton
         '
-        Me.PrintKitCheckListButton.Location = New System.Drawing.Point(438, 178)
+        Me.PrintKitCheckListButton.Location = New System.Drawing.Point(3, 230)
         Me.PrintKitCheckListButton.Name = "PrintKitCheckListButton"
         Me.PrintKitCheckListButton.Size = New System.Drawing.Size(160, 25)
-        Me.PrintKitCheckListButton.TabIndex = 31
+        Me.PrintKitCheckListButton.TabIndex = 21
         Me.PrintKitCheckListButton.Text = "Print Kit Check List"
         Me.PrintKitCheckListButton.UseVisualStyleBackColor = True
         '
         'PrintKitCheckListPreviewButton
         '
-        Me.PrintKitCheckListPreviewButton.Location = New System.Drawing.Point(3, 209)
+        Me.PrintKitCheckListPreviewButton.Location = New System.Drawing.Point(169, 230)
         Me.PrintKitCheckListPreviewButton.Name = "PrintKitCheckListPreviewButton"
         Me.PrintKitCheckListPreviewButton.Size = New System.Drawing.Size(216, 25)
-        Me.PrintKitCheckListPreviewButton.TabIndex = 32
+        Me.PrintKitCheckListPreviewButton.TabIndex = 22
         Me.PrintKitCheckListPreviewButton.Text = "Print Kit Check List Preview"
         Me.PrintKitCheckListPreviewButton.UseVisualStyleBackColor = True
         '
         'PrintKitDetailsButton
         '
-        Me.PrintKitDetailsButton.Location = New System.Drawing.Point(225, 209)
+        Me.PrintKitDetailsButton.Location = New System.Drawing.Point(391, 230)
         Me.PrintKitDetailsButton.Name = "PrintKitDetailsButton"
         Me.PrintKitDetailsButton.Size = New System.Drawing.Size(139, 25)
-        Me.PrintKitDetailsButton.TabIndex = 33
+        Me.PrintKitDetailsButton.TabIndex = 23
         Me.PrintKitDetailsButton.Text = "Print Kit Details"
         Me.PrintKitDetailsButton.UseVisualStyleBackColor = True
         '
         'PrintKitListButton
         '
-        Me.PrintKitListButton.Location = New System.Drawing.Point(370, 209)
+        Me.PrintKitListButton.Location = New System.Drawing.Point(536, 230)
         Me.PrintKitListButton.Name = "PrintKitListButton"
         Me.PrintKitListButton.Size = New System.Drawing.Size(118, 25)
-        Me.PrintKitListButton.TabIndex = 34
+        Me.PrintKitListButton.TabIndex = 24
         Me.PrintKitListButton.Text = "Print Kit List"
         Me.PrintKitListButton.UseVisualStyleBackColor = True
         '
         'Panel17
         '
-        Me.Panel17.Controls.Add(Me.Label113)
-        Me.Panel17.Controls.Add(Me.AddKitDetailsButton)
         Me.Panel17.Controls.Add(Me.KitDetailsListBox)
         Me.Panel17.Controls.Add(Me.KitTypeComboBox)
+        Me.Panel17.Controls.Add(Me.AddKitDetailsButton)
         Me.Panel17.Controls.Add(Me.RemoveKitButton)
+        Me.Panel17.Controls.Add(Me.Label113)
         Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Location = New System.Drawing.Point(3, 240)
+        Me.Panel17.Location = New System.Drawing.Point(3, 261)
         Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(522, 192)
-        Me.Panel17.TabIndex = 35
-        '
-        'Label113
-        '
-        Me.Label113.Location = New System.Drawing.Point(3, 3)
-        Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(20, 20)
-        Me.Label113.TabIndex = 0
-        Me.Label113.Text = ""
-        '
-        'AddKitDetailsButton
-        '
-        Me.AddKitDetailsButton.Location = New System.Drawing.Point(3, 29)
-        Me.AddKitDetailsButton.Name = "AddKitDetailsButton"
-        Me.AddKitDetailsButton.Size = New System.Drawing.Size(125, 25)
-        Me.AddKitDetailsButton.TabIndex = 1
-        Me.AddKitDetailsButton.Text = "Add Kit Details"
-        Me.AddKitDetailsButton.UseVisualStyleBackColor = True
+        Me.Panel17.Size = New System.Drawing.Size(295, 223)
+        Me.Panel17.TabIndex = 25
         '
         'KitDetailsListBox
         '
-        Me.KitDetailsListBox.Location = New System.Drawing.Point(134, 29)
+        Me.KitDetailsListBox.Location = New System.Drawing.Point(3, 3)
         Me.KitDetailsListBox.Name = "KitDetailsListBox"
         Me.KitDetailsListBox.Size = New System.Drawing.Size(150, 160)
-        Me.KitDetailsListBox.TabIndex = 2
+        Me.KitDetailsListBox.TabIndex = 0
         Me.KitDetailsListBox.FormattingEnabled = True
         '
         'KitTypeComboBox
         '
-        Me.KitTypeComboBox.Location = New System.Drawing.Point(290, 29)
+        Me.KitTypeComboBox.Location = New System.Drawing.Point(159, 3)
         Me.KitTypeComboBox.Name = "KitTypeComboBox"
         Me.KitTypeComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.KitTypeComboBox.TabIndex = 3
+        Me.KitTypeComboBox.TabIndex = 1
+        '
+        'AddKitDetailsButton
+        '
+        Me.AddKitDetailsButton.Location = New System.Drawing.Point(3, 169)
+        Me.AddKitDetailsButton.Name = "AddKitDetailsButton"
+        Me.AddKitDetailsButton.Size = New System.Drawing.Size(125, 25)
+        Me.AddKitDetailsButton.TabIndex = 2
+        Me.AddKitDetailsButton.Text = "Add Kit Details"
+        Me.AddKitDetailsButton.UseVisualStyleBackColor = True
         '
         'RemoveKitButton
         '
-        Me.RemoveKitButton.Location = New System.Drawing.Point(426, 29)
+        Me.RemoveKitButton.Location = New System.Drawing.Point(134, 169)
         Me.RemoveKitButton.Name = "RemoveKitButton"
         Me.RemoveKitButton.Size = New System.Drawing.Size(90, 25)
-        Me.RemoveKitButton.TabIndex = 4
+        Me.RemoveKitButton.TabIndex = 3
         Me.RemoveKitButton.Text = "Remove Kit"
         Me.RemoveKitButton.UseVisualStyleBackColor = True
         '
+        'Label113
+        '
+        Me.Label113.Location = New System.Drawing.Point(3, 200)
+        Me.Label113.Name = "Label113"
+        Me.Label113.Size = New System.Drawing.Size(20, 20)
+        Me.Label113.TabIndex = 4
+        Me.Label113.Text = ""
+        '
         'EquipmentListEditPanel
         '
-        Me.EquipmentListEditPanel.Controls.Add(Me.Label31)
         Me.EquipmentListEditPanel.Controls.Add(Me.EditEquipmentListComboBox)
         Me.EquipmentListEditPanel.Controls.Add(Me.EditEquipmentListTextBox)
         Me.EquipmentListEditPanel.Controls.Add(Me.EditEquipmentListAddButton)
         Me.EquipmentListEditPanel.Controls.Add(Me.EditEquipmentListRemoveButton)
+        Me.EquipmentListEditPanel.Controls.Add(Me.Label31)
         Me.EquipmentListEditPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EquipmentListEditPanel.Location = New System.Drawing.Point(3, 438)
+        Me.EquipmentListEditPanel.Location = New System.Drawing.Point(3, 490)
         Me.EquipmentListEditPanel.Name = "EquipmentListEditPanel"
-        Me.EquipmentListEditPanel.Size = New System.Drawing.Size(668, 57)
-        Me.EquipmentListEditPanel.TabIndex = 36
-        '
-        'Label31
-        '
-        Me.Label31.Location = New System.Drawing.Point(3, 3)
-        Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(20, 20)
-        Me.Label31.TabIndex = 0
-        Me.Label31.Text = ""
+        Me.EquipmentListEditPanel.Size = New System.Drawing.Size(396, 84)
+        Me.EquipmentListEditPanel.TabIndex = 26
         '
         'EditEquipmentListComboBox
         '
-        Me.EditEquipmentListComboBox.Location = New System.Drawing.Point(3, 29)
+        Me.EditEquipmentListComboBox.Location = New System.Drawing.Point(3, 3)
         Me.EditEquipmentListComboBox.Name = "EditEquipmentListComboBox"
         Me.EditEquipmentListComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.EditEquipmentListComboBox.TabIndex = 1
+        Me.EditEquipmentListComboBox.TabIndex = 0
         '
         'EditEquipmentListTextBox
         '
-        Me.EditEquipmentListTextBox.Location = New System.Drawing.Point(139, 29)
+        Me.EditEquipmentListTextBox.Location = New System.Drawing.Point(139, 3)
         Me.EditEquipmentListTextBox.Name = "EditEquipmentListTextBox"
         Me.EditEquipmentListTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.EditEquipmentListTextBox.TabIndex = 2
+        Me.EditEquipmentListTextBox.TabIndex = 1
         '
         'EditEquipmentListAddButton
         '
-        Me.EditEquipmentListAddButton.Location = New System.Drawing.Point(275, 29)
+        Me.EditEquipmentListAddButton.Location = New System.Drawing.Point(3, 30)
         Me.EditEquipmentListAddButton.Name = "EditEquipmentListAddButton"
         Me.EditEquipmentListAddButton.Size = New System.Drawing.Size(181, 25)
-        Me.EditEquipmentListAddButton.TabIndex = 3
+        Me.EditEquipmentListAddButton.TabIndex = 2
         Me.EditEquipmentListAddButton.Text = "Edit Equipment List Add"
         Me.EditEquipmentListAddButton.UseVisualStyleBackColor = True
         '
         'EditEquipmentListRemoveButton
         '
-        Me.EditEquipmentListRemoveButton.Location = New System.Drawing.Point(462, 29)
+        Me.EditEquipmentListRemoveButton.Location = New System.Drawing.Point(190, 30)
         Me.EditEquipmentListRemoveButton.Name = "EditEquipmentListRemoveButton"
         Me.EditEquipmentListRemoveButton.Size = New System.Drawing.Size(200, 25)
-        Me.EditEquipmentListRemoveButton.TabIndex = 4
+        Me.EditEquipmentListRemoveButton.TabIndex = 3
         Me.EditEquipmentListRemoveButton.Text = "Edit Equipment List Remove"
         Me.EditEquipmentListRemoveButton.UseVisualStyleBackColor = True
         '
+        'Label31
+        '
+        Me.Label31.Location = New System.Drawing.Point(3, 61)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(20, 20)
+        Me.Label31.TabIndex = 4
+        Me.Label31.Text = ""
+        '
         'KitHoursPanel
         '
-        Me.KitHoursPanel.Controls.Add(Me.Label149)
-        Me.KitHoursPanel.Controls.Add(Me.KitHoursButton)
         Me.KitHoursPanel.Controls.Add(Me.KitHoursSinceMecInsLabel)
         Me.KitHoursPanel.Controls.Add(Me.KitHoursSinceSerInsLabel)
         Me.KitHoursPanel.Controls.Add(Me.KitHoursSinceVisInsLabel)
         Me.KitHoursPanel.Controls.Add(Me.KitTotalDivedHoursLabel)
+        Me.KitHoursPanel.Controls.Add(Me.KitHoursButton)
+        Me.KitHoursPanel.Controls.Add(Me.Label149)
         Me.KitHoursPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.KitHoursPanel.Location = New System.Drawing.Point(3, 501)
+        Me.KitHoursPanel.Location = New System.Drawing.Point(3, 580)
         Me.KitHoursPanel.Name = "KitHoursPanel"
-        Me.KitHoursPanel.Size = New System.Drawing.Size(617, 83)
-        Me.KitHoursPanel.TabIndex = 37
+        Me.KitHoursPanel.Size = New System.Drawing.Size(689, 83)
+        Me.KitHoursPanel.TabIndex = 27
         '
-        'Label149
+        'KitHoursSinceMecInsLabel
         '
-        Me.Label149.Location = New System.Drawing.Point(3, 3)
-        Me.Label149.Name = "Label149"
-        Me.Label149.Size = New System.Drawing.Size(20, 20)
-        Me.Label149.TabIndex = 0
-        Me.Label149.Text = ""
+        Me.KitHoursSinceMecInsLabel.Location = New System.Drawing.Point(3, 3)
+        Me.KitHoursSinceMecInsLabel.Name = "KitHoursSinceMecInsLabel"
+        Me.KitHoursSinceMecInsLabel.Size = New System.Drawing.Size(169, 20)
+        Me.KitHoursSinceMecInsLabel.TabIndex = 0
+        Me.KitHoursSinceMecInsLabel.Text = "Kit Hours Since Mec Ins"
+        '
+        'KitHoursSinceSerInsLabel
+        '
+        Me.KitHoursSinceSerInsLabel.Location = New System.Drawing.Point(178, 3)
+        Me.KitHoursSinceSerInsLabel.Name = "KitHoursSinceSerInsLabel"
+        Me.KitHoursSinceSerInsLabel.Size = New System.Drawing.Size(169, 20)
+        Me.KitHoursSinceSerInsLabel.TabIndex = 1
+        Me.KitHoursSinceSerInsLabel.Text = "Kit Hours Since Ser Ins"
+        '
+        'KitHoursSinceVisInsLabel
+        '
+        Me.KitHoursSinceVisInsLabel.Location = New System.Drawing.Point(353, 3)
+        Me.KitHoursSinceVisInsLabel.Name = "KitHoursSinceVisInsLabel"
+        Me.KitHoursSinceVisInsLabel.Size = New System.Drawing.Size(169, 20)
+        Me.KitHoursSinceVisInsLabel.TabIndex = 2
+        Me.KitHoursSinceVisInsLabel.Text = "Kit Hours Since Vis Ins"
+        '
+        'KitTotalDivedHoursLabel
+        '
+        Me.KitTotalDivedHoursLabel.Location = New System.Drawing.Point(528, 3)
+        Me.KitTotalDivedHoursLabel.Name = "KitTotalDivedHoursLabel"
+        Me.KitTotalDivedHoursLabel.Size = New System.Drawing.Size(155, 20)
+        Me.KitTotalDivedHoursLabel.TabIndex = 3
+        Me.KitTotalDivedHoursLabel.Text = "Kit Total Dived Hours"
         '
         'KitHoursButton
         '
         Me.KitHoursButton.Location = New System.Drawing.Point(3, 29)
         Me.KitHoursButton.Name = "KitHoursButton"
         Me.KitHoursButton.Size = New System.Drawing.Size(83, 25)
-        Me.KitHoursButton.TabIndex = 1
+        Me.KitHoursButton.TabIndex = 4
         Me.KitHoursButton.Text = "Kit Hours"
         Me.KitHoursButton.UseVisualStyleBackColor = True
         '
-        'KitHoursSinceMecInsLabel
+        'Label149
         '
-        Me.KitHoursSinceMecInsLabel.Location = New System.Drawing.Point(92, 29)
-        Me.KitHoursSinceMecInsLabel.Name = "KitHoursSinceMecInsLabel"
-        Me.KitHoursSinceMecInsLabel.Size = New System.Drawing.Size(169, 20)
-        Me.KitHoursSinceMecInsLabel.TabIndex = 2
-        Me.KitHoursSinceMecInsLabel.Text = "Kit Hours Since Mec Ins"
-        '
-        'KitHoursSinceSerInsLabel
-        '
-        Me.KitHoursSinceSerInsLabel.Location = New System.Drawing.Point(267, 29)
-        Me.KitHoursSinceSerInsLabel.Name = "KitHoursSinceSerInsLabel"
-        Me.KitHoursSinceSerInsLabel.Size = New System.Drawing.Size(169, 20)
-        Me.KitHoursSinceSerInsLabel.TabIndex = 3
-        Me.KitHoursSinceSerInsLabel.Text = "Kit Hours Since Ser Ins"
-        '
-        'KitHoursSinceVisInsLabel
-        '
-        Me.KitHoursSinceVisInsLabel.Location = New System.Drawing.Point(442, 29)
-        Me.KitHoursSinceVisInsLabel.Name = "KitHoursSinceVisInsLabel"
-        Me.KitHoursSinceVisInsLabel.Size = New System.Drawing.Size(169, 20)
-        Me.KitHoursSinceVisInsLabel.TabIndex = 4
-        Me.KitHoursSinceVisInsLabel.Text = "Kit Hours Since Vis Ins"
-        '
-        'KitTotalDivedHoursLabel
-        '
-        Me.KitTotalDivedHoursLabel.Location = New System.Drawing.Point(3, 60)
-        Me.KitTotalDivedHoursLabel.Name = "KitTotalDivedHoursLabel"
-        Me.KitTotalDivedHoursLabel.Size = New System.Drawing.Size(155, 20)
-        Me.KitTotalDivedHoursLabel.TabIndex = 5
-        Me.KitTotalDivedHoursLabel.Text = "Kit Total Dived Hours"
+        Me.Label149.Location = New System.Drawing.Point(3, 60)
+        Me.Label149.Name = "Label149"
+        Me.Label149.Size = New System.Drawing.Size(20, 20)
+        Me.Label149.TabIndex = 5
+        Me.Label149.Text = ""
         '
         'KitInspectionPanel
         '
-        Me.KitInspectionPanel.Controls.Add(Me.Label139)
-        Me.KitInspectionPanel.Controls.Add(Me.Label140)
-        Me.KitInspectionPanel.Controls.Add(Me.Label141)
-        Me.KitInspectionPanel.Controls.Add(Me.Label142)
-        Me.KitInspectionPanel.Controls.Add(Me.Label143)
-        Me.KitInspectionPanel.Controls.Add(Me.Label144)
-        Me.KitInspectionPanel.Controls.Add(Me.Label147)
-        Me.KitInspectionPanel.Controls.Add(Me.Label148)
         Me.KitInspectionPanel.Controls.Add(Me.KitLastMecDateTimePicker)
         Me.KitInspectionPanel.Controls.Add(Me.KitLastSerDateTimePicker)
         Me.KitInspectionPanel.Controls.Add(Me.KitLastVisDateTimePicker)
@@ -6416,215 +6328,316 @@ Partial Class Form1
         Me.KitInspectionPanel.Controls.Add(Me.KitRecMecComboBox)
         Me.KitInspectionPanel.Controls.Add(Me.KitRecSerComboBox)
         Me.KitInspectionPanel.Controls.Add(Me.KitRecVisComboBox)
+        Me.KitInspectionPanel.Controls.Add(Me.Label139)
+        Me.KitInspectionPanel.Controls.Add(Me.Label140)
+        Me.KitInspectionPanel.Controls.Add(Me.Label141)
+        Me.KitInspectionPanel.Controls.Add(Me.Label142)
+        Me.KitInspectionPanel.Controls.Add(Me.Label143)
+        Me.KitInspectionPanel.Controls.Add(Me.Label144)
+        Me.KitInspectionPanel.Controls.Add(Me.Label147)
+        Me.KitInspectionPanel.Controls.Add(Me.Label148)
         Me.KitInspectionPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.KitInspectionPanel.Location = New System.Drawing.Point(3, 590)
+        Me.KitInspectionPanel.Location = New System.Drawing.Point(3, 669)
         Me.KitInspectionPanel.Name = "KitInspectionPanel"
         Me.KitInspectionPanel.Size = New System.Drawing.Size(723, 79)
-        Me.KitInspectionPanel.TabIndex = 38
-        '
-        'Label139
-        '
-        Me.Label139.Location = New System.Drawing.Point(3, 3)
-        Me.Label139.Name = "Label139"
-        Me.Label139.Size = New System.Drawing.Size(20, 20)
-        Me.Label139.TabIndex = 0
-        Me.Label139.Text = ""
-        '
-        'Label140
-        '
-        Me.Label140.Location = New System.Drawing.Point(29, 3)
-        Me.Label140.Name = "Label140"
-        Me.Label140.Size = New System.Drawing.Size(20, 20)
-        Me.Label140.TabIndex = 1
-        Me.Label140.Text = ""
-        '
-        'Label141
-        '
-        Me.Label141.Location = New System.Drawing.Point(55, 3)
-        Me.Label141.Name = "Label141"
-        Me.Label141.Size = New System.Drawing.Size(20, 20)
-        Me.Label141.TabIndex = 2
-        Me.Label141.Text = ""
-        '
-        'Label142
-        '
-        Me.Label142.Location = New System.Drawing.Point(81, 3)
-        Me.Label142.Name = "Label142"
-        Me.Label142.Size = New System.Drawing.Size(20, 20)
-        Me.Label142.TabIndex = 3
-        Me.Label142.Text = ""
-        '
-        'Label143
-        '
-        Me.Label143.Location = New System.Drawing.Point(107, 3)
-        Me.Label143.Name = "Label143"
-        Me.Label143.Size = New System.Drawing.Size(20, 20)
-        Me.Label143.TabIndex = 4
-        Me.Label143.Text = ""
-        '
-        'Label144
-        '
-        Me.Label144.Location = New System.Drawing.Point(133, 3)
-        Me.Label144.Name = "Label144"
-        Me.Label144.Size = New System.Drawing.Size(20, 20)
-        Me.Label144.TabIndex = 5
-        Me.Label144.Text = ""
-        '
-        'Label147
-        '
-        Me.Label147.Location = New System.Drawing.Point(159, 3)
-        Me.Label147.Name = "Label147"
-        Me.Label147.Size = New System.Drawing.Size(20, 20)
-        Me.Label147.TabIndex = 6
-        Me.Label147.Text = ""
-        '
-        'Label148
-        '
-        Me.Label148.Location = New System.Drawing.Point(185, 3)
-        Me.Label148.Name = "Label148"
-        Me.Label148.Size = New System.Drawing.Size(20, 20)
-        Me.Label148.TabIndex = 7
-        Me.Label148.Text = ""
+        Me.KitInspectionPanel.TabIndex = 28
         '
         'KitLastMecDateTimePicker
         '
-        Me.KitLastMecDateTimePicker.Location = New System.Drawing.Point(3, 29)
+        Me.KitLastMecDateTimePicker.Location = New System.Drawing.Point(3, 3)
         Me.KitLastMecDateTimePicker.Name = "KitLastMecDateTimePicker"
         Me.KitLastMecDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitLastMecDateTimePicker.TabIndex = 8
+        Me.KitLastMecDateTimePicker.TabIndex = 0
         Me.KitLastMecDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitLastSerDateTimePicker
         '
-        Me.KitLastSerDateTimePicker.Location = New System.Drawing.Point(159, 29)
+        Me.KitLastSerDateTimePicker.Location = New System.Drawing.Point(159, 3)
         Me.KitLastSerDateTimePicker.Name = "KitLastSerDateTimePicker"
         Me.KitLastSerDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitLastSerDateTimePicker.TabIndex = 9
+        Me.KitLastSerDateTimePicker.TabIndex = 1
         Me.KitLastSerDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitLastVisDateTimePicker
         '
-        Me.KitLastVisDateTimePicker.Location = New System.Drawing.Point(315, 29)
+        Me.KitLastVisDateTimePicker.Location = New System.Drawing.Point(315, 3)
         Me.KitLastVisDateTimePicker.Name = "KitLastVisDateTimePicker"
         Me.KitLastVisDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitLastVisDateTimePicker.TabIndex = 10
+        Me.KitLastVisDateTimePicker.TabIndex = 2
         Me.KitLastVisDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitNextMecDateTimePicker
         '
-        Me.KitNextMecDateTimePicker.Location = New System.Drawing.Point(471, 29)
+        Me.KitNextMecDateTimePicker.Location = New System.Drawing.Point(471, 3)
         Me.KitNextMecDateTimePicker.Name = "KitNextMecDateTimePicker"
         Me.KitNextMecDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitNextMecDateTimePicker.TabIndex = 11
+        Me.KitNextMecDateTimePicker.TabIndex = 3
         Me.KitNextMecDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitNextSerDateTimePicker
         '
-        Me.KitNextSerDateTimePicker.Location = New System.Drawing.Point(3, 55)
+        Me.KitNextSerDateTimePicker.Location = New System.Drawing.Point(3, 29)
         Me.KitNextSerDateTimePicker.Name = "KitNextSerDateTimePicker"
         Me.KitNextSerDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitNextSerDateTimePicker.TabIndex = 12
+        Me.KitNextSerDateTimePicker.TabIndex = 4
         Me.KitNextSerDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitNextVisDateTimePicker
         '
-        Me.KitNextVisDateTimePicker.Location = New System.Drawing.Point(159, 55)
+        Me.KitNextVisDateTimePicker.Location = New System.Drawing.Point(159, 29)
         Me.KitNextVisDateTimePicker.Name = "KitNextVisDateTimePicker"
         Me.KitNextVisDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitNextVisDateTimePicker.TabIndex = 13
+        Me.KitNextVisDateTimePicker.TabIndex = 5
         Me.KitNextVisDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitRecMecComboBox
         '
-        Me.KitRecMecComboBox.Location = New System.Drawing.Point(315, 55)
+        Me.KitRecMecComboBox.Location = New System.Drawing.Point(315, 29)
         Me.KitRecMecComboBox.Name = "KitRecMecComboBox"
         Me.KitRecMecComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.KitRecMecComboBox.TabIndex = 14
+        Me.KitRecMecComboBox.TabIndex = 6
         '
         'KitRecSerComboBox
         '
-        Me.KitRecSerComboBox.Location = New System.Drawing.Point(451, 55)
+        Me.KitRecSerComboBox.Location = New System.Drawing.Point(451, 29)
         Me.KitRecSerComboBox.Name = "KitRecSerComboBox"
         Me.KitRecSerComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.KitRecSerComboBox.TabIndex = 15
+        Me.KitRecSerComboBox.TabIndex = 7
         '
         'KitRecVisComboBox
         '
-        Me.KitRecVisComboBox.Location = New System.Drawing.Point(587, 55)
+        Me.KitRecVisComboBox.Location = New System.Drawing.Point(587, 29)
         Me.KitRecVisComboBox.Name = "KitRecVisComboBox"
         Me.KitRecVisComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.KitRecVisComboBox.TabIndex = 16
+        Me.KitRecVisComboBox.TabIndex = 8
+        '
+        'Label139
+        '
+        Me.Label139.Location = New System.Drawing.Point(3, 56)
+        Me.Label139.Name = "Label139"
+        Me.Label139.Size = New System.Drawing.Size(20, 20)
+        Me.Label139.TabIndex = 9
+        Me.Label139.Text = ""
+        '
+        'Label140
+        '
+        Me.Label140.Location = New System.Drawing.Point(29, 56)
+        Me.Label140.Name = "Label140"
+        Me.Label140.Size = New System.Drawing.Size(20, 20)
+        Me.Label140.TabIndex = 10
+        Me.Label140.Text = ""
+        '
+        'Label141
+        '
+        Me.Label141.Location = New System.Drawing.Point(55, 56)
+        Me.Label141.Name = "Label141"
+        Me.Label141.Size = New System.Drawing.Size(20, 20)
+        Me.Label141.TabIndex = 11
+        Me.Label141.Text = ""
+        '
+        'Label142
+        '
+        Me.Label142.Location = New System.Drawing.Point(81, 56)
+        Me.Label142.Name = "Label142"
+        Me.Label142.Size = New System.Drawing.Size(20, 20)
+        Me.Label142.TabIndex = 12
+        Me.Label142.Text = ""
+        '
+        'Label143
+        '
+        Me.Label143.Location = New System.Drawing.Point(107, 56)
+        Me.Label143.Name = "Label143"
+        Me.Label143.Size = New System.Drawing.Size(20, 20)
+        Me.Label143.TabIndex = 13
+        Me.Label143.Text = ""
+        '
+        'Label144
+        '
+        Me.Label144.Location = New System.Drawing.Point(133, 56)
+        Me.Label144.Name = "Label144"
+        Me.Label144.Size = New System.Drawing.Size(20, 20)
+        Me.Label144.TabIndex = 14
+        Me.Label144.Text = ""
+        '
+        'Label147
+        '
+        Me.Label147.Location = New System.Drawing.Point(159, 56)
+        Me.Label147.Name = "Label147"
+        Me.Label147.Size = New System.Drawing.Size(20, 20)
+        Me.Label147.TabIndex = 15
+        Me.Label147.Text = ""
+        '
+        'Label148
+        '
+        Me.Label148.Location = New System.Drawing.Point(185, 56)
+        Me.Label148.Name = "Label148"
+        Me.Label148.Size = New System.Drawing.Size(20, 20)
+        Me.Label148.TabIndex = 16
+        Me.Label148.Text = ""
         '
         'KitOptionsPanel
         '
-        Me.KitOptionsPanel.Controls.Add(Me.Label153)
-        Me.KitOptionsPanel.Controls.Add(Me.Label154)
         Me.KitOptionsPanel.Controls.Add(Me.KitCheckListCheckBox)
         Me.KitOptionsPanel.Controls.Add(Me.KitDispossessedCheckBox)
         Me.KitOptionsPanel.Controls.Add(Me.KitDispossessedDateTimePicker)
         Me.KitOptionsPanel.Controls.Add(Me.KitPartOfDefaultCheckBox)
+        Me.KitOptionsPanel.Controls.Add(Me.Label153)
+        Me.KitOptionsPanel.Controls.Add(Me.Label154)
         Me.KitOptionsPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.KitOptionsPanel.Location = New System.Drawing.Point(3, 675)
+        Me.KitOptionsPanel.Location = New System.Drawing.Point(3, 754)
         Me.KitOptionsPanel.Name = "KitOptionsPanel"
         Me.KitOptionsPanel.Size = New System.Drawing.Size(598, 54)
-        Me.KitOptionsPanel.TabIndex = 39
-        '
-        'Label153
-        '
-        Me.Label153.Location = New System.Drawing.Point(3, 3)
-        Me.Label153.Name = "Label153"
-        Me.Label153.Size = New System.Drawing.Size(20, 20)
-        Me.Label153.TabIndex = 0
-        Me.Label153.Text = ""
-        '
-        'Label154
-        '
-        Me.Label154.Location = New System.Drawing.Point(29, 3)
-        Me.Label154.Name = "Label154"
-        Me.Label154.Size = New System.Drawing.Size(20, 20)
-        Me.Label154.TabIndex = 1
-        Me.Label154.Text = ""
+        Me.KitOptionsPanel.TabIndex = 29
         '
         'KitCheckListCheckBox
         '
-        Me.KitCheckListCheckBox.Location = New System.Drawing.Point(3, 29)
+        Me.KitCheckListCheckBox.Location = New System.Drawing.Point(3, 3)
         Me.KitCheckListCheckBox.Name = "KitCheckListCheckBox"
         Me.KitCheckListCheckBox.Size = New System.Drawing.Size(124, 22)
-        Me.KitCheckListCheckBox.TabIndex = 2
+        Me.KitCheckListCheckBox.TabIndex = 0
         Me.KitCheckListCheckBox.Text = "Kit Check List"
         Me.KitCheckListCheckBox.UseVisualStyleBackColor = True
         '
         'KitDispossessedCheckBox
         '
-        Me.KitDispossessedCheckBox.Location = New System.Drawing.Point(133, 29)
+        Me.KitDispossessedCheckBox.Location = New System.Drawing.Point(133, 3)
         Me.KitDispossessedCheckBox.Name = "KitDispossessedCheckBox"
         Me.KitDispossessedCheckBox.Size = New System.Drawing.Size(138, 22)
-        Me.KitDispossessedCheckBox.TabIndex = 3
+        Me.KitDispossessedCheckBox.TabIndex = 1
         Me.KitDispossessedCheckBox.Text = "Kit Dispossessed"
         Me.KitDispossessedCheckBox.UseVisualStyleBackColor = True
         '
         'KitDispossessedDateTimePicker
         '
-        Me.KitDispossessedDateTimePicker.Location = New System.Drawing.Point(277, 29)
+        Me.KitDispossessedDateTimePicker.Location = New System.Drawing.Point(277, 3)
         Me.KitDispossessedDateTimePicker.Name = "KitDispossessedDateTimePicker"
         Me.KitDispossessedDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.KitDispossessedDateTimePicker.TabIndex = 4
+        Me.KitDispossessedDateTimePicker.TabIndex = 2
         Me.KitDispossessedDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'KitPartOfDefaultCheckBox
         '
-        Me.KitPartOfDefaultCheckBox.Location = New System.Drawing.Point(433, 29)
+        Me.KitPartOfDefaultCheckBox.Location = New System.Drawing.Point(433, 3)
         Me.KitPartOfDefaultCheckBox.Name = "KitPartOfDefaultCheckBox"
         Me.KitPartOfDefaultCheckBox.Size = New System.Drawing.Size(159, 22)
-        Me.KitPartOfDefaultCheckBox.TabIndex = 5
+        Me.KitPartOfDefaultCheckBox.TabIndex = 3
         Me.KitPartOfDefaultCheckBox.Text = "Kit Part Of Default"
         Me.KitPartOfDefaultCheckBox.UseVisualStyleBackColor = True
         '
+        'Label153
+        '
+        Me.Label153.Location = New System.Drawing.Point(3, 31)
+        Me.Label153.Name = "Label153"
+        Me.Label153.Size = New System.Drawing.Size(20, 20)
+        Me.Label153.TabIndex = 4
+        Me.Label153.Text = ""
+        '
+        'Label154
+        '
+        Me.Label154.Location = New System.Drawing.Point(29, 31)
+        Me.Label154.Name = "Label154"
+        Me.Label154.Size = New System.Drawing.Size(20, 20)
+        Me.Label154.TabIndex = 5
+        Me.Label154.Text = ""
+        '
+        'Label114
+        '
+        Me.Label114.Location = New System.Drawing.Point(3, 814)
+        Me.Label114.Name = "Label114"
+        Me.Label114.Size = New System.Drawing.Size(20, 20)
+        Me.Label114.TabIndex = 30
+        Me.Label114.Text = ""
+        '
+        'Label117
+        '
+        Me.Label117.Location = New System.Drawing.Point(29, 814)
+        Me.Label117.Name = "Label117"
+        Me.Label117.Size = New System.Drawing.Size(20, 20)
+        Me.Label117.TabIndex = 31
+        Me.Label117.Text = ""
+        '
+        'Label119
+        '
+        Me.Label119.Location = New System.Drawing.Point(55, 814)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Size = New System.Drawing.Size(20, 20)
+        Me.Label119.TabIndex = 32
+        Me.Label119.Text = ""
+        '
+        'Label120
+        '
+        Me.Label120.Location = New System.Drawing.Point(81, 814)
+        Me.Label120.Name = "Label120"
+        Me.Label120.Size = New System.Drawing.Size(20, 20)
+        Me.Label120.TabIndex = 33
+        Me.Label120.Text = ""
+        '
+        'Label123
+        '
+        Me.Label123.Location = New System.Drawing.Point(107, 814)
+        Me.Label123.Name = "Label123"
+        Me.Label123.Size = New System.Drawing.Size(20, 20)
+        Me.Label123.TabIndex = 34
+        Me.Label123.Text = ""
+        '
+        'Label136
+        '
+        Me.Label136.Location = New System.Drawing.Point(133, 814)
+        Me.Label136.Name = "Label136"
+        Me.Label136.Size = New System.Drawing.Size(20, 20)
+        Me.Label136.TabIndex = 35
+        Me.Label136.Text = ""
+        '
+        'Label138
+        '
+        Me.Label138.Location = New System.Drawing.Point(159, 814)
+        Me.Label138.Name = "Label138"
+        Me.Label138.Size = New System.Drawing.Size(20, 20)
+        Me.Label138.TabIndex = 36
+        Me.Label138.Text = ""
+        '
+        'Label152
+        '
+        Me.Label152.Location = New System.Drawing.Point(185, 814)
+        Me.Label152.Name = "Label152"
+        Me.Label152.Size = New System.Drawing.Size(20, 20)
+        Me.Label152.TabIndex = 37
+        Me.Label152.Text = ""
+        '
+        'Label158
+        '
+        Me.Label158.Location = New System.Drawing.Point(211, 814)
+        Me.Label158.Name = "Label158"
+        Me.Label158.Size = New System.Drawing.Size(20, 20)
+        Me.Label158.TabIndex = 38
+        Me.Label158.Text = ""
+        '
+        'Label161
+        '
+        Me.Label161.Location = New System.Drawing.Point(237, 814)
+        Me.Label161.Name = "Label161"
+        Me.Label161.Size = New System.Drawing.Size(20, 20)
+        Me.Label161.TabIndex = 39
+        Me.Label161.Text = ""
+        '
         'BuddyPanel
         '
-        Me.BuddyPanel.Controls.Add(Me.Label26)
-        Me.BuddyPanel.Controls.Add(Me.Label28)
-        Me.BuddyPanel.Controls.Add(Me.Label29)
+        Me.BuddyPanel.Controls.Add(Me.BuddyCountryLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyCountryTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyCountyLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyCountyTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyHouseNumberLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyHouseNumberTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyMobileNumberLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyMobileNumberTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyPostCodeLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyPostCodeTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyStreetLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyStreetTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyTownLabel)
+        Me.BuddyPanel.Controls.Add(Me.BuddyTownTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyPhotoLocationLabel)
+        Me.BuddyPanel.Controls.Add(Me.FirstAndLastNameLabel)
         Me.BuddyPanel.Controls.Add(Me.BuddyListBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyPictureBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyAddressTextBox)
@@ -6634,412 +6647,399 @@ Partial Class Form1
         Me.BuddyPanel.Controls.Add(Me.BuddyClubNameTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyClubPhoneNumberTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyClubWebPageTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyCountryLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyCountryTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyCountyLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyCountyTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyEMailTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyFirstNameTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyHouseNumberLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyHouseNumberTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyLastNameTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyMailToButton)
-        Me.BuddyPanel.Controls.Add(Me.BuddyMapButton)
-        Me.BuddyPanel.Controls.Add(Me.BuddyMobileNumberLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyMobileNumberTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyNotesTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyOganizationComboBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyPhoneNumberTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyPhotoLocationLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyPostCodeLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyPostCodeTextBox)
         Me.BuddyPanel.Controls.Add(Me.BuddyQualificationComboBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyStreetLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyStreetTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyTownLabel)
-        Me.BuddyPanel.Controls.Add(Me.BuddyTownTextBox)
-        Me.BuddyPanel.Controls.Add(Me.BuddyWebLinkButton)
         Me.BuddyPanel.Controls.Add(Me.BuddyWebPageTextBox)
+        Me.BuddyPanel.Controls.Add(Me.BuddyMailToButton)
+        Me.BuddyPanel.Controls.Add(Me.BuddyMapButton)
+        Me.BuddyPanel.Controls.Add(Me.BuddyWebLinkButton)
         Me.BuddyPanel.Controls.Add(Me.ChooseClubButton)
-        Me.BuddyPanel.Controls.Add(Me.FirstAndLastNameLabel)
         Me.BuddyPanel.Controls.Add(Me.LoadBuddyPhotoButton)
         Me.BuddyPanel.Controls.Add(Me.PreviewBuddyDetailsButton)
         Me.BuddyPanel.Controls.Add(Me.PreviewBuddyListButton)
         Me.BuddyPanel.Controls.Add(Me.PrintBuddyDetailsButton)
         Me.BuddyPanel.Controls.Add(Me.PrintBuddyListButton)
         Me.BuddyPanel.Controls.Add(Me.RemoveBuddyPhotoButton)
+        Me.BuddyPanel.Controls.Add(Me.Label26)
+        Me.BuddyPanel.Controls.Add(Me.Label28)
+        Me.BuddyPanel.Controls.Add(Me.Label29)
         Me.BuddyPanel.AutoScroll = True
         Me.BuddyPanel.Location = New System.Drawing.Point(4, 57)
         Me.BuddyPanel.Name = "BuddyPanel"
         Me.BuddyPanel.Size = New System.Drawing.Size(762, 493)
         Me.BuddyPanel.TabIndex = 5
         '
-        'Label26
+        'BuddyCountryLabel
         '
-        Me.Label26.Location = New System.Drawing.Point(3, 3)
-        Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(20, 20)
-        Me.Label26.TabIndex = 0
-        Me.Label26.Text = ""
+        Me.BuddyCountryLabel.Location = New System.Drawing.Point(3, 3)
+        Me.BuddyCountryLabel.Name = "BuddyCountryLabel"
+        Me.BuddyCountryLabel.Size = New System.Drawing.Size(99, 20)
+        Me.BuddyCountryLabel.TabIndex = 0
+        Me.BuddyCountryLabel.Text = "Buddy Country"
         '
-        'Label28
+        'BuddyCountryTextBox
         '
-        Me.Label28.Location = New System.Drawing.Point(29, 3)
-        Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(20, 20)
-        Me.Label28.TabIndex = 1
-        Me.Label28.Text = ""
+        Me.BuddyCountryTextBox.Location = New System.Drawing.Point(108, 3)
+        Me.BuddyCountryTextBox.Name = "BuddyCountryTextBox"
+        Me.BuddyCountryTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyCountryTextBox.TabIndex = 1
         '
-        'Label29
+        'BuddyCountyLabel
         '
-        Me.Label29.Location = New System.Drawing.Point(55, 3)
-        Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(20, 20)
-        Me.Label29.TabIndex = 2
-        Me.Label29.Text = ""
+        Me.BuddyCountyLabel.Location = New System.Drawing.Point(244, 3)
+        Me.BuddyCountyLabel.Name = "BuddyCountyLabel"
+        Me.BuddyCountyLabel.Size = New System.Drawing.Size(57, 20)
+        Me.BuddyCountyLabel.TabIndex = 2
+        Me.BuddyCountyLabel.Text = "County:"
+        '
+        'BuddyCountyTextBox
+        '
+        Me.BuddyCountyTextBox.Location = New System.Drawing.Point(307, 3)
+        Me.BuddyCountyTextBox.Name = "BuddyCountyTextBox"
+        Me.BuddyCountyTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyCountyTextBox.TabIndex = 3
+        '
+        'BuddyHouseNumberLabel
+        '
+        Me.BuddyHouseNumberLabel.Location = New System.Drawing.Point(443, 3)
+        Me.BuddyHouseNumberLabel.Name = "BuddyHouseNumberLabel"
+        Me.BuddyHouseNumberLabel.Size = New System.Drawing.Size(134, 20)
+        Me.BuddyHouseNumberLabel.TabIndex = 4
+        Me.BuddyHouseNumberLabel.Text = "Buddy House Number"
+        '
+        'BuddyHouseNumberTextBox
+        '
+        Me.BuddyHouseNumberTextBox.Location = New System.Drawing.Point(583, 3)
+        Me.BuddyHouseNumberTextBox.Name = "BuddyHouseNumberTextBox"
+        Me.BuddyHouseNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyHouseNumberTextBox.TabIndex = 5
+        '
+        'BuddyMobileNumberLabel
+        '
+        Me.BuddyMobileNumberLabel.Location = New System.Drawing.Point(3, 29)
+        Me.BuddyMobileNumberLabel.Name = "BuddyMobileNumberLabel"
+        Me.BuddyMobileNumberLabel.Size = New System.Drawing.Size(141, 20)
+        Me.BuddyMobileNumberLabel.TabIndex = 6
+        Me.BuddyMobileNumberLabel.Text = "Buddy Mobile Number"
+        '
+        'BuddyMobileNumberTextBox
+        '
+        Me.BuddyMobileNumberTextBox.Location = New System.Drawing.Point(150, 29)
+        Me.BuddyMobileNumberTextBox.Name = "BuddyMobileNumberTextBox"
+        Me.BuddyMobileNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyMobileNumberTextBox.TabIndex = 7
+        '
+        'BuddyPostCodeLabel
+        '
+        Me.BuddyPostCodeLabel.Location = New System.Drawing.Point(286, 29)
+        Me.BuddyPostCodeLabel.Name = "BuddyPostCodeLabel"
+        Me.BuddyPostCodeLabel.Size = New System.Drawing.Size(71, 20)
+        Me.BuddyPostCodeLabel.TabIndex = 8
+        Me.BuddyPostCodeLabel.Text = "Post Code"
+        '
+        'BuddyPostCodeTextBox
+        '
+        Me.BuddyPostCodeTextBox.Location = New System.Drawing.Point(363, 29)
+        Me.BuddyPostCodeTextBox.Name = "BuddyPostCodeTextBox"
+        Me.BuddyPostCodeTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyPostCodeTextBox.TabIndex = 9
+        '
+        'BuddyStreetLabel
+        '
+        Me.BuddyStreetLabel.Location = New System.Drawing.Point(499, 29)
+        Me.BuddyStreetLabel.Name = "BuddyStreetLabel"
+        Me.BuddyStreetLabel.Size = New System.Drawing.Size(92, 20)
+        Me.BuddyStreetLabel.TabIndex = 10
+        Me.BuddyStreetLabel.Text = "Buddy Street"
+        '
+        'BuddyStreetTextBox
+        '
+        Me.BuddyStreetTextBox.Location = New System.Drawing.Point(597, 29)
+        Me.BuddyStreetTextBox.Name = "BuddyStreetTextBox"
+        Me.BuddyStreetTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyStreetTextBox.TabIndex = 11
+        '
+        'BuddyTownLabel
+        '
+        Me.BuddyTownLabel.Location = New System.Drawing.Point(3, 55)
+        Me.BuddyTownLabel.Name = "BuddyTownLabel"
+        Me.BuddyTownLabel.Size = New System.Drawing.Size(43, 20)
+        Me.BuddyTownLabel.TabIndex = 12
+        Me.BuddyTownLabel.Text = "Town:"
+        '
+        'BuddyTownTextBox
+        '
+        Me.BuddyTownTextBox.Location = New System.Drawing.Point(52, 55)
+        Me.BuddyTownTextBox.Name = "BuddyTownTextBox"
+        Me.BuddyTownTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyTownTextBox.TabIndex = 13
+        '
+        'BuddyPhotoLocationLabel
+        '
+        Me.BuddyPhotoLocationLabel.Location = New System.Drawing.Point(3, 81)
+        Me.BuddyPhotoLocationLabel.Name = "BuddyPhotoLocationLabel"
+        Me.BuddyPhotoLocationLabel.Size = New System.Drawing.Size(148, 20)
+        Me.BuddyPhotoLocationLabel.TabIndex = 14
+        Me.BuddyPhotoLocationLabel.Text = "Buddy Photo Location"
+        '
+        'FirstAndLastNameLabel
+        '
+        Me.FirstAndLastNameLabel.Location = New System.Drawing.Point(157, 81)
+        Me.FirstAndLastNameLabel.Name = "FirstAndLastNameLabel"
+        Me.FirstAndLastNameLabel.Size = New System.Drawing.Size(141, 20)
+        Me.FirstAndLastNameLabel.TabIndex = 15
+        Me.FirstAndLastNameLabel.Text = "First And Last Name"
         '
         'BuddyListBox
         '
-        Me.BuddyListBox.Location = New System.Drawing.Point(3, 29)
+        Me.BuddyListBox.Location = New System.Drawing.Point(3, 107)
         Me.BuddyListBox.Name = "BuddyListBox"
         Me.BuddyListBox.Size = New System.Drawing.Size(150, 160)
-        Me.BuddyListBox.TabIndex = 3
+        Me.BuddyListBox.TabIndex = 16
         Me.BuddyListBox.FormattingEnabled = True
         '
         'BuddyPictureBox
         '
-        Me.BuddyPictureBox.Location = New System.Drawing.Point(159, 29)
+        Me.BuddyPictureBox.Location = New System.Drawing.Point(159, 107)
         Me.BuddyPictureBox.Name = "BuddyPictureBox"
         Me.BuddyPictureBox.Size = New System.Drawing.Size(120, 150)
-        Me.BuddyPictureBox.TabIndex = 4
+        Me.BuddyPictureBox.TabIndex = 17
         Me.BuddyPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.BuddyPictureBox.TabStop = False
         '
         'BuddyAddressTextBox
         '
-        Me.BuddyAddressTextBox.Location = New System.Drawing.Point(285, 29)
+        Me.BuddyAddressTextBox.Location = New System.Drawing.Point(285, 107)
         Me.BuddyAddressTextBox.Name = "BuddyAddressTextBox"
         Me.BuddyAddressTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyAddressTextBox.TabIndex = 5
+        Me.BuddyAddressTextBox.TabIndex = 18
         '
         'BuddyCertificationTextBox
         '
-        Me.BuddyCertificationTextBox.Location = New System.Drawing.Point(421, 29)
+        Me.BuddyCertificationTextBox.Location = New System.Drawing.Point(421, 107)
         Me.BuddyCertificationTextBox.Name = "BuddyCertificationTextBox"
         Me.BuddyCertificationTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyCertificationTextBox.TabIndex = 6
+        Me.BuddyCertificationTextBox.TabIndex = 19
         '
         'BuddyClubAddressTextBox
         '
-        Me.BuddyClubAddressTextBox.Location = New System.Drawing.Point(557, 29)
+        Me.BuddyClubAddressTextBox.Location = New System.Drawing.Point(557, 107)
         Me.BuddyClubAddressTextBox.Name = "BuddyClubAddressTextBox"
         Me.BuddyClubAddressTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyClubAddressTextBox.TabIndex = 7
+        Me.BuddyClubAddressTextBox.TabIndex = 20
         '
         'BuddyClubEMailTextBox
         '
-        Me.BuddyClubEMailTextBox.Location = New System.Drawing.Point(3, 195)
+        Me.BuddyClubEMailTextBox.Location = New System.Drawing.Point(3, 273)
         Me.BuddyClubEMailTextBox.Name = "BuddyClubEMailTextBox"
         Me.BuddyClubEMailTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyClubEMailTextBox.TabIndex = 8
+        Me.BuddyClubEMailTextBox.TabIndex = 21
         '
         'BuddyClubNameTextBox
         '
-        Me.BuddyClubNameTextBox.Location = New System.Drawing.Point(139, 195)
+        Me.BuddyClubNameTextBox.Location = New System.Drawing.Point(139, 273)
         Me.BuddyClubNameTextBox.Name = "BuddyClubNameTextBox"
         Me.BuddyClubNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyClubNameTextBox.TabIndex = 9
+        Me.BuddyClubNameTextBox.TabIndex = 22
         '
         'BuddyClubPhoneNumberTextBox
         '
-        Me.BuddyClubPhoneNumberTextBox.Location = New System.Drawing.Point(275, 195)
+        Me.BuddyClubPhoneNumberTextBox.Location = New System.Drawing.Point(275, 273)
         Me.BuddyClubPhoneNumberTextBox.Name = "BuddyClubPhoneNumberTextBox"
         Me.BuddyClubPhoneNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyClubPhoneNumberTextBox.TabIndex = 10
+        Me.BuddyClubPhoneNumberTextBox.TabIndex = 23
         '
         'BuddyClubWebPageTextBox
         '
-        Me.BuddyClubWebPageTextBox.Location = New System.Drawing.Point(411, 195)
+        Me.BuddyClubWebPageTextBox.Location = New System.Drawing.Point(411, 273)
         Me.BuddyClubWebPageTextBox.Name = "BuddyClubWebPageTextBox"
         Me.BuddyClubWebPageTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyClubWebPageTextBox.TabIndex = 11
-        '
-        'BuddyCountryLabel
-        '
-        Me.BuddyCountryLabel.Location = New System.Drawing.Point(3, 221)
-        Me.BuddyCountryLabel.Name = "BuddyCountryLabel"
-        Me.BuddyCountryLabel.Size = New System.Drawing.Size(99, 20)
-        Me.BuddyCountryLabel.TabIndex = 12
-        Me.BuddyCountryLabel.Text = "Buddy Country"
-        '
-        'BuddyCountryTextBox
-        '
-        Me.BuddyCountryTextBox.Location = New System.Drawing.Point(108, 221)
-        Me.BuddyCountryTextBox.Name = "BuddyCountryTextBox"
-        Me.BuddyCountryTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyCountryTextBox.TabIndex = 13
-        '
-        'BuddyCountyLabel
-        '
-        Me.BuddyCountyLabel.Location = New System.Drawing.Point(244, 221)
-        Me.BuddyCountyLabel.Name = "BuddyCountyLabel"
-        Me.BuddyCountyLabel.Size = New System.Drawing.Size(57, 20)
-        Me.BuddyCountyLabel.TabIndex = 14
-        Me.BuddyCountyLabel.Text = "County:"
-        '
-        'BuddyCountyTextBox
-        '
-        Me.BuddyCountyTextBox.Location = New System.Drawing.Point(307, 221)
-        Me.BuddyCountyTextBox.Name = "BuddyCountyTextBox"
-        Me.BuddyCountyTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyCountyTextBox.TabIndex = 15
+        Me.BuddyClubWebPageTextBox.TabIndex = 24
         '
         'BuddyEMailTextBox
         '
-        Me.BuddyEMailTextBox.Location = New System.Drawing.Point(443, 221)
+        Me.BuddyEMailTextBox.Location = New System.Drawing.Point(547, 273)
         Me.BuddyEMailTextBox.Name = "BuddyEMailTextBox"
         Me.BuddyEMailTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyEMailTextBox.TabIndex = 16
+        Me.BuddyEMailTextBox.TabIndex = 25
         '
         'BuddyFirstNameTextBox
         '
-        Me.BuddyFirstNameTextBox.Location = New System.Drawing.Point(579, 221)
+        Me.BuddyFirstNameTextBox.Location = New System.Drawing.Point(3, 299)
         Me.BuddyFirstNameTextBox.Name = "BuddyFirstNameTextBox"
         Me.BuddyFirstNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyFirstNameTextBox.TabIndex = 17
-        '
-        'BuddyHouseNumberLabel
-        '
-        Me.BuddyHouseNumberLabel.Location = New System.Drawing.Point(3, 247)
-        Me.BuddyHouseNumberLabel.Name = "BuddyHouseNumberLabel"
-        Me.BuddyHouseNumberLabel.Size = New System.Drawing.Size(134, 20)
-        Me.BuddyHouseNumberLabel.TabIndex = 18
-        Me.BuddyHouseNumberLabel.Text = "Buddy House Number"
-        '
-        'BuddyHouseNumberTextBox
-        '
-        Me.BuddyHouseNumberTextBox.Location = New System.Drawing.Point(143, 247)
-        Me.BuddyHouseNumberTextBox.Name = "BuddyHouseNumberTextBox"
-        Me.BuddyHouseNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyHouseNumberTextBox.TabIndex = 19
+        Me.BuddyFirstNameTextBox.TabIndex = 26
         '
         'BuddyLastNameTextBox
         '
-        Me.BuddyLastNameTextBox.Location = New System.Drawing.Point(279, 247)
+        Me.BuddyLastNameTextBox.Location = New System.Drawing.Point(139, 299)
         Me.BuddyLastNameTextBox.Name = "BuddyLastNameTextBox"
         Me.BuddyLastNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyLastNameTextBox.TabIndex = 20
-        '
-        'BuddyMailToButton
-        '
-        Me.BuddyMailToButton.Location = New System.Drawing.Point(415, 247)
-        Me.BuddyMailToButton.Name = "BuddyMailToButton"
-        Me.BuddyMailToButton.Size = New System.Drawing.Size(111, 25)
-        Me.BuddyMailToButton.TabIndex = 21
-        Me.BuddyMailToButton.Text = "Buddy Mail To"
-        Me.BuddyMailToButton.UseVisualStyleBackColor = True
-        '
-        'BuddyMapButton
-        '
-        Me.BuddyMapButton.Location = New System.Drawing.Point(532, 247)
-        Me.BuddyMapButton.Name = "BuddyMapButton"
-        Me.BuddyMapButton.Size = New System.Drawing.Size(83, 25)
-        Me.BuddyMapButton.TabIndex = 22
-        Me.BuddyMapButton.Text = "Buddy Map"
-        Me.BuddyMapButton.UseVisualStyleBackColor = True
-        '
-        'BuddyMobileNumberLabel
-        '
-        Me.BuddyMobileNumberLabel.Location = New System.Drawing.Point(3, 278)
-        Me.BuddyMobileNumberLabel.Name = "BuddyMobileNumberLabel"
-        Me.BuddyMobileNumberLabel.Size = New System.Drawing.Size(141, 20)
-        Me.BuddyMobileNumberLabel.TabIndex = 23
-        Me.BuddyMobileNumberLabel.Text = "Buddy Mobile Number"
-        '
-        'BuddyMobileNumberTextBox
-        '
-        Me.BuddyMobileNumberTextBox.Location = New System.Drawing.Point(150, 278)
-        Me.BuddyMobileNumberTextBox.Name = "BuddyMobileNumberTextBox"
-        Me.BuddyMobileNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyMobileNumberTextBox.TabIndex = 24
+        Me.BuddyLastNameTextBox.TabIndex = 27
         '
         'BuddyNotesTextBox
         '
-        Me.BuddyNotesTextBox.Location = New System.Drawing.Point(286, 278)
+        Me.BuddyNotesTextBox.Location = New System.Drawing.Point(275, 299)
         Me.BuddyNotesTextBox.Name = "BuddyNotesTextBox"
         Me.BuddyNotesTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.BuddyNotesTextBox.TabIndex = 25
+        Me.BuddyNotesTextBox.TabIndex = 28
         Me.BuddyNotesTextBox.Multiline = True
         Me.BuddyNotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'BuddyOganizationComboBox
         '
-        Me.BuddyOganizationComboBox.Location = New System.Drawing.Point(552, 278)
+        Me.BuddyOganizationComboBox.Location = New System.Drawing.Point(541, 299)
         Me.BuddyOganizationComboBox.Name = "BuddyOganizationComboBox"
         Me.BuddyOganizationComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.BuddyOganizationComboBox.TabIndex = 26
+        Me.BuddyOganizationComboBox.TabIndex = 29
         '
         'BuddyPhoneNumberTextBox
         '
-        Me.BuddyPhoneNumberTextBox.Location = New System.Drawing.Point(3, 344)
+        Me.BuddyPhoneNumberTextBox.Location = New System.Drawing.Point(3, 365)
         Me.BuddyPhoneNumberTextBox.Name = "BuddyPhoneNumberTextBox"
         Me.BuddyPhoneNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyPhoneNumberTextBox.TabIndex = 27
-        '
-        'BuddyPhotoLocationLabel
-        '
-        Me.BuddyPhotoLocationLabel.Location = New System.Drawing.Point(139, 344)
-        Me.BuddyPhotoLocationLabel.Name = "BuddyPhotoLocationLabel"
-        Me.BuddyPhotoLocationLabel.Size = New System.Drawing.Size(148, 20)
-        Me.BuddyPhotoLocationLabel.TabIndex = 28
-        Me.BuddyPhotoLocationLabel.Text = "Buddy Photo Location"
-        '
-        'BuddyPostCodeLabel
-        '
-        Me.BuddyPostCodeLabel.Location = New System.Drawing.Point(293, 344)
-        Me.BuddyPostCodeLabel.Name = "BuddyPostCodeLabel"
-        Me.BuddyPostCodeLabel.Size = New System.Drawing.Size(71, 20)
-        Me.BuddyPostCodeLabel.TabIndex = 29
-        Me.BuddyPostCodeLabel.Text = "Post Code"
-        '
-        'BuddyPostCodeTextBox
-        '
-        Me.BuddyPostCodeTextBox.Location = New System.Drawing.Point(370, 344)
-        Me.BuddyPostCodeTextBox.Name = "BuddyPostCodeTextBox"
-        Me.BuddyPostCodeTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyPostCodeTextBox.TabIndex = 30
+        Me.BuddyPhoneNumberTextBox.TabIndex = 30
         '
         'BuddyQualificationComboBox
         '
-        Me.BuddyQualificationComboBox.Location = New System.Drawing.Point(506, 344)
+        Me.BuddyQualificationComboBox.Location = New System.Drawing.Point(139, 365)
         Me.BuddyQualificationComboBox.Name = "BuddyQualificationComboBox"
         Me.BuddyQualificationComboBox.Size = New System.Drawing.Size(130, 21)
         Me.BuddyQualificationComboBox.TabIndex = 31
         '
-        'BuddyStreetLabel
+        'BuddyWebPageTextBox
         '
-        Me.BuddyStreetLabel.Location = New System.Drawing.Point(3, 371)
-        Me.BuddyStreetLabel.Name = "BuddyStreetLabel"
-        Me.BuddyStreetLabel.Size = New System.Drawing.Size(92, 20)
-        Me.BuddyStreetLabel.TabIndex = 32
-        Me.BuddyStreetLabel.Text = "Buddy Street"
+        Me.BuddyWebPageTextBox.Location = New System.Drawing.Point(275, 365)
+        Me.BuddyWebPageTextBox.Name = "BuddyWebPageTextBox"
+        Me.BuddyWebPageTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyWebPageTextBox.TabIndex = 32
         '
-        'BuddyStreetTextBox
+        'BuddyMailToButton
         '
-        Me.BuddyStreetTextBox.Location = New System.Drawing.Point(101, 371)
-        Me.BuddyStreetTextBox.Name = "BuddyStreetTextBox"
-        Me.BuddyStreetTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyStreetTextBox.TabIndex = 33
+        Me.BuddyMailToButton.Location = New System.Drawing.Point(3, 392)
+        Me.BuddyMailToButton.Name = "BuddyMailToButton"
+        Me.BuddyMailToButton.Size = New System.Drawing.Size(111, 25)
+        Me.BuddyMailToButton.TabIndex = 33
+        Me.BuddyMailToButton.Text = "Buddy Mail To"
+        Me.BuddyMailToButton.UseVisualStyleBackColor = True
         '
-        'BuddyTownLabel
+        'BuddyMapButton
         '
-        Me.BuddyTownLabel.Location = New System.Drawing.Point(237, 371)
-        Me.BuddyTownLabel.Name = "BuddyTownLabel"
-        Me.BuddyTownLabel.Size = New System.Drawing.Size(43, 20)
-        Me.BuddyTownLabel.TabIndex = 34
-        Me.BuddyTownLabel.Text = "Town:"
-        '
-        'BuddyTownTextBox
-        '
-        Me.BuddyTownTextBox.Location = New System.Drawing.Point(286, 371)
-        Me.BuddyTownTextBox.Name = "BuddyTownTextBox"
-        Me.BuddyTownTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyTownTextBox.TabIndex = 35
+        Me.BuddyMapButton.Location = New System.Drawing.Point(120, 392)
+        Me.BuddyMapButton.Name = "BuddyMapButton"
+        Me.BuddyMapButton.Size = New System.Drawing.Size(83, 25)
+        Me.BuddyMapButton.TabIndex = 34
+        Me.BuddyMapButton.Text = "Buddy Map"
+        Me.BuddyMapButton.UseVisualStyleBackColor = True
         '
         'BuddyWebLinkButton
         '
-        Me.BuddyWebLinkButton.Location = New System.Drawing.Point(422, 371)
+        Me.BuddyWebLinkButton.Location = New System.Drawing.Point(209, 392)
         Me.BuddyWebLinkButton.Name = "BuddyWebLinkButton"
         Me.BuddyWebLinkButton.Size = New System.Drawing.Size(118, 25)
-        Me.BuddyWebLinkButton.TabIndex = 36
+        Me.BuddyWebLinkButton.TabIndex = 35
         Me.BuddyWebLinkButton.Text = "Buddy Web Link"
         Me.BuddyWebLinkButton.UseVisualStyleBackColor = True
         '
-        'BuddyWebPageTextBox
-        '
-        Me.BuddyWebPageTextBox.Location = New System.Drawing.Point(546, 371)
-        Me.BuddyWebPageTextBox.Name = "BuddyWebPageTextBox"
-        Me.BuddyWebPageTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyWebPageTextBox.TabIndex = 37
-        '
         'ChooseClubButton
         '
-        Me.ChooseClubButton.Location = New System.Drawing.Point(3, 402)
+        Me.ChooseClubButton.Location = New System.Drawing.Point(333, 392)
         Me.ChooseClubButton.Name = "ChooseClubButton"
         Me.ChooseClubButton.Size = New System.Drawing.Size(97, 25)
-        Me.ChooseClubButton.TabIndex = 38
+        Me.ChooseClubButton.TabIndex = 36
         Me.ChooseClubButton.Text = "Choose Club"
         Me.ChooseClubButton.UseVisualStyleBackColor = True
         '
-        'FirstAndLastNameLabel
-        '
-        Me.FirstAndLastNameLabel.Location = New System.Drawing.Point(106, 402)
-        Me.FirstAndLastNameLabel.Name = "FirstAndLastNameLabel"
-        Me.FirstAndLastNameLabel.Size = New System.Drawing.Size(141, 20)
-        Me.FirstAndLastNameLabel.TabIndex = 39
-        Me.FirstAndLastNameLabel.Text = "First And Last Name"
-        '
         'LoadBuddyPhotoButton
         '
-        Me.LoadBuddyPhotoButton.Location = New System.Drawing.Point(253, 402)
+        Me.LoadBuddyPhotoButton.Location = New System.Drawing.Point(436, 392)
         Me.LoadBuddyPhotoButton.Name = "LoadBuddyPhotoButton"
         Me.LoadBuddyPhotoButton.Size = New System.Drawing.Size(132, 25)
-        Me.LoadBuddyPhotoButton.TabIndex = 40
+        Me.LoadBuddyPhotoButton.TabIndex = 37
         Me.LoadBuddyPhotoButton.Text = "Load Buddy Photo"
         Me.LoadBuddyPhotoButton.UseVisualStyleBackColor = True
         '
         'PreviewBuddyDetailsButton
         '
-        Me.PreviewBuddyDetailsButton.Location = New System.Drawing.Point(391, 402)
+        Me.PreviewBuddyDetailsButton.Location = New System.Drawing.Point(3, 423)
         Me.PreviewBuddyDetailsButton.Name = "PreviewBuddyDetailsButton"
         Me.PreviewBuddyDetailsButton.Size = New System.Drawing.Size(167, 25)
-        Me.PreviewBuddyDetailsButton.TabIndex = 41
+        Me.PreviewBuddyDetailsButton.TabIndex = 38
         Me.PreviewBuddyDetailsButton.Text = "Preview Buddy Details"
         Me.PreviewBuddyDetailsButton.UseVisualStyleBackColor = True
         '
         'PreviewBuddyListButton
         '
-        Me.PreviewBuddyListButton.Location = New System.Drawing.Point(564, 402)
+        Me.PreviewBuddyListButton.Location = New System.Drawing.Point(176, 423)
         Me.PreviewBuddyListButton.Name = "PreviewBuddyListButton"
         Me.PreviewBuddyListButton.Size = New System.Drawing.Size(146, 25)
-        Me.PreviewBuddyListButton.TabIndex = 42
+        Me.PreviewBuddyListButton.TabIndex = 39
         Me.PreviewBuddyListButton.Text = "Preview Buddy List"
         Me.PreviewBuddyListButton.UseVisualStyleBackColor = True
         '
         'PrintBuddyDetailsButton
         '
-        Me.PrintBuddyDetailsButton.Location = New System.Drawing.Point(3, 433)
+        Me.PrintBuddyDetailsButton.Location = New System.Drawing.Point(328, 423)
         Me.PrintBuddyDetailsButton.Name = "PrintBuddyDetailsButton"
         Me.PrintBuddyDetailsButton.Size = New System.Drawing.Size(153, 25)
-        Me.PrintBuddyDetailsButton.TabIndex = 43
+        Me.PrintBuddyDetailsButton.TabIndex = 40
         Me.PrintBuddyDetailsButton.Text = "Print Buddy Details"
         Me.PrintBuddyDetailsButton.UseVisualStyleBackColor = True
         '
         'PrintBuddyListButton
         '
-        Me.PrintBuddyListButton.Location = New System.Drawing.Point(162, 433)
+        Me.PrintBuddyListButton.Location = New System.Drawing.Point(487, 423)
         Me.PrintBuddyListButton.Name = "PrintBuddyListButton"
         Me.PrintBuddyListButton.Size = New System.Drawing.Size(132, 25)
-        Me.PrintBuddyListButton.TabIndex = 44
+        Me.PrintBuddyListButton.TabIndex = 41
         Me.PrintBuddyListButton.Text = "Print Buddy List"
         Me.PrintBuddyListButton.UseVisualStyleBackColor = True
         '
         'RemoveBuddyPhotoButton
         '
-        Me.RemoveBuddyPhotoButton.Location = New System.Drawing.Point(300, 433)
+        Me.RemoveBuddyPhotoButton.Location = New System.Drawing.Point(3, 454)
         Me.RemoveBuddyPhotoButton.Name = "RemoveBuddyPhotoButton"
         Me.RemoveBuddyPhotoButton.Size = New System.Drawing.Size(146, 25)
-        Me.RemoveBuddyPhotoButton.TabIndex = 45
+        Me.RemoveBuddyPhotoButton.TabIndex = 42
         Me.RemoveBuddyPhotoButton.Text = "Remove Buddy Photo"
         Me.RemoveBuddyPhotoButton.UseVisualStyleBackColor = True
+        '
+        'Label26
+        '
+        Me.Label26.Location = New System.Drawing.Point(3, 485)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(20, 20)
+        Me.Label26.TabIndex = 43
+        Me.Label26.Text = ""
+        '
+        'Label28
+        '
+        Me.Label28.Location = New System.Drawing.Point(29, 485)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(20, 20)
+        Me.Label28.TabIndex = 44
+        Me.Label28.Text = ""
+        '
+        'Label29
+        '
+        Me.Label29.Location = New System.Drawing.Point(55, 485)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(20, 20)
+        Me.Label29.TabIndex = 45
+        Me.Label29.Text = ""
         '
         'SettingsPanel
         '
         Me.SettingsPanel.Controls.Add(Me.CheckBox2)
-        Me.SettingsPanel.Controls.Add(Me.Button4)
-        Me.SettingsPanel.Controls.Add(Me.FlagPictureBox)
         Me.SettingsPanel.Controls.Add(Me.FlagRadioButton1)
         Me.SettingsPanel.Controls.Add(Me.FlagRadioButton2)
+        Me.SettingsPanel.Controls.Add(Me.Button4)
+        Me.SettingsPanel.Controls.Add(Me.FlagPictureBox)
         Me.SettingsPanel.Controls.Add(Me.Panel3)
         Me.SettingsPanel.Controls.Add(Me.Panel6)
         Me.SettingsPanel.Controls.Add(Me.SetRegistrationPanel)
@@ -7058,270 +7058,270 @@ Partial Class Form1
         Me.CheckBox2.Text = ""
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
-        'Button4
-        '
-        Me.Button4.Location = New System.Drawing.Point(49, 3)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(60, 25)
-        Me.Button4.TabIndex = 1
-        Me.Button4.Text = ""
-        Me.Button4.UseVisualStyleBackColor = True
-        '
-        'FlagPictureBox
-        '
-        Me.FlagPictureBox.Location = New System.Drawing.Point(3, 34)
-        Me.FlagPictureBox.Name = "FlagPictureBox"
-        Me.FlagPictureBox.Size = New System.Drawing.Size(60, 40)
-        Me.FlagPictureBox.TabIndex = 2
-        Me.FlagPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FlagPictureBox.TabStop = False
-        '
         'FlagRadioButton1
         '
-        Me.FlagRadioButton1.Location = New System.Drawing.Point(69, 34)
+        Me.FlagRadioButton1.Location = New System.Drawing.Point(49, 3)
         Me.FlagRadioButton1.Name = "FlagRadioButton1"
         Me.FlagRadioButton1.Size = New System.Drawing.Size(75, 22)
-        Me.FlagRadioButton1.TabIndex = 3
+        Me.FlagRadioButton1.TabIndex = 1
         Me.FlagRadioButton1.Text = "UK Flag"
         Me.FlagRadioButton1.UseVisualStyleBackColor = True
         '
         'FlagRadioButton2
         '
-        Me.FlagRadioButton2.Location = New System.Drawing.Point(150, 34)
+        Me.FlagRadioButton2.Location = New System.Drawing.Point(130, 3)
         Me.FlagRadioButton2.Name = "FlagRadioButton2"
         Me.FlagRadioButton2.Size = New System.Drawing.Size(75, 22)
-        Me.FlagRadioButton2.TabIndex = 4
+        Me.FlagRadioButton2.TabIndex = 2
         Me.FlagRadioButton2.Text = "US Flag"
         Me.FlagRadioButton2.UseVisualStyleBackColor = True
         '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(3, 31)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(60, 25)
+        Me.Button4.TabIndex = 3
+        Me.Button4.Text = ""
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'FlagPictureBox
+        '
+        Me.FlagPictureBox.Location = New System.Drawing.Point(3, 62)
+        Me.FlagPictureBox.Name = "FlagPictureBox"
+        Me.FlagPictureBox.Size = New System.Drawing.Size(60, 40)
+        Me.FlagPictureBox.TabIndex = 4
+        Me.FlagPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FlagPictureBox.TabStop = False
+        '
         'Panel3
         '
-        Me.Panel3.Controls.Add(Me.ChosenMesurementLabel)
         Me.Panel3.Controls.Add(Me.SetMesurementRadioButton1)
         Me.Panel3.Controls.Add(Me.SetMesurementRadioButton2)
+        Me.Panel3.Controls.Add(Me.ChosenMesurementLabel)
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Location = New System.Drawing.Point(231, 34)
+        Me.Panel3.Location = New System.Drawing.Point(3, 108)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(165, 54)
         Me.Panel3.TabIndex = 5
         '
-        'ChosenMesurementLabel
-        '
-        Me.ChosenMesurementLabel.Location = New System.Drawing.Point(3, 3)
-        Me.ChosenMesurementLabel.Name = "ChosenMesurementLabel"
-        Me.ChosenMesurementLabel.Size = New System.Drawing.Size(127, 20)
-        Me.ChosenMesurementLabel.TabIndex = 0
-        Me.ChosenMesurementLabel.Text = "Chosen Mesurement"
-        '
         'SetMesurementRadioButton1
         '
-        Me.SetMesurementRadioButton1.Location = New System.Drawing.Point(3, 29)
+        Me.SetMesurementRadioButton1.Location = New System.Drawing.Point(3, 3)
         Me.SetMesurementRadioButton1.Name = "SetMesurementRadioButton1"
         Me.SetMesurementRadioButton1.Size = New System.Drawing.Size(68, 22)
-        Me.SetMesurementRadioButton1.TabIndex = 1
+        Me.SetMesurementRadioButton1.TabIndex = 0
         Me.SetMesurementRadioButton1.Text = "Metric"
         Me.SetMesurementRadioButton1.UseVisualStyleBackColor = True
         '
         'SetMesurementRadioButton2
         '
-        Me.SetMesurementRadioButton2.Location = New System.Drawing.Point(77, 29)
+        Me.SetMesurementRadioButton2.Location = New System.Drawing.Point(77, 3)
         Me.SetMesurementRadioButton2.Name = "SetMesurementRadioButton2"
         Me.SetMesurementRadioButton2.Size = New System.Drawing.Size(82, 22)
-        Me.SetMesurementRadioButton2.TabIndex = 2
+        Me.SetMesurementRadioButton2.TabIndex = 1
         Me.SetMesurementRadioButton2.Text = "Imperial"
         Me.SetMesurementRadioButton2.UseVisualStyleBackColor = True
         '
+        'ChosenMesurementLabel
+        '
+        Me.ChosenMesurementLabel.Location = New System.Drawing.Point(3, 31)
+        Me.ChosenMesurementLabel.Name = "ChosenMesurementLabel"
+        Me.ChosenMesurementLabel.Size = New System.Drawing.Size(127, 20)
+        Me.ChosenMesurementLabel.TabIndex = 2
+        Me.ChosenMesurementLabel.Text = "Chosen Mesurement"
+        '
         'Panel6
         '
-        Me.Panel6.Controls.Add(Me.Label37)
-        Me.Panel6.Controls.Add(Me.ChoseExplorerButton)
         Me.Panel6.Controls.Add(Me.ExplorerRadioButton1)
         Me.Panel6.Controls.Add(Me.ExplorerRadioButton2)
         Me.Panel6.Controls.Add(Me.ExplorerLocationLabel)
+        Me.Panel6.Controls.Add(Me.ChoseExplorerButton)
+        Me.Panel6.Controls.Add(Me.Label37)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Location = New System.Drawing.Point(402, 34)
+        Me.Panel6.Location = New System.Drawing.Point(174, 108)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.Size = New System.Drawing.Size(207, 111)
         Me.Panel6.TabIndex = 6
         '
-        'Label37
-        '
-        Me.Label37.Location = New System.Drawing.Point(3, 3)
-        Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(20, 20)
-        Me.Label37.TabIndex = 0
-        Me.Label37.Text = ""
-        '
-        'ChoseExplorerButton
-        '
-        Me.ChoseExplorerButton.Location = New System.Drawing.Point(3, 29)
-        Me.ChoseExplorerButton.Name = "ChoseExplorerButton"
-        Me.ChoseExplorerButton.Size = New System.Drawing.Size(118, 25)
-        Me.ChoseExplorerButton.TabIndex = 1
-        Me.ChoseExplorerButton.Text = "Chose Explorer"
-        Me.ChoseExplorerButton.UseVisualStyleBackColor = True
-        '
         'ExplorerRadioButton1
         '
-        Me.ExplorerRadioButton1.Location = New System.Drawing.Point(3, 60)
+        Me.ExplorerRadioButton1.Location = New System.Drawing.Point(3, 3)
         Me.ExplorerRadioButton1.Name = "ExplorerRadioButton1"
         Me.ExplorerRadioButton1.Size = New System.Drawing.Size(96, 22)
-        Me.ExplorerRadioButton1.TabIndex = 2
+        Me.ExplorerRadioButton1.TabIndex = 0
         Me.ExplorerRadioButton1.Text = "Explorer 1"
         Me.ExplorerRadioButton1.UseVisualStyleBackColor = True
         '
         'ExplorerRadioButton2
         '
-        Me.ExplorerRadioButton2.Location = New System.Drawing.Point(105, 60)
+        Me.ExplorerRadioButton2.Location = New System.Drawing.Point(105, 3)
         Me.ExplorerRadioButton2.Name = "ExplorerRadioButton2"
         Me.ExplorerRadioButton2.Size = New System.Drawing.Size(96, 22)
-        Me.ExplorerRadioButton2.TabIndex = 3
+        Me.ExplorerRadioButton2.TabIndex = 1
         Me.ExplorerRadioButton2.Text = "Explorer 2"
         Me.ExplorerRadioButton2.UseVisualStyleBackColor = True
         '
         'ExplorerLocationLabel
         '
-        Me.ExplorerLocationLabel.Location = New System.Drawing.Point(3, 88)
+        Me.ExplorerLocationLabel.Location = New System.Drawing.Point(3, 31)
         Me.ExplorerLocationLabel.Name = "ExplorerLocationLabel"
         Me.ExplorerLocationLabel.Size = New System.Drawing.Size(127, 20)
-        Me.ExplorerLocationLabel.TabIndex = 4
+        Me.ExplorerLocationLabel.TabIndex = 2
         Me.ExplorerLocationLabel.Text = "Explorer Location"
+        '
+        'ChoseExplorerButton
+        '
+        Me.ChoseExplorerButton.Location = New System.Drawing.Point(3, 57)
+        Me.ChoseExplorerButton.Name = "ChoseExplorerButton"
+        Me.ChoseExplorerButton.Size = New System.Drawing.Size(118, 25)
+        Me.ChoseExplorerButton.TabIndex = 3
+        Me.ChoseExplorerButton.Text = "Chose Explorer"
+        Me.ChoseExplorerButton.UseVisualStyleBackColor = True
+        '
+        'Label37
+        '
+        Me.Label37.Location = New System.Drawing.Point(3, 88)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(20, 20)
+        Me.Label37.TabIndex = 4
+        Me.Label37.Text = ""
         '
         'SetRegistrationPanel
         '
-        Me.SetRegistrationPanel.Controls.Add(Me.Label49)
-        Me.SetRegistrationPanel.Controls.Add(Me.Label51)
-        Me.SetRegistrationPanel.Controls.Add(Me.Label53)
-        Me.SetRegistrationPanel.Controls.Add(Me.Label55)
-        Me.SetRegistrationPanel.Controls.Add(Me.SetAddressTextBox)
-        Me.SetRegistrationPanel.Controls.Add(Me.SetEMailTextBox)
         Me.SetRegistrationPanel.Controls.Add(Me.SetFirstNameLabel)
         Me.SetRegistrationPanel.Controls.Add(Me.SetFirstNameTextBox)
         Me.SetRegistrationPanel.Controls.Add(Me.SetLastNameLabel)
         Me.SetRegistrationPanel.Controls.Add(Me.SetLastNameTextBox)
-        Me.SetRegistrationPanel.Controls.Add(Me.SetMobileNumberTextBox)
-        Me.SetRegistrationPanel.Controls.Add(Me.SetPhoneNumberTextBox)
         Me.SetRegistrationPanel.Controls.Add(Me.SetRegistrationLabel)
         Me.SetRegistrationPanel.Controls.Add(Me.SetSerialLabel)
+        Me.SetRegistrationPanel.Controls.Add(Me.SetAddressTextBox)
+        Me.SetRegistrationPanel.Controls.Add(Me.SetEMailTextBox)
+        Me.SetRegistrationPanel.Controls.Add(Me.SetMobileNumberTextBox)
+        Me.SetRegistrationPanel.Controls.Add(Me.SetPhoneNumberTextBox)
         Me.SetRegistrationPanel.Controls.Add(Me.SetSerialNumberTextBox)
+        Me.SetRegistrationPanel.Controls.Add(Me.Label49)
+        Me.SetRegistrationPanel.Controls.Add(Me.Label51)
+        Me.SetRegistrationPanel.Controls.Add(Me.Label53)
+        Me.SetRegistrationPanel.Controls.Add(Me.Label55)
         Me.SetRegistrationPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SetRegistrationPanel.Location = New System.Drawing.Point(3, 151)
+        Me.SetRegistrationPanel.Location = New System.Drawing.Point(3, 225)
         Me.SetRegistrationPanel.Name = "SetRegistrationPanel"
-        Me.SetRegistrationPanel.Size = New System.Drawing.Size(726, 104)
+        Me.SetRegistrationPanel.Size = New System.Drawing.Size(683, 104)
         Me.SetRegistrationPanel.TabIndex = 7
-        '
-        'Label49
-        '
-        Me.Label49.Location = New System.Drawing.Point(3, 3)
-        Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(20, 20)
-        Me.Label49.TabIndex = 0
-        Me.Label49.Text = ""
-        '
-        'Label51
-        '
-        Me.Label51.Location = New System.Drawing.Point(29, 3)
-        Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(20, 20)
-        Me.Label51.TabIndex = 1
-        Me.Label51.Text = ""
-        '
-        'Label53
-        '
-        Me.Label53.Location = New System.Drawing.Point(55, 3)
-        Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(20, 20)
-        Me.Label53.TabIndex = 2
-        Me.Label53.Text = ""
-        '
-        'Label55
-        '
-        Me.Label55.Location = New System.Drawing.Point(81, 3)
-        Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(20, 20)
-        Me.Label55.TabIndex = 3
-        Me.Label55.Text = ""
-        '
-        'SetAddressTextBox
-        '
-        Me.SetAddressTextBox.Location = New System.Drawing.Point(3, 29)
-        Me.SetAddressTextBox.Name = "SetAddressTextBox"
-        Me.SetAddressTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetAddressTextBox.TabIndex = 4
-        '
-        'SetEMailTextBox
-        '
-        Me.SetEMailTextBox.Location = New System.Drawing.Point(139, 29)
-        Me.SetEMailTextBox.Name = "SetEMailTextBox"
-        Me.SetEMailTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetEMailTextBox.TabIndex = 5
         '
         'SetFirstNameLabel
         '
-        Me.SetFirstNameLabel.Location = New System.Drawing.Point(275, 29)
+        Me.SetFirstNameLabel.Location = New System.Drawing.Point(3, 3)
         Me.SetFirstNameLabel.Name = "SetFirstNameLabel"
         Me.SetFirstNameLabel.Size = New System.Drawing.Size(106, 20)
-        Me.SetFirstNameLabel.TabIndex = 6
+        Me.SetFirstNameLabel.TabIndex = 0
         Me.SetFirstNameLabel.Text = "Set First Name"
         '
         'SetFirstNameTextBox
         '
-        Me.SetFirstNameTextBox.Location = New System.Drawing.Point(387, 29)
+        Me.SetFirstNameTextBox.Location = New System.Drawing.Point(115, 3)
         Me.SetFirstNameTextBox.Name = "SetFirstNameTextBox"
         Me.SetFirstNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetFirstNameTextBox.TabIndex = 7
+        Me.SetFirstNameTextBox.TabIndex = 1
         '
         'SetLastNameLabel
         '
-        Me.SetLastNameLabel.Location = New System.Drawing.Point(3, 55)
+        Me.SetLastNameLabel.Location = New System.Drawing.Point(251, 3)
         Me.SetLastNameLabel.Name = "SetLastNameLabel"
         Me.SetLastNameLabel.Size = New System.Drawing.Size(99, 20)
-        Me.SetLastNameLabel.TabIndex = 8
+        Me.SetLastNameLabel.TabIndex = 2
         Me.SetLastNameLabel.Text = "Set Last Name"
         '
         'SetLastNameTextBox
         '
-        Me.SetLastNameTextBox.Location = New System.Drawing.Point(108, 55)
+        Me.SetLastNameTextBox.Location = New System.Drawing.Point(356, 3)
         Me.SetLastNameTextBox.Name = "SetLastNameTextBox"
         Me.SetLastNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetLastNameTextBox.TabIndex = 9
-        '
-        'SetMobileNumberTextBox
-        '
-        Me.SetMobileNumberTextBox.Location = New System.Drawing.Point(244, 55)
-        Me.SetMobileNumberTextBox.Name = "SetMobileNumberTextBox"
-        Me.SetMobileNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetMobileNumberTextBox.TabIndex = 10
-        '
-        'SetPhoneNumberTextBox
-        '
-        Me.SetPhoneNumberTextBox.Location = New System.Drawing.Point(380, 55)
-        Me.SetPhoneNumberTextBox.Name = "SetPhoneNumberTextBox"
-        Me.SetPhoneNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetPhoneNumberTextBox.TabIndex = 11
+        Me.SetLastNameTextBox.TabIndex = 3
         '
         'SetRegistrationLabel
         '
-        Me.SetRegistrationLabel.Location = New System.Drawing.Point(516, 55)
+        Me.SetRegistrationLabel.Location = New System.Drawing.Point(3, 29)
         Me.SetRegistrationLabel.Name = "SetRegistrationLabel"
         Me.SetRegistrationLabel.Size = New System.Drawing.Size(120, 20)
-        Me.SetRegistrationLabel.TabIndex = 12
+        Me.SetRegistrationLabel.TabIndex = 4
         Me.SetRegistrationLabel.Text = "Set Registration"
         '
         'SetSerialLabel
         '
-        Me.SetSerialLabel.Location = New System.Drawing.Point(642, 55)
+        Me.SetSerialLabel.Location = New System.Drawing.Point(129, 29)
         Me.SetSerialLabel.Name = "SetSerialLabel"
         Me.SetSerialLabel.Size = New System.Drawing.Size(78, 20)
-        Me.SetSerialLabel.TabIndex = 13
+        Me.SetSerialLabel.TabIndex = 5
         Me.SetSerialLabel.Text = "Set Serial"
+        '
+        'SetAddressTextBox
+        '
+        Me.SetAddressTextBox.Location = New System.Drawing.Point(3, 55)
+        Me.SetAddressTextBox.Name = "SetAddressTextBox"
+        Me.SetAddressTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SetAddressTextBox.TabIndex = 6
+        '
+        'SetEMailTextBox
+        '
+        Me.SetEMailTextBox.Location = New System.Drawing.Point(139, 55)
+        Me.SetEMailTextBox.Name = "SetEMailTextBox"
+        Me.SetEMailTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SetEMailTextBox.TabIndex = 7
+        '
+        'SetMobileNumberTextBox
+        '
+        Me.SetMobileNumberTextBox.Location = New System.Drawing.Point(275, 55)
+        Me.SetMobileNumberTextBox.Name = "SetMobileNumberTextBox"
+        Me.SetMobileNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SetMobileNumberTextBox.TabIndex = 8
+        '
+        'SetPhoneNumberTextBox
+        '
+        Me.SetPhoneNumberTextBox.Location = New System.Drawing.Point(411, 55)
+        Me.SetPhoneNumberTextBox.Name = "SetPhoneNumberTextBox"
+        Me.SetPhoneNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SetPhoneNumberTextBox.TabIndex = 9
         '
         'SetSerialNumberTextBox
         '
-        Me.SetSerialNumberTextBox.Location = New System.Drawing.Point(3, 81)
+        Me.SetSerialNumberTextBox.Location = New System.Drawing.Point(547, 55)
         Me.SetSerialNumberTextBox.Name = "SetSerialNumberTextBox"
         Me.SetSerialNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SetSerialNumberTextBox.TabIndex = 14
+        Me.SetSerialNumberTextBox.TabIndex = 10
+        '
+        'Label49
+        '
+        Me.Label49.Location = New System.Drawing.Point(3, 81)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(20, 20)
+        Me.Label49.TabIndex = 11
+        Me.Label49.Text = ""
+        '
+        'Label51
+        '
+        Me.Label51.Location = New System.Drawing.Point(29, 81)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(20, 20)
+        Me.Label51.TabIndex = 12
+        Me.Label51.Text = ""
+        '
+        'Label53
+        '
+        Me.Label53.Location = New System.Drawing.Point(55, 81)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(20, 20)
+        Me.Label53.TabIndex = 13
+        Me.Label53.Text = ""
+        '
+        'Label55
+        '
+        Me.Label55.Location = New System.Drawing.Point(81, 81)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(20, 20)
+        Me.Label55.TabIndex = 14
+        Me.Label55.Text = ""
         '
         'SiteButton
         '
@@ -7404,11 +7404,11 @@ Partial Class Form1
         '
         'ProfilePanel
         '
-        Me.ProfilePanel.Controls.Add(Me.CalcPG_Button)
-        Me.ProfilePanel.Controls.Add(Me.DiveProfilePictureBox)
-        Me.ProfilePanel.Controls.Add(Me.SetOrganizationProfileComboBox)
         Me.ProfilePanel.Controls.Add(Me.UnitsOfMeshureLabel)
         Me.ProfilePanel.Controls.Add(Me.UnitsOfMesureLabel)
+        Me.ProfilePanel.Controls.Add(Me.SetOrganizationProfileComboBox)
+        Me.ProfilePanel.Controls.Add(Me.CalcPG_Button)
+        Me.ProfilePanel.Controls.Add(Me.DiveProfilePictureBox)
         Me.ProfilePanel.Controls.Add(Me.Panel7)
         Me.ProfilePanel.Controls.Add(Me.DiveProfilePanel)
         Me.ProfilePanel.Controls.Add(Me.EndOfDivePanel)
@@ -7421,108 +7421,108 @@ Partial Class Form1
         Me.ProfilePanel.Size = New System.Drawing.Size(600, 450)
         Me.ProfilePanel.TabIndex = 16
         '
+        'UnitsOfMeshureLabel
+        '
+        Me.UnitsOfMeshureLabel.Location = New System.Drawing.Point(3, 3)
+        Me.UnitsOfMeshureLabel.Name = "UnitsOfMeshureLabel"
+        Me.UnitsOfMeshureLabel.Size = New System.Drawing.Size(120, 20)
+        Me.UnitsOfMeshureLabel.TabIndex = 0
+        Me.UnitsOfMeshureLabel.Text = "Units Of Meshure"
+        '
+        'UnitsOfMesureLabel
+        '
+        Me.UnitsOfMesureLabel.Location = New System.Drawing.Point(129, 3)
+        Me.UnitsOfMesureLabel.Name = "UnitsOfMesureLabel"
+        Me.UnitsOfMesureLabel.Size = New System.Drawing.Size(113, 20)
+        Me.UnitsOfMesureLabel.TabIndex = 1
+        Me.UnitsOfMesureLabel.Text = "Units Of Mesure"
+        '
+        'SetOrganizationProfileComboBox
+        '
+        Me.SetOrganizationProfileComboBox.Location = New System.Drawing.Point(3, 29)
+        Me.SetOrganizationProfileComboBox.Name = "SetOrganizationProfileComboBox"
+        Me.SetOrganizationProfileComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.SetOrganizationProfileComboBox.TabIndex = 2
+        '
         'CalcPG_Button
         '
-        Me.CalcPG_Button.Location = New System.Drawing.Point(3, 3)
+        Me.CalcPG_Button.Location = New System.Drawing.Point(3, 56)
         Me.CalcPG_Button.Name = "CalcPG_Button"
         Me.CalcPG_Button.Size = New System.Drawing.Size(83, 25)
-        Me.CalcPG_Button.TabIndex = 0
+        Me.CalcPG_Button.TabIndex = 3
         Me.CalcPG_Button.Text = "Calculate"
         Me.CalcPG_Button.UseVisualStyleBackColor = True
         '
         'DiveProfilePictureBox
         '
-        Me.DiveProfilePictureBox.Location = New System.Drawing.Point(92, 3)
+        Me.DiveProfilePictureBox.Location = New System.Drawing.Point(3, 87)
         Me.DiveProfilePictureBox.Name = "DiveProfilePictureBox"
         Me.DiveProfilePictureBox.Size = New System.Drawing.Size(120, 60)
-        Me.DiveProfilePictureBox.TabIndex = 1
+        Me.DiveProfilePictureBox.TabIndex = 4
         Me.DiveProfilePictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.DiveProfilePictureBox.TabStop = False
         '
-        'SetOrganizationProfileComboBox
-        '
-        Me.SetOrganizationProfileComboBox.Location = New System.Drawing.Point(218, 3)
-        Me.SetOrganizationProfileComboBox.Name = "SetOrganizationProfileComboBox"
-        Me.SetOrganizationProfileComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.SetOrganizationProfileComboBox.TabIndex = 2
-        '
-        'UnitsOfMeshureLabel
-        '
-        Me.UnitsOfMeshureLabel.Location = New System.Drawing.Point(354, 3)
-        Me.UnitsOfMeshureLabel.Name = "UnitsOfMeshureLabel"
-        Me.UnitsOfMeshureLabel.Size = New System.Drawing.Size(120, 20)
-        Me.UnitsOfMeshureLabel.TabIndex = 3
-        Me.UnitsOfMeshureLabel.Text = "Units Of Meshure"
-        '
-        'UnitsOfMesureLabel
-        '
-        Me.UnitsOfMesureLabel.Location = New System.Drawing.Point(3, 69)
-        Me.UnitsOfMesureLabel.Name = "UnitsOfMesureLabel"
-        Me.UnitsOfMesureLabel.Size = New System.Drawing.Size(113, 20)
-        Me.UnitsOfMesureLabel.TabIndex = 4
-        Me.UnitsOfMesureLabel.Text = "Units Of Mesure"
-        '
         'Panel7
         '
-        Me.Panel7.Controls.Add(Me.Label150)
         Me.Panel7.Controls.Add(Me.HoursLabel)
         Me.Panel7.Controls.Add(Me.MinutesLabel)
         Me.Panel7.Controls.Add(Me.TotalDiveTimeLabel)
         Me.Panel7.Controls.Add(Me.TotalHoursLabel)
         Me.Panel7.Controls.Add(Me.TotalMinutesLabel)
+        Me.Panel7.Controls.Add(Me.Label150)
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Location = New System.Drawing.Point(3, 95)
+        Me.Panel7.Location = New System.Drawing.Point(3, 153)
         Me.Panel7.Name = "Panel7"
         Me.Panel7.Size = New System.Drawing.Size(430, 52)
         Me.Panel7.TabIndex = 5
         '
-        'Label150
-        '
-        Me.Label150.Location = New System.Drawing.Point(3, 3)
-        Me.Label150.Name = "Label150"
-        Me.Label150.Size = New System.Drawing.Size(20, 20)
-        Me.Label150.TabIndex = 0
-        Me.Label150.Text = ""
-        '
         'HoursLabel
         '
-        Me.HoursLabel.Location = New System.Drawing.Point(3, 29)
+        Me.HoursLabel.Location = New System.Drawing.Point(3, 3)
         Me.HoursLabel.Name = "HoursLabel"
         Me.HoursLabel.Size = New System.Drawing.Size(43, 20)
-        Me.HoursLabel.TabIndex = 1
+        Me.HoursLabel.TabIndex = 0
         Me.HoursLabel.Text = "Hours"
         '
         'MinutesLabel
         '
-        Me.MinutesLabel.Location = New System.Drawing.Point(52, 29)
+        Me.MinutesLabel.Location = New System.Drawing.Point(52, 3)
         Me.MinutesLabel.Name = "MinutesLabel"
         Me.MinutesLabel.Size = New System.Drawing.Size(57, 20)
-        Me.MinutesLabel.TabIndex = 2
+        Me.MinutesLabel.TabIndex = 1
         Me.MinutesLabel.Text = "Minutes"
         '
         'TotalDiveTimeLabel
         '
-        Me.TotalDiveTimeLabel.Location = New System.Drawing.Point(115, 29)
+        Me.TotalDiveTimeLabel.Location = New System.Drawing.Point(115, 3)
         Me.TotalDiveTimeLabel.Name = "TotalDiveTimeLabel"
         Me.TotalDiveTimeLabel.Size = New System.Drawing.Size(113, 20)
-        Me.TotalDiveTimeLabel.TabIndex = 3
+        Me.TotalDiveTimeLabel.TabIndex = 2
         Me.TotalDiveTimeLabel.Text = "Total Dive Time"
         '
         'TotalHoursLabel
         '
-        Me.TotalHoursLabel.Location = New System.Drawing.Point(234, 29)
+        Me.TotalHoursLabel.Location = New System.Drawing.Point(234, 3)
         Me.TotalHoursLabel.Name = "TotalHoursLabel"
         Me.TotalHoursLabel.Size = New System.Drawing.Size(85, 20)
-        Me.TotalHoursLabel.TabIndex = 4
+        Me.TotalHoursLabel.TabIndex = 3
         Me.TotalHoursLabel.Text = "Total Hours"
         '
         'TotalMinutesLabel
         '
-        Me.TotalMinutesLabel.Location = New System.Drawing.Point(325, 29)
+        Me.TotalMinutesLabel.Location = New System.Drawing.Point(325, 3)
         Me.TotalMinutesLabel.Name = "TotalMinutesLabel"
         Me.TotalMinutesLabel.Size = New System.Drawing.Size(99, 20)
-        Me.TotalMinutesLabel.TabIndex = 5
+        Me.TotalMinutesLabel.TabIndex = 4
         Me.TotalMinutesLabel.Text = "Total Minutes"
+        '
+        'Label150
+        '
+        Me.Label150.Location = New System.Drawing.Point(3, 29)
+        Me.Label150.Name = "Label150"
+        Me.Label150.Size = New System.Drawing.Size(20, 20)
+        Me.Label150.TabIndex = 5
+        Me.Label150.Text = ""
         '
         'DiveProfilePanel
         '
@@ -7536,7 +7536,7 @@ Partial Class Form1
         Me.DiveProfilePanel.Controls.Add(Me.DCTissueLoadingLabel)
         Me.DiveProfilePanel.Controls.Add(Me.DCWaterTemperatureLabel)
         Me.DiveProfilePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DiveProfilePanel.Location = New System.Drawing.Point(3, 153)
+        Me.DiveProfilePanel.Location = New System.Drawing.Point(3, 211)
         Me.DiveProfilePanel.Name = "DiveProfilePanel"
         Me.DiveProfilePanel.Size = New System.Drawing.Size(585, 140)
         Me.DiveProfilePanel.TabIndex = 6
@@ -7615,100 +7615,100 @@ Partial Class Form1
         '
         'EndOfDivePanel
         '
-        Me.EndOfDivePanel.Controls.Add(Me.EndOfDiveLoadingsLabel)
         Me.EndOfDivePanel.Controls.Add(Me.O2LoadingLabel)
         Me.EndOfDivePanel.Controls.Add(Me.O2LoadingProgressBar)
-        Me.EndOfDivePanel.Controls.Add(Me.O2ValComNumericUpDown)
+        Me.EndOfDivePanel.Controls.Add(Me.EndOfDiveLoadingsLabel)
         Me.EndOfDivePanel.Controls.Add(Me.O2ValTabLabel)
-        Me.EndOfDivePanel.Controls.Add(Me.TLLoadingProgressBar)
-        Me.EndOfDivePanel.Controls.Add(Me.TLValComNumericUpDown)
         Me.EndOfDivePanel.Controls.Add(Me.TLValTabLabel)
         Me.EndOfDivePanel.Controls.Add(Me.TisueLoadingLabel)
+        Me.EndOfDivePanel.Controls.Add(Me.O2ValComNumericUpDown)
+        Me.EndOfDivePanel.Controls.Add(Me.TLLoadingProgressBar)
+        Me.EndOfDivePanel.Controls.Add(Me.TLValComNumericUpDown)
         Me.EndOfDivePanel.Controls.Add(Me.TypeOfLoadingPanel)
         Me.EndOfDivePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EndOfDivePanel.Location = New System.Drawing.Point(3, 299)
+        Me.EndOfDivePanel.Location = New System.Drawing.Point(3, 357)
         Me.EndOfDivePanel.Name = "EndOfDivePanel"
-        Me.EndOfDivePanel.Size = New System.Drawing.Size(541, 86)
+        Me.EndOfDivePanel.Size = New System.Drawing.Size(423, 112)
         Me.EndOfDivePanel.TabIndex = 7
-        '
-        'EndOfDiveLoadingsLabel
-        '
-        Me.EndOfDiveLoadingsLabel.Location = New System.Drawing.Point(3, 3)
-        Me.EndOfDiveLoadingsLabel.Name = "EndOfDiveLoadingsLabel"
-        Me.EndOfDiveLoadingsLabel.Size = New System.Drawing.Size(148, 20)
-        Me.EndOfDiveLoadingsLabel.TabIndex = 0
-        Me.EndOfDiveLoadingsLabel.Text = "End Of Dive Loadings"
         '
         'O2LoadingLabel
         '
-        Me.O2LoadingLabel.Location = New System.Drawing.Point(157, 3)
+        Me.O2LoadingLabel.Location = New System.Drawing.Point(3, 3)
         Me.O2LoadingLabel.Name = "O2LoadingLabel"
         Me.O2LoadingLabel.Size = New System.Drawing.Size(71, 20)
-        Me.O2LoadingLabel.TabIndex = 1
+        Me.O2LoadingLabel.TabIndex = 0
         Me.O2LoadingLabel.Text = "O2Loading"
         '
         'O2LoadingProgressBar
         '
-        Me.O2LoadingProgressBar.Location = New System.Drawing.Point(234, 3)
+        Me.O2LoadingProgressBar.Location = New System.Drawing.Point(80, 3)
         Me.O2LoadingProgressBar.Name = "O2LoadingProgressBar"
         Me.O2LoadingProgressBar.Size = New System.Drawing.Size(200, 18)
-        Me.O2LoadingProgressBar.TabIndex = 2
+        Me.O2LoadingProgressBar.TabIndex = 1
         Me.O2LoadingProgressBar.Maximum = 20
         '
-        'O2ValComNumericUpDown
+        'EndOfDiveLoadingsLabel
         '
-        Me.O2ValComNumericUpDown.Location = New System.Drawing.Point(440, 3)
-        Me.O2ValComNumericUpDown.Name = "O2ValComNumericUpDown"
-        Me.O2ValComNumericUpDown.Size = New System.Drawing.Size(60, 20)
-        Me.O2ValComNumericUpDown.TabIndex = 3
-        Me.O2ValComNumericUpDown.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.EndOfDiveLoadingsLabel.Location = New System.Drawing.Point(3, 29)
+        Me.EndOfDiveLoadingsLabel.Name = "EndOfDiveLoadingsLabel"
+        Me.EndOfDiveLoadingsLabel.Size = New System.Drawing.Size(148, 20)
+        Me.EndOfDiveLoadingsLabel.TabIndex = 2
+        Me.EndOfDiveLoadingsLabel.Text = "End Of Dive Loadings"
         '
         'O2ValTabLabel
         '
-        Me.O2ValTabLabel.Location = New System.Drawing.Point(3, 29)
+        Me.O2ValTabLabel.Location = New System.Drawing.Point(157, 29)
         Me.O2ValTabLabel.Name = "O2ValTabLabel"
         Me.O2ValTabLabel.Size = New System.Drawing.Size(71, 20)
-        Me.O2ValTabLabel.TabIndex = 4
+        Me.O2ValTabLabel.TabIndex = 3
         Me.O2ValTabLabel.Text = "O2Val Tab"
-        '
-        'TLLoadingProgressBar
-        '
-        Me.TLLoadingProgressBar.Location = New System.Drawing.Point(80, 29)
-        Me.TLLoadingProgressBar.Name = "TLLoadingProgressBar"
-        Me.TLLoadingProgressBar.Size = New System.Drawing.Size(200, 18)
-        Me.TLLoadingProgressBar.TabIndex = 5
-        Me.TLLoadingProgressBar.Maximum = 20
-        '
-        'TLValComNumericUpDown
-        '
-        Me.TLValComNumericUpDown.Location = New System.Drawing.Point(286, 29)
-        Me.TLValComNumericUpDown.Name = "TLValComNumericUpDown"
-        Me.TLValComNumericUpDown.Size = New System.Drawing.Size(60, 20)
-        Me.TLValComNumericUpDown.TabIndex = 6
-        Me.TLValComNumericUpDown.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'TLValTabLabel
         '
-        Me.TLValTabLabel.Location = New System.Drawing.Point(352, 29)
+        Me.TLValTabLabel.Location = New System.Drawing.Point(234, 29)
         Me.TLValTabLabel.Name = "TLValTabLabel"
         Me.TLValTabLabel.Size = New System.Drawing.Size(78, 20)
-        Me.TLValTabLabel.TabIndex = 7
+        Me.TLValTabLabel.TabIndex = 4
         Me.TLValTabLabel.Text = "TL Val Tab"
         '
         'TisueLoadingLabel
         '
-        Me.TisueLoadingLabel.Location = New System.Drawing.Point(436, 29)
+        Me.TisueLoadingLabel.Location = New System.Drawing.Point(318, 29)
         Me.TisueLoadingLabel.Name = "TisueLoadingLabel"
         Me.TisueLoadingLabel.Size = New System.Drawing.Size(99, 20)
-        Me.TisueLoadingLabel.TabIndex = 8
+        Me.TisueLoadingLabel.TabIndex = 5
         Me.TisueLoadingLabel.Text = "Tisue Loading"
+        '
+        'O2ValComNumericUpDown
+        '
+        Me.O2ValComNumericUpDown.Location = New System.Drawing.Point(3, 55)
+        Me.O2ValComNumericUpDown.Name = "O2ValComNumericUpDown"
+        Me.O2ValComNumericUpDown.Size = New System.Drawing.Size(60, 20)
+        Me.O2ValComNumericUpDown.TabIndex = 6
+        Me.O2ValComNumericUpDown.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        '
+        'TLLoadingProgressBar
+        '
+        Me.TLLoadingProgressBar.Location = New System.Drawing.Point(69, 55)
+        Me.TLLoadingProgressBar.Name = "TLLoadingProgressBar"
+        Me.TLLoadingProgressBar.Size = New System.Drawing.Size(200, 18)
+        Me.TLLoadingProgressBar.TabIndex = 7
+        Me.TLLoadingProgressBar.Maximum = 20
+        '
+        'TLValComNumericUpDown
+        '
+        Me.TLValComNumericUpDown.Location = New System.Drawing.Point(275, 55)
+        Me.TLValComNumericUpDown.Name = "TLValComNumericUpDown"
+        Me.TLValComNumericUpDown.Size = New System.Drawing.Size(60, 20)
+        Me.TLValComNumericUpDown.TabIndex = 8
+        Me.TLValComNumericUpDown.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'TypeOfLoadingPanel
         '
         Me.TypeOfLoadingPanel.Controls.Add(Me.TissueLoadingTypeRadioButton1)
         Me.TypeOfLoadingPanel.Controls.Add(Me.TissueLoadingTypeRadioButton2)
         Me.TypeOfLoadingPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TypeOfLoadingPanel.Location = New System.Drawing.Point(3, 55)
+        Me.TypeOfLoadingPanel.Location = New System.Drawing.Point(3, 81)
         Me.TypeOfLoadingPanel.Name = "TypeOfLoadingPanel"
         Me.TypeOfLoadingPanel.Size = New System.Drawing.Size(361, 28)
         Me.TypeOfLoadingPanel.TabIndex = 9
@@ -7792,7 +7792,7 @@ Partial Class Form1
         Me.PadiRecProfilePanel.Controls.Add(Me.TimeOutDateTimePicker)
         Me.PadiRecProfilePanel.Controls.Add(Me.ProfileTNTLabel)
         Me.PadiRecProfilePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PadiRecProfilePanel.Location = New System.Drawing.Point(3, 391)
+        Me.PadiRecProfilePanel.Location = New System.Drawing.Point(3, 475)
         Me.PadiRecProfilePanel.Name = "PadiRecProfilePanel"
         Me.PadiRecProfilePanel.Size = New System.Drawing.Size(332, 466)
         Me.PadiRecProfilePanel.TabIndex = 8
@@ -8292,7 +8292,7 @@ Partial Class Form1
         Me.ProTankFO2StartEndPanel.Controls.Add(Me.ProStartPresuePanel)
         Me.ProTankFO2StartEndPanel.Controls.Add(Me.ProUsedPresuePanel)
         Me.ProTankFO2StartEndPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ProTankFO2StartEndPanel.Location = New System.Drawing.Point(3, 863)
+        Me.ProTankFO2StartEndPanel.Location = New System.Drawing.Point(3, 947)
         Me.ProTankFO2StartEndPanel.Name = "ProTankFO2StartEndPanel"
         Me.ProTankFO2StartEndPanel.Size = New System.Drawing.Size(566, 285)
         Me.ProTankFO2StartEndPanel.TabIndex = 9
@@ -8363,150 +8363,150 @@ Partial Class Form1
         '
         'ProEndPresuePanel
         '
+        Me.ProEndPresuePanel.Controls.Add(Me.ProEndLabel)
         Me.ProEndPresuePanel.Controls.Add(Me.Decon1TankEndPressureTextBox)
         Me.ProEndPresuePanel.Controls.Add(Me.Decon2TankEndPressureTextBox)
         Me.ProEndPresuePanel.Controls.Add(Me.MainTankEndPressureTextBox)
         Me.ProEndPresuePanel.Controls.Add(Me.PonyTankEndPressureTextBox)
-        Me.ProEndPresuePanel.Controls.Add(Me.ProEndLabel)
         Me.ProEndPresuePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProEndPresuePanel.Location = New System.Drawing.Point(3, 55)
         Me.ProEndPresuePanel.Name = "ProEndPresuePanel"
         Me.ProEndPresuePanel.Size = New System.Drawing.Size(547, 52)
         Me.ProEndPresuePanel.TabIndex = 8
         '
+        'ProEndLabel
+        '
+        Me.ProEndLabel.Location = New System.Drawing.Point(3, 3)
+        Me.ProEndLabel.Name = "ProEndLabel"
+        Me.ProEndLabel.Size = New System.Drawing.Size(57, 20)
+        Me.ProEndLabel.TabIndex = 0
+        Me.ProEndLabel.Text = "Pro End"
+        '
         'Decon1TankEndPressureTextBox
         '
-        Me.Decon1TankEndPressureTextBox.Location = New System.Drawing.Point(3, 3)
+        Me.Decon1TankEndPressureTextBox.Location = New System.Drawing.Point(3, 29)
         Me.Decon1TankEndPressureTextBox.Name = "Decon1TankEndPressureTextBox"
         Me.Decon1TankEndPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.Decon1TankEndPressureTextBox.TabIndex = 0
+        Me.Decon1TankEndPressureTextBox.TabIndex = 1
         '
         'Decon2TankEndPressureTextBox
         '
-        Me.Decon2TankEndPressureTextBox.Location = New System.Drawing.Point(139, 3)
+        Me.Decon2TankEndPressureTextBox.Location = New System.Drawing.Point(139, 29)
         Me.Decon2TankEndPressureTextBox.Name = "Decon2TankEndPressureTextBox"
         Me.Decon2TankEndPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.Decon2TankEndPressureTextBox.TabIndex = 1
+        Me.Decon2TankEndPressureTextBox.TabIndex = 2
         '
         'MainTankEndPressureTextBox
         '
-        Me.MainTankEndPressureTextBox.Location = New System.Drawing.Point(275, 3)
+        Me.MainTankEndPressureTextBox.Location = New System.Drawing.Point(275, 29)
         Me.MainTankEndPressureTextBox.Name = "MainTankEndPressureTextBox"
         Me.MainTankEndPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.MainTankEndPressureTextBox.TabIndex = 2
+        Me.MainTankEndPressureTextBox.TabIndex = 3
         '
         'PonyTankEndPressureTextBox
         '
-        Me.PonyTankEndPressureTextBox.Location = New System.Drawing.Point(411, 3)
+        Me.PonyTankEndPressureTextBox.Location = New System.Drawing.Point(411, 29)
         Me.PonyTankEndPressureTextBox.Name = "PonyTankEndPressureTextBox"
         Me.PonyTankEndPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.PonyTankEndPressureTextBox.TabIndex = 3
-        '
-        'ProEndLabel
-        '
-        Me.ProEndLabel.Location = New System.Drawing.Point(3, 29)
-        Me.ProEndLabel.Name = "ProEndLabel"
-        Me.ProEndLabel.Size = New System.Drawing.Size(57, 20)
-        Me.ProEndLabel.TabIndex = 4
-        Me.ProEndLabel.Text = "Pro End"
+        Me.PonyTankEndPressureTextBox.TabIndex = 4
         '
         'ProFO2Panel
         '
+        Me.ProFO2Panel.Controls.Add(Me.ProFO2Label)
         Me.ProFO2Panel.Controls.Add(Me.Decon1FO2ComboBox)
         Me.ProFO2Panel.Controls.Add(Me.Decon2FO2ComboBox)
         Me.ProFO2Panel.Controls.Add(Me.MainTankFO2ComboBox)
         Me.ProFO2Panel.Controls.Add(Me.PonyTankFO2ComboBox)
-        Me.ProFO2Panel.Controls.Add(Me.ProFO2Label)
         Me.ProFO2Panel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProFO2Panel.Location = New System.Drawing.Point(3, 113)
         Me.ProFO2Panel.Name = "ProFO2Panel"
         Me.ProFO2Panel.Size = New System.Drawing.Size(547, 53)
         Me.ProFO2Panel.TabIndex = 9
         '
+        'ProFO2Label
+        '
+        Me.ProFO2Label.Location = New System.Drawing.Point(3, 3)
+        Me.ProFO2Label.Name = "ProFO2Label"
+        Me.ProFO2Label.Size = New System.Drawing.Size(57, 20)
+        Me.ProFO2Label.TabIndex = 0
+        Me.ProFO2Label.Text = "Pro FO2"
+        '
         'Decon1FO2ComboBox
         '
-        Me.Decon1FO2ComboBox.Location = New System.Drawing.Point(3, 3)
+        Me.Decon1FO2ComboBox.Location = New System.Drawing.Point(3, 29)
         Me.Decon1FO2ComboBox.Name = "Decon1FO2ComboBox"
         Me.Decon1FO2ComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.Decon1FO2ComboBox.TabIndex = 0
+        Me.Decon1FO2ComboBox.TabIndex = 1
         '
         'Decon2FO2ComboBox
         '
-        Me.Decon2FO2ComboBox.Location = New System.Drawing.Point(139, 3)
+        Me.Decon2FO2ComboBox.Location = New System.Drawing.Point(139, 29)
         Me.Decon2FO2ComboBox.Name = "Decon2FO2ComboBox"
         Me.Decon2FO2ComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.Decon2FO2ComboBox.TabIndex = 1
+        Me.Decon2FO2ComboBox.TabIndex = 2
         '
         'MainTankFO2ComboBox
         '
-        Me.MainTankFO2ComboBox.Location = New System.Drawing.Point(275, 3)
+        Me.MainTankFO2ComboBox.Location = New System.Drawing.Point(275, 29)
         Me.MainTankFO2ComboBox.Name = "MainTankFO2ComboBox"
         Me.MainTankFO2ComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.MainTankFO2ComboBox.TabIndex = 2
+        Me.MainTankFO2ComboBox.TabIndex = 3
         '
         'PonyTankFO2ComboBox
         '
-        Me.PonyTankFO2ComboBox.Location = New System.Drawing.Point(411, 3)
+        Me.PonyTankFO2ComboBox.Location = New System.Drawing.Point(411, 29)
         Me.PonyTankFO2ComboBox.Name = "PonyTankFO2ComboBox"
         Me.PonyTankFO2ComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.PonyTankFO2ComboBox.TabIndex = 3
-        '
-        'ProFO2Label
-        '
-        Me.ProFO2Label.Location = New System.Drawing.Point(3, 30)
-        Me.ProFO2Label.Name = "ProFO2Label"
-        Me.ProFO2Label.Size = New System.Drawing.Size(57, 20)
-        Me.ProFO2Label.TabIndex = 4
-        Me.ProFO2Label.Text = "Pro FO2"
+        Me.PonyTankFO2ComboBox.TabIndex = 4
         '
         'ProStartPresuePanel
         '
+        Me.ProStartPresuePanel.Controls.Add(Me.ProStartLabel)
         Me.ProStartPresuePanel.Controls.Add(Me.Decon1TankStartPressureTextBox)
         Me.ProStartPresuePanel.Controls.Add(Me.Decon2TankStartPressureTextBox)
         Me.ProStartPresuePanel.Controls.Add(Me.MainTankStartPressureTextBox)
         Me.ProStartPresuePanel.Controls.Add(Me.PonyTankStartPressureTextBox)
-        Me.ProStartPresuePanel.Controls.Add(Me.ProStartLabel)
         Me.ProStartPresuePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProStartPresuePanel.Location = New System.Drawing.Point(3, 172)
         Me.ProStartPresuePanel.Name = "ProStartPresuePanel"
         Me.ProStartPresuePanel.Size = New System.Drawing.Size(547, 52)
         Me.ProStartPresuePanel.TabIndex = 10
         '
+        'ProStartLabel
+        '
+        Me.ProStartLabel.Location = New System.Drawing.Point(3, 3)
+        Me.ProStartLabel.Name = "ProStartLabel"
+        Me.ProStartLabel.Size = New System.Drawing.Size(71, 20)
+        Me.ProStartLabel.TabIndex = 0
+        Me.ProStartLabel.Text = "Pro Start"
+        '
         'Decon1TankStartPressureTextBox
         '
-        Me.Decon1TankStartPressureTextBox.Location = New System.Drawing.Point(3, 3)
+        Me.Decon1TankStartPressureTextBox.Location = New System.Drawing.Point(3, 29)
         Me.Decon1TankStartPressureTextBox.Name = "Decon1TankStartPressureTextBox"
         Me.Decon1TankStartPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.Decon1TankStartPressureTextBox.TabIndex = 0
+        Me.Decon1TankStartPressureTextBox.TabIndex = 1
         '
         'Decon2TankStartPressureTextBox
         '
-        Me.Decon2TankStartPressureTextBox.Location = New System.Drawing.Point(139, 3)
+        Me.Decon2TankStartPressureTextBox.Location = New System.Drawing.Point(139, 29)
         Me.Decon2TankStartPressureTextBox.Name = "Decon2TankStartPressureTextBox"
         Me.Decon2TankStartPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.Decon2TankStartPressureTextBox.TabIndex = 1
+        Me.Decon2TankStartPressureTextBox.TabIndex = 2
         '
         'MainTankStartPressureTextBox
         '
-        Me.MainTankStartPressureTextBox.Location = New System.Drawing.Point(275, 3)
+        Me.MainTankStartPressureTextBox.Location = New System.Drawing.Point(275, 29)
         Me.MainTankStartPressureTextBox.Name = "MainTankStartPressureTextBox"
         Me.MainTankStartPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.MainTankStartPressureTextBox.TabIndex = 2
+        Me.MainTankStartPressureTextBox.TabIndex = 3
         '
         'PonyTankStartPressureTextBox
         '
-        Me.PonyTankStartPressureTextBox.Location = New System.Drawing.Point(411, 3)
+        Me.PonyTankStartPressureTextBox.Location = New System.Drawing.Point(411, 29)
         Me.PonyTankStartPressureTextBox.Name = "PonyTankStartPressureTextBox"
         Me.PonyTankStartPressureTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.PonyTankStartPressureTextBox.TabIndex = 3
-        '
-        'ProStartLabel
-        '
-        Me.ProStartLabel.Location = New System.Drawing.Point(3, 29)
-        Me.ProStartLabel.Name = "ProStartLabel"
-        Me.ProStartLabel.Size = New System.Drawing.Size(71, 20)
-        Me.ProStartLabel.TabIndex = 4
-        Me.ProStartLabel.Text = "Pro Start"
+        Me.PonyTankStartPressureTextBox.TabIndex = 4
         '
         'ProUsedPresuePanel
         '
@@ -8567,9 +8567,9 @@ Partial Class Form1
         Me.ProfileTypePanel.Controls.Add(Me.ProfileTypeRadioButton1)
         Me.ProfileTypePanel.Controls.Add(Me.ProfileTypeRadioButton2)
         Me.ProfileTypePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ProfileTypePanel.Location = New System.Drawing.Point(3, 1154)
+        Me.ProfileTypePanel.Location = New System.Drawing.Point(3, 1238)
         Me.ProfileTypePanel.Name = "ProfileTypePanel"
-        Me.ProfileTypePanel.Size = New System.Drawing.Size(361, 28)
+        Me.ProfileTypePanel.Size = New System.Drawing.Size(231, 56)
         Me.ProfileTypePanel.TabIndex = 10
         '
         'ProfileTypeLabel
@@ -8591,7 +8591,7 @@ Partial Class Form1
         '
         'ProfileTypeRadioButton2
         '
-        Me.ProfileTypeRadioButton2.Location = New System.Drawing.Point(231, 3)
+        Me.ProfileTypeRadioButton2.Location = New System.Drawing.Point(3, 31)
         Me.ProfileTypeRadioButton2.Name = "ProfileTypeRadioButton2"
         Me.ProfileTypeRadioButton2.Size = New System.Drawing.Size(124, 22)
         Me.ProfileTypeRadioButton2.TabIndex = 2
@@ -8601,15 +8601,7 @@ Partial Class Form1
         'KitPanel
         '
         Me.KitPanel.Controls.Add(Me.BCDCheckBox)
-        Me.KitPanel.Controls.Add(Me.BackBCDPictureBox)
-        Me.KitPanel.Controls.Add(Me.BackFeetPictureBox)
-        Me.KitPanel.Controls.Add(Me.BackHeadPictureBox)
-        Me.KitPanel.Controls.Add(Me.BackLHandPictureBox)
-        Me.KitPanel.Controls.Add(Me.BackNifePictureBox)
-        Me.KitPanel.Controls.Add(Me.BackRHandPictureBox)
-        Me.KitPanel.Controls.Add(Me.BackWeightPictureBox)
         Me.KitPanel.Controls.Add(Me.BootsCheckBox)
-        Me.KitPanel.Controls.Add(Me.ClearSelectionButton)
         Me.KitPanel.Controls.Add(Me.DepthGuageCheckBox)
         Me.KitPanel.Controls.Add(Me.DiveKitCheckBox1)
         Me.KitPanel.Controls.Add(Me.DiveKitCheckBox2)
@@ -8628,6 +8620,23 @@ Partial Class Form1
         Me.KitPanel.Controls.Add(Me.DiveKitCheckBox15)
         Me.KitPanel.Controls.Add(Me.DiveKitCheckBox16)
         Me.KitPanel.Controls.Add(Me.FinsCheckBox)
+        Me.KitPanel.Controls.Add(Me.GlovesCheckBox)
+        Me.KitPanel.Controls.Add(Me.HoodCheckBox)
+        Me.KitPanel.Controls.Add(Me.KnifeCheckBox)
+        Me.KitPanel.Controls.Add(Me.MaskCheckBox)
+        Me.KitPanel.Controls.Add(Me.MittensCheckBox)
+        Me.KitPanel.Controls.Add(Me.SPGCheckBox)
+        Me.KitPanel.Controls.Add(Me.SnorkelCheckBox)
+        Me.KitPanel.Controls.Add(Me.WeightCheckBox)
+        Me.KitPanel.Controls.Add(Me.ClearSelectionButton)
+        Me.KitPanel.Controls.Add(Me.LoadKitButton)
+        Me.KitPanel.Controls.Add(Me.BackBCDPictureBox)
+        Me.KitPanel.Controls.Add(Me.BackFeetPictureBox)
+        Me.KitPanel.Controls.Add(Me.BackHeadPictureBox)
+        Me.KitPanel.Controls.Add(Me.BackLHandPictureBox)
+        Me.KitPanel.Controls.Add(Me.BackNifePictureBox)
+        Me.KitPanel.Controls.Add(Me.BackRHandPictureBox)
+        Me.KitPanel.Controls.Add(Me.BackWeightPictureBox)
         Me.KitPanel.Controls.Add(Me.FrontBCDPictureBox)
         Me.KitPanel.Controls.Add(Me.FrontFeetPictureBox)
         Me.KitPanel.Controls.Add(Me.FrontHeadPictureBox)
@@ -8635,15 +8644,6 @@ Partial Class Form1
         Me.KitPanel.Controls.Add(Me.FrontNifePictureBox)
         Me.KitPanel.Controls.Add(Me.FrontRHandPictureBox)
         Me.KitPanel.Controls.Add(Me.FrontWeightPictureBox)
-        Me.KitPanel.Controls.Add(Me.GlovesCheckBox)
-        Me.KitPanel.Controls.Add(Me.HoodCheckBox)
-        Me.KitPanel.Controls.Add(Me.KnifeCheckBox)
-        Me.KitPanel.Controls.Add(Me.LoadKitButton)
-        Me.KitPanel.Controls.Add(Me.MaskCheckBox)
-        Me.KitPanel.Controls.Add(Me.MittensCheckBox)
-        Me.KitPanel.Controls.Add(Me.SPGCheckBox)
-        Me.KitPanel.Controls.Add(Me.SnorkelCheckBox)
-        Me.KitPanel.Controls.Add(Me.WeightCheckBox)
         Me.KitPanel.Controls.Add(Me.Panel26)
         Me.KitPanel.Controls.Add(Me.DiveSuitPanel)
         Me.KitPanel.Controls.Add(Me.RegulatorPanel)
@@ -8664,344 +8664,209 @@ Partial Class Form1
         Me.BCDCheckBox.Text = "BCD"
         Me.BCDCheckBox.UseVisualStyleBackColor = True
         '
-        'BackBCDPictureBox
-        '
-        Me.BackBCDPictureBox.Location = New System.Drawing.Point(56, 3)
-        Me.BackBCDPictureBox.Name = "BackBCDPictureBox"
-        Me.BackBCDPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackBCDPictureBox.TabIndex = 1
-        Me.BackBCDPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackBCDPictureBox.TabStop = False
-        '
-        'BackFeetPictureBox
-        '
-        Me.BackFeetPictureBox.Location = New System.Drawing.Point(122, 3)
-        Me.BackFeetPictureBox.Name = "BackFeetPictureBox"
-        Me.BackFeetPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackFeetPictureBox.TabIndex = 2
-        Me.BackFeetPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackFeetPictureBox.TabStop = False
-        '
-        'BackHeadPictureBox
-        '
-        Me.BackHeadPictureBox.Location = New System.Drawing.Point(188, 3)
-        Me.BackHeadPictureBox.Name = "BackHeadPictureBox"
-        Me.BackHeadPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackHeadPictureBox.TabIndex = 3
-        Me.BackHeadPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackHeadPictureBox.TabStop = False
-        '
-        'BackLHandPictureBox
-        '
-        Me.BackLHandPictureBox.Location = New System.Drawing.Point(254, 3)
-        Me.BackLHandPictureBox.Name = "BackLHandPictureBox"
-        Me.BackLHandPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackLHandPictureBox.TabIndex = 4
-        Me.BackLHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackLHandPictureBox.TabStop = False
-        '
-        'BackNifePictureBox
-        '
-        Me.BackNifePictureBox.Location = New System.Drawing.Point(320, 3)
-        Me.BackNifePictureBox.Name = "BackNifePictureBox"
-        Me.BackNifePictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackNifePictureBox.TabIndex = 5
-        Me.BackNifePictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackNifePictureBox.TabStop = False
-        '
-        'BackRHandPictureBox
-        '
-        Me.BackRHandPictureBox.Location = New System.Drawing.Point(386, 3)
-        Me.BackRHandPictureBox.Name = "BackRHandPictureBox"
-        Me.BackRHandPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackRHandPictureBox.TabIndex = 6
-        Me.BackRHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackRHandPictureBox.TabStop = False
-        '
-        'BackWeightPictureBox
-        '
-        Me.BackWeightPictureBox.Location = New System.Drawing.Point(452, 3)
-        Me.BackWeightPictureBox.Name = "BackWeightPictureBox"
-        Me.BackWeightPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.BackWeightPictureBox.TabIndex = 7
-        Me.BackWeightPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BackWeightPictureBox.TabStop = False
-        '
         'BootsCheckBox
         '
-        Me.BootsCheckBox.Location = New System.Drawing.Point(3, 119)
+        Me.BootsCheckBox.Location = New System.Drawing.Point(56, 3)
         Me.BootsCheckBox.Name = "BootsCheckBox"
         Me.BootsCheckBox.Size = New System.Drawing.Size(61, 22)
-        Me.BootsCheckBox.TabIndex = 8
+        Me.BootsCheckBox.TabIndex = 1
         Me.BootsCheckBox.Text = "Boots"
         Me.BootsCheckBox.UseVisualStyleBackColor = True
         '
-        'ClearSelectionButton
-        '
-        Me.ClearSelectionButton.Location = New System.Drawing.Point(70, 119)
-        Me.ClearSelectionButton.Name = "ClearSelectionButton"
-        Me.ClearSelectionButton.Size = New System.Drawing.Size(125, 25)
-        Me.ClearSelectionButton.TabIndex = 9
-        Me.ClearSelectionButton.Text = "Clear Selection"
-        Me.ClearSelectionButton.UseVisualStyleBackColor = True
-        '
         'DepthGuageCheckBox
         '
-        Me.DepthGuageCheckBox.Location = New System.Drawing.Point(201, 119)
+        Me.DepthGuageCheckBox.Location = New System.Drawing.Point(123, 3)
         Me.DepthGuageCheckBox.Name = "DepthGuageCheckBox"
         Me.DepthGuageCheckBox.Size = New System.Drawing.Size(160, 40)
-        Me.DepthGuageCheckBox.TabIndex = 10
+        Me.DepthGuageCheckBox.TabIndex = 2
         Me.DepthGuageCheckBox.Text = "Depth Guage"
         Me.DepthGuageCheckBox.UseVisualStyleBackColor = True
         Me.DepthGuageCheckBox.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox1
         '
-        Me.DiveKitCheckBox1.Location = New System.Drawing.Point(3, 165)
+        Me.DiveKitCheckBox1.Location = New System.Drawing.Point(3, 49)
         Me.DiveKitCheckBox1.Name = "DiveKitCheckBox1"
         Me.DiveKitCheckBox1.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox1.TabIndex = 11
+        Me.DiveKitCheckBox1.TabIndex = 3
         Me.DiveKitCheckBox1.Text = "Compass"
         Me.DiveKitCheckBox1.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox2
         '
-        Me.DiveKitCheckBox2.Location = New System.Drawing.Point(169, 165)
+        Me.DiveKitCheckBox2.Location = New System.Drawing.Point(169, 49)
         Me.DiveKitCheckBox2.Name = "DiveKitCheckBox2"
         Me.DiveKitCheckBox2.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox2.TabIndex = 12
+        Me.DiveKitCheckBox2.TabIndex = 4
         Me.DiveKitCheckBox2.Text = "Computer"
         Me.DiveKitCheckBox2.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox3
         '
-        Me.DiveKitCheckBox3.Location = New System.Drawing.Point(335, 165)
+        Me.DiveKitCheckBox3.Location = New System.Drawing.Point(335, 49)
         Me.DiveKitCheckBox3.Name = "DiveKitCheckBox3"
         Me.DiveKitCheckBox3.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox3.TabIndex = 13
+        Me.DiveKitCheckBox3.TabIndex = 5
         Me.DiveKitCheckBox3.Text = "Strobe"
         Me.DiveKitCheckBox3.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox4
         '
-        Me.DiveKitCheckBox4.Location = New System.Drawing.Point(3, 211)
+        Me.DiveKitCheckBox4.Location = New System.Drawing.Point(3, 95)
         Me.DiveKitCheckBox4.Name = "DiveKitCheckBox4"
         Me.DiveKitCheckBox4.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox4.TabIndex = 14
+        Me.DiveKitCheckBox4.TabIndex = 6
         Me.DiveKitCheckBox4.Text = "Small Flashlight"
         Me.DiveKitCheckBox4.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox5
         '
-        Me.DiveKitCheckBox5.Location = New System.Drawing.Point(169, 211)
+        Me.DiveKitCheckBox5.Location = New System.Drawing.Point(169, 95)
         Me.DiveKitCheckBox5.Name = "DiveKitCheckBox5"
         Me.DiveKitCheckBox5.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox5.TabIndex = 15
+        Me.DiveKitCheckBox5.TabIndex = 7
         Me.DiveKitCheckBox5.Text = "Large Flashlight"
         Me.DiveKitCheckBox5.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox5.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox6
         '
-        Me.DiveKitCheckBox6.Location = New System.Drawing.Point(335, 211)
+        Me.DiveKitCheckBox6.Location = New System.Drawing.Point(335, 95)
         Me.DiveKitCheckBox6.Name = "DiveKitCheckBox6"
         Me.DiveKitCheckBox6.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox6.TabIndex = 16
+        Me.DiveKitCheckBox6.TabIndex = 8
         Me.DiveKitCheckBox6.Text = "Buoy"
         Me.DiveKitCheckBox6.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox6.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox7
         '
-        Me.DiveKitCheckBox7.Location = New System.Drawing.Point(3, 257)
+        Me.DiveKitCheckBox7.Location = New System.Drawing.Point(3, 141)
         Me.DiveKitCheckBox7.Name = "DiveKitCheckBox7"
         Me.DiveKitCheckBox7.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox7.TabIndex = 17
+        Me.DiveKitCheckBox7.TabIndex = 9
         Me.DiveKitCheckBox7.Text = "Reel"
         Me.DiveKitCheckBox7.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox7.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox8
         '
-        Me.DiveKitCheckBox8.Location = New System.Drawing.Point(169, 257)
+        Me.DiveKitCheckBox8.Location = New System.Drawing.Point(169, 141)
         Me.DiveKitCheckBox8.Name = "DiveKitCheckBox8"
         Me.DiveKitCheckBox8.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox8.TabIndex = 18
+        Me.DiveKitCheckBox8.TabIndex = 10
         Me.DiveKitCheckBox8.Text = "Net"
         Me.DiveKitCheckBox8.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox8.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox9
         '
-        Me.DiveKitCheckBox9.Location = New System.Drawing.Point(335, 257)
+        Me.DiveKitCheckBox9.Location = New System.Drawing.Point(335, 141)
         Me.DiveKitCheckBox9.Name = "DiveKitCheckBox9"
         Me.DiveKitCheckBox9.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox9.TabIndex = 19
+        Me.DiveKitCheckBox9.TabIndex = 11
         Me.DiveKitCheckBox9.Text = "Slate"
         Me.DiveKitCheckBox9.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox9.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox10
         '
-        Me.DiveKitCheckBox10.Location = New System.Drawing.Point(3, 303)
+        Me.DiveKitCheckBox10.Location = New System.Drawing.Point(3, 187)
         Me.DiveKitCheckBox10.Name = "DiveKitCheckBox10"
         Me.DiveKitCheckBox10.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox10.TabIndex = 20
+        Me.DiveKitCheckBox10.TabIndex = 12
         Me.DiveKitCheckBox10.Text = "Camera"
         Me.DiveKitCheckBox10.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox10.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox11
         '
-        Me.DiveKitCheckBox11.Location = New System.Drawing.Point(169, 303)
+        Me.DiveKitCheckBox11.Location = New System.Drawing.Point(169, 187)
         Me.DiveKitCheckBox11.Name = "DiveKitCheckBox11"
         Me.DiveKitCheckBox11.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox11.TabIndex = 21
+        Me.DiveKitCheckBox11.TabIndex = 13
         Me.DiveKitCheckBox11.Text = "Video"
         Me.DiveKitCheckBox11.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox11.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox12
         '
-        Me.DiveKitCheckBox12.Location = New System.Drawing.Point(335, 303)
+        Me.DiveKitCheckBox12.Location = New System.Drawing.Point(335, 187)
         Me.DiveKitCheckBox12.Name = "DiveKitCheckBox12"
         Me.DiveKitCheckBox12.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox12.TabIndex = 22
+        Me.DiveKitCheckBox12.TabIndex = 14
         Me.DiveKitCheckBox12.Text = "Spear Gun"
         Me.DiveKitCheckBox12.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox12.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox13
         '
-        Me.DiveKitCheckBox13.Location = New System.Drawing.Point(3, 349)
+        Me.DiveKitCheckBox13.Location = New System.Drawing.Point(3, 233)
         Me.DiveKitCheckBox13.Name = "DiveKitCheckBox13"
         Me.DiveKitCheckBox13.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox13.TabIndex = 23
+        Me.DiveKitCheckBox13.TabIndex = 15
         Me.DiveKitCheckBox13.Text = "Scooter"
         Me.DiveKitCheckBox13.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox13.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox14
         '
-        Me.DiveKitCheckBox14.Location = New System.Drawing.Point(169, 349)
+        Me.DiveKitCheckBox14.Location = New System.Drawing.Point(169, 233)
         Me.DiveKitCheckBox14.Name = "DiveKitCheckBox14"
         Me.DiveKitCheckBox14.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox14.TabIndex = 24
+        Me.DiveKitCheckBox14.TabIndex = 16
         Me.DiveKitCheckBox14.Text = "Buddy Line"
         Me.DiveKitCheckBox14.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox14.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox15
         '
-        Me.DiveKitCheckBox15.Location = New System.Drawing.Point(335, 349)
+        Me.DiveKitCheckBox15.Location = New System.Drawing.Point(335, 233)
         Me.DiveKitCheckBox15.Name = "DiveKitCheckBox15"
         Me.DiveKitCheckBox15.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox15.TabIndex = 25
+        Me.DiveKitCheckBox15.TabIndex = 17
         Me.DiveKitCheckBox15.Text = "Flag"
         Me.DiveKitCheckBox15.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox15.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'DiveKitCheckBox16
         '
-        Me.DiveKitCheckBox16.Location = New System.Drawing.Point(3, 395)
+        Me.DiveKitCheckBox16.Location = New System.Drawing.Point(3, 279)
         Me.DiveKitCheckBox16.Name = "DiveKitCheckBox16"
         Me.DiveKitCheckBox16.Size = New System.Drawing.Size(160, 40)
-        Me.DiveKitCheckBox16.TabIndex = 26
+        Me.DiveKitCheckBox16.TabIndex = 18
         Me.DiveKitCheckBox16.Text = "First Aid"
         Me.DiveKitCheckBox16.UseVisualStyleBackColor = True
         Me.DiveKitCheckBox16.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'FinsCheckBox
         '
-        Me.FinsCheckBox.Location = New System.Drawing.Point(3, 441)
+        Me.FinsCheckBox.Location = New System.Drawing.Point(3, 325)
         Me.FinsCheckBox.Name = "FinsCheckBox"
         Me.FinsCheckBox.Size = New System.Drawing.Size(54, 22)
-        Me.FinsCheckBox.TabIndex = 27
+        Me.FinsCheckBox.TabIndex = 19
         Me.FinsCheckBox.Text = "Fins"
         Me.FinsCheckBox.UseVisualStyleBackColor = True
         '
-        'FrontBCDPictureBox
-        '
-        Me.FrontBCDPictureBox.Location = New System.Drawing.Point(63, 441)
-        Me.FrontBCDPictureBox.Name = "FrontBCDPictureBox"
-        Me.FrontBCDPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontBCDPictureBox.TabIndex = 28
-        Me.FrontBCDPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontBCDPictureBox.TabStop = False
-        '
-        'FrontFeetPictureBox
-        '
-        Me.FrontFeetPictureBox.Location = New System.Drawing.Point(129, 441)
-        Me.FrontFeetPictureBox.Name = "FrontFeetPictureBox"
-        Me.FrontFeetPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontFeetPictureBox.TabIndex = 29
-        Me.FrontFeetPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontFeetPictureBox.TabStop = False
-        '
-        'FrontHeadPictureBox
-        '
-        Me.FrontHeadPictureBox.Location = New System.Drawing.Point(195, 441)
-        Me.FrontHeadPictureBox.Name = "FrontHeadPictureBox"
-        Me.FrontHeadPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontHeadPictureBox.TabIndex = 30
-        Me.FrontHeadPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontHeadPictureBox.TabStop = False
-        '
-        'FrontLHandPictureBox
-        '
-        Me.FrontLHandPictureBox.Location = New System.Drawing.Point(261, 441)
-        Me.FrontLHandPictureBox.Name = "FrontLHandPictureBox"
-        Me.FrontLHandPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontLHandPictureBox.TabIndex = 31
-        Me.FrontLHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontLHandPictureBox.TabStop = False
-        '
-        'FrontNifePictureBox
-        '
-        Me.FrontNifePictureBox.Location = New System.Drawing.Point(327, 441)
-        Me.FrontNifePictureBox.Name = "FrontNifePictureBox"
-        Me.FrontNifePictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontNifePictureBox.TabIndex = 32
-        Me.FrontNifePictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontNifePictureBox.TabStop = False
-        '
-        'FrontRHandPictureBox
-        '
-        Me.FrontRHandPictureBox.Location = New System.Drawing.Point(393, 441)
-        Me.FrontRHandPictureBox.Name = "FrontRHandPictureBox"
-        Me.FrontRHandPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontRHandPictureBox.TabIndex = 33
-        Me.FrontRHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontRHandPictureBox.TabStop = False
-        '
-        'FrontWeightPictureBox
-        '
-        Me.FrontWeightPictureBox.Location = New System.Drawing.Point(459, 441)
-        Me.FrontWeightPictureBox.Name = "FrontWeightPictureBox"
-        Me.FrontWeightPictureBox.Size = New System.Drawing.Size(60, 110)
-        Me.FrontWeightPictureBox.TabIndex = 34
-        Me.FrontWeightPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.FrontWeightPictureBox.TabStop = False
-        '
         'GlovesCheckBox
         '
-        Me.GlovesCheckBox.Location = New System.Drawing.Point(3, 557)
+        Me.GlovesCheckBox.Location = New System.Drawing.Point(63, 325)
         Me.GlovesCheckBox.Name = "GlovesCheckBox"
         Me.GlovesCheckBox.Size = New System.Drawing.Size(68, 22)
-        Me.GlovesCheckBox.TabIndex = 35
+        Me.GlovesCheckBox.TabIndex = 20
         Me.GlovesCheckBox.Text = "Gloves"
         Me.GlovesCheckBox.UseVisualStyleBackColor = True
         '
         'HoodCheckBox
         '
-        Me.HoodCheckBox.Location = New System.Drawing.Point(77, 557)
+        Me.HoodCheckBox.Location = New System.Drawing.Point(137, 325)
         Me.HoodCheckBox.Name = "HoodCheckBox"
         Me.HoodCheckBox.Size = New System.Drawing.Size(160, 40)
-        Me.HoodCheckBox.TabIndex = 36
+        Me.HoodCheckBox.TabIndex = 21
         Me.HoodCheckBox.Text = "Hood"
         Me.HoodCheckBox.UseVisualStyleBackColor = True
         Me.HoodCheckBox.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
@@ -9009,72 +8874,207 @@ Partial Class Form1
         '
         'KnifeCheckBox
         '
-        Me.KnifeCheckBox.Location = New System.Drawing.Point(243, 557)
+        Me.KnifeCheckBox.Location = New System.Drawing.Point(303, 325)
         Me.KnifeCheckBox.Name = "KnifeCheckBox"
         Me.KnifeCheckBox.Size = New System.Drawing.Size(61, 22)
-        Me.KnifeCheckBox.TabIndex = 37
+        Me.KnifeCheckBox.TabIndex = 22
         Me.KnifeCheckBox.Text = "Knife"
         Me.KnifeCheckBox.UseVisualStyleBackColor = True
         '
-        'LoadKitButton
-        '
-        Me.LoadKitButton.Location = New System.Drawing.Point(310, 557)
-        Me.LoadKitButton.Name = "LoadKitButton"
-        Me.LoadKitButton.Size = New System.Drawing.Size(76, 25)
-        Me.LoadKitButton.TabIndex = 38
-        Me.LoadKitButton.Text = "Load Kit"
-        Me.LoadKitButton.UseVisualStyleBackColor = True
-        '
         'MaskCheckBox
         '
-        Me.MaskCheckBox.Location = New System.Drawing.Point(392, 557)
+        Me.MaskCheckBox.Location = New System.Drawing.Point(370, 325)
         Me.MaskCheckBox.Name = "MaskCheckBox"
         Me.MaskCheckBox.Size = New System.Drawing.Size(54, 22)
-        Me.MaskCheckBox.TabIndex = 39
+        Me.MaskCheckBox.TabIndex = 23
         Me.MaskCheckBox.Text = "Mask"
         Me.MaskCheckBox.UseVisualStyleBackColor = True
         '
         'MittensCheckBox
         '
-        Me.MittensCheckBox.Location = New System.Drawing.Point(452, 557)
+        Me.MittensCheckBox.Location = New System.Drawing.Point(430, 325)
         Me.MittensCheckBox.Name = "MittensCheckBox"
         Me.MittensCheckBox.Size = New System.Drawing.Size(75, 22)
-        Me.MittensCheckBox.TabIndex = 40
+        Me.MittensCheckBox.TabIndex = 24
         Me.MittensCheckBox.Text = "Mittens"
         Me.MittensCheckBox.UseVisualStyleBackColor = True
         '
         'SPGCheckBox
         '
-        Me.SPGCheckBox.Location = New System.Drawing.Point(3, 603)
+        Me.SPGCheckBox.Location = New System.Drawing.Point(3, 371)
         Me.SPGCheckBox.Name = "SPGCheckBox"
         Me.SPGCheckBox.Size = New System.Drawing.Size(160, 40)
-        Me.SPGCheckBox.TabIndex = 41
+        Me.SPGCheckBox.TabIndex = 25
         Me.SPGCheckBox.Text = "SPG"
         Me.SPGCheckBox.UseVisualStyleBackColor = True
         Me.SPGCheckBox.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         '
         'SnorkelCheckBox
         '
-        Me.SnorkelCheckBox.Location = New System.Drawing.Point(169, 603)
+        Me.SnorkelCheckBox.Location = New System.Drawing.Point(169, 371)
         Me.SnorkelCheckBox.Name = "SnorkelCheckBox"
         Me.SnorkelCheckBox.Size = New System.Drawing.Size(75, 22)
-        Me.SnorkelCheckBox.TabIndex = 42
+        Me.SnorkelCheckBox.TabIndex = 26
         Me.SnorkelCheckBox.Text = "Snorkel"
         Me.SnorkelCheckBox.UseVisualStyleBackColor = True
         '
         'WeightCheckBox
         '
-        Me.WeightCheckBox.Location = New System.Drawing.Point(250, 603)
+        Me.WeightCheckBox.Location = New System.Drawing.Point(250, 371)
         Me.WeightCheckBox.Name = "WeightCheckBox"
         Me.WeightCheckBox.Size = New System.Drawing.Size(68, 22)
-        Me.WeightCheckBox.TabIndex = 43
+        Me.WeightCheckBox.TabIndex = 27
         Me.WeightCheckBox.Text = "Weight"
         Me.WeightCheckBox.UseVisualStyleBackColor = True
+        '
+        'ClearSelectionButton
+        '
+        Me.ClearSelectionButton.Location = New System.Drawing.Point(3, 417)
+        Me.ClearSelectionButton.Name = "ClearSelectionButton"
+        Me.ClearSelectionButton.Size = New System.Drawing.Size(125, 25)
+        Me.ClearSelectionButton.TabIndex = 28
+        Me.ClearSelectionButton.Text = "Clear Selection"
+        Me.ClearSelectionButton.UseVisualStyleBackColor = True
+        '
+        'LoadKitButton
+        '
+        Me.LoadKitButton.Location = New System.Drawing.Point(134, 417)
+        Me.LoadKitButton.Name = "LoadKitButton"
+        Me.LoadKitButton.Size = New System.Drawing.Size(76, 25)
+        Me.LoadKitButton.TabIndex = 29
+        Me.LoadKitButton.Text = "Load Kit"
+        Me.LoadKitButton.UseVisualStyleBackColor = True
+        '
+        'BackBCDPictureBox
+        '
+        Me.BackBCDPictureBox.Location = New System.Drawing.Point(3, 448)
+        Me.BackBCDPictureBox.Name = "BackBCDPictureBox"
+        Me.BackBCDPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackBCDPictureBox.TabIndex = 30
+        Me.BackBCDPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackBCDPictureBox.TabStop = False
+        '
+        'BackFeetPictureBox
+        '
+        Me.BackFeetPictureBox.Location = New System.Drawing.Point(69, 448)
+        Me.BackFeetPictureBox.Name = "BackFeetPictureBox"
+        Me.BackFeetPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackFeetPictureBox.TabIndex = 31
+        Me.BackFeetPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackFeetPictureBox.TabStop = False
+        '
+        'BackHeadPictureBox
+        '
+        Me.BackHeadPictureBox.Location = New System.Drawing.Point(135, 448)
+        Me.BackHeadPictureBox.Name = "BackHeadPictureBox"
+        Me.BackHeadPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackHeadPictureBox.TabIndex = 32
+        Me.BackHeadPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackHeadPictureBox.TabStop = False
+        '
+        'BackLHandPictureBox
+        '
+        Me.BackLHandPictureBox.Location = New System.Drawing.Point(201, 448)
+        Me.BackLHandPictureBox.Name = "BackLHandPictureBox"
+        Me.BackLHandPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackLHandPictureBox.TabIndex = 33
+        Me.BackLHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackLHandPictureBox.TabStop = False
+        '
+        'BackNifePictureBox
+        '
+        Me.BackNifePictureBox.Location = New System.Drawing.Point(267, 448)
+        Me.BackNifePictureBox.Name = "BackNifePictureBox"
+        Me.BackNifePictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackNifePictureBox.TabIndex = 34
+        Me.BackNifePictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackNifePictureBox.TabStop = False
+        '
+        'BackRHandPictureBox
+        '
+        Me.BackRHandPictureBox.Location = New System.Drawing.Point(333, 448)
+        Me.BackRHandPictureBox.Name = "BackRHandPictureBox"
+        Me.BackRHandPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackRHandPictureBox.TabIndex = 35
+        Me.BackRHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackRHandPictureBox.TabStop = False
+        '
+        'BackWeightPictureBox
+        '
+        Me.BackWeightPictureBox.Location = New System.Drawing.Point(399, 448)
+        Me.BackWeightPictureBox.Name = "BackWeightPictureBox"
+        Me.BackWeightPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.BackWeightPictureBox.TabIndex = 36
+        Me.BackWeightPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BackWeightPictureBox.TabStop = False
+        '
+        'FrontBCDPictureBox
+        '
+        Me.FrontBCDPictureBox.Location = New System.Drawing.Point(465, 448)
+        Me.FrontBCDPictureBox.Name = "FrontBCDPictureBox"
+        Me.FrontBCDPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontBCDPictureBox.TabIndex = 37
+        Me.FrontBCDPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontBCDPictureBox.TabStop = False
+        '
+        'FrontFeetPictureBox
+        '
+        Me.FrontFeetPictureBox.Location = New System.Drawing.Point(3, 564)
+        Me.FrontFeetPictureBox.Name = "FrontFeetPictureBox"
+        Me.FrontFeetPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontFeetPictureBox.TabIndex = 38
+        Me.FrontFeetPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontFeetPictureBox.TabStop = False
+        '
+        'FrontHeadPictureBox
+        '
+        Me.FrontHeadPictureBox.Location = New System.Drawing.Point(69, 564)
+        Me.FrontHeadPictureBox.Name = "FrontHeadPictureBox"
+        Me.FrontHeadPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontHeadPictureBox.TabIndex = 39
+        Me.FrontHeadPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontHeadPictureBox.TabStop = False
+        '
+        'FrontLHandPictureBox
+        '
+        Me.FrontLHandPictureBox.Location = New System.Drawing.Point(135, 564)
+        Me.FrontLHandPictureBox.Name = "FrontLHandPictureBox"
+        Me.FrontLHandPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontLHandPictureBox.TabIndex = 40
+        Me.FrontLHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontLHandPictureBox.TabStop = False
+        '
+        'FrontNifePictureBox
+        '
+        Me.FrontNifePictureBox.Location = New System.Drawing.Point(201, 564)
+        Me.FrontNifePictureBox.Name = "FrontNifePictureBox"
+        Me.FrontNifePictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontNifePictureBox.TabIndex = 41
+        Me.FrontNifePictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontNifePictureBox.TabStop = False
+        '
+        'FrontRHandPictureBox
+        '
+        Me.FrontRHandPictureBox.Location = New System.Drawing.Point(267, 564)
+        Me.FrontRHandPictureBox.Name = "FrontRHandPictureBox"
+        Me.FrontRHandPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontRHandPictureBox.TabIndex = 42
+        Me.FrontRHandPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontRHandPictureBox.TabStop = False
+        '
+        'FrontWeightPictureBox
+        '
+        Me.FrontWeightPictureBox.Location = New System.Drawing.Point(333, 564)
+        Me.FrontWeightPictureBox.Name = "FrontWeightPictureBox"
+        Me.FrontWeightPictureBox.Size = New System.Drawing.Size(60, 110)
+        Me.FrontWeightPictureBox.TabIndex = 43
+        Me.FrontWeightPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.FrontWeightPictureBox.TabStop = False
         '
         'Panel26
         '
         Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Location = New System.Drawing.Point(3, 649)
+        Me.Panel26.Location = New System.Drawing.Point(3, 680)
         Me.Panel26.Name = "Panel26"
         Me.Panel26.Size = New System.Drawing.Size(40, 20)
         Me.Panel26.TabIndex = 44
@@ -9089,9 +9089,9 @@ Partial Class Form1
         Me.DiveSuitPanel.Controls.Add(Me.DiveSuitRadioButton5)
         Me.DiveSuitPanel.Controls.Add(Me.ThermalsCheckBox)
         Me.DiveSuitPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DiveSuitPanel.Location = New System.Drawing.Point(3, 675)
+        Me.DiveSuitPanel.Location = New System.Drawing.Point(3, 706)
         Me.DiveSuitPanel.Name = "DiveSuitPanel"
-        Me.DiveSuitPanel.Size = New System.Drawing.Size(491, 84)
+        Me.DiveSuitPanel.Size = New System.Drawing.Size(516, 84)
         Me.DiveSuitPanel.TabIndex = 45
         '
         'DiveSuitLabel
@@ -9113,7 +9113,7 @@ Partial Class Form1
         '
         'DiveSuitRadioButton2
         '
-        Me.DiveSuitRadioButton2.Location = New System.Drawing.Point(217, 3)
+        Me.DiveSuitRadioButton2.Location = New System.Drawing.Point(3, 31)
         Me.DiveSuitRadioButton2.Name = "DiveSuitRadioButton2"
         Me.DiveSuitRadioButton2.Size = New System.Drawing.Size(131, 22)
         Me.DiveSuitRadioButton2.TabIndex = 2
@@ -9122,7 +9122,7 @@ Partial Class Form1
         '
         'DiveSuitRadioButton3
         '
-        Me.DiveSuitRadioButton3.Location = New System.Drawing.Point(354, 3)
+        Me.DiveSuitRadioButton3.Location = New System.Drawing.Point(140, 31)
         Me.DiveSuitRadioButton3.Name = "DiveSuitRadioButton3"
         Me.DiveSuitRadioButton3.Size = New System.Drawing.Size(131, 22)
         Me.DiveSuitRadioButton3.TabIndex = 3
@@ -9131,7 +9131,7 @@ Partial Class Form1
         '
         'DiveSuitRadioButton4
         '
-        Me.DiveSuitRadioButton4.Location = New System.Drawing.Point(3, 31)
+        Me.DiveSuitRadioButton4.Location = New System.Drawing.Point(277, 31)
         Me.DiveSuitRadioButton4.Name = "DiveSuitRadioButton4"
         Me.DiveSuitRadioButton4.Size = New System.Drawing.Size(131, 22)
         Me.DiveSuitRadioButton4.TabIndex = 4
@@ -9140,7 +9140,7 @@ Partial Class Form1
         '
         'DiveSuitRadioButton5
         '
-        Me.DiveSuitRadioButton5.Location = New System.Drawing.Point(140, 31)
+        Me.DiveSuitRadioButton5.Location = New System.Drawing.Point(414, 31)
         Me.DiveSuitRadioButton5.Name = "DiveSuitRadioButton5"
         Me.DiveSuitRadioButton5.Size = New System.Drawing.Size(96, 22)
         Me.DiveSuitRadioButton5.TabIndex = 5
@@ -9158,9 +9158,6 @@ Partial Class Form1
         '
         'RegulatorPanel
         '
-        Me.RegulatorPanel.Controls.Add(Me.Label27)
-        Me.RegulatorPanel.Controls.Add(Me.Label38)
-        Me.RegulatorPanel.Controls.Add(Me.Label39)
         Me.RegulatorPanel.Controls.Add(Me.PriRegCheckBox1)
         Me.RegulatorPanel.Controls.Add(Me.PriRegCheckBox2)
         Me.RegulatorPanel.Controls.Add(Me.PriRegCheckBox3)
@@ -9171,290 +9168,250 @@ Partial Class Form1
         Me.RegulatorPanel.Controls.Add(Me.SecRegCheckBox3)
         Me.RegulatorPanel.Controls.Add(Me.SecRegCheckBox4)
         Me.RegulatorPanel.Controls.Add(Me.SecRegCheckBox5)
+        Me.RegulatorPanel.Controls.Add(Me.Label27)
+        Me.RegulatorPanel.Controls.Add(Me.Label38)
+        Me.RegulatorPanel.Controls.Add(Me.Label39)
         Me.RegulatorPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.RegulatorPanel.Location = New System.Drawing.Point(3, 765)
+        Me.RegulatorPanel.Location = New System.Drawing.Point(3, 796)
         Me.RegulatorPanel.Name = "RegulatorPanel"
-        Me.RegulatorPanel.Size = New System.Drawing.Size(556, 56)
+        Me.RegulatorPanel.Size = New System.Drawing.Size(573, 82)
         Me.RegulatorPanel.TabIndex = 46
-        '
-        'Label27
-        '
-        Me.Label27.Location = New System.Drawing.Point(3, 3)
-        Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(20, 20)
-        Me.Label27.TabIndex = 0
-        Me.Label27.Text = ""
-        '
-        'Label38
-        '
-        Me.Label38.Location = New System.Drawing.Point(29, 3)
-        Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(20, 20)
-        Me.Label38.TabIndex = 1
-        Me.Label38.Text = ""
-        '
-        'Label39
-        '
-        Me.Label39.Location = New System.Drawing.Point(55, 3)
-        Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(20, 20)
-        Me.Label39.TabIndex = 2
-        Me.Label39.Text = ""
         '
         'PriRegCheckBox1
         '
-        Me.PriRegCheckBox1.Location = New System.Drawing.Point(81, 3)
+        Me.PriRegCheckBox1.Location = New System.Drawing.Point(3, 3)
         Me.PriRegCheckBox1.Name = "PriRegCheckBox1"
         Me.PriRegCheckBox1.Size = New System.Drawing.Size(89, 22)
-        Me.PriRegCheckBox1.TabIndex = 3
+        Me.PriRegCheckBox1.TabIndex = 0
         Me.PriRegCheckBox1.Text = "Pri Reg 1"
         Me.PriRegCheckBox1.UseVisualStyleBackColor = True
         '
         'PriRegCheckBox2
         '
-        Me.PriRegCheckBox2.Location = New System.Drawing.Point(176, 3)
+        Me.PriRegCheckBox2.Location = New System.Drawing.Point(98, 3)
         Me.PriRegCheckBox2.Name = "PriRegCheckBox2"
         Me.PriRegCheckBox2.Size = New System.Drawing.Size(89, 22)
-        Me.PriRegCheckBox2.TabIndex = 4
+        Me.PriRegCheckBox2.TabIndex = 1
         Me.PriRegCheckBox2.Text = "Pri Reg 2"
         Me.PriRegCheckBox2.UseVisualStyleBackColor = True
         '
         'PriRegCheckBox3
         '
-        Me.PriRegCheckBox3.Location = New System.Drawing.Point(271, 3)
+        Me.PriRegCheckBox3.Location = New System.Drawing.Point(193, 3)
         Me.PriRegCheckBox3.Name = "PriRegCheckBox3"
         Me.PriRegCheckBox3.Size = New System.Drawing.Size(89, 22)
-        Me.PriRegCheckBox3.TabIndex = 5
+        Me.PriRegCheckBox3.TabIndex = 2
         Me.PriRegCheckBox3.Text = "Pri Reg 3"
         Me.PriRegCheckBox3.UseVisualStyleBackColor = True
         '
         'PriRegCheckBox4
         '
-        Me.PriRegCheckBox4.Location = New System.Drawing.Point(366, 3)
+        Me.PriRegCheckBox4.Location = New System.Drawing.Point(288, 3)
         Me.PriRegCheckBox4.Name = "PriRegCheckBox4"
         Me.PriRegCheckBox4.Size = New System.Drawing.Size(89, 22)
-        Me.PriRegCheckBox4.TabIndex = 6
+        Me.PriRegCheckBox4.TabIndex = 3
         Me.PriRegCheckBox4.Text = "Pri Reg 4"
         Me.PriRegCheckBox4.UseVisualStyleBackColor = True
         '
         'PriRegCheckBox5
         '
-        Me.PriRegCheckBox5.Location = New System.Drawing.Point(461, 3)
+        Me.PriRegCheckBox5.Location = New System.Drawing.Point(383, 3)
         Me.PriRegCheckBox5.Name = "PriRegCheckBox5"
         Me.PriRegCheckBox5.Size = New System.Drawing.Size(89, 22)
-        Me.PriRegCheckBox5.TabIndex = 7
+        Me.PriRegCheckBox5.TabIndex = 4
         Me.PriRegCheckBox5.Text = "Pri Reg 5"
         Me.PriRegCheckBox5.UseVisualStyleBackColor = True
         '
         'SecRegCheckBox1
         '
-        Me.SecRegCheckBox1.Location = New System.Drawing.Point(3, 31)
+        Me.SecRegCheckBox1.Location = New System.Drawing.Point(478, 3)
         Me.SecRegCheckBox1.Name = "SecRegCheckBox1"
         Me.SecRegCheckBox1.Size = New System.Drawing.Size(89, 22)
-        Me.SecRegCheckBox1.TabIndex = 8
+        Me.SecRegCheckBox1.TabIndex = 5
         Me.SecRegCheckBox1.Text = "Sec Reg 1"
         Me.SecRegCheckBox1.UseVisualStyleBackColor = True
         '
         'SecRegCheckBox2
         '
-        Me.SecRegCheckBox2.Location = New System.Drawing.Point(98, 31)
+        Me.SecRegCheckBox2.Location = New System.Drawing.Point(3, 31)
         Me.SecRegCheckBox2.Name = "SecRegCheckBox2"
         Me.SecRegCheckBox2.Size = New System.Drawing.Size(89, 22)
-        Me.SecRegCheckBox2.TabIndex = 9
+        Me.SecRegCheckBox2.TabIndex = 6
         Me.SecRegCheckBox2.Text = "Sec Reg 2"
         Me.SecRegCheckBox2.UseVisualStyleBackColor = True
         '
         'SecRegCheckBox3
         '
-        Me.SecRegCheckBox3.Location = New System.Drawing.Point(193, 31)
+        Me.SecRegCheckBox3.Location = New System.Drawing.Point(98, 31)
         Me.SecRegCheckBox3.Name = "SecRegCheckBox3"
         Me.SecRegCheckBox3.Size = New System.Drawing.Size(89, 22)
-        Me.SecRegCheckBox3.TabIndex = 10
+        Me.SecRegCheckBox3.TabIndex = 7
         Me.SecRegCheckBox3.Text = "Sec Reg 3"
         Me.SecRegCheckBox3.UseVisualStyleBackColor = True
         '
         'SecRegCheckBox4
         '
-        Me.SecRegCheckBox4.Location = New System.Drawing.Point(288, 31)
+        Me.SecRegCheckBox4.Location = New System.Drawing.Point(193, 31)
         Me.SecRegCheckBox4.Name = "SecRegCheckBox4"
         Me.SecRegCheckBox4.Size = New System.Drawing.Size(89, 22)
-        Me.SecRegCheckBox4.TabIndex = 11
+        Me.SecRegCheckBox4.TabIndex = 8
         Me.SecRegCheckBox4.Text = "Sec Reg 4"
         Me.SecRegCheckBox4.UseVisualStyleBackColor = True
         '
         'SecRegCheckBox5
         '
-        Me.SecRegCheckBox5.Location = New System.Drawing.Point(383, 31)
+        Me.SecRegCheckBox5.Location = New System.Drawing.Point(288, 31)
         Me.SecRegCheckBox5.Name = "SecRegCheckBox5"
         Me.SecRegCheckBox5.Size = New System.Drawing.Size(89, 22)
-        Me.SecRegCheckBox5.TabIndex = 12
+        Me.SecRegCheckBox5.TabIndex = 9
         Me.SecRegCheckBox5.Text = "Sec Reg 5"
         Me.SecRegCheckBox5.UseVisualStyleBackColor = True
         '
+        'Label27
+        '
+        Me.Label27.Location = New System.Drawing.Point(3, 59)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(20, 20)
+        Me.Label27.TabIndex = 10
+        Me.Label27.Text = ""
+        '
+        'Label38
+        '
+        Me.Label38.Location = New System.Drawing.Point(29, 59)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(20, 20)
+        Me.Label38.TabIndex = 11
+        Me.Label38.Text = ""
+        '
+        'Label39
+        '
+        Me.Label39.Location = New System.Drawing.Point(55, 59)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(20, 20)
+        Me.Label39.TabIndex = 12
+        Me.Label39.Text = ""
+        '
         'TanksPanel
         '
-        Me.TanksPanel.Controls.Add(Me.Label145)
-        Me.TanksPanel.Controls.Add(Me.DCTankWPTextBox1)
-        Me.TanksPanel.Controls.Add(Me.DCTankWPTextBox2)
         Me.TanksPanel.Controls.Add(Me.DeconTank1CheckBox)
         Me.TanksPanel.Controls.Add(Me.DeconTank2CheckBox)
         Me.TanksPanel.Controls.Add(Me.MainTankCheckBox1)
         Me.TanksPanel.Controls.Add(Me.MainTankCheckBox2)
-        Me.TanksPanel.Controls.Add(Me.MainTankWPTextBox1)
-        Me.TanksPanel.Controls.Add(Me.MainTankWPTextBox2)
+        Me.TanksPanel.Controls.Add(Me.PonyTankCheckBox)
         Me.TanksPanel.Controls.Add(Me.PPDeConSize1Label)
         Me.TanksPanel.Controls.Add(Me.PPDeConSize2Label)
         Me.TanksPanel.Controls.Add(Me.PPMainSizeLabel1)
         Me.TanksPanel.Controls.Add(Me.PPMainSizeLabel2)
         Me.TanksPanel.Controls.Add(Me.PPPonySizeLabel)
-        Me.TanksPanel.Controls.Add(Me.PonyTankCheckBox)
-        Me.TanksPanel.Controls.Add(Me.PonyTankWPTextBox)
         Me.TanksPanel.Controls.Add(Me.TankUnitLabel01)
         Me.TanksPanel.Controls.Add(Me.TankUnitLabel02)
         Me.TanksPanel.Controls.Add(Me.TankUnitLabel03)
         Me.TanksPanel.Controls.Add(Me.TankUnitLabel04)
         Me.TanksPanel.Controls.Add(Me.TankUnitLabel05)
         Me.TanksPanel.Controls.Add(Me.TanksLabel)
+        Me.TanksPanel.Controls.Add(Me.DCTankWPTextBox1)
+        Me.TanksPanel.Controls.Add(Me.DCTankWPTextBox2)
+        Me.TanksPanel.Controls.Add(Me.MainTankWPTextBox1)
+        Me.TanksPanel.Controls.Add(Me.MainTankWPTextBox2)
+        Me.TanksPanel.Controls.Add(Me.PonyTankWPTextBox)
+        Me.TanksPanel.Controls.Add(Me.Label145)
         Me.TanksPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TanksPanel.Location = New System.Drawing.Point(3, 827)
+        Me.TanksPanel.Location = New System.Drawing.Point(3, 884)
         Me.TanksPanel.Name = "TanksPanel"
-        Me.TanksPanel.Size = New System.Drawing.Size(437, 214)
+        Me.TanksPanel.Size = New System.Drawing.Size(547, 292)
         Me.TanksPanel.TabIndex = 47
-        '
-        'Label145
-        '
-        Me.Label145.Location = New System.Drawing.Point(3, 3)
-        Me.Label145.Name = "Label145"
-        Me.Label145.Size = New System.Drawing.Size(20, 20)
-        Me.Label145.TabIndex = 0
-        Me.Label145.Text = ""
-        '
-        'DCTankWPTextBox1
-        '
-        Me.DCTankWPTextBox1.Location = New System.Drawing.Point(29, 3)
-        Me.DCTankWPTextBox1.Name = "DCTankWPTextBox1"
-        Me.DCTankWPTextBox1.Size = New System.Drawing.Size(130, 20)
-        Me.DCTankWPTextBox1.TabIndex = 1
-        '
-        'DCTankWPTextBox2
-        '
-        Me.DCTankWPTextBox2.Location = New System.Drawing.Point(165, 3)
-        Me.DCTankWPTextBox2.Name = "DCTankWPTextBox2"
-        Me.DCTankWPTextBox2.Size = New System.Drawing.Size(130, 20)
-        Me.DCTankWPTextBox2.TabIndex = 2
         '
         'DeconTank1CheckBox
         '
-        Me.DeconTank1CheckBox.Location = New System.Drawing.Point(3, 29)
+        Me.DeconTank1CheckBox.Location = New System.Drawing.Point(3, 3)
         Me.DeconTank1CheckBox.Name = "DeconTank1CheckBox"
         Me.DeconTank1CheckBox.Size = New System.Drawing.Size(61, 22)
-        Me.DeconTank1CheckBox.TabIndex = 3
+        Me.DeconTank1CheckBox.TabIndex = 0
         Me.DeconTank1CheckBox.Text = "DC(1)"
         Me.DeconTank1CheckBox.UseVisualStyleBackColor = True
         '
         'DeconTank2CheckBox
         '
-        Me.DeconTank2CheckBox.Location = New System.Drawing.Point(70, 29)
+        Me.DeconTank2CheckBox.Location = New System.Drawing.Point(70, 3)
         Me.DeconTank2CheckBox.Name = "DeconTank2CheckBox"
         Me.DeconTank2CheckBox.Size = New System.Drawing.Size(61, 22)
-        Me.DeconTank2CheckBox.TabIndex = 4
+        Me.DeconTank2CheckBox.TabIndex = 1
         Me.DeconTank2CheckBox.Text = "DC(2)"
         Me.DeconTank2CheckBox.UseVisualStyleBackColor = True
         '
         'MainTankCheckBox1
         '
-        Me.MainTankCheckBox1.Location = New System.Drawing.Point(3, 57)
+        Me.MainTankCheckBox1.Location = New System.Drawing.Point(3, 31)
         Me.MainTankCheckBox1.Name = "MainTankCheckBox1"
         Me.MainTankCheckBox1.Size = New System.Drawing.Size(75, 22)
-        Me.MainTankCheckBox1.TabIndex = 5
+        Me.MainTankCheckBox1.TabIndex = 2
         Me.MainTankCheckBox1.Text = "Tank(1)"
         Me.MainTankCheckBox1.UseVisualStyleBackColor = True
         '
         'MainTankCheckBox2
         '
-        Me.MainTankCheckBox2.Location = New System.Drawing.Point(84, 57)
+        Me.MainTankCheckBox2.Location = New System.Drawing.Point(84, 31)
         Me.MainTankCheckBox2.Name = "MainTankCheckBox2"
         Me.MainTankCheckBox2.Size = New System.Drawing.Size(75, 22)
-        Me.MainTankCheckBox2.TabIndex = 6
+        Me.MainTankCheckBox2.TabIndex = 3
         Me.MainTankCheckBox2.Text = "Tank(2)"
         Me.MainTankCheckBox2.UseVisualStyleBackColor = True
         '
-        'MainTankWPTextBox1
+        'PonyTankCheckBox
         '
-        Me.MainTankWPTextBox1.Location = New System.Drawing.Point(165, 57)
-        Me.MainTankWPTextBox1.Name = "MainTankWPTextBox1"
-        Me.MainTankWPTextBox1.Size = New System.Drawing.Size(130, 20)
-        Me.MainTankWPTextBox1.TabIndex = 7
-        '
-        'MainTankWPTextBox2
-        '
-        Me.MainTankWPTextBox2.Location = New System.Drawing.Point(301, 57)
-        Me.MainTankWPTextBox2.Name = "MainTankWPTextBox2"
-        Me.MainTankWPTextBox2.Size = New System.Drawing.Size(130, 20)
-        Me.MainTankWPTextBox2.TabIndex = 8
+        Me.PonyTankCheckBox.Location = New System.Drawing.Point(3, 59)
+        Me.PonyTankCheckBox.Name = "PonyTankCheckBox"
+        Me.PonyTankCheckBox.Size = New System.Drawing.Size(54, 22)
+        Me.PonyTankCheckBox.TabIndex = 4
+        Me.PonyTankCheckBox.Text = "Pony"
+        Me.PonyTankCheckBox.UseVisualStyleBackColor = True
         '
         'PPDeConSize1Label
         '
-        Me.PPDeConSize1Label.Location = New System.Drawing.Point(3, 85)
+        Me.PPDeConSize1Label.Location = New System.Drawing.Point(3, 87)
         Me.PPDeConSize1Label.Name = "PPDeConSize1Label"
         Me.PPDeConSize1Label.Size = New System.Drawing.Size(120, 20)
-        Me.PPDeConSize1Label.TabIndex = 9
+        Me.PPDeConSize1Label.TabIndex = 5
         Me.PPDeConSize1Label.Text = "PP De Con Size 1"
         '
         'PPDeConSize2Label
         '
-        Me.PPDeConSize2Label.Location = New System.Drawing.Point(129, 85)
+        Me.PPDeConSize2Label.Location = New System.Drawing.Point(129, 87)
         Me.PPDeConSize2Label.Name = "PPDeConSize2Label"
         Me.PPDeConSize2Label.Size = New System.Drawing.Size(120, 20)
-        Me.PPDeConSize2Label.TabIndex = 10
+        Me.PPDeConSize2Label.TabIndex = 6
         Me.PPDeConSize2Label.Text = "PP De Con Size 2"
         '
         'PPMainSizeLabel1
         '
-        Me.PPMainSizeLabel1.Location = New System.Drawing.Point(3, 111)
+        Me.PPMainSizeLabel1.Location = New System.Drawing.Point(3, 113)
         Me.PPMainSizeLabel1.Name = "PPMainSizeLabel1"
         Me.PPMainSizeLabel1.Size = New System.Drawing.Size(106, 20)
-        Me.PPMainSizeLabel1.TabIndex = 11
+        Me.PPMainSizeLabel1.TabIndex = 7
         Me.PPMainSizeLabel1.Text = "PP Main Size 1"
         '
         'PPMainSizeLabel2
         '
-        Me.PPMainSizeLabel2.Location = New System.Drawing.Point(115, 111)
+        Me.PPMainSizeLabel2.Location = New System.Drawing.Point(115, 113)
         Me.PPMainSizeLabel2.Name = "PPMainSizeLabel2"
         Me.PPMainSizeLabel2.Size = New System.Drawing.Size(106, 20)
-        Me.PPMainSizeLabel2.TabIndex = 12
+        Me.PPMainSizeLabel2.TabIndex = 8
         Me.PPMainSizeLabel2.Text = "PP Main Size 2"
         '
         'PPPonySizeLabel
         '
-        Me.PPPonySizeLabel.Location = New System.Drawing.Point(3, 137)
+        Me.PPPonySizeLabel.Location = New System.Drawing.Point(3, 139)
         Me.PPPonySizeLabel.Name = "PPPonySizeLabel"
         Me.PPPonySizeLabel.Size = New System.Drawing.Size(92, 20)
-        Me.PPPonySizeLabel.TabIndex = 13
+        Me.PPPonySizeLabel.TabIndex = 9
         Me.PPPonySizeLabel.Text = "PP Pony Size"
-        '
-        'PonyTankCheckBox
-        '
-        Me.PonyTankCheckBox.Location = New System.Drawing.Point(101, 137)
-        Me.PonyTankCheckBox.Name = "PonyTankCheckBox"
-        Me.PonyTankCheckBox.Size = New System.Drawing.Size(54, 22)
-        Me.PonyTankCheckBox.TabIndex = 14
-        Me.PonyTankCheckBox.Text = "Pony"
-        Me.PonyTankCheckBox.UseVisualStyleBackColor = True
-        '
-        'PonyTankWPTextBox
-        '
-        Me.PonyTankWPTextBox.Location = New System.Drawing.Point(161, 137)
-        Me.PonyTankWPTextBox.Name = "PonyTankWPTextBox"
-        Me.PonyTankWPTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.PonyTankWPTextBox.TabIndex = 15
         '
         'TankUnitLabel01
         '
         Me.TankUnitLabel01.Location = New System.Drawing.Point(3, 165)
         Me.TankUnitLabel01.Name = "TankUnitLabel01"
         Me.TankUnitLabel01.Size = New System.Drawing.Size(30, 20)
-        Me.TankUnitLabel01.TabIndex = 16
+        Me.TankUnitLabel01.TabIndex = 10
         Me.TankUnitLabel01.Text = "L"
         '
         'TankUnitLabel02
@@ -9462,7 +9419,7 @@ Partial Class Form1
         Me.TankUnitLabel02.Location = New System.Drawing.Point(39, 165)
         Me.TankUnitLabel02.Name = "TankUnitLabel02"
         Me.TankUnitLabel02.Size = New System.Drawing.Size(30, 20)
-        Me.TankUnitLabel02.TabIndex = 17
+        Me.TankUnitLabel02.TabIndex = 11
         Me.TankUnitLabel02.Text = "L"
         '
         'TankUnitLabel03
@@ -9470,7 +9427,7 @@ Partial Class Form1
         Me.TankUnitLabel03.Location = New System.Drawing.Point(75, 165)
         Me.TankUnitLabel03.Name = "TankUnitLabel03"
         Me.TankUnitLabel03.Size = New System.Drawing.Size(30, 20)
-        Me.TankUnitLabel03.TabIndex = 18
+        Me.TankUnitLabel03.TabIndex = 12
         Me.TankUnitLabel03.Text = "L"
         '
         'TankUnitLabel04
@@ -9478,7 +9435,7 @@ Partial Class Form1
         Me.TankUnitLabel04.Location = New System.Drawing.Point(111, 165)
         Me.TankUnitLabel04.Name = "TankUnitLabel04"
         Me.TankUnitLabel04.Size = New System.Drawing.Size(30, 20)
-        Me.TankUnitLabel04.TabIndex = 19
+        Me.TankUnitLabel04.TabIndex = 13
         Me.TankUnitLabel04.Text = "L"
         '
         'TankUnitLabel05
@@ -9486,7 +9443,7 @@ Partial Class Form1
         Me.TankUnitLabel05.Location = New System.Drawing.Point(147, 165)
         Me.TankUnitLabel05.Name = "TankUnitLabel05"
         Me.TankUnitLabel05.Size = New System.Drawing.Size(30, 20)
-        Me.TankUnitLabel05.TabIndex = 20
+        Me.TankUnitLabel05.TabIndex = 14
         Me.TankUnitLabel05.Text = "L"
         '
         'TanksLabel
@@ -9494,254 +9451,257 @@ Partial Class Form1
         Me.TanksLabel.Location = New System.Drawing.Point(3, 191)
         Me.TanksLabel.Name = "TanksLabel"
         Me.TanksLabel.Size = New System.Drawing.Size(43, 20)
-        Me.TanksLabel.TabIndex = 21
+        Me.TanksLabel.TabIndex = 15
         Me.TanksLabel.Text = "Tanks"
+        '
+        'DCTankWPTextBox1
+        '
+        Me.DCTankWPTextBox1.Location = New System.Drawing.Point(3, 217)
+        Me.DCTankWPTextBox1.Name = "DCTankWPTextBox1"
+        Me.DCTankWPTextBox1.Size = New System.Drawing.Size(130, 20)
+        Me.DCTankWPTextBox1.TabIndex = 16
+        '
+        'DCTankWPTextBox2
+        '
+        Me.DCTankWPTextBox2.Location = New System.Drawing.Point(139, 217)
+        Me.DCTankWPTextBox2.Name = "DCTankWPTextBox2"
+        Me.DCTankWPTextBox2.Size = New System.Drawing.Size(130, 20)
+        Me.DCTankWPTextBox2.TabIndex = 17
+        '
+        'MainTankWPTextBox1
+        '
+        Me.MainTankWPTextBox1.Location = New System.Drawing.Point(275, 217)
+        Me.MainTankWPTextBox1.Name = "MainTankWPTextBox1"
+        Me.MainTankWPTextBox1.Size = New System.Drawing.Size(130, 20)
+        Me.MainTankWPTextBox1.TabIndex = 18
+        '
+        'MainTankWPTextBox2
+        '
+        Me.MainTankWPTextBox2.Location = New System.Drawing.Point(411, 217)
+        Me.MainTankWPTextBox2.Name = "MainTankWPTextBox2"
+        Me.MainTankWPTextBox2.Size = New System.Drawing.Size(130, 20)
+        Me.MainTankWPTextBox2.TabIndex = 19
+        '
+        'PonyTankWPTextBox
+        '
+        Me.PonyTankWPTextBox.Location = New System.Drawing.Point(3, 243)
+        Me.PonyTankWPTextBox.Name = "PonyTankWPTextBox"
+        Me.PonyTankWPTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.PonyTankWPTextBox.TabIndex = 20
+        '
+        'Label145
+        '
+        Me.Label145.Location = New System.Drawing.Point(3, 269)
+        Me.Label145.Name = "Label145"
+        Me.Label145.Size = New System.Drawing.Size(20, 20)
+        Me.Label145.TabIndex = 21
+        Me.Label145.Text = ""
         '
         'WeightsPanel
         '
-        Me.WeightsPanel.Controls.Add(Me.WeightLabel)
-        Me.WeightsPanel.Controls.Add(Me.WeightValueUpDown)
         Me.WeightsPanel.Controls.Add(Me.WeightsLabel)
         Me.WeightsPanel.Controls.Add(Me.WeightsRadioButton1)
         Me.WeightsPanel.Controls.Add(Me.WeightsRadioButton2)
+        Me.WeightsPanel.Controls.Add(Me.WeightLabel)
+        Me.WeightsPanel.Controls.Add(Me.WeightValueUpDown)
         Me.WeightsPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.WeightsPanel.Location = New System.Drawing.Point(3, 1047)
+        Me.WeightsPanel.Location = New System.Drawing.Point(3, 1182)
         Me.WeightsPanel.Name = "WeightsPanel"
-        Me.WeightsPanel.Size = New System.Drawing.Size(358, 28)
+        Me.WeightsPanel.Size = New System.Drawing.Size(161, 108)
         Me.WeightsPanel.TabIndex = 48
-        '
-        'WeightLabel
-        '
-        Me.WeightLabel.Location = New System.Drawing.Point(3, 3)
-        Me.WeightLabel.Name = "WeightLabel"
-        Me.WeightLabel.Size = New System.Drawing.Size(30, 20)
-        Me.WeightLabel.TabIndex = 0
-        Me.WeightLabel.Text = "Kg"
-        '
-        'WeightValueUpDown
-        '
-        Me.WeightValueUpDown.Location = New System.Drawing.Point(39, 3)
-        Me.WeightValueUpDown.Name = "WeightValueUpDown"
-        Me.WeightValueUpDown.Size = New System.Drawing.Size(60, 20)
-        Me.WeightValueUpDown.TabIndex = 1
-        Me.WeightValueUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'WeightsLabel
         '
-        Me.WeightsLabel.Location = New System.Drawing.Point(105, 3)
+        Me.WeightsLabel.Location = New System.Drawing.Point(3, 3)
         Me.WeightsLabel.Name = "WeightsLabel"
         Me.WeightsLabel.Size = New System.Drawing.Size(57, 20)
-        Me.WeightsLabel.TabIndex = 2
+        Me.WeightsLabel.TabIndex = 0
         Me.WeightsLabel.Text = "Weights"
         '
         'WeightsRadioButton1
         '
-        Me.WeightsRadioButton1.Location = New System.Drawing.Point(168, 3)
+        Me.WeightsRadioButton1.Location = New System.Drawing.Point(66, 3)
         Me.WeightsRadioButton1.Name = "WeightsRadioButton1"
         Me.WeightsRadioButton1.Size = New System.Drawing.Size(89, 22)
-        Me.WeightsRadioButton1.TabIndex = 3
+        Me.WeightsRadioButton1.TabIndex = 1
         Me.WeightsRadioButton1.Text = "Weights 1"
         Me.WeightsRadioButton1.UseVisualStyleBackColor = True
         '
         'WeightsRadioButton2
         '
-        Me.WeightsRadioButton2.Location = New System.Drawing.Point(263, 3)
+        Me.WeightsRadioButton2.Location = New System.Drawing.Point(3, 31)
         Me.WeightsRadioButton2.Name = "WeightsRadioButton2"
         Me.WeightsRadioButton2.Size = New System.Drawing.Size(89, 22)
-        Me.WeightsRadioButton2.TabIndex = 4
+        Me.WeightsRadioButton2.TabIndex = 2
         Me.WeightsRadioButton2.Text = "Weights 2"
         Me.WeightsRadioButton2.UseVisualStyleBackColor = True
         '
+        'WeightLabel
+        '
+        Me.WeightLabel.Location = New System.Drawing.Point(3, 59)
+        Me.WeightLabel.Name = "WeightLabel"
+        Me.WeightLabel.Size = New System.Drawing.Size(30, 20)
+        Me.WeightLabel.TabIndex = 3
+        Me.WeightLabel.Text = "Kg"
+        '
+        'WeightValueUpDown
+        '
+        Me.WeightValueUpDown.Location = New System.Drawing.Point(3, 85)
+        Me.WeightValueUpDown.Name = "WeightValueUpDown"
+        Me.WeightValueUpDown.Size = New System.Drawing.Size(60, 20)
+        Me.WeightValueUpDown.TabIndex = 4
+        Me.WeightValueUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
+        '
         'PrintPanel
         '
+        Me.PrintPanel.Controls.Add(Me.PrintBorderCheckBox)
+        Me.PrintPanel.Controls.Add(Me.PrintDataCheckBox)
+        Me.PrintPanel.Controls.Add(Me.PrintFormCheckBox)
+        Me.PrintPanel.Controls.Add(Me.PrintPunchHolesCheckBox)
+        Me.PrintPanel.Controls.Add(Me.PrintUpSideDownCheckBox)
+        Me.PrintPanel.Controls.Add(Me.PPVLabel)
         Me.PrintPanel.Controls.Add(Me.TextBox1)
+        Me.PrintPanel.Controls.Add(Me.LogPrintPreviewControl)
+        Me.PrintPanel.Controls.Add(Me.LogCoverPreviewButton)
+        Me.PrintPanel.Controls.Add(Me.LogCoverPrintButton)
+        Me.PrintPanel.Controls.Add(Me.LogInNewWindowButton)
+        Me.PrintPanel.Controls.Add(Me.PrintLogButton)
+        Me.PrintPanel.Controls.Add(Me.PrintSettingsButton)
+        Me.PrintPanel.Controls.Add(Me.Panel13)
         Me.PrintPanel.Controls.Add(Me.Label20)
         Me.PrintPanel.Controls.Add(Me.Label21)
         Me.PrintPanel.Controls.Add(Me.Label22)
         Me.PrintPanel.Controls.Add(Me.Label35)
         Me.PrintPanel.Controls.Add(Me.Label36)
-        Me.PrintPanel.Controls.Add(Me.LogCoverPreviewButton)
-        Me.PrintPanel.Controls.Add(Me.LogCoverPrintButton)
-        Me.PrintPanel.Controls.Add(Me.LogInNewWindowButton)
-        Me.PrintPanel.Controls.Add(Me.LogPrintPreviewControl)
-        Me.PrintPanel.Controls.Add(Me.PPVLabel)
-        Me.PrintPanel.Controls.Add(Me.PrintBorderCheckBox)
-        Me.PrintPanel.Controls.Add(Me.PrintDataCheckBox)
-        Me.PrintPanel.Controls.Add(Me.PrintFormCheckBox)
-        Me.PrintPanel.Controls.Add(Me.PrintLogButton)
-        Me.PrintPanel.Controls.Add(Me.PrintPunchHolesCheckBox)
-        Me.PrintPanel.Controls.Add(Me.PrintSettingsButton)
-        Me.PrintPanel.Controls.Add(Me.PrintUpSideDownCheckBox)
-        Me.PrintPanel.Controls.Add(Me.Panel13)
         Me.PrintPanel.AutoScroll = True
         Me.PrintPanel.Location = New System.Drawing.Point(170, 90)
         Me.PrintPanel.Name = "PrintPanel"
         Me.PrintPanel.Size = New System.Drawing.Size(600, 450)
         Me.PrintPanel.TabIndex = 18
         '
-        'TextBox1
-        '
-        Me.TextBox1.Location = New System.Drawing.Point(3, 3)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(260, 60)
-        Me.TextBox1.TabIndex = 0
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        '
-        'Label20
-        '
-        Me.Label20.Location = New System.Drawing.Point(269, 3)
-        Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(20, 20)
-        Me.Label20.TabIndex = 1
-        Me.Label20.Text = ""
-        '
-        'Label21
-        '
-        Me.Label21.Location = New System.Drawing.Point(295, 3)
-        Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(20, 20)
-        Me.Label21.TabIndex = 2
-        Me.Label21.Text = ""
-        '
-        'Label22
-        '
-        Me.Label22.Location = New System.Drawing.Point(321, 3)
-        Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(20, 20)
-        Me.Label22.TabIndex = 3
-        Me.Label22.Text = ""
-        '
-        'Label35
-        '
-        Me.Label35.Location = New System.Drawing.Point(347, 3)
-        Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(20, 20)
-        Me.Label35.TabIndex = 4
-        Me.Label35.Text = ""
-        '
-        'Label36
-        '
-        Me.Label36.Location = New System.Drawing.Point(373, 3)
-        Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(20, 20)
-        Me.Label36.TabIndex = 5
-        Me.Label36.Text = ""
-        '
-        'LogCoverPreviewButton
-        '
-        Me.LogCoverPreviewButton.Location = New System.Drawing.Point(3, 69)
-        Me.LogCoverPreviewButton.Name = "LogCoverPreviewButton"
-        Me.LogCoverPreviewButton.Size = New System.Drawing.Size(139, 25)
-        Me.LogCoverPreviewButton.TabIndex = 6
-        Me.LogCoverPreviewButton.Text = "Log Cover Preview"
-        Me.LogCoverPreviewButton.UseVisualStyleBackColor = True
-        '
-        'LogCoverPrintButton
-        '
-        Me.LogCoverPrintButton.Location = New System.Drawing.Point(148, 69)
-        Me.LogCoverPrintButton.Name = "LogCoverPrintButton"
-        Me.LogCoverPrintButton.Size = New System.Drawing.Size(125, 25)
-        Me.LogCoverPrintButton.TabIndex = 7
-        Me.LogCoverPrintButton.Text = "Log Cover Print"
-        Me.LogCoverPrintButton.UseVisualStyleBackColor = True
-        '
-        'LogInNewWindowButton
-        '
-        Me.LogInNewWindowButton.Location = New System.Drawing.Point(279, 69)
-        Me.LogInNewWindowButton.Name = "LogInNewWindowButton"
-        Me.LogInNewWindowButton.Size = New System.Drawing.Size(139, 25)
-        Me.LogInNewWindowButton.TabIndex = 8
-        Me.LogInNewWindowButton.Text = "Log In New Window"
-        Me.LogInNewWindowButton.UseVisualStyleBackColor = True
-        '
-        'LogPrintPreviewControl
-        '
-        Me.LogPrintPreviewControl.Location = New System.Drawing.Point(3, 100)
-        Me.LogPrintPreviewControl.Name = "LogPrintPreviewControl"
-        Me.LogPrintPreviewControl.Size = New System.Drawing.Size(330, 400)
-        Me.LogPrintPreviewControl.TabIndex = 9
-        '
-        'PPVLabel
-        '
-        Me.PPVLabel.Location = New System.Drawing.Point(339, 100)
-        Me.PPVLabel.Name = "PPVLabel"
-        Me.PPVLabel.Size = New System.Drawing.Size(30, 20)
-        Me.PPVLabel.TabIndex = 10
-        Me.PPVLabel.Text = "PPV"
-        '
         'PrintBorderCheckBox
         '
-        Me.PrintBorderCheckBox.Location = New System.Drawing.Point(375, 100)
+        Me.PrintBorderCheckBox.Location = New System.Drawing.Point(3, 3)
         Me.PrintBorderCheckBox.Name = "PrintBorderCheckBox"
         Me.PrintBorderCheckBox.Size = New System.Drawing.Size(110, 22)
-        Me.PrintBorderCheckBox.TabIndex = 11
+        Me.PrintBorderCheckBox.TabIndex = 0
         Me.PrintBorderCheckBox.Text = "Print Border"
         Me.PrintBorderCheckBox.UseVisualStyleBackColor = True
         '
         'PrintDataCheckBox
         '
-        Me.PrintDataCheckBox.Location = New System.Drawing.Point(3, 506)
+        Me.PrintDataCheckBox.Location = New System.Drawing.Point(119, 3)
         Me.PrintDataCheckBox.Name = "PrintDataCheckBox"
         Me.PrintDataCheckBox.Size = New System.Drawing.Size(96, 22)
-        Me.PrintDataCheckBox.TabIndex = 12
+        Me.PrintDataCheckBox.TabIndex = 1
         Me.PrintDataCheckBox.Text = "Print Data"
         Me.PrintDataCheckBox.UseVisualStyleBackColor = True
         '
         'PrintFormCheckBox
         '
-        Me.PrintFormCheckBox.Location = New System.Drawing.Point(105, 506)
+        Me.PrintFormCheckBox.Location = New System.Drawing.Point(221, 3)
         Me.PrintFormCheckBox.Name = "PrintFormCheckBox"
         Me.PrintFormCheckBox.Size = New System.Drawing.Size(96, 22)
-        Me.PrintFormCheckBox.TabIndex = 13
+        Me.PrintFormCheckBox.TabIndex = 2
         Me.PrintFormCheckBox.Text = "Print Form"
         Me.PrintFormCheckBox.UseVisualStyleBackColor = True
         '
-        'PrintLogButton
-        '
-        Me.PrintLogButton.Location = New System.Drawing.Point(207, 506)
-        Me.PrintLogButton.Name = "PrintLogButton"
-        Me.PrintLogButton.Size = New System.Drawing.Size(83, 25)
-        Me.PrintLogButton.TabIndex = 14
-        Me.PrintLogButton.Text = "Print Log"
-        Me.PrintLogButton.UseVisualStyleBackColor = True
-        '
         'PrintPunchHolesCheckBox
         '
-        Me.PrintPunchHolesCheckBox.Location = New System.Drawing.Point(296, 506)
+        Me.PrintPunchHolesCheckBox.Location = New System.Drawing.Point(323, 3)
         Me.PrintPunchHolesCheckBox.Name = "PrintPunchHolesCheckBox"
         Me.PrintPunchHolesCheckBox.Size = New System.Drawing.Size(145, 22)
-        Me.PrintPunchHolesCheckBox.TabIndex = 15
+        Me.PrintPunchHolesCheckBox.TabIndex = 3
         Me.PrintPunchHolesCheckBox.Text = "Print Punch Holes"
         Me.PrintPunchHolesCheckBox.UseVisualStyleBackColor = True
         '
-        'PrintSettingsButton
-        '
-        Me.PrintSettingsButton.Location = New System.Drawing.Point(447, 506)
-        Me.PrintSettingsButton.Name = "PrintSettingsButton"
-        Me.PrintSettingsButton.Size = New System.Drawing.Size(118, 25)
-        Me.PrintSettingsButton.TabIndex = 16
-        Me.PrintSettingsButton.Text = "Print Settings"
-        Me.PrintSettingsButton.UseVisualStyleBackColor = True
-        '
         'PrintUpSideDownCheckBox
         '
-        Me.PrintUpSideDownCheckBox.Location = New System.Drawing.Point(3, 537)
+        Me.PrintUpSideDownCheckBox.Location = New System.Drawing.Point(3, 31)
         Me.PrintUpSideDownCheckBox.Name = "PrintUpSideDownCheckBox"
         Me.PrintUpSideDownCheckBox.Size = New System.Drawing.Size(152, 22)
-        Me.PrintUpSideDownCheckBox.TabIndex = 17
+        Me.PrintUpSideDownCheckBox.TabIndex = 4
         Me.PrintUpSideDownCheckBox.Text = "Print Up Side Down"
         Me.PrintUpSideDownCheckBox.UseVisualStyleBackColor = True
+        '
+        'PPVLabel
+        '
+        Me.PPVLabel.Location = New System.Drawing.Point(3, 59)
+        Me.PPVLabel.Name = "PPVLabel"
+        Me.PPVLabel.Size = New System.Drawing.Size(30, 20)
+        Me.PPVLabel.TabIndex = 5
+        Me.PPVLabel.Text = "PPV"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(3, 85)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(260, 60)
+        Me.TextBox1.TabIndex = 6
+        Me.TextBox1.Multiline = True
+        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        '
+        'LogPrintPreviewControl
+        '
+        Me.LogPrintPreviewControl.Location = New System.Drawing.Point(3, 151)
+        Me.LogPrintPreviewControl.Name = "LogPrintPreviewControl"
+        Me.LogPrintPreviewControl.Size = New System.Drawing.Size(330, 400)
+        Me.LogPrintPreviewControl.TabIndex = 7
+        '
+        'LogCoverPreviewButton
+        '
+        Me.LogCoverPreviewButton.Location = New System.Drawing.Point(3, 557)
+        Me.LogCoverPreviewButton.Name = "LogCoverPreviewButton"
+        Me.LogCoverPreviewButton.Size = New System.Drawing.Size(139, 25)
+        Me.LogCoverPreviewButton.TabIndex = 8
+        Me.LogCoverPreviewButton.Text = "Log Cover Preview"
+        Me.LogCoverPreviewButton.UseVisualStyleBackColor = True
+        '
+        'LogCoverPrintButton
+        '
+        Me.LogCoverPrintButton.Location = New System.Drawing.Point(148, 557)
+        Me.LogCoverPrintButton.Name = "LogCoverPrintButton"
+        Me.LogCoverPrintButton.Size = New System.Drawing.Size(125, 25)
+        Me.LogCoverPrintButton.TabIndex = 9
+        Me.LogCoverPrintButton.Text = "Log Cover Print"
+        Me.LogCoverPrintButton.UseVisualStyleBackColor = True
+        '
+        'LogInNewWindowButton
+        '
+        Me.LogInNewWindowButton.Location = New System.Drawing.Point(279, 557)
+        Me.LogInNewWindowButton.Name = "LogInNewWindowButton"
+        Me.LogInNewWindowButton.Size = New System.Drawing.Size(139, 25)
+        Me.LogInNewWindowButton.TabIndex = 10
+        Me.LogInNewWindowButton.Text = "Log In New Window"
+        Me.LogInNewWindowButton.UseVisualStyleBackColor = True
+        '
+        'PrintLogButton
+        '
+        Me.PrintLogButton.Location = New System.Drawing.Point(424, 557)
+        Me.PrintLogButton.Name = "PrintLogButton"
+        Me.PrintLogButton.Size = New System.Drawing.Size(83, 25)
+        Me.PrintLogButton.TabIndex = 11
+        Me.PrintLogButton.Text = "Print Log"
+        Me.PrintLogButton.UseVisualStyleBackColor = True
+        '
+        'PrintSettingsButton
+        '
+        Me.PrintSettingsButton.Location = New System.Drawing.Point(3, 588)
+        Me.PrintSettingsButton.Name = "PrintSettingsButton"
+        Me.PrintSettingsButton.Size = New System.Drawing.Size(118, 25)
+        Me.PrintSettingsButton.TabIndex = 12
+        Me.PrintSettingsButton.Text = "Print Settings"
+        Me.PrintSettingsButton.UseVisualStyleBackColor = True
         '
         'Panel13
         '
         Me.Panel13.Controls.Add(Me.PrintMarginRadioButton1)
         Me.Panel13.Controls.Add(Me.PrintMarginRadioButton2)
         Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Location = New System.Drawing.Point(3, 565)
+        Me.Panel13.Location = New System.Drawing.Point(3, 619)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.Size = New System.Drawing.Size(263, 28)
-        Me.Panel13.TabIndex = 18
+        Me.Panel13.TabIndex = 13
         '
         'PrintMarginRadioButton1
         '
@@ -9761,26 +9721,51 @@ Partial Class Form1
         Me.PrintMarginRadioButton2.Text = "Print Margin 2"
         Me.PrintMarginRadioButton2.UseVisualStyleBackColor = True
         '
+        'Label20
+        '
+        Me.Label20.Location = New System.Drawing.Point(3, 653)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(20, 20)
+        Me.Label20.TabIndex = 14
+        Me.Label20.Text = ""
+        '
+        'Label21
+        '
+        Me.Label21.Location = New System.Drawing.Point(29, 653)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(20, 20)
+        Me.Label21.TabIndex = 15
+        Me.Label21.Text = ""
+        '
+        'Label22
+        '
+        Me.Label22.Location = New System.Drawing.Point(55, 653)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(20, 20)
+        Me.Label22.TabIndex = 16
+        Me.Label22.Text = ""
+        '
+        'Label35
+        '
+        Me.Label35.Location = New System.Drawing.Point(81, 653)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(20, 20)
+        Me.Label35.TabIndex = 17
+        Me.Label35.Text = ""
+        '
+        'Label36
+        '
+        Me.Label36.Location = New System.Drawing.Point(107, 653)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(20, 20)
+        Me.Label36.TabIndex = 18
+        Me.Label36.Text = ""
+        '
         'ImportPanel
         '
-        Me.ImportPanel.Controls.Add(Me.Label54)
-        Me.ImportPanel.Controls.Add(Me.Label77)
-        Me.ImportPanel.Controls.Add(Me.Label79)
-        Me.ImportPanel.Controls.Add(Me.Label83)
-        Me.ImportPanel.Controls.Add(Me.Label90)
-        Me.ImportPanel.Controls.Add(Me.Label92)
-        Me.ImportPanel.Controls.Add(Me.Label93)
-        Me.ImportPanel.Controls.Add(Me.Label94)
-        Me.ImportPanel.Controls.Add(Me.Label95)
-        Me.ImportPanel.Controls.Add(Me.Label97)
-        Me.ImportPanel.Controls.Add(Me.Label98)
-        Me.ImportPanel.Controls.Add(Me.Label99)
-        Me.ImportPanel.Controls.Add(Me.Label100)
-        Me.ImportPanel.Controls.Add(Me.Label101)
-        Me.ImportPanel.Controls.Add(Me.Label103)
-        Me.ImportPanel.Controls.Add(Me.DiveComputerTypeLabel)
-        Me.ImportPanel.Controls.Add(Me.ImportListBox)
         Me.ImportPanel.Controls.Add(Me.ImportLabel3)
+        Me.ImportPanel.Controls.Add(Me.ImportListBox)
+        Me.ImportPanel.Controls.Add(Me.DiveComputerTypeLabel)
         Me.ImportPanel.Controls.Add(Me.ImportLabel4)
         Me.ImportPanel.Controls.Add(Me.ImportLabel5)
         Me.ImportPanel.Controls.Add(Me.ImportLabel6)
@@ -9828,210 +9813,105 @@ Partial Class Form1
         Me.ImportPanel.Controls.Add(Me.ImportLocationPanel)
         Me.ImportPanel.Controls.Add(Me.ImportProfilePanel)
         Me.ImportPanel.Controls.Add(Me.OceanicPanel)
+        Me.ImportPanel.Controls.Add(Me.Label54)
+        Me.ImportPanel.Controls.Add(Me.Label77)
+        Me.ImportPanel.Controls.Add(Me.Label79)
+        Me.ImportPanel.Controls.Add(Me.Label83)
+        Me.ImportPanel.Controls.Add(Me.Label90)
+        Me.ImportPanel.Controls.Add(Me.Label92)
+        Me.ImportPanel.Controls.Add(Me.Label93)
+        Me.ImportPanel.Controls.Add(Me.Label94)
+        Me.ImportPanel.Controls.Add(Me.Label95)
+        Me.ImportPanel.Controls.Add(Me.Label97)
+        Me.ImportPanel.Controls.Add(Me.Label98)
+        Me.ImportPanel.Controls.Add(Me.Label99)
+        Me.ImportPanel.Controls.Add(Me.Label100)
+        Me.ImportPanel.Controls.Add(Me.Label101)
+        Me.ImportPanel.Controls.Add(Me.Label103)
         Me.ImportPanel.AutoScroll = True
         Me.ImportPanel.Location = New System.Drawing.Point(170, 90)
         Me.ImportPanel.Name = "ImportPanel"
         Me.ImportPanel.Size = New System.Drawing.Size(600, 450)
         Me.ImportPanel.TabIndex = 19
         '
-        'Label54
+        'ImportLabel3
         '
-        Me.Label54.Location = New System.Drawing.Point(3, 3)
-        Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(20, 20)
-        Me.Label54.TabIndex = 0
-        Me.Label54.Text = ""
-        '
-        'Label77
-        '
-        Me.Label77.Location = New System.Drawing.Point(29, 3)
-        Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(20, 20)
-        Me.Label77.TabIndex = 1
-        Me.Label77.Text = ""
-        '
-        'Label79
-        '
-        Me.Label79.Location = New System.Drawing.Point(55, 3)
-        Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(20, 20)
-        Me.Label79.TabIndex = 2
-        Me.Label79.Text = ""
-        '
-        'Label83
-        '
-        Me.Label83.Location = New System.Drawing.Point(81, 3)
-        Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(20, 20)
-        Me.Label83.TabIndex = 3
-        Me.Label83.Text = ""
-        '
-        'Label90
-        '
-        Me.Label90.Location = New System.Drawing.Point(107, 3)
-        Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(20, 20)
-        Me.Label90.TabIndex = 4
-        Me.Label90.Text = ""
-        '
-        'Label92
-        '
-        Me.Label92.Location = New System.Drawing.Point(133, 3)
-        Me.Label92.Name = "Label92"
-        Me.Label92.Size = New System.Drawing.Size(20, 20)
-        Me.Label92.TabIndex = 5
-        Me.Label92.Text = ""
-        '
-        'Label93
-        '
-        Me.Label93.Location = New System.Drawing.Point(159, 3)
-        Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(20, 20)
-        Me.Label93.TabIndex = 6
-        Me.Label93.Text = ""
-        '
-        'Label94
-        '
-        Me.Label94.Location = New System.Drawing.Point(185, 3)
-        Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(20, 20)
-        Me.Label94.TabIndex = 7
-        Me.Label94.Text = ""
-        '
-        'Label95
-        '
-        Me.Label95.Location = New System.Drawing.Point(211, 3)
-        Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(20, 20)
-        Me.Label95.TabIndex = 8
-        Me.Label95.Text = ""
-        '
-        'Label97
-        '
-        Me.Label97.Location = New System.Drawing.Point(237, 3)
-        Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(20, 20)
-        Me.Label97.TabIndex = 9
-        Me.Label97.Text = ""
-        '
-        'Label98
-        '
-        Me.Label98.Location = New System.Drawing.Point(263, 3)
-        Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(20, 20)
-        Me.Label98.TabIndex = 10
-        Me.Label98.Text = ""
-        '
-        'Label99
-        '
-        Me.Label99.Location = New System.Drawing.Point(289, 3)
-        Me.Label99.Name = "Label99"
-        Me.Label99.Size = New System.Drawing.Size(20, 20)
-        Me.Label99.TabIndex = 11
-        Me.Label99.Text = ""
-        '
-        'Label100
-        '
-        Me.Label100.Location = New System.Drawing.Point(315, 3)
-        Me.Label100.Name = "Label100"
-        Me.Label100.Size = New System.Drawing.Size(20, 20)
-        Me.Label100.TabIndex = 12
-        Me.Label100.Text = ""
-        '
-        'Label101
-        '
-        Me.Label101.Location = New System.Drawing.Point(341, 3)
-        Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(20, 20)
-        Me.Label101.TabIndex = 13
-        Me.Label101.Text = ""
-        '
-        'Label103
-        '
-        Me.Label103.Location = New System.Drawing.Point(367, 3)
-        Me.Label103.Name = "Label103"
-        Me.Label103.Size = New System.Drawing.Size(20, 20)
-        Me.Label103.TabIndex = 14
-        Me.Label103.Text = ""
-        '
-        'DiveComputerTypeLabel
-        '
-        Me.DiveComputerTypeLabel.Location = New System.Drawing.Point(3, 29)
-        Me.DiveComputerTypeLabel.Name = "DiveComputerTypeLabel"
-        Me.DiveComputerTypeLabel.Size = New System.Drawing.Size(134, 20)
-        Me.DiveComputerTypeLabel.TabIndex = 15
-        Me.DiveComputerTypeLabel.Text = "Dive Computer Type"
+        Me.ImportLabel3.Location = New System.Drawing.Point(3, 3)
+        Me.ImportLabel3.Name = "ImportLabel3"
+        Me.ImportLabel3.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel3.TabIndex = 0
+        Me.ImportLabel3.Text = "Import 3"
         '
         'ImportListBox
         '
-        Me.ImportListBox.Location = New System.Drawing.Point(143, 29)
+        Me.ImportListBox.Location = New System.Drawing.Point(73, 3)
         Me.ImportListBox.Name = "ImportListBox"
         Me.ImportListBox.Size = New System.Drawing.Size(150, 160)
-        Me.ImportListBox.TabIndex = 16
+        Me.ImportListBox.TabIndex = 1
         Me.ImportListBox.FormattingEnabled = True
         '
-        'ImportLabel3
+        'DiveComputerTypeLabel
         '
-        Me.ImportLabel3.Location = New System.Drawing.Point(299, 29)
-        Me.ImportLabel3.Name = "ImportLabel3"
-        Me.ImportLabel3.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel3.TabIndex = 17
-        Me.ImportLabel3.Text = "Import 3"
+        Me.DiveComputerTypeLabel.Location = New System.Drawing.Point(3, 169)
+        Me.DiveComputerTypeLabel.Name = "DiveComputerTypeLabel"
+        Me.DiveComputerTypeLabel.Size = New System.Drawing.Size(134, 20)
+        Me.DiveComputerTypeLabel.TabIndex = 2
+        Me.DiveComputerTypeLabel.Text = "Dive Computer Type"
         '
         'ImportLabel4
         '
-        Me.ImportLabel4.Location = New System.Drawing.Point(369, 29)
+        Me.ImportLabel4.Location = New System.Drawing.Point(3, 195)
         Me.ImportLabel4.Name = "ImportLabel4"
         Me.ImportLabel4.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel4.TabIndex = 18
+        Me.ImportLabel4.TabIndex = 3
         Me.ImportLabel4.Text = "Import 4"
         '
         'ImportLabel5
         '
-        Me.ImportLabel5.Location = New System.Drawing.Point(439, 29)
+        Me.ImportLabel5.Location = New System.Drawing.Point(73, 195)
         Me.ImportLabel5.Name = "ImportLabel5"
         Me.ImportLabel5.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel5.TabIndex = 19
+        Me.ImportLabel5.TabIndex = 4
         Me.ImportLabel5.Text = "Import 5"
         '
         'ImportLabel6
         '
-        Me.ImportLabel6.Location = New System.Drawing.Point(509, 29)
+        Me.ImportLabel6.Location = New System.Drawing.Point(143, 195)
         Me.ImportLabel6.Name = "ImportLabel6"
         Me.ImportLabel6.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel6.TabIndex = 20
+        Me.ImportLabel6.TabIndex = 5
         Me.ImportLabel6.Text = "Import 6"
         '
         'ImportLabel7
         '
-        Me.ImportLabel7.Location = New System.Drawing.Point(3, 195)
+        Me.ImportLabel7.Location = New System.Drawing.Point(213, 195)
         Me.ImportLabel7.Name = "ImportLabel7"
         Me.ImportLabel7.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel7.TabIndex = 21
+        Me.ImportLabel7.TabIndex = 6
         Me.ImportLabel7.Text = "Import 7"
         '
         'ImportLabel8
         '
-        Me.ImportLabel8.Location = New System.Drawing.Point(73, 195)
+        Me.ImportLabel8.Location = New System.Drawing.Point(283, 195)
         Me.ImportLabel8.Name = "ImportLabel8"
         Me.ImportLabel8.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel8.TabIndex = 22
+        Me.ImportLabel8.TabIndex = 7
         Me.ImportLabel8.Text = "Import 8"
         '
         'ImportLabel9
         '
-        Me.ImportLabel9.Location = New System.Drawing.Point(143, 195)
+        Me.ImportLabel9.Location = New System.Drawing.Point(353, 195)
         Me.ImportLabel9.Name = "ImportLabel9"
         Me.ImportLabel9.Size = New System.Drawing.Size(64, 20)
-        Me.ImportLabel9.TabIndex = 23
+        Me.ImportLabel9.TabIndex = 8
         Me.ImportLabel9.Text = "Import 9"
         '
         'ImportLabel10
         '
-        Me.ImportLabel10.Location = New System.Drawing.Point(213, 195)
+        Me.ImportLabel10.Location = New System.Drawing.Point(423, 195)
         Me.ImportLabel10.Name = "ImportLabel10"
         Me.ImportLabel10.Size = New System.Drawing.Size(71, 20)
-        Me.ImportLabel10.TabIndex = 24
+        Me.ImportLabel10.TabIndex = 9
         Me.ImportLabel10.Text = "Import 10"
         '
         'ImportAirCTempLabel
@@ -10039,7 +9919,7 @@ Partial Class Form1
         Me.ImportAirCTempLabel.Location = New System.Drawing.Point(3, 221)
         Me.ImportAirCTempLabel.Name = "ImportAirCTempLabel"
         Me.ImportAirCTempLabel.Size = New System.Drawing.Size(127, 20)
-        Me.ImportAirCTempLabel.TabIndex = 25
+        Me.ImportAirCTempLabel.TabIndex = 10
         Me.ImportAirCTempLabel.Text = "Import Air C Temp"
         '
         'ImportAirFTempLabel
@@ -10047,7 +9927,7 @@ Partial Class Form1
         Me.ImportAirFTempLabel.Location = New System.Drawing.Point(136, 221)
         Me.ImportAirFTempLabel.Name = "ImportAirFTempLabel"
         Me.ImportAirFTempLabel.Size = New System.Drawing.Size(30, 20)
-        Me.ImportAirFTempLabel.TabIndex = 26
+        Me.ImportAirFTempLabel.TabIndex = 11
         Me.ImportAirFTempLabel.Text = "0"
         '
         'ImportBottomCTempLabel
@@ -10055,7 +9935,7 @@ Partial Class Form1
         Me.ImportBottomCTempLabel.Location = New System.Drawing.Point(172, 221)
         Me.ImportBottomCTempLabel.Name = "ImportBottomCTempLabel"
         Me.ImportBottomCTempLabel.Size = New System.Drawing.Size(148, 20)
-        Me.ImportBottomCTempLabel.TabIndex = 27
+        Me.ImportBottomCTempLabel.TabIndex = 12
         Me.ImportBottomCTempLabel.Text = "Import Bottom C Temp"
         '
         'ImportBottomFTempLabel
@@ -10063,7 +9943,7 @@ Partial Class Form1
         Me.ImportBottomFTempLabel.Location = New System.Drawing.Point(326, 221)
         Me.ImportBottomFTempLabel.Name = "ImportBottomFTempLabel"
         Me.ImportBottomFTempLabel.Size = New System.Drawing.Size(30, 20)
-        Me.ImportBottomFTempLabel.TabIndex = 28
+        Me.ImportBottomFTempLabel.TabIndex = 13
         Me.ImportBottomFTempLabel.Text = "0"
         '
         'ImportBottomTimeLabel
@@ -10071,7 +9951,7 @@ Partial Class Form1
         Me.ImportBottomTimeLabel.Location = New System.Drawing.Point(362, 221)
         Me.ImportBottomTimeLabel.Name = "ImportBottomTimeLabel"
         Me.ImportBottomTimeLabel.Size = New System.Drawing.Size(43, 20)
-        Me.ImportBottomTimeLabel.TabIndex = 29
+        Me.ImportBottomTimeLabel.TabIndex = 14
         Me.ImportBottomTimeLabel.Text = "00:00"
         '
         'ImportBottomTimeLabelVal
@@ -10079,7 +9959,7 @@ Partial Class Form1
         Me.ImportBottomTimeLabelVal.Location = New System.Drawing.Point(411, 221)
         Me.ImportBottomTimeLabelVal.Name = "ImportBottomTimeLabelVal"
         Me.ImportBottomTimeLabelVal.Size = New System.Drawing.Size(162, 20)
-        Me.ImportBottomTimeLabelVal.TabIndex = 30
+        Me.ImportBottomTimeLabelVal.TabIndex = 15
         Me.ImportBottomTimeLabelVal.Text = "Import Bottom Time Val"
         '
         'ImportDateLabel
@@ -10087,7 +9967,7 @@ Partial Class Form1
         Me.ImportDateLabel.Location = New System.Drawing.Point(3, 247)
         Me.ImportDateLabel.Name = "ImportDateLabel"
         Me.ImportDateLabel.Size = New System.Drawing.Size(78, 20)
-        Me.ImportDateLabel.TabIndex = 31
+        Me.ImportDateLabel.TabIndex = 16
         Me.ImportDateLabel.Text = "09/03/1960"
         '
         'ImportEndBARLabel1
@@ -10095,7 +9975,7 @@ Partial Class Form1
         Me.ImportEndBARLabel1.Location = New System.Drawing.Point(3, 273)
         Me.ImportEndBARLabel1.Name = "ImportEndBARLabel1"
         Me.ImportEndBARLabel1.Size = New System.Drawing.Size(120, 20)
-        Me.ImportEndBARLabel1.TabIndex = 32
+        Me.ImportEndBARLabel1.TabIndex = 17
         Me.ImportEndBARLabel1.Text = "Import End BAR 1"
         '
         'ImportEndBARLabel2
@@ -10103,7 +9983,7 @@ Partial Class Form1
         Me.ImportEndBARLabel2.Location = New System.Drawing.Point(129, 273)
         Me.ImportEndBARLabel2.Name = "ImportEndBARLabel2"
         Me.ImportEndBARLabel2.Size = New System.Drawing.Size(120, 20)
-        Me.ImportEndBARLabel2.TabIndex = 33
+        Me.ImportEndBARLabel2.TabIndex = 18
         Me.ImportEndBARLabel2.Text = "Import End BAR 2"
         '
         'ImportEndBARLabel3
@@ -10111,7 +9991,7 @@ Partial Class Form1
         Me.ImportEndBARLabel3.Location = New System.Drawing.Point(255, 273)
         Me.ImportEndBARLabel3.Name = "ImportEndBARLabel3"
         Me.ImportEndBARLabel3.Size = New System.Drawing.Size(120, 20)
-        Me.ImportEndBARLabel3.TabIndex = 34
+        Me.ImportEndBARLabel3.TabIndex = 19
         Me.ImportEndBARLabel3.Text = "Import End BAR 3"
         '
         'ImportEndBARLabel1Val
@@ -10119,7 +9999,7 @@ Partial Class Form1
         Me.ImportEndBARLabel1Val.Location = New System.Drawing.Point(3, 299)
         Me.ImportEndBARLabel1Val.Name = "ImportEndBARLabel1Val"
         Me.ImportEndBARLabel1Val.Size = New System.Drawing.Size(141, 20)
-        Me.ImportEndBARLabel1Val.TabIndex = 35
+        Me.ImportEndBARLabel1Val.TabIndex = 20
         Me.ImportEndBARLabel1Val.Text = "Import End BAR 1Val"
         '
         'ImportEndPSILabel1
@@ -10127,7 +10007,7 @@ Partial Class Form1
         Me.ImportEndPSILabel1.Location = New System.Drawing.Point(3, 325)
         Me.ImportEndPSILabel1.Name = "ImportEndPSILabel1"
         Me.ImportEndPSILabel1.Size = New System.Drawing.Size(30, 20)
-        Me.ImportEndPSILabel1.TabIndex = 36
+        Me.ImportEndPSILabel1.TabIndex = 21
         Me.ImportEndPSILabel1.Text = "0"
         '
         'ImportEndPSILabel2
@@ -10135,7 +10015,7 @@ Partial Class Form1
         Me.ImportEndPSILabel2.Location = New System.Drawing.Point(39, 325)
         Me.ImportEndPSILabel2.Name = "ImportEndPSILabel2"
         Me.ImportEndPSILabel2.Size = New System.Drawing.Size(30, 20)
-        Me.ImportEndPSILabel2.TabIndex = 37
+        Me.ImportEndPSILabel2.TabIndex = 22
         Me.ImportEndPSILabel2.Text = "0"
         '
         'ImportEndPSILabel3
@@ -10143,7 +10023,7 @@ Partial Class Form1
         Me.ImportEndPSILabel3.Location = New System.Drawing.Point(75, 325)
         Me.ImportEndPSILabel3.Name = "ImportEndPSILabel3"
         Me.ImportEndPSILabel3.Size = New System.Drawing.Size(30, 20)
-        Me.ImportEndPSILabel3.TabIndex = 38
+        Me.ImportEndPSILabel3.TabIndex = 23
         Me.ImportEndPSILabel3.Text = "0"
         '
         'ImportFO2_Label1
@@ -10151,7 +10031,7 @@ Partial Class Form1
         Me.ImportFO2_Label1.Location = New System.Drawing.Point(111, 325)
         Me.ImportFO2_Label1.Name = "ImportFO2_Label1"
         Me.ImportFO2_Label1.Size = New System.Drawing.Size(30, 20)
-        Me.ImportFO2_Label1.TabIndex = 39
+        Me.ImportFO2_Label1.TabIndex = 24
         Me.ImportFO2_Label1.Text = "21"
         '
         'ImportFO2_Label2
@@ -10159,7 +10039,7 @@ Partial Class Form1
         Me.ImportFO2_Label2.Location = New System.Drawing.Point(147, 325)
         Me.ImportFO2_Label2.Name = "ImportFO2_Label2"
         Me.ImportFO2_Label2.Size = New System.Drawing.Size(30, 20)
-        Me.ImportFO2_Label2.TabIndex = 40
+        Me.ImportFO2_Label2.TabIndex = 25
         Me.ImportFO2_Label2.Text = "21"
         '
         'ImportFO2_Label3
@@ -10167,7 +10047,7 @@ Partial Class Form1
         Me.ImportFO2_Label3.Location = New System.Drawing.Point(183, 325)
         Me.ImportFO2_Label3.Name = "ImportFO2_Label3"
         Me.ImportFO2_Label3.Size = New System.Drawing.Size(30, 20)
-        Me.ImportFO2_Label3.TabIndex = 41
+        Me.ImportFO2_Label3.TabIndex = 26
         Me.ImportFO2_Label3.Text = "21"
         '
         'ImportFO2_Label1Val
@@ -10175,7 +10055,7 @@ Partial Class Form1
         Me.ImportFO2_Label1Val.Location = New System.Drawing.Point(3, 351)
         Me.ImportFO2_Label1Val.Name = "ImportFO2_Label1Val"
         Me.ImportFO2_Label1Val.Size = New System.Drawing.Size(113, 20)
-        Me.ImportFO2_Label1Val.TabIndex = 42
+        Me.ImportFO2_Label1Val.TabIndex = 27
         Me.ImportFO2_Label1Val.Text = "Import FO2 1Val"
         '
         'ImportMaxDepthFLabel
@@ -10183,7 +10063,7 @@ Partial Class Form1
         Me.ImportMaxDepthFLabel.Location = New System.Drawing.Point(122, 351)
         Me.ImportMaxDepthFLabel.Name = "ImportMaxDepthFLabel"
         Me.ImportMaxDepthFLabel.Size = New System.Drawing.Size(30, 20)
-        Me.ImportMaxDepthFLabel.TabIndex = 43
+        Me.ImportMaxDepthFLabel.TabIndex = 28
         Me.ImportMaxDepthFLabel.Text = "0"
         '
         'ImportMaxDepthMLabel
@@ -10191,7 +10071,7 @@ Partial Class Form1
         Me.ImportMaxDepthMLabel.Location = New System.Drawing.Point(158, 351)
         Me.ImportMaxDepthMLabel.Name = "ImportMaxDepthMLabel"
         Me.ImportMaxDepthMLabel.Size = New System.Drawing.Size(134, 20)
-        Me.ImportMaxDepthMLabel.TabIndex = 44
+        Me.ImportMaxDepthMLabel.TabIndex = 29
         Me.ImportMaxDepthMLabel.Text = "Import Max Depth M"
         '
         'ImportSILabel
@@ -10199,7 +10079,7 @@ Partial Class Form1
         Me.ImportSILabel.Location = New System.Drawing.Point(298, 351)
         Me.ImportSILabel.Name = "ImportSILabel"
         Me.ImportSILabel.Size = New System.Drawing.Size(43, 20)
-        Me.ImportSILabel.TabIndex = 45
+        Me.ImportSILabel.TabIndex = 30
         Me.ImportSILabel.Text = "00:00"
         '
         'ImportSILabelVal
@@ -10207,7 +10087,7 @@ Partial Class Form1
         Me.ImportSILabelVal.Location = New System.Drawing.Point(347, 351)
         Me.ImportSILabelVal.Name = "ImportSILabelVal"
         Me.ImportSILabelVal.Size = New System.Drawing.Size(99, 20)
-        Me.ImportSILabelVal.TabIndex = 46
+        Me.ImportSILabelVal.TabIndex = 31
         Me.ImportSILabelVal.Text = "Import SI Val"
         '
         'ImportStartBARLabel1
@@ -10215,7 +10095,7 @@ Partial Class Form1
         Me.ImportStartBARLabel1.Location = New System.Drawing.Point(3, 377)
         Me.ImportStartBARLabel1.Name = "ImportStartBARLabel1"
         Me.ImportStartBARLabel1.Size = New System.Drawing.Size(134, 20)
-        Me.ImportStartBARLabel1.TabIndex = 47
+        Me.ImportStartBARLabel1.TabIndex = 32
         Me.ImportStartBARLabel1.Text = "Import Start BAR 1"
         '
         'ImportStartBARLabel2
@@ -10223,7 +10103,7 @@ Partial Class Form1
         Me.ImportStartBARLabel2.Location = New System.Drawing.Point(143, 377)
         Me.ImportStartBARLabel2.Name = "ImportStartBARLabel2"
         Me.ImportStartBARLabel2.Size = New System.Drawing.Size(134, 20)
-        Me.ImportStartBARLabel2.TabIndex = 48
+        Me.ImportStartBARLabel2.TabIndex = 33
         Me.ImportStartBARLabel2.Text = "Import Start BAR 2"
         '
         'ImportStartBARLabel3
@@ -10231,7 +10111,7 @@ Partial Class Form1
         Me.ImportStartBARLabel3.Location = New System.Drawing.Point(283, 377)
         Me.ImportStartBARLabel3.Name = "ImportStartBARLabel3"
         Me.ImportStartBARLabel3.Size = New System.Drawing.Size(134, 20)
-        Me.ImportStartBARLabel3.TabIndex = 49
+        Me.ImportStartBARLabel3.TabIndex = 34
         Me.ImportStartBARLabel3.Text = "Import Start BAR 3"
         '
         'ImportStartBARLabel1Val
@@ -10239,7 +10119,7 @@ Partial Class Form1
         Me.ImportStartBARLabel1Val.Location = New System.Drawing.Point(3, 403)
         Me.ImportStartBARLabel1Val.Name = "ImportStartBARLabel1Val"
         Me.ImportStartBARLabel1Val.Size = New System.Drawing.Size(155, 20)
-        Me.ImportStartBARLabel1Val.TabIndex = 50
+        Me.ImportStartBARLabel1Val.TabIndex = 35
         Me.ImportStartBARLabel1Val.Text = "Import Start BAR 1Val"
         '
         'ImportStartPSILabel1
@@ -10247,7 +10127,7 @@ Partial Class Form1
         Me.ImportStartPSILabel1.Location = New System.Drawing.Point(3, 429)
         Me.ImportStartPSILabel1.Name = "ImportStartPSILabel1"
         Me.ImportStartPSILabel1.Size = New System.Drawing.Size(30, 20)
-        Me.ImportStartPSILabel1.TabIndex = 51
+        Me.ImportStartPSILabel1.TabIndex = 36
         Me.ImportStartPSILabel1.Text = "0"
         '
         'ImportStartPSILabel2
@@ -10255,7 +10135,7 @@ Partial Class Form1
         Me.ImportStartPSILabel2.Location = New System.Drawing.Point(39, 429)
         Me.ImportStartPSILabel2.Name = "ImportStartPSILabel2"
         Me.ImportStartPSILabel2.Size = New System.Drawing.Size(30, 20)
-        Me.ImportStartPSILabel2.TabIndex = 52
+        Me.ImportStartPSILabel2.TabIndex = 37
         Me.ImportStartPSILabel2.Text = "0"
         '
         'ImportStartPSILabel3
@@ -10263,7 +10143,7 @@ Partial Class Form1
         Me.ImportStartPSILabel3.Location = New System.Drawing.Point(75, 429)
         Me.ImportStartPSILabel3.Name = "ImportStartPSILabel3"
         Me.ImportStartPSILabel3.Size = New System.Drawing.Size(30, 20)
-        Me.ImportStartPSILabel3.TabIndex = 53
+        Me.ImportStartPSILabel3.TabIndex = 38
         Me.ImportStartPSILabel3.Text = "0"
         '
         'ImportSurfaceCTempLabel
@@ -10271,7 +10151,7 @@ Partial Class Form1
         Me.ImportSurfaceCTempLabel.Location = New System.Drawing.Point(3, 455)
         Me.ImportSurfaceCTempLabel.Name = "ImportSurfaceCTempLabel"
         Me.ImportSurfaceCTempLabel.Size = New System.Drawing.Size(155, 20)
-        Me.ImportSurfaceCTempLabel.TabIndex = 54
+        Me.ImportSurfaceCTempLabel.TabIndex = 39
         Me.ImportSurfaceCTempLabel.Text = "Import Surface C Temp"
         '
         'ImportSurfaceFTempLabel
@@ -10279,7 +10159,7 @@ Partial Class Form1
         Me.ImportSurfaceFTempLabel.Location = New System.Drawing.Point(164, 455)
         Me.ImportSurfaceFTempLabel.Name = "ImportSurfaceFTempLabel"
         Me.ImportSurfaceFTempLabel.Size = New System.Drawing.Size(30, 20)
-        Me.ImportSurfaceFTempLabel.TabIndex = 55
+        Me.ImportSurfaceFTempLabel.TabIndex = 40
         Me.ImportSurfaceFTempLabel.Text = "0"
         '
         'ImportTimeInLabel
@@ -10287,7 +10167,7 @@ Partial Class Form1
         Me.ImportTimeInLabel.Location = New System.Drawing.Point(200, 455)
         Me.ImportTimeInLabel.Name = "ImportTimeInLabel"
         Me.ImportTimeInLabel.Size = New System.Drawing.Size(43, 20)
-        Me.ImportTimeInLabel.TabIndex = 56
+        Me.ImportTimeInLabel.TabIndex = 41
         Me.ImportTimeInLabel.Text = "00:00"
         '
         'ImportTimeOutLabel
@@ -10295,24 +10175,24 @@ Partial Class Form1
         Me.ImportTimeOutLabel.Location = New System.Drawing.Point(249, 455)
         Me.ImportTimeOutLabel.Name = "ImportTimeOutLabel"
         Me.ImportTimeOutLabel.Size = New System.Drawing.Size(43, 20)
-        Me.ImportTimeOutLabel.TabIndex = 57
+        Me.ImportTimeOutLabel.TabIndex = 42
         Me.ImportTimeOutLabel.Text = "00:00"
         '
         'LogDataTextBox
         '
-        Me.LogDataTextBox.Location = New System.Drawing.Point(298, 455)
+        Me.LogDataTextBox.Location = New System.Drawing.Point(3, 481)
         Me.LogDataTextBox.Name = "LogDataTextBox"
         Me.LogDataTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.LogDataTextBox.TabIndex = 58
+        Me.LogDataTextBox.TabIndex = 43
         Me.LogDataTextBox.Multiline = True
         Me.LogDataTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'ProfileDataTextBox
         '
-        Me.ProfileDataTextBox.Location = New System.Drawing.Point(3, 521)
+        Me.ProfileDataTextBox.Location = New System.Drawing.Point(269, 481)
         Me.ProfileDataTextBox.Name = "ProfileDataTextBox"
         Me.ProfileDataTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.ProfileDataTextBox.TabIndex = 59
+        Me.ProfileDataTextBox.TabIndex = 44
         Me.ProfileDataTextBox.Multiline = True
         Me.ProfileDataTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
@@ -10359,10 +10239,10 @@ Partial Class Form1
         Me.Panel9.Controls.Add(Me.ImportO2Box19)
         Me.Panel9.Controls.Add(Me.ImportO2Box20)
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Location = New System.Drawing.Point(3, 587)
+        Me.Panel9.Location = New System.Drawing.Point(3, 547)
         Me.Panel9.Name = "Panel9"
         Me.Panel9.Size = New System.Drawing.Size(411, 48)
-        Me.Panel9.TabIndex = 60
+        Me.Panel9.TabIndex = 45
         '
         'ImportN2Box01
         '
@@ -10726,158 +10606,278 @@ Partial Class Form1
         '
         'ImpoertButtonPanel
         '
+        Me.ImpoertButtonPanel.Controls.Add(Me.ImportLabel11)
         Me.ImpoertButtonPanel.Controls.Add(Me.ImportButton1)
         Me.ImpoertButtonPanel.Controls.Add(Me.ImportButton2)
-        Me.ImpoertButtonPanel.Controls.Add(Me.ImportLabel11)
         Me.ImpoertButtonPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ImpoertButtonPanel.Location = New System.Drawing.Point(3, 641)
+        Me.ImpoertButtonPanel.Location = New System.Drawing.Point(3, 601)
         Me.ImpoertButtonPanel.Name = "ImpoertButtonPanel"
-        Me.ImpoertButtonPanel.Size = New System.Drawing.Size(244, 31)
-        Me.ImpoertButtonPanel.TabIndex = 61
+        Me.ImpoertButtonPanel.Size = New System.Drawing.Size(167, 57)
+        Me.ImpoertButtonPanel.TabIndex = 46
+        '
+        'ImportLabel11
+        '
+        Me.ImportLabel11.Location = New System.Drawing.Point(3, 3)
+        Me.ImportLabel11.Name = "ImportLabel11"
+        Me.ImportLabel11.Size = New System.Drawing.Size(71, 20)
+        Me.ImportLabel11.TabIndex = 0
+        Me.ImportLabel11.Text = "Import 11"
         '
         'ImportButton1
         '
-        Me.ImportButton1.Location = New System.Drawing.Point(3, 3)
+        Me.ImportButton1.Location = New System.Drawing.Point(3, 29)
         Me.ImportButton1.Name = "ImportButton1"
         Me.ImportButton1.Size = New System.Drawing.Size(76, 25)
-        Me.ImportButton1.TabIndex = 0
+        Me.ImportButton1.TabIndex = 1
         Me.ImportButton1.Text = "Import 1"
         Me.ImportButton1.UseVisualStyleBackColor = True
         '
         'ImportButton2
         '
-        Me.ImportButton2.Location = New System.Drawing.Point(85, 3)
+        Me.ImportButton2.Location = New System.Drawing.Point(85, 29)
         Me.ImportButton2.Name = "ImportButton2"
         Me.ImportButton2.Size = New System.Drawing.Size(76, 25)
-        Me.ImportButton2.TabIndex = 1
+        Me.ImportButton2.TabIndex = 2
         Me.ImportButton2.Text = "Import 2"
         Me.ImportButton2.UseVisualStyleBackColor = True
         '
-        'ImportLabel11
-        '
-        Me.ImportLabel11.Location = New System.Drawing.Point(167, 3)
-        Me.ImportLabel11.Name = "ImportLabel11"
-        Me.ImportLabel11.Size = New System.Drawing.Size(71, 20)
-        Me.ImportLabel11.TabIndex = 2
-        Me.ImportLabel11.Text = "Import 11"
-        '
         'ImportLocationPanel
         '
+        Me.ImportLocationPanel.Controls.Add(Me.DatabaseLocationLabel)
+        Me.ImportLocationPanel.Controls.Add(Me.DatabaseLocationButton)
+        Me.ImportLocationPanel.Controls.Add(Me.UserNameLabel)
+        Me.ImportLocationPanel.Controls.Add(Me.UserNameLabelLabel)
+        Me.ImportLocationPanel.Controls.Add(Me.DiveComputerMakesComboBox)
+        Me.ImportLocationPanel.Controls.Add(Me.DiveComputerModelComboBox)
         Me.ImportLocationPanel.Controls.Add(Me.Label1)
         Me.ImportLocationPanel.Controls.Add(Me.Label4)
         Me.ImportLocationPanel.Controls.Add(Me.Label72)
         Me.ImportLocationPanel.Controls.Add(Me.Label73)
-        Me.ImportLocationPanel.Controls.Add(Me.DatabaseLocationLabel)
-        Me.ImportLocationPanel.Controls.Add(Me.DatabaseLocationButton)
-        Me.ImportLocationPanel.Controls.Add(Me.DiveComputerMakesComboBox)
-        Me.ImportLocationPanel.Controls.Add(Me.DiveComputerModelComboBox)
-        Me.ImportLocationPanel.Controls.Add(Me.UserNameLabel)
-        Me.ImportLocationPanel.Controls.Add(Me.UserNameLabelLabel)
         Me.ImportLocationPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ImportLocationPanel.Location = New System.Drawing.Point(3, 678)
+        Me.ImportLocationPanel.Location = New System.Drawing.Point(176, 601)
         Me.ImportLocationPanel.Name = "ImportLocationPanel"
-        Me.ImportLocationPanel.Size = New System.Drawing.Size(553, 83)
-        Me.ImportLocationPanel.TabIndex = 62
-        '
-        'Label1
-        '
-        Me.Label1.Location = New System.Drawing.Point(3, 3)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(20, 20)
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = ""
-        '
-        'Label4
-        '
-        Me.Label4.Location = New System.Drawing.Point(29, 3)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(20, 20)
-        Me.Label4.TabIndex = 1
-        Me.Label4.Text = ""
-        '
-        'Label72
-        '
-        Me.Label72.Location = New System.Drawing.Point(55, 3)
-        Me.Label72.Name = "Label72"
-        Me.Label72.Size = New System.Drawing.Size(20, 20)
-        Me.Label72.TabIndex = 2
-        Me.Label72.Text = ""
-        '
-        'Label73
-        '
-        Me.Label73.Location = New System.Drawing.Point(81, 3)
-        Me.Label73.Name = "Label73"
-        Me.Label73.Size = New System.Drawing.Size(20, 20)
-        Me.Label73.TabIndex = 3
-        Me.Label73.Text = ""
+        Me.ImportLocationPanel.Size = New System.Drawing.Size(281, 110)
+        Me.ImportLocationPanel.TabIndex = 47
         '
         'DatabaseLocationLabel
         '
-        Me.DatabaseLocationLabel.Location = New System.Drawing.Point(3, 29)
+        Me.DatabaseLocationLabel.Location = New System.Drawing.Point(3, 3)
         Me.DatabaseLocationLabel.Name = "DatabaseLocationLabel"
         Me.DatabaseLocationLabel.Size = New System.Drawing.Size(127, 20)
-        Me.DatabaseLocationLabel.TabIndex = 4
+        Me.DatabaseLocationLabel.TabIndex = 0
         Me.DatabaseLocationLabel.Text = "Database Location"
         '
         'DatabaseLocationButton
         '
-        Me.DatabaseLocationButton.Location = New System.Drawing.Point(136, 29)
+        Me.DatabaseLocationButton.Location = New System.Drawing.Point(136, 3)
         Me.DatabaseLocationButton.Name = "DatabaseLocationButton"
         Me.DatabaseLocationButton.Size = New System.Drawing.Size(139, 25)
-        Me.DatabaseLocationButton.TabIndex = 5
+        Me.DatabaseLocationButton.TabIndex = 1
         Me.DatabaseLocationButton.Text = "Database Location"
         Me.DatabaseLocationButton.UseVisualStyleBackColor = True
         '
-        'DiveComputerMakesComboBox
-        '
-        Me.DiveComputerMakesComboBox.Location = New System.Drawing.Point(281, 29)
-        Me.DiveComputerMakesComboBox.Name = "DiveComputerMakesComboBox"
-        Me.DiveComputerMakesComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.DiveComputerMakesComboBox.TabIndex = 6
-        '
-        'DiveComputerModelComboBox
-        '
-        Me.DiveComputerModelComboBox.Location = New System.Drawing.Point(417, 29)
-        Me.DiveComputerModelComboBox.Name = "DiveComputerModelComboBox"
-        Me.DiveComputerModelComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.DiveComputerModelComboBox.TabIndex = 7
-        '
         'UserNameLabel
         '
-        Me.UserNameLabel.Location = New System.Drawing.Point(3, 60)
+        Me.UserNameLabel.Location = New System.Drawing.Point(3, 34)
         Me.UserNameLabel.Name = "UserNameLabel"
         Me.UserNameLabel.Size = New System.Drawing.Size(71, 20)
-        Me.UserNameLabel.TabIndex = 8
+        Me.UserNameLabel.TabIndex = 2
         Me.UserNameLabel.Text = "User Name"
         '
         'UserNameLabelLabel
         '
-        Me.UserNameLabelLabel.Location = New System.Drawing.Point(80, 60)
+        Me.UserNameLabelLabel.Location = New System.Drawing.Point(80, 34)
         Me.UserNameLabelLabel.Name = "UserNameLabelLabel"
         Me.UserNameLabelLabel.Size = New System.Drawing.Size(71, 20)
-        Me.UserNameLabelLabel.TabIndex = 9
+        Me.UserNameLabelLabel.TabIndex = 3
         Me.UserNameLabelLabel.Text = "User Name"
+        '
+        'DiveComputerMakesComboBox
+        '
+        Me.DiveComputerMakesComboBox.Location = New System.Drawing.Point(3, 60)
+        Me.DiveComputerMakesComboBox.Name = "DiveComputerMakesComboBox"
+        Me.DiveComputerMakesComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.DiveComputerMakesComboBox.TabIndex = 4
+        '
+        'DiveComputerModelComboBox
+        '
+        Me.DiveComputerModelComboBox.Location = New System.Drawing.Point(139, 60)
+        Me.DiveComputerModelComboBox.Name = "DiveComputerModelComboBox"
+        Me.DiveComputerModelComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.DiveComputerModelComboBox.TabIndex = 5
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(3, 87)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(20, 20)
+        Me.Label1.TabIndex = 6
+        Me.Label1.Text = ""
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(29, 87)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(20, 20)
+        Me.Label4.TabIndex = 7
+        Me.Label4.Text = ""
+        '
+        'Label72
+        '
+        Me.Label72.Location = New System.Drawing.Point(55, 87)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(20, 20)
+        Me.Label72.TabIndex = 8
+        Me.Label72.Text = ""
+        '
+        'Label73
+        '
+        Me.Label73.Location = New System.Drawing.Point(81, 87)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(20, 20)
+        Me.Label73.TabIndex = 9
+        Me.Label73.Text = ""
         '
         'ImportProfilePanel
         '
         Me.ImportProfilePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ImportProfilePanel.Location = New System.Drawing.Point(3, 767)
+        Me.ImportProfilePanel.Location = New System.Drawing.Point(3, 717)
         Me.ImportProfilePanel.Name = "ImportProfilePanel"
         Me.ImportProfilePanel.Size = New System.Drawing.Size(585, 140)
-        Me.ImportProfilePanel.TabIndex = 63
+        Me.ImportProfilePanel.TabIndex = 48
         '
         'OceanicPanel
         '
         Me.OceanicPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.OceanicPanel.Location = New System.Drawing.Point(3, 913)
+        Me.OceanicPanel.Location = New System.Drawing.Point(3, 863)
         Me.OceanicPanel.Name = "OceanicPanel"
         Me.OceanicPanel.Size = New System.Drawing.Size(40, 20)
-        Me.OceanicPanel.TabIndex = 64
+        Me.OceanicPanel.TabIndex = 49
+        '
+        'Label54
+        '
+        Me.Label54.Location = New System.Drawing.Point(3, 889)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(20, 20)
+        Me.Label54.TabIndex = 50
+        Me.Label54.Text = ""
+        '
+        'Label77
+        '
+        Me.Label77.Location = New System.Drawing.Point(29, 889)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(20, 20)
+        Me.Label77.TabIndex = 51
+        Me.Label77.Text = ""
+        '
+        'Label79
+        '
+        Me.Label79.Location = New System.Drawing.Point(55, 889)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(20, 20)
+        Me.Label79.TabIndex = 52
+        Me.Label79.Text = ""
+        '
+        'Label83
+        '
+        Me.Label83.Location = New System.Drawing.Point(81, 889)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(20, 20)
+        Me.Label83.TabIndex = 53
+        Me.Label83.Text = ""
+        '
+        'Label90
+        '
+        Me.Label90.Location = New System.Drawing.Point(107, 889)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(20, 20)
+        Me.Label90.TabIndex = 54
+        Me.Label90.Text = ""
+        '
+        'Label92
+        '
+        Me.Label92.Location = New System.Drawing.Point(133, 889)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(20, 20)
+        Me.Label92.TabIndex = 55
+        Me.Label92.Text = ""
+        '
+        'Label93
+        '
+        Me.Label93.Location = New System.Drawing.Point(159, 889)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(20, 20)
+        Me.Label93.TabIndex = 56
+        Me.Label93.Text = ""
+        '
+        'Label94
+        '
+        Me.Label94.Location = New System.Drawing.Point(185, 889)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(20, 20)
+        Me.Label94.TabIndex = 57
+        Me.Label94.Text = ""
+        '
+        'Label95
+        '
+        Me.Label95.Location = New System.Drawing.Point(211, 889)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(20, 20)
+        Me.Label95.TabIndex = 58
+        Me.Label95.Text = ""
+        '
+        'Label97
+        '
+        Me.Label97.Location = New System.Drawing.Point(237, 889)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(20, 20)
+        Me.Label97.TabIndex = 59
+        Me.Label97.Text = ""
+        '
+        'Label98
+        '
+        Me.Label98.Location = New System.Drawing.Point(263, 889)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(20, 20)
+        Me.Label98.TabIndex = 60
+        Me.Label98.Text = ""
+        '
+        'Label99
+        '
+        Me.Label99.Location = New System.Drawing.Point(289, 889)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(20, 20)
+        Me.Label99.TabIndex = 61
+        Me.Label99.Text = ""
+        '
+        'Label100
+        '
+        Me.Label100.Location = New System.Drawing.Point(315, 889)
+        Me.Label100.Name = "Label100"
+        Me.Label100.Size = New System.Drawing.Size(20, 20)
+        Me.Label100.TabIndex = 62
+        Me.Label100.Text = ""
+        '
+        'Label101
+        '
+        Me.Label101.Location = New System.Drawing.Point(341, 889)
+        Me.Label101.Name = "Label101"
+        Me.Label101.Size = New System.Drawing.Size(20, 20)
+        Me.Label101.TabIndex = 63
+        Me.Label101.Text = ""
+        '
+        'Label103
+        '
+        Me.Label103.Location = New System.Drawing.Point(367, 889)
+        Me.Label103.Name = "Label103"
+        Me.Label103.Size = New System.Drawing.Size(20, 20)
+        Me.Label103.TabIndex = 64
+        Me.Label103.Text = ""
         '
         'DownloaddPanel
         '
-        Me.DownloaddPanel.Controls.Add(Me.ExportToPDAButton03)
         Me.DownloaddPanel.Controls.Add(Me.FileTransferProgressBar)
+        Me.DownloaddPanel.Controls.Add(Me.ExportToPDAButton03)
         Me.DownloaddPanel.Controls.Add(Me.NewPDALogButton)
         Me.DownloaddPanel.Controls.Add(Me.TempFileButton)
         Me.DownloaddPanel.Controls.Add(Me.Panel2)
@@ -10890,25 +10890,25 @@ Partial Class Form1
         Me.DownloaddPanel.Size = New System.Drawing.Size(600, 450)
         Me.DownloaddPanel.TabIndex = 20
         '
+        'FileTransferProgressBar
+        '
+        Me.FileTransferProgressBar.Location = New System.Drawing.Point(3, 3)
+        Me.FileTransferProgressBar.Name = "FileTransferProgressBar"
+        Me.FileTransferProgressBar.Size = New System.Drawing.Size(200, 18)
+        Me.FileTransferProgressBar.TabIndex = 0
+        '
         'ExportToPDAButton03
         '
-        Me.ExportToPDAButton03.Location = New System.Drawing.Point(3, 3)
+        Me.ExportToPDAButton03.Location = New System.Drawing.Point(3, 27)
         Me.ExportToPDAButton03.Name = "ExportToPDAButton03"
         Me.ExportToPDAButton03.Size = New System.Drawing.Size(125, 25)
-        Me.ExportToPDAButton03.TabIndex = 0
+        Me.ExportToPDAButton03.TabIndex = 1
         Me.ExportToPDAButton03.Text = "Export To PDA 3"
         Me.ExportToPDAButton03.UseVisualStyleBackColor = True
         '
-        'FileTransferProgressBar
-        '
-        Me.FileTransferProgressBar.Location = New System.Drawing.Point(3, 34)
-        Me.FileTransferProgressBar.Name = "FileTransferProgressBar"
-        Me.FileTransferProgressBar.Size = New System.Drawing.Size(200, 18)
-        Me.FileTransferProgressBar.TabIndex = 1
-        '
         'NewPDALogButton
         '
-        Me.NewPDALogButton.Location = New System.Drawing.Point(209, 34)
+        Me.NewPDALogButton.Location = New System.Drawing.Point(3, 58)
         Me.NewPDALogButton.Name = "NewPDALogButton"
         Me.NewPDALogButton.Size = New System.Drawing.Size(97, 25)
         Me.NewPDALogButton.TabIndex = 2
@@ -10917,7 +10917,7 @@ Partial Class Form1
         '
         'TempFileButton
         '
-        Me.TempFileButton.Location = New System.Drawing.Point(312, 34)
+        Me.TempFileButton.Location = New System.Drawing.Point(106, 58)
         Me.TempFileButton.Name = "TempFileButton"
         Me.TempFileButton.Size = New System.Drawing.Size(83, 25)
         Me.TempFileButton.TabIndex = 3
@@ -10926,86 +10926,86 @@ Partial Class Form1
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.Label23)
         Me.Panel2.Controls.Add(Me.ImportFromPDAButton01)
         Me.Panel2.Controls.Add(Me.ImportFromPDAButton02)
+        Me.Panel2.Controls.Add(Me.Label23)
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Location = New System.Drawing.Point(3, 65)
+        Me.Panel2.Location = New System.Drawing.Point(3, 89)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(319, 31)
+        Me.Panel2.Size = New System.Drawing.Size(293, 57)
         Me.Panel2.TabIndex = 4
-        '
-        'Label23
-        '
-        Me.Label23.Location = New System.Drawing.Point(3, 3)
-        Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(20, 20)
-        Me.Label23.TabIndex = 0
-        Me.Label23.Text = ""
         '
         'ImportFromPDAButton01
         '
-        Me.ImportFromPDAButton01.Location = New System.Drawing.Point(29, 3)
+        Me.ImportFromPDAButton01.Location = New System.Drawing.Point(3, 3)
         Me.ImportFromPDAButton01.Name = "ImportFromPDAButton01"
         Me.ImportFromPDAButton01.Size = New System.Drawing.Size(139, 25)
-        Me.ImportFromPDAButton01.TabIndex = 1
+        Me.ImportFromPDAButton01.TabIndex = 0
         Me.ImportFromPDAButton01.Text = "Import From PDA 1"
         Me.ImportFromPDAButton01.UseVisualStyleBackColor = True
         '
         'ImportFromPDAButton02
         '
-        Me.ImportFromPDAButton02.Location = New System.Drawing.Point(174, 3)
+        Me.ImportFromPDAButton02.Location = New System.Drawing.Point(148, 3)
         Me.ImportFromPDAButton02.Name = "ImportFromPDAButton02"
         Me.ImportFromPDAButton02.Size = New System.Drawing.Size(139, 25)
-        Me.ImportFromPDAButton02.TabIndex = 2
+        Me.ImportFromPDAButton02.TabIndex = 1
         Me.ImportFromPDAButton02.Text = "Import From PDA 2"
         Me.ImportFromPDAButton02.UseVisualStyleBackColor = True
         '
+        'Label23
+        '
+        Me.Label23.Location = New System.Drawing.Point(3, 34)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(20, 20)
+        Me.Label23.TabIndex = 2
+        Me.Label23.Text = ""
+        '
         'Panel10
         '
-        Me.Panel10.Controls.Add(Me.Label25)
         Me.Panel10.Controls.Add(Me.ExportToPDAButton01)
         Me.Panel10.Controls.Add(Me.ExportToPDAButton02)
+        Me.Panel10.Controls.Add(Me.Label25)
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Location = New System.Drawing.Point(3, 102)
+        Me.Panel10.Location = New System.Drawing.Point(302, 89)
         Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(291, 31)
+        Me.Panel10.Size = New System.Drawing.Size(265, 57)
         Me.Panel10.TabIndex = 5
-        '
-        'Label25
-        '
-        Me.Label25.Location = New System.Drawing.Point(3, 3)
-        Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(20, 20)
-        Me.Label25.TabIndex = 0
-        Me.Label25.Text = ""
         '
         'ExportToPDAButton01
         '
-        Me.ExportToPDAButton01.Location = New System.Drawing.Point(29, 3)
+        Me.ExportToPDAButton01.Location = New System.Drawing.Point(3, 3)
         Me.ExportToPDAButton01.Name = "ExportToPDAButton01"
         Me.ExportToPDAButton01.Size = New System.Drawing.Size(125, 25)
-        Me.ExportToPDAButton01.TabIndex = 1
+        Me.ExportToPDAButton01.TabIndex = 0
         Me.ExportToPDAButton01.Text = "Export To PDA 1"
         Me.ExportToPDAButton01.UseVisualStyleBackColor = True
         '
         'ExportToPDAButton02
         '
-        Me.ExportToPDAButton02.Location = New System.Drawing.Point(160, 3)
+        Me.ExportToPDAButton02.Location = New System.Drawing.Point(134, 3)
         Me.ExportToPDAButton02.Name = "ExportToPDAButton02"
         Me.ExportToPDAButton02.Size = New System.Drawing.Size(125, 25)
-        Me.ExportToPDAButton02.TabIndex = 2
+        Me.ExportToPDAButton02.TabIndex = 1
         Me.ExportToPDAButton02.Text = "Export To PDA 2"
         Me.ExportToPDAButton02.UseVisualStyleBackColor = True
+        '
+        'Label25
+        '
+        Me.Label25.Location = New System.Drawing.Point(3, 34)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(20, 20)
+        Me.Label25.TabIndex = 2
+        Me.Label25.Text = ""
         '
         'Panel14
         '
         Me.Panel14.Controls.Add(Me.PDALogListLabel)
         Me.Panel14.Controls.Add(Me.PDASyncListBox)
         Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Location = New System.Drawing.Point(300, 102)
+        Me.Panel14.Location = New System.Drawing.Point(3, 152)
         Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(257, 166)
+        Me.Panel14.Size = New System.Drawing.Size(159, 192)
         Me.Panel14.TabIndex = 6
         '
         'PDALogListLabel
@@ -11018,7 +11018,7 @@ Partial Class Form1
         '
         'PDASyncListBox
         '
-        Me.PDASyncListBox.Location = New System.Drawing.Point(101, 3)
+        Me.PDASyncListBox.Location = New System.Drawing.Point(3, 29)
         Me.PDASyncListBox.Name = "PDASyncListBox"
         Me.PDASyncListBox.Size = New System.Drawing.Size(150, 160)
         Me.PDASyncListBox.TabIndex = 1
@@ -11026,206 +11026,194 @@ Partial Class Form1
         '
         'PDADatabaseLocationPanel
         '
-        Me.PDADatabaseLocationPanel.Controls.Add(Me.Label24)
         Me.PDADatabaseLocationPanel.Controls.Add(Me.PDADatabaseLocationButton)
         Me.PDADatabaseLocationPanel.Controls.Add(Me.PDA_To_Temp_Button)
         Me.PDADatabaseLocationPanel.Controls.Add(Me.Temp_To_PDA_Button)
+        Me.PDADatabaseLocationPanel.Controls.Add(Me.Label24)
         Me.PDADatabaseLocationPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PDADatabaseLocationPanel.Location = New System.Drawing.Point(3, 274)
+        Me.PDADatabaseLocationPanel.Location = New System.Drawing.Point(3, 350)
         Me.PDADatabaseLocationPanel.Name = "PDADatabaseLocationPanel"
         Me.PDADatabaseLocationPanel.Size = New System.Drawing.Size(382, 57)
         Me.PDADatabaseLocationPanel.TabIndex = 7
         '
-        'Label24
-        '
-        Me.Label24.Location = New System.Drawing.Point(3, 3)
-        Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(20, 20)
-        Me.Label24.TabIndex = 0
-        Me.Label24.Text = ""
-        '
         'PDADatabaseLocationButton
         '
-        Me.PDADatabaseLocationButton.Location = New System.Drawing.Point(3, 29)
+        Me.PDADatabaseLocationButton.Location = New System.Drawing.Point(3, 3)
         Me.PDADatabaseLocationButton.Name = "PDADatabaseLocationButton"
         Me.PDADatabaseLocationButton.Size = New System.Drawing.Size(167, 25)
-        Me.PDADatabaseLocationButton.TabIndex = 1
+        Me.PDADatabaseLocationButton.TabIndex = 0
         Me.PDADatabaseLocationButton.Text = "PDA Database Location"
         Me.PDADatabaseLocationButton.UseVisualStyleBackColor = True
         '
         'PDA_To_Temp_Button
         '
-        Me.PDA_To_Temp_Button.Location = New System.Drawing.Point(176, 29)
+        Me.PDA_To_Temp_Button.Location = New System.Drawing.Point(176, 3)
         Me.PDA_To_Temp_Button.Name = "PDA_To_Temp_Button"
         Me.PDA_To_Temp_Button.Size = New System.Drawing.Size(97, 25)
-        Me.PDA_To_Temp_Button.TabIndex = 2
+        Me.PDA_To_Temp_Button.TabIndex = 1
         Me.PDA_To_Temp_Button.Text = "PDA To Temp"
         Me.PDA_To_Temp_Button.UseVisualStyleBackColor = True
         '
         'Temp_To_PDA_Button
         '
-        Me.Temp_To_PDA_Button.Location = New System.Drawing.Point(279, 29)
+        Me.Temp_To_PDA_Button.Location = New System.Drawing.Point(279, 3)
         Me.Temp_To_PDA_Button.Name = "Temp_To_PDA_Button"
         Me.Temp_To_PDA_Button.Size = New System.Drawing.Size(97, 25)
-        Me.Temp_To_PDA_Button.TabIndex = 3
+        Me.Temp_To_PDA_Button.TabIndex = 2
         Me.Temp_To_PDA_Button.Text = "Temp To PDA"
         Me.Temp_To_PDA_Button.UseVisualStyleBackColor = True
         '
+        'Label24
+        '
+        Me.Label24.Location = New System.Drawing.Point(3, 34)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(20, 20)
+        Me.Label24.TabIndex = 3
+        Me.Label24.Text = ""
+        '
         'PhotosPanel
         '
-        Me.PhotosPanel.Controls.Add(Me.Label82)
-        Me.PhotosPanel.Controls.Add(Me.Label106)
-        Me.PhotosPanel.Controls.Add(Me.Label107)
-        Me.PhotosPanel.Controls.Add(Me.AddPhotoLinkButton)
         Me.PhotosPanel.Controls.Add(Me.DiveKitPhotoLinksLabel)
         Me.PhotosPanel.Controls.Add(Me.PhotoNameTextBox)
         Me.PhotosPanel.Controls.Add(Me.PhotoNotesTextBox)
         Me.PhotosPanel.Controls.Add(Me.PhotoNumberTextBox)
-        Me.PhotosPanel.Controls.Add(Me.PhotosPictureBox)
+        Me.PhotosPanel.Controls.Add(Me.AddPhotoLinkButton)
         Me.PhotosPanel.Controls.Add(Me.RemovePhotoLinkButton)
+        Me.PhotosPanel.Controls.Add(Me.PhotosPictureBox)
         Me.PhotosPanel.Controls.Add(Me.PhotoListPanel)
+        Me.PhotosPanel.Controls.Add(Me.Label82)
+        Me.PhotosPanel.Controls.Add(Me.Label106)
+        Me.PhotosPanel.Controls.Add(Me.Label107)
         Me.PhotosPanel.AutoScroll = True
         Me.PhotosPanel.Location = New System.Drawing.Point(170, 90)
         Me.PhotosPanel.Name = "PhotosPanel"
         Me.PhotosPanel.Size = New System.Drawing.Size(600, 450)
         Me.PhotosPanel.TabIndex = 21
         '
-        'Label82
-        '
-        Me.Label82.Location = New System.Drawing.Point(3, 3)
-        Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(20, 20)
-        Me.Label82.TabIndex = 0
-        Me.Label82.Text = ""
-        '
-        'Label106
-        '
-        Me.Label106.Location = New System.Drawing.Point(29, 3)
-        Me.Label106.Name = "Label106"
-        Me.Label106.Size = New System.Drawing.Size(20, 20)
-        Me.Label106.TabIndex = 1
-        Me.Label106.Text = ""
-        '
-        'Label107
-        '
-        Me.Label107.Location = New System.Drawing.Point(55, 3)
-        Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(20, 20)
-        Me.Label107.TabIndex = 2
-        Me.Label107.Text = ""
-        '
-        'AddPhotoLinkButton
-        '
-        Me.AddPhotoLinkButton.Location = New System.Drawing.Point(3, 29)
-        Me.AddPhotoLinkButton.Name = "AddPhotoLinkButton"
-        Me.AddPhotoLinkButton.Size = New System.Drawing.Size(118, 25)
-        Me.AddPhotoLinkButton.TabIndex = 3
-        Me.AddPhotoLinkButton.Text = "Add Photo Link"
-        Me.AddPhotoLinkButton.UseVisualStyleBackColor = True
-        '
         'DiveKitPhotoLinksLabel
         '
-        Me.DiveKitPhotoLinksLabel.Location = New System.Drawing.Point(127, 29)
+        Me.DiveKitPhotoLinksLabel.Location = New System.Drawing.Point(3, 3)
         Me.DiveKitPhotoLinksLabel.Name = "DiveKitPhotoLinksLabel"
         Me.DiveKitPhotoLinksLabel.Size = New System.Drawing.Size(148, 20)
-        Me.DiveKitPhotoLinksLabel.TabIndex = 4
+        Me.DiveKitPhotoLinksLabel.TabIndex = 0
         Me.DiveKitPhotoLinksLabel.Text = "Dive Kit Photo Links"
         '
         'PhotoNameTextBox
         '
-        Me.PhotoNameTextBox.Location = New System.Drawing.Point(281, 29)
+        Me.PhotoNameTextBox.Location = New System.Drawing.Point(3, 29)
         Me.PhotoNameTextBox.Name = "PhotoNameTextBox"
         Me.PhotoNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.PhotoNameTextBox.TabIndex = 5
+        Me.PhotoNameTextBox.TabIndex = 1
         '
         'PhotoNotesTextBox
         '
-        Me.PhotoNotesTextBox.Location = New System.Drawing.Point(3, 60)
+        Me.PhotoNotesTextBox.Location = New System.Drawing.Point(139, 29)
         Me.PhotoNotesTextBox.Name = "PhotoNotesTextBox"
         Me.PhotoNotesTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.PhotoNotesTextBox.TabIndex = 6
+        Me.PhotoNotesTextBox.TabIndex = 2
         Me.PhotoNotesTextBox.Multiline = True
         Me.PhotoNotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         '
         'PhotoNumberTextBox
         '
-        Me.PhotoNumberTextBox.Location = New System.Drawing.Point(269, 60)
+        Me.PhotoNumberTextBox.Location = New System.Drawing.Point(405, 29)
         Me.PhotoNumberTextBox.Name = "PhotoNumberTextBox"
         Me.PhotoNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.PhotoNumberTextBox.TabIndex = 7
+        Me.PhotoNumberTextBox.TabIndex = 3
+        '
+        'AddPhotoLinkButton
+        '
+        Me.AddPhotoLinkButton.Location = New System.Drawing.Point(3, 95)
+        Me.AddPhotoLinkButton.Name = "AddPhotoLinkButton"
+        Me.AddPhotoLinkButton.Size = New System.Drawing.Size(118, 25)
+        Me.AddPhotoLinkButton.TabIndex = 4
+        Me.AddPhotoLinkButton.Text = "Add Photo Link"
+        Me.AddPhotoLinkButton.UseVisualStyleBackColor = True
+        '
+        'RemovePhotoLinkButton
+        '
+        Me.RemovePhotoLinkButton.Location = New System.Drawing.Point(127, 95)
+        Me.RemovePhotoLinkButton.Name = "RemovePhotoLinkButton"
+        Me.RemovePhotoLinkButton.Size = New System.Drawing.Size(139, 25)
+        Me.RemovePhotoLinkButton.TabIndex = 5
+        Me.RemovePhotoLinkButton.Text = "Remove Photo Link"
+        Me.RemovePhotoLinkButton.UseVisualStyleBackColor = True
         '
         'PhotosPictureBox
         '
         Me.PhotosPictureBox.Location = New System.Drawing.Point(3, 126)
         Me.PhotosPictureBox.Name = "PhotosPictureBox"
         Me.PhotosPictureBox.Size = New System.Drawing.Size(300, 220)
-        Me.PhotosPictureBox.TabIndex = 8
+        Me.PhotosPictureBox.TabIndex = 6
         Me.PhotosPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PhotosPictureBox.TabStop = False
         '
-        'RemovePhotoLinkButton
-        '
-        Me.RemovePhotoLinkButton.Location = New System.Drawing.Point(309, 126)
-        Me.RemovePhotoLinkButton.Name = "RemovePhotoLinkButton"
-        Me.RemovePhotoLinkButton.Size = New System.Drawing.Size(139, 25)
-        Me.RemovePhotoLinkButton.TabIndex = 9
-        Me.RemovePhotoLinkButton.Text = "Remove Photo Link"
-        Me.RemovePhotoLinkButton.UseVisualStyleBackColor = True
-        '
         'PhotoListPanel
         '
-        Me.PhotoListPanel.Controls.Add(Me.Label76)
         Me.PhotoListPanel.Controls.Add(Me.PhotosListBox)
+        Me.PhotoListPanel.Controls.Add(Me.Label76)
         Me.PhotoListPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PhotoListPanel.Location = New System.Drawing.Point(3, 352)
+        Me.PhotoListPanel.Location = New System.Drawing.Point(309, 126)
         Me.PhotoListPanel.Name = "PhotoListPanel"
         Me.PhotoListPanel.Size = New System.Drawing.Size(159, 192)
-        Me.PhotoListPanel.TabIndex = 10
-        '
-        'Label76
-        '
-        Me.Label76.Location = New System.Drawing.Point(3, 3)
-        Me.Label76.Name = "Label76"
-        Me.Label76.Size = New System.Drawing.Size(20, 20)
-        Me.Label76.TabIndex = 0
-        Me.Label76.Text = ""
+        Me.PhotoListPanel.TabIndex = 7
         '
         'PhotosListBox
         '
-        Me.PhotosListBox.Location = New System.Drawing.Point(3, 29)
+        Me.PhotosListBox.Location = New System.Drawing.Point(3, 3)
         Me.PhotosListBox.Name = "PhotosListBox"
         Me.PhotosListBox.Size = New System.Drawing.Size(150, 160)
-        Me.PhotosListBox.TabIndex = 1
+        Me.PhotosListBox.TabIndex = 0
         Me.PhotosListBox.FormattingEnabled = True
+        '
+        'Label76
+        '
+        Me.Label76.Location = New System.Drawing.Point(3, 169)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(20, 20)
+        Me.Label76.TabIndex = 1
+        Me.Label76.Text = ""
+        '
+        'Label82
+        '
+        Me.Label82.Location = New System.Drawing.Point(3, 352)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(20, 20)
+        Me.Label82.TabIndex = 8
+        Me.Label82.Text = ""
+        '
+        'Label106
+        '
+        Me.Label106.Location = New System.Drawing.Point(29, 352)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Size = New System.Drawing.Size(20, 20)
+        Me.Label106.TabIndex = 9
+        Me.Label106.Text = ""
+        '
+        'Label107
+        '
+        Me.Label107.Location = New System.Drawing.Point(55, 352)
+        Me.Label107.Name = "Label107"
+        Me.Label107.Size = New System.Drawing.Size(20, 20)
+        Me.Label107.TabIndex = 10
+        Me.Label107.Text = ""
         '
         'SitePanel
         '
-        Me.SitePanel.Controls.Add(Me.Label5)
-        Me.SitePanel.Controls.Add(Me.Label6)
-        Me.SitePanel.Controls.Add(Me.Label7)
-        Me.SitePanel.Controls.Add(Me.Label13)
-        Me.SitePanel.Controls.Add(Me.Label14)
-        Me.SitePanel.Controls.Add(Me.Label34)
         Me.SitePanel.Controls.Add(Me.AirTempLabel)
         Me.SitePanel.Controls.Add(Me.AirTempTextBox)
-        Me.SitePanel.Controls.Add(Me.AltitudeTextBox)
         Me.SitePanel.Controls.Add(Me.BottomTempLabel)
         Me.SitePanel.Controls.Add(Me.BottomTempTextBox)
-        Me.SitePanel.Controls.Add(Me.BuddyTextBox)
-        Me.SitePanel.Controls.Add(Me.BuddyCertificationNumberTextBox)
         Me.SitePanel.Controls.Add(Me.BuddyNameLabel)
+        Me.SitePanel.Controls.Add(Me.BuddyTextBox)
         Me.SitePanel.Controls.Add(Me.CertificationLabel)
-        Me.SitePanel.Controls.Add(Me.ChooseBuddyButton)
-        Me.SitePanel.Controls.Add(Me.ChooseSiteButton)
-        Me.SitePanel.Controls.Add(Me.CopyPSiteDiscriptionButton)
-        Me.SitePanel.Controls.Add(Me.CopyPSiteNotesButton)
-        Me.SitePanel.Controls.Add(Me.DiveDateTimePicker)
-        Me.SitePanel.Controls.Add(Me.DiveCommentsTextBox)
+        Me.SitePanel.Controls.Add(Me.BuddyCertificationNumberTextBox)
         Me.SitePanel.Controls.Add(Me.DiveDateLabel)
+        Me.SitePanel.Controls.Add(Me.DiveDateTimePicker)
         Me.SitePanel.Controls.Add(Me.DiveNumberLabel)
         Me.SitePanel.Controls.Add(Me.DiveNumberTextBox)
-        Me.SitePanel.Controls.Add(Me.DiveSiteDiscriptionTextBox)
-        Me.SitePanel.Controls.Add(Me.DiveSiteNameTextBox)
+        Me.SitePanel.Controls.Add(Me.SurfaceTempLabel)
+        Me.SitePanel.Controls.Add(Me.SurfaceTempTextBox)
         Me.SitePanel.Controls.Add(Me.DiveTypeCheckBox1)
         Me.SitePanel.Controls.Add(Me.DiveTypeCheckBox2)
         Me.SitePanel.Controls.Add(Me.DiveTypeCheckBox3)
@@ -11234,482 +11222,494 @@ Partial Class Form1
         Me.SitePanel.Controls.Add(Me.DiveTypeCheckBox6)
         Me.SitePanel.Controls.Add(Me.DiveTypeCheckBox7)
         Me.SitePanel.Controls.Add(Me.DiveTypeCheckBox8)
-        Me.SitePanel.Controls.Add(Me.EasternTextBox)
-        Me.SitePanel.Controls.Add(Me.HightTypeLabel)
-        Me.SitePanel.Controls.Add(Me.NorthernTextBox)
         Me.SitePanel.Controls.Add(Me.SataliteViewCheckBox)
-        Me.SitePanel.Controls.Add(Me.SurfaceTempLabel)
-        Me.SitePanel.Controls.Add(Me.SurfaceTempTextBox)
-        Me.SitePanel.Controls.Add(Me.TempTypeLabel1)
-        Me.SitePanel.Controls.Add(Me.TempTypeLabel2)
-        Me.SitePanel.Controls.Add(Me.TempTypeLabel3)
         Me.SitePanel.Controls.Add(Me.VisibilityRadioButton1)
         Me.SitePanel.Controls.Add(Me.VisibilityRadioButton2)
         Me.SitePanel.Controls.Add(Me.VisibilityRadioButton3)
         Me.SitePanel.Controls.Add(Me.VisibilityRadioButton4)
         Me.SitePanel.Controls.Add(Me.VisibilityRadioButton5)
         Me.SitePanel.Controls.Add(Me.VisibilityRadioButton6)
+        Me.SitePanel.Controls.Add(Me.HightTypeLabel)
+        Me.SitePanel.Controls.Add(Me.TempTypeLabel1)
+        Me.SitePanel.Controls.Add(Me.TempTypeLabel2)
+        Me.SitePanel.Controls.Add(Me.TempTypeLabel3)
+        Me.SitePanel.Controls.Add(Me.AltitudeTextBox)
+        Me.SitePanel.Controls.Add(Me.DiveCommentsTextBox)
+        Me.SitePanel.Controls.Add(Me.DiveSiteDiscriptionTextBox)
+        Me.SitePanel.Controls.Add(Me.DiveSiteNameTextBox)
+        Me.SitePanel.Controls.Add(Me.EasternTextBox)
+        Me.SitePanel.Controls.Add(Me.NorthernTextBox)
+        Me.SitePanel.Controls.Add(Me.ChooseBuddyButton)
+        Me.SitePanel.Controls.Add(Me.ChooseSiteButton)
+        Me.SitePanel.Controls.Add(Me.CopyPSiteDiscriptionButton)
+        Me.SitePanel.Controls.Add(Me.CopyPSiteNotesButton)
         Me.SitePanel.Controls.Add(Me.WebLocationButton)
         Me.SitePanel.Controls.Add(Me.Panel12)
+        Me.SitePanel.Controls.Add(Me.Label5)
+        Me.SitePanel.Controls.Add(Me.Label6)
+        Me.SitePanel.Controls.Add(Me.Label7)
+        Me.SitePanel.Controls.Add(Me.Label13)
+        Me.SitePanel.Controls.Add(Me.Label14)
+        Me.SitePanel.Controls.Add(Me.Label34)
         Me.SitePanel.AutoScroll = True
         Me.SitePanel.Location = New System.Drawing.Point(170, 90)
         Me.SitePanel.Name = "SitePanel"
         Me.SitePanel.Size = New System.Drawing.Size(600, 450)
         Me.SitePanel.TabIndex = 22
         '
-        'Label5
-        '
-        Me.Label5.Location = New System.Drawing.Point(3, 3)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(20, 20)
-        Me.Label5.TabIndex = 0
-        Me.Label5.Text = ""
-        '
-        'Label6
-        '
-        Me.Label6.Location = New System.Drawing.Point(29, 3)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(20, 20)
-        Me.Label6.TabIndex = 1
-        Me.Label6.Text = ""
-        '
-        'Label7
-        '
-        Me.Label7.Location = New System.Drawing.Point(55, 3)
-        Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(20, 20)
-        Me.Label7.TabIndex = 2
-        Me.Label7.Text = ""
-        '
-        'Label13
-        '
-        Me.Label13.Location = New System.Drawing.Point(81, 3)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(20, 20)
-        Me.Label13.TabIndex = 3
-        Me.Label13.Text = ""
-        '
-        'Label14
-        '
-        Me.Label14.Location = New System.Drawing.Point(107, 3)
-        Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(20, 20)
-        Me.Label14.TabIndex = 4
-        Me.Label14.Text = ""
-        '
-        'Label34
-        '
-        Me.Label34.Location = New System.Drawing.Point(133, 3)
-        Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(20, 20)
-        Me.Label34.TabIndex = 5
-        Me.Label34.Text = ""
-        '
         'AirTempLabel
         '
-        Me.AirTempLabel.Location = New System.Drawing.Point(3, 29)
+        Me.AirTempLabel.Location = New System.Drawing.Point(3, 3)
         Me.AirTempLabel.Name = "AirTempLabel"
         Me.AirTempLabel.Size = New System.Drawing.Size(64, 20)
-        Me.AirTempLabel.TabIndex = 6
+        Me.AirTempLabel.TabIndex = 0
         Me.AirTempLabel.Text = "Air Temp"
         '
         'AirTempTextBox
         '
-        Me.AirTempTextBox.Location = New System.Drawing.Point(73, 29)
+        Me.AirTempTextBox.Location = New System.Drawing.Point(73, 3)
         Me.AirTempTextBox.Name = "AirTempTextBox"
         Me.AirTempTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.AirTempTextBox.TabIndex = 7
-        '
-        'AltitudeTextBox
-        '
-        Me.AltitudeTextBox.Location = New System.Drawing.Point(209, 29)
-        Me.AltitudeTextBox.Name = "AltitudeTextBox"
-        Me.AltitudeTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.AltitudeTextBox.TabIndex = 8
+        Me.AirTempTextBox.TabIndex = 1
         '
         'BottomTempLabel
         '
-        Me.BottomTempLabel.Location = New System.Drawing.Point(345, 29)
+        Me.BottomTempLabel.Location = New System.Drawing.Point(209, 3)
         Me.BottomTempLabel.Name = "BottomTempLabel"
         Me.BottomTempLabel.Size = New System.Drawing.Size(85, 20)
-        Me.BottomTempLabel.TabIndex = 9
+        Me.BottomTempLabel.TabIndex = 2
         Me.BottomTempLabel.Text = "Bottom Temp"
         '
         'BottomTempTextBox
         '
-        Me.BottomTempTextBox.Location = New System.Drawing.Point(436, 29)
+        Me.BottomTempTextBox.Location = New System.Drawing.Point(300, 3)
         Me.BottomTempTextBox.Name = "BottomTempTextBox"
         Me.BottomTempTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BottomTempTextBox.TabIndex = 10
-        '
-        'BuddyTextBox
-        '
-        Me.BuddyTextBox.Location = New System.Drawing.Point(3, 55)
-        Me.BuddyTextBox.Name = "BuddyTextBox"
-        Me.BuddyTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyTextBox.TabIndex = 11
-        '
-        'BuddyCertificationNumberTextBox
-        '
-        Me.BuddyCertificationNumberTextBox.Location = New System.Drawing.Point(139, 55)
-        Me.BuddyCertificationNumberTextBox.Name = "BuddyCertificationNumberTextBox"
-        Me.BuddyCertificationNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.BuddyCertificationNumberTextBox.TabIndex = 12
+        Me.BottomTempTextBox.TabIndex = 3
         '
         'BuddyNameLabel
         '
-        Me.BuddyNameLabel.Location = New System.Drawing.Point(275, 55)
+        Me.BuddyNameLabel.Location = New System.Drawing.Point(3, 29)
         Me.BuddyNameLabel.Name = "BuddyNameLabel"
         Me.BuddyNameLabel.Size = New System.Drawing.Size(78, 20)
-        Me.BuddyNameLabel.TabIndex = 13
+        Me.BuddyNameLabel.TabIndex = 4
         Me.BuddyNameLabel.Text = "Buddy Name"
+        '
+        'BuddyTextBox
+        '
+        Me.BuddyTextBox.Location = New System.Drawing.Point(87, 29)
+        Me.BuddyTextBox.Name = "BuddyTextBox"
+        Me.BuddyTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyTextBox.TabIndex = 5
         '
         'CertificationLabel
         '
-        Me.CertificationLabel.Location = New System.Drawing.Point(359, 55)
+        Me.CertificationLabel.Location = New System.Drawing.Point(223, 29)
         Me.CertificationLabel.Name = "CertificationLabel"
         Me.CertificationLabel.Size = New System.Drawing.Size(99, 20)
-        Me.CertificationLabel.TabIndex = 14
+        Me.CertificationLabel.TabIndex = 6
         Me.CertificationLabel.Text = "Certification"
         '
-        'ChooseBuddyButton
+        'BuddyCertificationNumberTextBox
         '
-        Me.ChooseBuddyButton.Location = New System.Drawing.Point(464, 55)
-        Me.ChooseBuddyButton.Name = "ChooseBuddyButton"
-        Me.ChooseBuddyButton.Size = New System.Drawing.Size(104, 25)
-        Me.ChooseBuddyButton.TabIndex = 15
-        Me.ChooseBuddyButton.Text = "Choose Buddy"
-        Me.ChooseBuddyButton.UseVisualStyleBackColor = True
-        '
-        'ChooseSiteButton
-        '
-        Me.ChooseSiteButton.Location = New System.Drawing.Point(3, 86)
-        Me.ChooseSiteButton.Name = "ChooseSiteButton"
-        Me.ChooseSiteButton.Size = New System.Drawing.Size(97, 25)
-        Me.ChooseSiteButton.TabIndex = 16
-        Me.ChooseSiteButton.Text = "Choose Site"
-        Me.ChooseSiteButton.UseVisualStyleBackColor = True
-        '
-        'CopyPSiteDiscriptionButton
-        '
-        Me.CopyPSiteDiscriptionButton.Location = New System.Drawing.Point(106, 86)
-        Me.CopyPSiteDiscriptionButton.Name = "CopyPSiteDiscriptionButton"
-        Me.CopyPSiteDiscriptionButton.Size = New System.Drawing.Size(181, 25)
-        Me.CopyPSiteDiscriptionButton.TabIndex = 17
-        Me.CopyPSiteDiscriptionButton.Text = "Copy P Site Discription"
-        Me.CopyPSiteDiscriptionButton.UseVisualStyleBackColor = True
-        '
-        'CopyPSiteNotesButton
-        '
-        Me.CopyPSiteNotesButton.Location = New System.Drawing.Point(293, 86)
-        Me.CopyPSiteNotesButton.Name = "CopyPSiteNotesButton"
-        Me.CopyPSiteNotesButton.Size = New System.Drawing.Size(139, 25)
-        Me.CopyPSiteNotesButton.TabIndex = 18
-        Me.CopyPSiteNotesButton.Text = "Copy P Site Notes"
-        Me.CopyPSiteNotesButton.UseVisualStyleBackColor = True
-        '
-        'DiveDateTimePicker
-        '
-        Me.DiveDateTimePicker.Location = New System.Drawing.Point(3, 117)
-        Me.DiveDateTimePicker.Name = "DiveDateTimePicker"
-        Me.DiveDateTimePicker.Size = New System.Drawing.Size(150, 20)
-        Me.DiveDateTimePicker.TabIndex = 19
-        Me.DiveDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        '
-        'DiveCommentsTextBox
-        '
-        Me.DiveCommentsTextBox.Location = New System.Drawing.Point(159, 117)
-        Me.DiveCommentsTextBox.Name = "DiveCommentsTextBox"
-        Me.DiveCommentsTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.DiveCommentsTextBox.TabIndex = 20
-        Me.DiveCommentsTextBox.Multiline = True
-        Me.DiveCommentsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.BuddyCertificationNumberTextBox.Location = New System.Drawing.Point(328, 29)
+        Me.BuddyCertificationNumberTextBox.Name = "BuddyCertificationNumberTextBox"
+        Me.BuddyCertificationNumberTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.BuddyCertificationNumberTextBox.TabIndex = 7
         '
         'DiveDateLabel
         '
-        Me.DiveDateLabel.Location = New System.Drawing.Point(425, 117)
+        Me.DiveDateLabel.Location = New System.Drawing.Point(3, 55)
         Me.DiveDateLabel.Name = "DiveDateLabel"
         Me.DiveDateLabel.Size = New System.Drawing.Size(71, 20)
-        Me.DiveDateLabel.TabIndex = 21
+        Me.DiveDateLabel.TabIndex = 8
         Me.DiveDateLabel.Text = "Dive Date"
+        '
+        'DiveDateTimePicker
+        '
+        Me.DiveDateTimePicker.Location = New System.Drawing.Point(80, 55)
+        Me.DiveDateTimePicker.Name = "DiveDateTimePicker"
+        Me.DiveDateTimePicker.Size = New System.Drawing.Size(150, 20)
+        Me.DiveDateTimePicker.TabIndex = 9
+        Me.DiveDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'DiveNumberLabel
         '
-        Me.DiveNumberLabel.Location = New System.Drawing.Point(3, 183)
+        Me.DiveNumberLabel.Location = New System.Drawing.Point(236, 55)
         Me.DiveNumberLabel.Name = "DiveNumberLabel"
         Me.DiveNumberLabel.Size = New System.Drawing.Size(85, 20)
-        Me.DiveNumberLabel.TabIndex = 22
+        Me.DiveNumberLabel.TabIndex = 10
         Me.DiveNumberLabel.Text = "Dive Number"
         '
         'DiveNumberTextBox
         '
-        Me.DiveNumberTextBox.Location = New System.Drawing.Point(94, 183)
+        Me.DiveNumberTextBox.Location = New System.Drawing.Point(327, 55)
         Me.DiveNumberTextBox.Name = "DiveNumberTextBox"
         Me.DiveNumberTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.DiveNumberTextBox.TabIndex = 23
+        Me.DiveNumberTextBox.TabIndex = 11
         '
-        'DiveSiteDiscriptionTextBox
+        'SurfaceTempLabel
         '
-        Me.DiveSiteDiscriptionTextBox.Location = New System.Drawing.Point(230, 183)
-        Me.DiveSiteDiscriptionTextBox.Name = "DiveSiteDiscriptionTextBox"
-        Me.DiveSiteDiscriptionTextBox.Size = New System.Drawing.Size(260, 60)
-        Me.DiveSiteDiscriptionTextBox.TabIndex = 24
-        Me.DiveSiteDiscriptionTextBox.Multiline = True
-        Me.DiveSiteDiscriptionTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.SurfaceTempLabel.Location = New System.Drawing.Point(3, 81)
+        Me.SurfaceTempLabel.Name = "SurfaceTempLabel"
+        Me.SurfaceTempLabel.Size = New System.Drawing.Size(92, 20)
+        Me.SurfaceTempLabel.TabIndex = 12
+        Me.SurfaceTempLabel.Text = "Surface Temp"
         '
-        'DiveSiteNameTextBox
+        'SurfaceTempTextBox
         '
-        Me.DiveSiteNameTextBox.Location = New System.Drawing.Point(3, 249)
-        Me.DiveSiteNameTextBox.Name = "DiveSiteNameTextBox"
-        Me.DiveSiteNameTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.DiveSiteNameTextBox.TabIndex = 25
+        Me.SurfaceTempTextBox.Location = New System.Drawing.Point(101, 81)
+        Me.SurfaceTempTextBox.Name = "SurfaceTempTextBox"
+        Me.SurfaceTempTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.SurfaceTempTextBox.TabIndex = 13
         '
         'DiveTypeCheckBox1
         '
-        Me.DiveTypeCheckBox1.Location = New System.Drawing.Point(3, 275)
+        Me.DiveTypeCheckBox1.Location = New System.Drawing.Point(3, 107)
         Me.DiveTypeCheckBox1.Name = "DiveTypeCheckBox1"
         Me.DiveTypeCheckBox1.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox1.TabIndex = 26
+        Me.DiveTypeCheckBox1.TabIndex = 14
         Me.DiveTypeCheckBox1.Text = "Dive Type 1"
         Me.DiveTypeCheckBox1.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox2
         '
-        Me.DiveTypeCheckBox2.Location = New System.Drawing.Point(112, 275)
+        Me.DiveTypeCheckBox2.Location = New System.Drawing.Point(112, 107)
         Me.DiveTypeCheckBox2.Name = "DiveTypeCheckBox2"
         Me.DiveTypeCheckBox2.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox2.TabIndex = 27
+        Me.DiveTypeCheckBox2.TabIndex = 15
         Me.DiveTypeCheckBox2.Text = "Dive Type 2"
         Me.DiveTypeCheckBox2.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox3
         '
-        Me.DiveTypeCheckBox3.Location = New System.Drawing.Point(221, 275)
+        Me.DiveTypeCheckBox3.Location = New System.Drawing.Point(221, 107)
         Me.DiveTypeCheckBox3.Name = "DiveTypeCheckBox3"
         Me.DiveTypeCheckBox3.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox3.TabIndex = 28
+        Me.DiveTypeCheckBox3.TabIndex = 16
         Me.DiveTypeCheckBox3.Text = "Dive Type 3"
         Me.DiveTypeCheckBox3.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox4
         '
-        Me.DiveTypeCheckBox4.Location = New System.Drawing.Point(330, 275)
+        Me.DiveTypeCheckBox4.Location = New System.Drawing.Point(330, 107)
         Me.DiveTypeCheckBox4.Name = "DiveTypeCheckBox4"
         Me.DiveTypeCheckBox4.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox4.TabIndex = 29
+        Me.DiveTypeCheckBox4.TabIndex = 17
         Me.DiveTypeCheckBox4.Text = "Dive Type 4"
         Me.DiveTypeCheckBox4.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox5
         '
-        Me.DiveTypeCheckBox5.Location = New System.Drawing.Point(439, 275)
+        Me.DiveTypeCheckBox5.Location = New System.Drawing.Point(439, 107)
         Me.DiveTypeCheckBox5.Name = "DiveTypeCheckBox5"
         Me.DiveTypeCheckBox5.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox5.TabIndex = 30
+        Me.DiveTypeCheckBox5.TabIndex = 18
         Me.DiveTypeCheckBox5.Text = "Dive Type 5"
         Me.DiveTypeCheckBox5.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox6
         '
-        Me.DiveTypeCheckBox6.Location = New System.Drawing.Point(3, 303)
+        Me.DiveTypeCheckBox6.Location = New System.Drawing.Point(3, 135)
         Me.DiveTypeCheckBox6.Name = "DiveTypeCheckBox6"
         Me.DiveTypeCheckBox6.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox6.TabIndex = 31
+        Me.DiveTypeCheckBox6.TabIndex = 19
         Me.DiveTypeCheckBox6.Text = "Dive Type 6"
         Me.DiveTypeCheckBox6.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox7
         '
-        Me.DiveTypeCheckBox7.Location = New System.Drawing.Point(112, 303)
+        Me.DiveTypeCheckBox7.Location = New System.Drawing.Point(112, 135)
         Me.DiveTypeCheckBox7.Name = "DiveTypeCheckBox7"
         Me.DiveTypeCheckBox7.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox7.TabIndex = 32
+        Me.DiveTypeCheckBox7.TabIndex = 20
         Me.DiveTypeCheckBox7.Text = "Dive Type 7"
         Me.DiveTypeCheckBox7.UseVisualStyleBackColor = True
         '
         'DiveTypeCheckBox8
         '
-        Me.DiveTypeCheckBox8.Location = New System.Drawing.Point(221, 303)
+        Me.DiveTypeCheckBox8.Location = New System.Drawing.Point(221, 135)
         Me.DiveTypeCheckBox8.Name = "DiveTypeCheckBox8"
         Me.DiveTypeCheckBox8.Size = New System.Drawing.Size(103, 22)
-        Me.DiveTypeCheckBox8.TabIndex = 33
+        Me.DiveTypeCheckBox8.TabIndex = 21
         Me.DiveTypeCheckBox8.Text = "Dive Type 8"
         Me.DiveTypeCheckBox8.UseVisualStyleBackColor = True
         '
-        'EasternTextBox
-        '
-        Me.EasternTextBox.Location = New System.Drawing.Point(3, 331)
-        Me.EasternTextBox.Name = "EasternTextBox"
-        Me.EasternTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.EasternTextBox.TabIndex = 34
-        '
-        'HightTypeLabel
-        '
-        Me.HightTypeLabel.Location = New System.Drawing.Point(139, 331)
-        Me.HightTypeLabel.Name = "HightTypeLabel"
-        Me.HightTypeLabel.Size = New System.Drawing.Size(30, 20)
-        Me.HightTypeLabel.TabIndex = 35
-        Me.HightTypeLabel.Text = "m"
-        '
-        'NorthernTextBox
-        '
-        Me.NorthernTextBox.Location = New System.Drawing.Point(175, 331)
-        Me.NorthernTextBox.Name = "NorthernTextBox"
-        Me.NorthernTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.NorthernTextBox.TabIndex = 36
-        '
         'SataliteViewCheckBox
         '
-        Me.SataliteViewCheckBox.Location = New System.Drawing.Point(311, 331)
+        Me.SataliteViewCheckBox.Location = New System.Drawing.Point(3, 163)
         Me.SataliteViewCheckBox.Name = "SataliteViewCheckBox"
         Me.SataliteViewCheckBox.Size = New System.Drawing.Size(117, 22)
-        Me.SataliteViewCheckBox.TabIndex = 37
+        Me.SataliteViewCheckBox.TabIndex = 22
         Me.SataliteViewCheckBox.Text = "Satalite View"
         Me.SataliteViewCheckBox.UseVisualStyleBackColor = True
         '
-        'SurfaceTempLabel
-        '
-        Me.SurfaceTempLabel.Location = New System.Drawing.Point(3, 359)
-        Me.SurfaceTempLabel.Name = "SurfaceTempLabel"
-        Me.SurfaceTempLabel.Size = New System.Drawing.Size(92, 20)
-        Me.SurfaceTempLabel.TabIndex = 38
-        Me.SurfaceTempLabel.Text = "Surface Temp"
-        '
-        'SurfaceTempTextBox
-        '
-        Me.SurfaceTempTextBox.Location = New System.Drawing.Point(101, 359)
-        Me.SurfaceTempTextBox.Name = "SurfaceTempTextBox"
-        Me.SurfaceTempTextBox.Size = New System.Drawing.Size(130, 20)
-        Me.SurfaceTempTextBox.TabIndex = 39
-        '
-        'TempTypeLabel1
-        '
-        Me.TempTypeLabel1.Location = New System.Drawing.Point(3, 385)
-        Me.TempTypeLabel1.Name = "TempTypeLabel1"
-        Me.TempTypeLabel1.Size = New System.Drawing.Size(30, 20)
-        Me.TempTypeLabel1.TabIndex = 40
-        Me.TempTypeLabel1.Text = "C"
-        '
-        'TempTypeLabel2
-        '
-        Me.TempTypeLabel2.Location = New System.Drawing.Point(39, 385)
-        Me.TempTypeLabel2.Name = "TempTypeLabel2"
-        Me.TempTypeLabel2.Size = New System.Drawing.Size(30, 20)
-        Me.TempTypeLabel2.TabIndex = 41
-        Me.TempTypeLabel2.Text = "C"
-        '
-        'TempTypeLabel3
-        '
-        Me.TempTypeLabel3.Location = New System.Drawing.Point(75, 385)
-        Me.TempTypeLabel3.Name = "TempTypeLabel3"
-        Me.TempTypeLabel3.Size = New System.Drawing.Size(30, 20)
-        Me.TempTypeLabel3.TabIndex = 42
-        Me.TempTypeLabel3.Text = "C"
-        '
         'VisibilityRadioButton1
         '
-        Me.VisibilityRadioButton1.Location = New System.Drawing.Point(111, 385)
+        Me.VisibilityRadioButton1.Location = New System.Drawing.Point(3, 191)
         Me.VisibilityRadioButton1.Name = "VisibilityRadioButton1"
         Me.VisibilityRadioButton1.Size = New System.Drawing.Size(61, 22)
-        Me.VisibilityRadioButton1.TabIndex = 43
+        Me.VisibilityRadioButton1.TabIndex = 23
         Me.VisibilityRadioButton1.Text = "< 1 m"
         Me.VisibilityRadioButton1.UseVisualStyleBackColor = True
         '
         'VisibilityRadioButton2
         '
-        Me.VisibilityRadioButton2.Location = New System.Drawing.Point(178, 385)
+        Me.VisibilityRadioButton2.Location = New System.Drawing.Point(70, 191)
         Me.VisibilityRadioButton2.Name = "VisibilityRadioButton2"
         Me.VisibilityRadioButton2.Size = New System.Drawing.Size(82, 22)
-        Me.VisibilityRadioButton2.TabIndex = 44
+        Me.VisibilityRadioButton2.TabIndex = 24
         Me.VisibilityRadioButton2.Text = "1 to 5 m"
         Me.VisibilityRadioButton2.UseVisualStyleBackColor = True
         '
         'VisibilityRadioButton3
         '
-        Me.VisibilityRadioButton3.Location = New System.Drawing.Point(266, 385)
+        Me.VisibilityRadioButton3.Location = New System.Drawing.Point(158, 191)
         Me.VisibilityRadioButton3.Name = "VisibilityRadioButton3"
         Me.VisibilityRadioButton3.Size = New System.Drawing.Size(89, 22)
-        Me.VisibilityRadioButton3.TabIndex = 45
+        Me.VisibilityRadioButton3.TabIndex = 25
         Me.VisibilityRadioButton3.Text = "5 to 10 m"
         Me.VisibilityRadioButton3.UseVisualStyleBackColor = True
         '
         'VisibilityRadioButton4
         '
-        Me.VisibilityRadioButton4.Location = New System.Drawing.Point(361, 385)
+        Me.VisibilityRadioButton4.Location = New System.Drawing.Point(253, 191)
         Me.VisibilityRadioButton4.Name = "VisibilityRadioButton4"
         Me.VisibilityRadioButton4.Size = New System.Drawing.Size(96, 22)
-        Me.VisibilityRadioButton4.TabIndex = 46
+        Me.VisibilityRadioButton4.TabIndex = 26
         Me.VisibilityRadioButton4.Text = "10 to 15 m"
         Me.VisibilityRadioButton4.UseVisualStyleBackColor = True
         '
         'VisibilityRadioButton5
         '
-        Me.VisibilityRadioButton5.Location = New System.Drawing.Point(463, 385)
+        Me.VisibilityRadioButton5.Location = New System.Drawing.Point(355, 191)
         Me.VisibilityRadioButton5.Name = "VisibilityRadioButton5"
         Me.VisibilityRadioButton5.Size = New System.Drawing.Size(96, 22)
-        Me.VisibilityRadioButton5.TabIndex = 47
+        Me.VisibilityRadioButton5.TabIndex = 27
         Me.VisibilityRadioButton5.Text = "15 to 20 m"
         Me.VisibilityRadioButton5.UseVisualStyleBackColor = True
         '
         'VisibilityRadioButton6
         '
-        Me.VisibilityRadioButton6.Location = New System.Drawing.Point(3, 413)
+        Me.VisibilityRadioButton6.Location = New System.Drawing.Point(457, 191)
         Me.VisibilityRadioButton6.Name = "VisibilityRadioButton6"
         Me.VisibilityRadioButton6.Size = New System.Drawing.Size(68, 22)
-        Me.VisibilityRadioButton6.TabIndex = 48
+        Me.VisibilityRadioButton6.TabIndex = 28
         Me.VisibilityRadioButton6.Text = "> 20 m"
         Me.VisibilityRadioButton6.UseVisualStyleBackColor = True
         '
+        'HightTypeLabel
+        '
+        Me.HightTypeLabel.Location = New System.Drawing.Point(3, 219)
+        Me.HightTypeLabel.Name = "HightTypeLabel"
+        Me.HightTypeLabel.Size = New System.Drawing.Size(30, 20)
+        Me.HightTypeLabel.TabIndex = 29
+        Me.HightTypeLabel.Text = "m"
+        '
+        'TempTypeLabel1
+        '
+        Me.TempTypeLabel1.Location = New System.Drawing.Point(3, 245)
+        Me.TempTypeLabel1.Name = "TempTypeLabel1"
+        Me.TempTypeLabel1.Size = New System.Drawing.Size(30, 20)
+        Me.TempTypeLabel1.TabIndex = 30
+        Me.TempTypeLabel1.Text = "C"
+        '
+        'TempTypeLabel2
+        '
+        Me.TempTypeLabel2.Location = New System.Drawing.Point(39, 245)
+        Me.TempTypeLabel2.Name = "TempTypeLabel2"
+        Me.TempTypeLabel2.Size = New System.Drawing.Size(30, 20)
+        Me.TempTypeLabel2.TabIndex = 31
+        Me.TempTypeLabel2.Text = "C"
+        '
+        'TempTypeLabel3
+        '
+        Me.TempTypeLabel3.Location = New System.Drawing.Point(75, 245)
+        Me.TempTypeLabel3.Name = "TempTypeLabel3"
+        Me.TempTypeLabel3.Size = New System.Drawing.Size(30, 20)
+        Me.TempTypeLabel3.TabIndex = 32
+        Me.TempTypeLabel3.Text = "C"
+        '
+        'AltitudeTextBox
+        '
+        Me.AltitudeTextBox.Location = New System.Drawing.Point(3, 271)
+        Me.AltitudeTextBox.Name = "AltitudeTextBox"
+        Me.AltitudeTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.AltitudeTextBox.TabIndex = 33
+        '
+        'DiveCommentsTextBox
+        '
+        Me.DiveCommentsTextBox.Location = New System.Drawing.Point(139, 271)
+        Me.DiveCommentsTextBox.Name = "DiveCommentsTextBox"
+        Me.DiveCommentsTextBox.Size = New System.Drawing.Size(260, 60)
+        Me.DiveCommentsTextBox.TabIndex = 34
+        Me.DiveCommentsTextBox.Multiline = True
+        Me.DiveCommentsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        '
+        'DiveSiteDiscriptionTextBox
+        '
+        Me.DiveSiteDiscriptionTextBox.Location = New System.Drawing.Point(3, 337)
+        Me.DiveSiteDiscriptionTextBox.Name = "DiveSiteDiscriptionTextBox"
+        Me.DiveSiteDiscriptionTextBox.Size = New System.Drawing.Size(260, 60)
+        Me.DiveSiteDiscriptionTextBox.TabIndex = 35
+        Me.DiveSiteDiscriptionTextBox.Multiline = True
+        Me.DiveSiteDiscriptionTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        '
+        'DiveSiteNameTextBox
+        '
+        Me.DiveSiteNameTextBox.Location = New System.Drawing.Point(269, 337)
+        Me.DiveSiteNameTextBox.Name = "DiveSiteNameTextBox"
+        Me.DiveSiteNameTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.DiveSiteNameTextBox.TabIndex = 36
+        '
+        'EasternTextBox
+        '
+        Me.EasternTextBox.Location = New System.Drawing.Point(405, 337)
+        Me.EasternTextBox.Name = "EasternTextBox"
+        Me.EasternTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.EasternTextBox.TabIndex = 37
+        '
+        'NorthernTextBox
+        '
+        Me.NorthernTextBox.Location = New System.Drawing.Point(3, 403)
+        Me.NorthernTextBox.Name = "NorthernTextBox"
+        Me.NorthernTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.NorthernTextBox.TabIndex = 38
+        '
+        'ChooseBuddyButton
+        '
+        Me.ChooseBuddyButton.Location = New System.Drawing.Point(3, 429)
+        Me.ChooseBuddyButton.Name = "ChooseBuddyButton"
+        Me.ChooseBuddyButton.Size = New System.Drawing.Size(104, 25)
+        Me.ChooseBuddyButton.TabIndex = 39
+        Me.ChooseBuddyButton.Text = "Choose Buddy"
+        Me.ChooseBuddyButton.UseVisualStyleBackColor = True
+        '
+        'ChooseSiteButton
+        '
+        Me.ChooseSiteButton.Location = New System.Drawing.Point(113, 429)
+        Me.ChooseSiteButton.Name = "ChooseSiteButton"
+        Me.ChooseSiteButton.Size = New System.Drawing.Size(97, 25)
+        Me.ChooseSiteButton.TabIndex = 40
+        Me.ChooseSiteButton.Text = "Choose Site"
+        Me.ChooseSiteButton.UseVisualStyleBackColor = True
+        '
+        'CopyPSiteDiscriptionButton
+        '
+        Me.CopyPSiteDiscriptionButton.Location = New System.Drawing.Point(216, 429)
+        Me.CopyPSiteDiscriptionButton.Name = "CopyPSiteDiscriptionButton"
+        Me.CopyPSiteDiscriptionButton.Size = New System.Drawing.Size(181, 25)
+        Me.CopyPSiteDiscriptionButton.TabIndex = 41
+        Me.CopyPSiteDiscriptionButton.Text = "Copy P Site Discription"
+        Me.CopyPSiteDiscriptionButton.UseVisualStyleBackColor = True
+        '
+        'CopyPSiteNotesButton
+        '
+        Me.CopyPSiteNotesButton.Location = New System.Drawing.Point(403, 429)
+        Me.CopyPSiteNotesButton.Name = "CopyPSiteNotesButton"
+        Me.CopyPSiteNotesButton.Size = New System.Drawing.Size(139, 25)
+        Me.CopyPSiteNotesButton.TabIndex = 42
+        Me.CopyPSiteNotesButton.Text = "Copy P Site Notes"
+        Me.CopyPSiteNotesButton.UseVisualStyleBackColor = True
+        '
         'WebLocationButton
         '
-        Me.WebLocationButton.Location = New System.Drawing.Point(3, 441)
+        Me.WebLocationButton.Location = New System.Drawing.Point(3, 460)
         Me.WebLocationButton.Name = "WebLocationButton"
         Me.WebLocationButton.Size = New System.Drawing.Size(60, 25)
-        Me.WebLocationButton.TabIndex = 49
+        Me.WebLocationButton.TabIndex = 43
         Me.WebLocationButton.Text = "Map"
         Me.WebLocationButton.UseVisualStyleBackColor = True
         '
         'Panel12
         '
-        Me.Panel12.Controls.Add(Me.Label12)
-        Me.Panel12.Controls.Add(Me.Label30)
         Me.Panel12.Controls.Add(Me.SiteOganizationComboBox)
         Me.Panel12.Controls.Add(Me.SiteQualificationComboBox)
+        Me.Panel12.Controls.Add(Me.Label12)
+        Me.Panel12.Controls.Add(Me.Label30)
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Location = New System.Drawing.Point(3, 472)
+        Me.Panel12.Location = New System.Drawing.Point(3, 491)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Size = New System.Drawing.Size(275, 53)
-        Me.Panel12.TabIndex = 50
+        Me.Panel12.TabIndex = 44
+        '
+        'SiteOganizationComboBox
+        '
+        Me.SiteOganizationComboBox.Location = New System.Drawing.Point(3, 3)
+        Me.SiteOganizationComboBox.Name = "SiteOganizationComboBox"
+        Me.SiteOganizationComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.SiteOganizationComboBox.TabIndex = 0
+        '
+        'SiteQualificationComboBox
+        '
+        Me.SiteQualificationComboBox.Location = New System.Drawing.Point(139, 3)
+        Me.SiteQualificationComboBox.Name = "SiteQualificationComboBox"
+        Me.SiteQualificationComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.SiteQualificationComboBox.TabIndex = 1
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(3, 3)
+        Me.Label12.Location = New System.Drawing.Point(3, 30)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(20, 20)
-        Me.Label12.TabIndex = 0
+        Me.Label12.TabIndex = 2
         Me.Label12.Text = ""
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(29, 3)
+        Me.Label30.Location = New System.Drawing.Point(29, 30)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(20, 20)
-        Me.Label30.TabIndex = 1
+        Me.Label30.TabIndex = 3
         Me.Label30.Text = ""
         '
-        'SiteOganizationComboBox
+        'Label5
         '
-        Me.SiteOganizationComboBox.Location = New System.Drawing.Point(3, 29)
-        Me.SiteOganizationComboBox.Name = "SiteOganizationComboBox"
-        Me.SiteOganizationComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.SiteOganizationComboBox.TabIndex = 2
+        Me.Label5.Location = New System.Drawing.Point(3, 550)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(20, 20)
+        Me.Label5.TabIndex = 45
+        Me.Label5.Text = ""
         '
-        'SiteQualificationComboBox
+        'Label6
         '
-        Me.SiteQualificationComboBox.Location = New System.Drawing.Point(139, 29)
-        Me.SiteQualificationComboBox.Name = "SiteQualificationComboBox"
-        Me.SiteQualificationComboBox.Size = New System.Drawing.Size(130, 21)
-        Me.SiteQualificationComboBox.TabIndex = 3
+        Me.Label6.Location = New System.Drawing.Point(29, 550)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(20, 20)
+        Me.Label6.TabIndex = 46
+        Me.Label6.Text = ""
+        '
+        'Label7
+        '
+        Me.Label7.Location = New System.Drawing.Point(55, 550)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(20, 20)
+        Me.Label7.TabIndex = 47
+        Me.Label7.Text = ""
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(81, 550)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(20, 20)
+        Me.Label13.TabIndex = 48
+        Me.Label13.Text = ""
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(107, 550)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(20, 20)
+        Me.Label14.TabIndex = 49
+        Me.Label14.Text = ""
+        '
+        'Label34
+        '
+        Me.Label34.Location = New System.Drawing.Point(133, 550)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(20, 20)
+        Me.Label34.TabIndex = 50
+        Me.Label34.Text = ""
         '
         'SiteNumberAndDateLabel
         '
@@ -12590,8 +12590,6 @@ Partial Class Form1
         '
         'Form1
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(769, 552)
         Me.Controls.Add(Me.TrainingPanel)
         Me.Controls.Add(Me.EquipmentPanel)

@@ -12,7 +12,6 @@ Namespace SqliteStandIn
 
         Private _connectionString As String = ""
         Private _inner As SqliteConnection
-        Private ReadOnly _readerCommands As New List(Of SqliteCommand)
 
         Public Overrides Property ConnectionString As String
             Get
@@ -69,10 +68,6 @@ Namespace SqliteStandIn
 
         Public Overrides Sub Close()
             If _inner Is Nothing Then Return
-            For Each cmd As SqliteCommand In _readerCommands
-                cmd.Dispose()
-            Next
-            _readerCommands.Clear()
             _inner.Dispose()
             _inner = Nothing
         End Sub

@@ -1,0 +1,252 @@
+Imports System.Drawing.Imaging
+Imports System.Drawing.Printing
+Imports System.Runtime.InteropServices
+Imports ObvaBex
+Imports Xunit
+
+''' <summary>
+''' Documents are rendered through the program's own PrintPage handlers with a preview controller
+''' (the CUPS stand-in queue of stubs/printer.sh must be running), and the data is found drawn by
+''' comparing the ink on the page with the data present and with it left out.
+''' </summary>
+Public Class PrintingTests
+
+    ' Renders doc as the print buttons do: with the log's page settings.
+    Private Shared Function Render(f As Form1, doc As PrintDocument) As Bitmap()
+        Dim controller As New PreviewPrintController
+        doc.DefaultPageSettings = f.LogPrintDocument.DefaultPageSettings
+        doc.PrintController = controller
+        Try
+            doc.Print()
+        Finally
+            doc.PrintController = Nothing
+        End Try
+        Return controller.GetPreviewPageInfo().Select(Function(p) New Bitmap(p.Image)).ToArray()
+    End Function
+
+    ' The number of dark pixels: text and black or dark blue drawing, not the gray rules.
+    Private Shared Function Ink(page As Bitmap) As Integer
+        Dim data = page.LockBits(New Rectangle(0, 0, page.Width, page.Height), ImageLockMode.ReadOnly, PixelFormat.Format32bppArgb)
+        Dim bytes(data.Stride * page.Height - 1) As Byte
+        Marshal.Copy(data.Scan0, bytes, 0, bytes.Length)
+        page.UnlockBits(data)
+        Dim count = 0
+        For i = 0 To bytes.Length - 4 Step 4
+            If bytes(i + 3) > 128 AndAlso CInt(bytes(i)) + bytes(i + 1) + bytes(i + 2) < 300 Then count += 1
+        Next
+        Return count
+    End Function
+
+    Private Shared Function InkOf(f As Form1, doc As PrintDocument) As Integer
+        Dim pages = Render(f, doc)
+        Assert.Single(pages)
+        Return Ink(pages(0))
+    End Function
+
+    Private Shared Function AddRow(source As BindingSource, ParamArray values() As Object) As DataRowView
+        Dim row = CType(source.AddNew(), DataRowView)
+        For i = 0 To values.Length - 1 Step 2
+            row(CStr(values(i))) = values(i + 1)
+        Next
+        source.EndEdit()
+        Return row
+    End Function
+
+    ' A user reaches a button by opening its panel; the handlers act only on a focused button.
+    Private Shared Sub ClickFocused(button As Button)
+        Dim c As Control = button
+        While c IsNot Nothing
+            c.Visible = True
+            c = c.Parent
+        End While
+        button.Focus()
+        Application.DoEvents()
+        Assert.True(button.Focused)
+        button.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub LogPageIsDrawnByItsHandler()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Assert.True(InkOf(f, f.LogPrintDocument) > 0)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBuddyListEndsAfterOnePage()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Assert.Equal(0, BuddyDetailsBindingSource.Count)
+            Assert.Single(Render(f, f.BuddyListPrintDocument))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BuddyListDrawsEachBuddyAndRunsOntoMorePages()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim empty = InkOf(f, f.BuddyListPrintDocument)
+            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789")
+            Dim one = InkOf(f, f.BuddyListPrintDocument)
+            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com")
+            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Bob Bell")
+            Dim three = InkOf(f, f.BuddyListPrintDocument)
+            Assert.True(one > empty)
+            Assert.True(three > one)
+
+            For i = 1 To 60
+                AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Buddy " & i.ToString("00"))
+            Next
+            Dim pages = Render(f, f.BuddyListPrintDocument)
+            Assert.Equal(2, pages.Length)
+            Assert.True(Ink(pages(1)) > empty)
+            ' A second job starts again from the first buddy.
+            Assert.Equal(2, Render(f, f.BuddyListPrintDocument).Length)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DetailsSheetsDrawTheCurrentRecord()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim buddy = AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
+            Dim bare = InkOf(f, f.BuddyDetailsPrintDocument)
+            buddy("BuddyStreet") = "Harbour Road"
+            buddy("BuddyPhoneNumber") = "0123 456789"
+            buddy("BuddyNotes") = "Prefers cold water wreck dives"
+            Assert.True(InkOf(f, f.BuddyDetailsPrintDocument) > bare)
+
+            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+            bare = InkOf(f, f.ClubDetailsPrintDocument)
+            club("ClubTown") = "Plymouth"
+            club("ClubDetails") = "Meets every Thursday at the quay"
+            Assert.True(InkOf(f, f.ClubDetailsPrintDocument) > bare)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SketchPagesDrawTheLinkedSketch()
+        Dim f As Form1 = TestHost.StartForm()
+        Dim sketchFile = Path.Combine(TestHost.DocumentsDir, "sketch.png")
+        Try
+            Using sketch As New Bitmap(200, 100)
+                Using g = Graphics.FromImage(sketch)
+                    g.Clear(Color.Black)
+                End Using
+                sketch.Save(sketchFile, ImageFormat.Png)
+            End Using
+            Dim site = AddRow(SiteDetailsBindingSource, "SiteName", "North Reef")
+            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+            Dim siteBare = InkOf(f, f.SiteMapPrintDocument)
+            Dim clubBare = InkOf(f, f.ClubMapPrintDocument)
+            site("SiteSketch") = sketchFile
+            club("ClubSketch") = sketchFile
+            ' Scaled to the page width the 2:1 sketch covers far more than its own 20,000 pixels.
+            Assert.True(InkOf(f, f.SiteMapPrintDocument) - siteBare > 50000)
+            Assert.True(InkOf(f, f.ClubMapPrintDocument) - clubBare > 50000)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DefaultKitListHoldsOnlyKitMarkedDefault()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.KitTypeComboBox.Text = "Mask"
+            Dim kitBefore = InkOf(f, f.KitListPrintDocument)
+            Dim defaultBefore = InkOf(f, f.DefaultKitListPrintDocument)
+            Dim item = AddRow(KitDetailsBindingSource, "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
+            Assert.True(InkOf(f, f.KitListPrintDocument) > kitBefore)
+            Assert.Equal(defaultBefore, InkOf(f, f.DefaultKitListPrintDocument))
+            item("KitPartOfDefaultKit") = True
+            Dim isDefault = InkOf(f, f.DefaultKitListPrintDocument)
+            Assert.True(isDefault > defaultBefore)
+            ' Printing walks every kit type but leaves the chosen one selected.
+            Assert.Equal("Mask", f.KitTypeComboBox.Text)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TrainingPageListsTheTickedQualifications()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.SetCategoryTrainingComboBox.Text = "Recreational"
+            f.RecQualCheckBox01.Text = "Open Water Diver"
+            f.RecQualCheckBox01.Checked = False
+            Dim unticked = InkOf(f, f.TrainingPrintDocument)
+            f.RecQualCheckBox01.Checked = True
+            f.RecQualTextBox01.Text = "OW-12345"
+            Assert.True(InkOf(f, f.TrainingPrintDocument) > unticked)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CoverCarriesTheUserName()
+        Dim f As Form1 = TestHost.StartForm()
+        Dim userName = DiveLogVariables.aUserName
+        Try
+            DiveLogVariables.aUserName = ""
+            Dim nameless = InkOf(f, f.FrontPagePrintDocument)
+            DiveLogVariables.aUserName = "Wim Waterman"
+            Assert.True(InkOf(f, f.FrontPagePrintDocument) > nameless)
+        Finally
+            DiveLogVariables.aUserName = userName
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintButtonOnAnUnregisteredCopyPrintsNothing()
+        Dim f As Form1 = TestHost.StartForm()
+        Dim printed = 0
+        Dim count As PrintPageEventHandler = Sub(s, e) printed += 1
+        AddHandler f.BuddyListPrintDocument.PrintPage, count
+        Try
+            Assert.False(DiveLogVariables.IsRegistered)
+            TestHost.MessageBoxTexts.Clear()
+            ClickFocused(f.PrintBuddyListButton)
+            Assert.Contains(TestHost.MessageBoxTexts, Function(t) t.StartsWith("Print Disabled"))
+            Assert.Equal(0, printed)
+        Finally
+            RemoveHandler f.BuddyListPrintDocument.PrintPage, count
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PreviewsShowTheDocumentOfTheirButton()
+        Dim f As Form1 = TestHost.StartForm()
+        Dim shown As New List(Of PrintDocument)
+        TestHost.OnModal(Function(form)
+                             If TypeOf form IsNot PrintPreviewForm Then Return False
+                             shown.Add(CType(form, PrintPreviewForm).PrintPreviewControl.Document)
+                             form.DialogResult = DialogResult.Cancel
+                             Return True
+                         End Function)
+        Try
+            ClickFocused(f.PreviewBuddyListButton)
+            f.SiteSketchPictureBox.Visible = True
+            Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            click.Invoke(f.SiteSketchPictureBox, {EventArgs.Empty})
+            Assert.Equal({f.BuddyListPrintDocument, f.SiteMapPrintDocument}, shown)
+        Finally
+            TestHost.OnModal(Nothing)
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+End Class
