@@ -82,8 +82,8 @@ Module DiveLogVariables
     ''' only be told apart by comparing against that value. The explicit initializer gives the same
     ''' value as leaving it out.
     ''' </summary>
-    Public a24Houre001 As Date = Nothing
-    Public a24Houre002 As Date = Nothing
+    Public a24Houre001 As Date = #3/9/1960#
+    Public a24Houre002 As Date = #3/9/1960#
 
     'Print Printing Fonts
     Public aFont4 As Font '2020-04-01

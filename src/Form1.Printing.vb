@@ -319,21 +319,18 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The kit of every type, as the check list walks it: each kit type is chosen in turn so the
-    ''' detail grid shows its items. With aDefaultOnly only items marked KitPartOfDefaultKit.
+    ''' The kit of every type in the order of the kit type list, read through the kit type rows'
+    ''' FK_KitType_KitDetails children. With aDefaultOnly only items marked KitPartOfDefaultKit.
     ''' </summary>
     Private Function KitRows(ByVal aDefaultOnly As Boolean) As List(Of String())
         Dim aRows As New List(Of String())
-        Dim aKitTypeIndex As Integer = KitTypeComboBox.SelectedIndex
-        For aRowNumber2 = 0 To KitTypeComboBox.Items.Count - 1
-            KitTypeComboBox.SelectedIndex = aRowNumber2
-            For Each aGridRow As DataGridViewRow In KitDetailsDataGridView.Rows
-                If Not aGridRow.IsNewRow AndAlso (Not aDefaultOnly OrElse aGridRow.Cells("KitPartOfDefaultKit").Value = True) Then
-                    aRows.Add({aGridRow.Cells("KitTypeAndNumber").Value.ToString, aGridRow.Cells("KitMake").Value.ToString, aGridRow.Cells("KitModel").Value.ToString, aGridRow.Cells("KitSerialNumber").Value.ToString})
+        For Each aKitType As DataRowView In KitTypeBindingSource
+            For Each aKit As DataRowView In aKitType.CreateChildView("FK_KitType_KitDetails")
+                If Not aDefaultOnly OrElse aKit("KitPartOfDefaultKit") = True Then
+                    aRows.Add({aKit("KitTypeAndNumber").ToString, aKit("KitMake").ToString, aKit("KitModel").ToString, aKit("KitSerialNumber").ToString})
                 End If
             Next
         Next
-        KitTypeComboBox.SelectedIndex = aKitTypeIndex
         Return aRows
     End Function
 
@@ -377,7 +374,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Function TrainingRows(ByVal aCategory As String) As List(Of String())
         Dim aRows As New List(Of String())
-        Dim aPrefix As String = If(aCategory = "Specialities", "Spec", aCategory.Substring(0, 3) & "Qual")
+        Dim aPrefix As String = If(aCategory = "Specialities", "Spec", Strings.Left(aCategory, 3) & "Qual")
         For aNumber = 1 To 26
             Dim aCheckBoxes() As Control = Controls.Find(aPrefix & "CheckBox" & Format(aNumber, "00"), True)
             If aCheckBoxes.Length > 0 Then

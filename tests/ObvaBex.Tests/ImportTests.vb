@@ -29,7 +29,10 @@ Public Class ImportTests
     Private Shared Sub ChooseDatabase(f As Form1, make As String, file As String)
         aChosenPannelButton = 5
         Calcs.DoPannelButtonClick()
+        f.Activate()
+        Application.DoEvents()
         f.DiveComputerMakesComboBox.Focus()
+        Application.DoEvents()
         f.DiveComputerMakesComboBox.Text = make
         AnswerFileDialog(f.OpenFileDialog, file)
         f.DatabaseLocationButton.PerformClick()

@@ -10,6 +10,7 @@ Imports Xunit
 ''' comparing the ink on the page with the data present and with it left out.
 ''' </summary>
 Public Class PrintingTests
+    Implements IDisposable
 
     ' Renders doc as the print buttons do: with the log's page settings.
     Private Shared Function Render(f As Form1, doc As PrintDocument) As Bitmap()
@@ -43,12 +44,20 @@ Public Class PrintingTests
         Return Ink(pages(0))
     End Function
 
-    Private Shared Function AddRow(source As BindingSource, ParamArray values() As Object) As DataRowView
-        Dim row = CType(source.AddNew(), DataRowView)
+    Private ReadOnly _added As New List(Of DataRow)
+
+    ' Adds a row to the table behind source and makes it the current record; Dispose removes it.
+    Private Function AddRow(source As BindingSource, ParamArray values() As Object) As DataRow
+        Dim table = CType(source.List, DataView).Table
+        Dim row = table.NewRow()
         For i = 0 To values.Length - 1 Step 2
             row(CStr(values(i))) = values(i + 1)
         Next
-        source.EndEdit()
+        table.Rows.Add(row)
+        _added.Add(row)
+        ' Mono's bound grid and list box miss a row added to the table until the source resets.
+        source.ResetBindings(False)
+        source.Position = source.Find(CStr(values(0)), values(1))
         Return row
     End Function
 
@@ -65,24 +74,35 @@ Public Class PrintingTests
         button.PerformClick()
     End Sub
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each row In _added
+            row.Delete()
+        Next
+    End Sub
+
     <Fact>
     Public Sub LogPageIsDrawnByItsHandler()
         Dim f As Form1 = TestHost.StartForm()
+        Dim form = f.PrintFormCheckBox.Checked
         Try
+            f.PrintFormCheckBox.Checked = True
             Assert.True(InkOf(f, f.LogPrintDocument) > 0)
         Finally
-            TestHost.CloseForm(f)
+            f.PrintFormCheckBox.Checked = form
         End Try
     End Sub
+
+    ' The buddy list shows only the rows a test marks as its own.
+    Private Const Marked As String = "BuddyNotes = 'printing test'"
 
     <Fact>
     Public Sub EmptyBuddyListEndsAfterOnePage()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            Assert.Equal(0, BuddyDetailsBindingSource.Count)
+            BuddyDetailsBindingSource.Filter = Marked
             Assert.Single(Render(f, f.BuddyListPrintDocument))
         Finally
-            TestHost.CloseForm(f)
+            BuddyDetailsBindingSource.RemoveFilter()
         End Try
     End Sub
 
@@ -90,17 +110,18 @@ Public Class PrintingTests
     Public Sub BuddyListDrawsEachBuddyAndRunsOntoMorePages()
         Dim f As Form1 = TestHost.StartForm()
         Try
+            BuddyDetailsBindingSource.Filter = Marked
             Dim empty = InkOf(f, f.BuddyListPrintDocument)
-            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789")
+            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789", "BuddyNotes", "printing test")
             Dim one = InkOf(f, f.BuddyListPrintDocument)
-            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com")
-            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Bob Bell")
+            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com", "BuddyNotes", "printing test")
+            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Bob Bell", "BuddyNotes", "printing test")
             Dim three = InkOf(f, f.BuddyListPrintDocument)
             Assert.True(one > empty)
             Assert.True(three > one)
 
             For i = 1 To 60
-                AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Buddy " & i.ToString("00"))
+                AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Buddy " & i.ToString("00"), "BuddyNotes", "printing test")
             Next
             Dim pages = Render(f, f.BuddyListPrintDocument)
             Assert.Equal(2, pages.Length)
@@ -108,89 +129,78 @@ Public Class PrintingTests
             ' A second job starts again from the first buddy.
             Assert.Equal(2, Render(f, f.BuddyListPrintDocument).Length)
         Finally
-            TestHost.CloseForm(f)
+            BuddyDetailsBindingSource.RemoveFilter()
         End Try
     End Sub
 
     <Fact>
     Public Sub DetailsSheetsDrawTheCurrentRecord()
         Dim f As Form1 = TestHost.StartForm()
-        Try
-            Dim buddy = AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
-            Dim bare = InkOf(f, f.BuddyDetailsPrintDocument)
-            buddy("BuddyStreet") = "Harbour Road"
-            buddy("BuddyPhoneNumber") = "0123 456789"
-            buddy("BuddyNotes") = "Prefers cold water wreck dives"
-            Assert.True(InkOf(f, f.BuddyDetailsPrintDocument) > bare)
+        Dim buddy = AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
+        Dim bare = InkOf(f, f.BuddyDetailsPrintDocument)
+        buddy("BuddyStreet") = "Harbour Road"
+        buddy("BuddyPhoneNumber") = "0123 456789"
+        buddy("BuddyNotes") = "Prefers cold water wreck dives"
+        Assert.True(InkOf(f, f.BuddyDetailsPrintDocument) > bare)
 
-            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
-            bare = InkOf(f, f.ClubDetailsPrintDocument)
-            club("ClubTown") = "Plymouth"
-            club("ClubDetails") = "Meets every Thursday at the quay"
-            Assert.True(InkOf(f, f.ClubDetailsPrintDocument) > bare)
-        Finally
-            TestHost.CloseForm(f)
-        End Try
+        Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+        bare = InkOf(f, f.ClubDetailsPrintDocument)
+        club("ClubTown") = "Plymouth"
+        club("ClubDetails") = "Meets every Thursday at the quay"
+        Assert.True(InkOf(f, f.ClubDetailsPrintDocument) > bare)
     End Sub
 
     <Fact>
     Public Sub SketchPagesDrawTheLinkedSketch()
         Dim f As Form1 = TestHost.StartForm()
         Dim sketchFile = Path.Combine(TestHost.DocumentsDir, "sketch.png")
-        Try
-            Using sketch As New Bitmap(200, 100)
-                Using g = Graphics.FromImage(sketch)
-                    g.Clear(Color.Black)
-                End Using
-                sketch.Save(sketchFile, ImageFormat.Png)
+        Using sketch As New Bitmap(200, 100)
+            Using g = Graphics.FromImage(sketch)
+                g.Clear(Color.Black)
             End Using
-            Dim site = AddRow(SiteDetailsBindingSource, "SiteName", "North Reef")
-            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
-            Dim siteBare = InkOf(f, f.SiteMapPrintDocument)
-            Dim clubBare = InkOf(f, f.ClubMapPrintDocument)
-            site("SiteSketch") = sketchFile
-            club("ClubSketch") = sketchFile
-            ' Scaled to the page width the 2:1 sketch covers far more than its own 20,000 pixels.
-            Assert.True(InkOf(f, f.SiteMapPrintDocument) - siteBare > 50000)
-            Assert.True(InkOf(f, f.ClubMapPrintDocument) - clubBare > 50000)
-        Finally
-            TestHost.CloseForm(f)
-        End Try
+            sketch.Save(sketchFile, ImageFormat.Png)
+        End Using
+        Dim site = AddRow(SiteDetailsBindingSource, "SiteName", "North Reef")
+        Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+        Dim siteBare = InkOf(f, f.SiteMapPrintDocument)
+        Dim clubBare = InkOf(f, f.ClubMapPrintDocument)
+        site("SiteSketch") = sketchFile
+        club("ClubSketch") = sketchFile
+        ' Scaled to the page width the 2:1 sketch covers far more than its own 20,000 pixels.
+        Assert.True(InkOf(f, f.SiteMapPrintDocument) - siteBare > 50000)
+        Assert.True(InkOf(f, f.ClubMapPrintDocument) - clubBare > 50000)
     End Sub
 
     <Fact>
     Public Sub DefaultKitListHoldsOnlyKitMarkedDefault()
         Dim f As Form1 = TestHost.StartForm()
-        Try
-            f.KitTypeComboBox.Text = "Mask"
-            Dim kitBefore = InkOf(f, f.KitListPrintDocument)
-            Dim defaultBefore = InkOf(f, f.DefaultKitListPrintDocument)
-            Dim item = AddRow(KitDetailsBindingSource, "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
-            Assert.True(InkOf(f, f.KitListPrintDocument) > kitBefore)
-            Assert.Equal(defaultBefore, InkOf(f, f.DefaultKitListPrintDocument))
-            item("KitPartOfDefaultKit") = True
-            Dim isDefault = InkOf(f, f.DefaultKitListPrintDocument)
-            Assert.True(isDefault > defaultBefore)
-            ' Printing walks every kit type but leaves the chosen one selected.
-            Assert.Equal("Mask", f.KitTypeComboBox.Text)
-        Finally
-            TestHost.CloseForm(f)
-        End Try
+        f.KitTypeComboBox.Text = "Mask"
+        Dim kitBefore = InkOf(f, f.KitListPrintDocument)
+        Dim defaultBefore = InkOf(f, f.DefaultKitListPrintDocument)
+        Dim item = AddRow(KitDetailsBindingSource, "DiveKitType", "Mask", "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
+        Assert.True(InkOf(f, f.KitListPrintDocument) > kitBefore)
+        Assert.Equal(defaultBefore, InkOf(f, f.DefaultKitListPrintDocument))
+        item("KitPartOfDefaultKit") = True
+        Assert.True(InkOf(f, f.DefaultKitListPrintDocument) > defaultBefore)
     End Sub
 
     <Fact>
     Public Sub TrainingPageListsTheTickedQualifications()
         Dim f As Form1 = TestHost.StartForm()
+        Dim category = f.SetCategoryTrainingComboBox.Text
+        Dim caption = f.RecQualCheckBox01.Text
+        Dim ticked = f.RecQualCheckBox01.Checked
         Try
             f.SetCategoryTrainingComboBox.Text = "Recreational"
             f.RecQualCheckBox01.Text = "Open Water Diver"
             f.RecQualCheckBox01.Checked = False
             Dim unticked = InkOf(f, f.TrainingPrintDocument)
             f.RecQualCheckBox01.Checked = True
-            f.RecQualTextBox01.Text = "OW-12345"
             Assert.True(InkOf(f, f.TrainingPrintDocument) > unticked)
         Finally
-            TestHost.CloseForm(f)
+            f.RecQualCheckBox01.Checked = ticked
+            f.RecQualCheckBox01.Text = caption
+            f.SetCategoryTrainingComboBox.Text = category
         End Try
     End Sub
 
@@ -205,7 +215,6 @@ Public Class PrintingTests
             Assert.True(InkOf(f, f.FrontPagePrintDocument) > nameless)
         Finally
             DiveLogVariables.aUserName = userName
-            TestHost.CloseForm(f)
         End Try
     End Sub
 
@@ -223,7 +232,6 @@ Public Class PrintingTests
             Assert.Equal(0, printed)
         Finally
             RemoveHandler f.BuddyListPrintDocument.PrintPage, count
-            TestHost.CloseForm(f)
         End Try
     End Sub
 
@@ -239,13 +247,12 @@ Public Class PrintingTests
                          End Function)
         Try
             ClickFocused(f.PreviewBuddyListButton)
-            f.SiteSketchPictureBox.Visible = True
+            ' A sketch picture is not focusable; a click on it opens the preview all the same.
             Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             click.Invoke(f.SiteSketchPictureBox, {EventArgs.Empty})
             Assert.Equal({f.BuddyListPrintDocument, f.SiteMapPrintDocument}, shown)
         Finally
             TestHost.OnModal(Nothing)
-            TestHost.CloseForm(f)
         End Try
     End Sub
 

@@ -48,9 +48,18 @@ Public Module TestHost
         Return _form
     End Function
 
+    ''' <summary>Closes the program as a user would and leaves nothing of it behind, so that the
+    ''' next StartForm is a fresh start: the forms' default instances are dropped and the modules'
+    ''' fields are made anew by running their initializers again.</summary>
     Public Sub CloseForm(f As Form1)
         f.Close()
-        ObvaBex.My.MyProject.Forms.Form1 = Nothing
+        Dim forms = ObvaBex.My.MyProject.Forms
+        For Each p In forms.GetType().GetProperties().Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType) AndAlso x.CanWrite)
+            p.SetValue(forms, Nothing)
+        Next
+        For Each t In GetType(Form1).Assembly.GetTypes().Where(Function(x) x.IsDefined(GetType(Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute), False))
+            t.TypeInitializer?.Invoke(Nothing, Nothing)
+        Next
         _form = Nothing
     End Sub
 
@@ -85,6 +94,7 @@ Public Module TestHost
                         Dim field = form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                         SyncLock MessageBoxTexts
                             MessageBoxTexts.Add(form.Text & ": " & CStr(field?.GetValue(form)))
+                            Console.Error.WriteLine("message box: " & MessageBoxTexts.Last())
                         End SyncLock
                         form.DialogResult = MessageBoxAnswer
                     ElseIf _modal Is Nothing OrElse Not _modal(form) Then
