@@ -163,7 +163,7 @@ Partial Public Class Form1
             Y_Start = Y_Start + aNewCarageReturn
             For aColumn = 0 To aHeadings.Length - 1
                 e.Graphics.DrawLine(Pens.Gray, X_Start + aColumns(aColumn), Y_Start - 4, X_Start + aColumns(aColumn), Y_Start + aNewCarageReturn - 4)
-                e.Graphics.DrawString(aRows(aPrintListRow)(aColumn), aFont8, Brushes.DarkBlue, New Rectangle(X_Start + aColumns(aColumn) + 4, Y_Start + 0, aColumns(aColumn + 1) - aColumns(aColumn) - 4, 18), FormatTextLeft)
+                e.Graphics.DrawString(aRows(aPrintListRow)(aColumn), aFont8, Brushes.DarkBlue, New Rectangle(X_Start + aColumns(aColumn) + 4, Y_Start + 0, aColumns(aColumn + 1) - aColumns(aColumn) - 4, 18))
             Next
             e.Graphics.DrawLine(Pens.Gray, X_Start + aColumns(aHeadings.Length), Y_Start - 4, X_Start + aColumns(aHeadings.Length), Y_Start + aNewCarageReturn - 4)
             e.Graphics.DrawLine(Pens.Gray, X_Start + aColumns(0), Y_Start + aNewCarageReturn - 4, X_Start + aColumns(aHeadings.Length), Y_Start + aNewCarageReturn - 4)

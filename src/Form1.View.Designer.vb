@@ -4,6 +4,11 @@ Partial Class Form1
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        MakeAddedRowCurrent(BuddyListBindingNavigator, ClubListBindingNavigator, SiteListBindingNavigator, KitTypeBindingNavigator,
+                            KitDetailsBindingNavigator, DiveSiteBindingNavigator, DiveKitBindingNavigator, DiveKitNumberBindingNavigator,
+                            DiveKitLabelsBindingNavigator, DiveProfileBindingNavigator, DiveProfileComputerBindingNavigator, DivePhotosBindingNavigator,
+                            CalcsPDA.PDASyncSiteBindingNavigator, CalcsPDA.PDASyncKitBindingNavigator, CalcsPDA.PDASyncProfileBindingNavigator,
+                            CalcsPDA.PDASyncProfileComputerBindingNavigator)
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -4,12 +4,12 @@
 # discarded. Needs cups-daemon and cups-client (installed by .ci/run). Run as root.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
-if ! pgrep -x cupsd >/dev/null 2>&1; then
+if ! lpstat -r 2>/dev/null | grep -q "is running"; then
     sed -i 's/^#\?FileDevice .*/FileDevice Yes/' /etc/cups/cups-files.conf
     mkdir -p /run/cups
     cupsd
     i=0
-    until lpstat -r >/dev/null 2>&1 || [ $i -ge 20 ]; do sleep 0.5; i=$((i + 1)); done
+    until lpstat -r 2>/dev/null | grep -q "is running" || [ $i -ge 20 ]; do sleep 0.5; i=$((i + 1)); done
 fi
 lpstat -p Dummy >/dev/null 2>&1 || lpadmin -p Dummy -E -v file:///dev/null -P "$here/dummy.ppd" 2>/dev/null
 lpadmin -d Dummy

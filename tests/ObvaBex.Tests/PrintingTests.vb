@@ -10,7 +10,6 @@ Imports Xunit
 ''' comparing the ink on the page with the data present and with it left out.
 ''' </summary>
 Public Class PrintingTests
-    Implements IDisposable
 
     ' Renders doc as the print buttons do: with the log's page settings.
     Private Shared Function Render(f As Form1, doc As PrintDocument) As Bitmap()
@@ -44,17 +43,14 @@ Public Class PrintingTests
         Return Ink(pages(0))
     End Function
 
-    Private ReadOnly _added As New List(Of DataRow)
-
-    ' Adds a row to the table behind source and makes it the current record; Dispose removes it.
-    Private Function AddRow(source As BindingSource, ParamArray values() As Object) As DataRow
+    ' Adds a row to the table behind source and makes it the current record.
+    Private Shared Function AddRow(source As BindingSource, ParamArray values() As Object) As DataRow
         Dim table = CType(source.List, DataView).Table
         Dim row = table.NewRow()
         For i = 0 To values.Length - 1 Step 2
             row(CStr(values(i))) = values(i + 1)
         Next
         table.Rows.Add(row)
-        _added.Add(row)
         ' Mono's bound grid and list box miss a row added to the table until the source resets.
         source.ResetBindings(False)
         source.Position = source.Find(CStr(values(0)), values(1))
@@ -74,21 +70,14 @@ Public Class PrintingTests
         button.PerformClick()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each row In _added
-            row.Delete()
-        Next
-    End Sub
-
     <Fact>
     Public Sub LogPageIsDrawnByItsHandler()
         Dim f As Form1 = TestHost.StartForm()
-        Dim form = f.PrintFormCheckBox.Checked
         Try
             f.PrintFormCheckBox.Checked = True
             Assert.True(InkOf(f, f.LogPrintDocument) > 0)
         Finally
-            f.PrintFormCheckBox.Checked = form
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
@@ -102,7 +91,7 @@ Public Class PrintingTests
             BuddyDetailsBindingSource.Filter = Marked
             Assert.Single(Render(f, f.BuddyListPrintDocument))
         Finally
-            BuddyDetailsBindingSource.RemoveFilter()
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
@@ -129,67 +118,76 @@ Public Class PrintingTests
             ' A second job starts again from the first buddy.
             Assert.Equal(2, Render(f, f.BuddyListPrintDocument).Length)
         Finally
-            BuddyDetailsBindingSource.RemoveFilter()
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
     <Fact>
     Public Sub DetailsSheetsDrawTheCurrentRecord()
         Dim f As Form1 = TestHost.StartForm()
-        Dim buddy = AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
-        Dim bare = InkOf(f, f.BuddyDetailsPrintDocument)
-        buddy("BuddyStreet") = "Harbour Road"
-        buddy("BuddyPhoneNumber") = "0123 456789"
-        buddy("BuddyNotes") = "Prefers cold water wreck dives"
-        Assert.True(InkOf(f, f.BuddyDetailsPrintDocument) > bare)
+        Try
+            Dim buddy = AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
+            Dim bare = InkOf(f, f.BuddyDetailsPrintDocument)
+            buddy("BuddyStreet") = "Harbour Road"
+            buddy("BuddyPhoneNumber") = "0123 456789"
+            buddy("BuddyNotes") = "Prefers cold water wreck dives"
+            Assert.True(InkOf(f, f.BuddyDetailsPrintDocument) > bare)
 
-        Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
-        bare = InkOf(f, f.ClubDetailsPrintDocument)
-        club("ClubTown") = "Plymouth"
-        club("ClubDetails") = "Meets every Thursday at the quay"
-        Assert.True(InkOf(f, f.ClubDetailsPrintDocument) > bare)
+            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+            bare = InkOf(f, f.ClubDetailsPrintDocument)
+            club("ClubTown") = "Plymouth"
+            club("ClubDetails") = "Meets every Thursday at the quay"
+            Assert.True(InkOf(f, f.ClubDetailsPrintDocument) > bare)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
     End Sub
 
     <Fact>
     Public Sub SketchPagesDrawTheLinkedSketch()
         Dim f As Form1 = TestHost.StartForm()
-        Dim sketchFile = Path.Combine(TestHost.DocumentsDir, "sketch.png")
-        Using sketch As New Bitmap(200, 100)
-            Using g = Graphics.FromImage(sketch)
-                g.Clear(Color.Black)
+        Try
+            Dim sketchFile = Path.Combine(TestHost.DocumentsDir, "sketch.png")
+            Using sketch As New Bitmap(200, 100)
+                Using g = Graphics.FromImage(sketch)
+                    g.Clear(Color.Black)
+                End Using
+                sketch.Save(sketchFile, ImageFormat.Png)
             End Using
-            sketch.Save(sketchFile, ImageFormat.Png)
-        End Using
-        Dim site = AddRow(SiteDetailsBindingSource, "SiteName", "North Reef")
-        Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
-        Dim siteBare = InkOf(f, f.SiteMapPrintDocument)
-        Dim clubBare = InkOf(f, f.ClubMapPrintDocument)
-        site("SiteSketch") = sketchFile
-        club("ClubSketch") = sketchFile
-        ' Scaled to the page width the 2:1 sketch covers far more than its own 20,000 pixels.
-        Assert.True(InkOf(f, f.SiteMapPrintDocument) - siteBare > 50000)
-        Assert.True(InkOf(f, f.ClubMapPrintDocument) - clubBare > 50000)
+            Dim site = AddRow(SiteDetailsBindingSource, "SiteName", "North Reef")
+            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+            Dim siteBare = InkOf(f, f.SiteMapPrintDocument)
+            Dim clubBare = InkOf(f, f.ClubMapPrintDocument)
+            site("SiteSketch") = sketchFile
+            club("ClubSketch") = sketchFile
+            ' Scaled to the page width the 2:1 sketch covers far more than its own 20,000 pixels.
+            Assert.True(InkOf(f, f.SiteMapPrintDocument) - siteBare > 50000)
+            Assert.True(InkOf(f, f.ClubMapPrintDocument) - clubBare > 50000)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
     End Sub
 
     <Fact>
     Public Sub DefaultKitListHoldsOnlyKitMarkedDefault()
         Dim f As Form1 = TestHost.StartForm()
-        f.KitTypeComboBox.Text = "Mask"
-        Dim kitBefore = InkOf(f, f.KitListPrintDocument)
-        Dim defaultBefore = InkOf(f, f.DefaultKitListPrintDocument)
-        Dim item = AddRow(KitDetailsBindingSource, "DiveKitType", "Mask", "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
-        Assert.True(InkOf(f, f.KitListPrintDocument) > kitBefore)
-        Assert.Equal(defaultBefore, InkOf(f, f.DefaultKitListPrintDocument))
-        item("KitPartOfDefaultKit") = True
-        Assert.True(InkOf(f, f.DefaultKitListPrintDocument) > defaultBefore)
+        Try
+            f.KitTypeComboBox.Text = "Mask"
+            Dim kitBefore = InkOf(f, f.KitListPrintDocument)
+            Dim defaultBefore = InkOf(f, f.DefaultKitListPrintDocument)
+            Dim item = AddRow(KitDetailsBindingSource, "DiveKitType", "Mask", "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
+            Assert.True(InkOf(f, f.KitListPrintDocument) > kitBefore)
+            Assert.Equal(defaultBefore, InkOf(f, f.DefaultKitListPrintDocument))
+            item("KitPartOfDefaultKit") = True
+            Assert.True(InkOf(f, f.DefaultKitListPrintDocument) > defaultBefore)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
     End Sub
 
     <Fact>
     Public Sub TrainingPageListsTheTickedQualifications()
         Dim f As Form1 = TestHost.StartForm()
-        Dim category = f.SetCategoryTrainingComboBox.Text
-        Dim caption = f.RecQualCheckBox01.Text
-        Dim ticked = f.RecQualCheckBox01.Checked
         Try
             f.SetCategoryTrainingComboBox.Text = "Recreational"
             f.RecQualCheckBox01.Text = "Open Water Diver"
@@ -198,61 +196,60 @@ Public Class PrintingTests
             f.RecQualCheckBox01.Checked = True
             Assert.True(InkOf(f, f.TrainingPrintDocument) > unticked)
         Finally
-            f.RecQualCheckBox01.Checked = ticked
-            f.RecQualCheckBox01.Text = caption
-            f.SetCategoryTrainingComboBox.Text = category
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
     <Fact>
     Public Sub CoverCarriesTheUserName()
         Dim f As Form1 = TestHost.StartForm()
-        Dim userName = DiveLogVariables.aUserName
         Try
             DiveLogVariables.aUserName = ""
             Dim nameless = InkOf(f, f.FrontPagePrintDocument)
             DiveLogVariables.aUserName = "Wim Waterman"
             Assert.True(InkOf(f, f.FrontPagePrintDocument) > nameless)
         Finally
-            DiveLogVariables.aUserName = userName
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
     <Fact>
     Public Sub PrintButtonOnAnUnregisteredCopyPrintsNothing()
         Dim f As Form1 = TestHost.StartForm()
-        Dim printed = 0
-        Dim count As PrintPageEventHandler = Sub(s, e) printed += 1
-        AddHandler f.BuddyListPrintDocument.PrintPage, count
         Try
+            Dim printed = 0
+            AddHandler f.BuddyListPrintDocument.PrintPage, Sub(s, e) printed += 1
             Assert.False(DiveLogVariables.IsRegistered)
             TestHost.MessageBoxTexts.Clear()
             ClickFocused(f.PrintBuddyListButton)
             Assert.Contains(TestHost.MessageBoxTexts, Function(t) t.StartsWith("Print Disabled"))
             Assert.Equal(0, printed)
         Finally
-            RemoveHandler f.BuddyListPrintDocument.PrintPage, count
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
     <Fact>
     Public Sub PreviewsShowTheDocumentOfTheirButton()
         Dim f As Form1 = TestHost.StartForm()
-        Dim shown As New List(Of PrintDocument)
-        TestHost.OnModal(Function(form)
-                             If TypeOf form IsNot PrintPreviewForm Then Return False
-                             shown.Add(CType(form, PrintPreviewForm).PrintPreviewControl.Document)
-                             form.DialogResult = DialogResult.Cancel
-                             Return True
-                         End Function)
         Try
+            Dim shown As New List(Of PrintDocument)
+            TestHost.OnModal(Function(form)
+                                 If TypeOf form IsNot PrintPreviewForm Then Return False
+                                 shown.Add(CType(form, PrintPreviewForm).PrintPreviewControl.Document)
+                                 form.DialogResult = DialogResult.Cancel
+                                 Return True
+                             End Function)
             ClickFocused(f.PreviewBuddyListButton)
+            ' The watcher answers a form once; the next preview gets a new default instance.
+            ObvaBex.My.MyProject.Forms.PrintPreviewForm = Nothing
             ' A sketch picture is not focusable; a click on it opens the preview all the same.
             Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             click.Invoke(f.SiteSketchPictureBox, {EventArgs.Empty})
             Assert.Equal({f.BuddyListPrintDocument, f.SiteMapPrintDocument}, shown)
         Finally
             TestHost.OnModal(Nothing)
+            TestHost.CloseForm(f)
         End Try
     End Sub
 
