@@ -7,20 +7,29 @@
 ''' list moves onto the new row, which sits last until it is committed.
 ''' </summary>
 Module BindingNavigatorAddNew
+    Private ReadOnly _laidAside As New List(Of DataGridView)
+
     Sub MakeAddedRowCurrent(ParamArray navigators() As BindingNavigator)
         For Each navigator In navigators
             Dim n = navigator
             Dim addNewItem = n.AddNewItem
+            ' Taken off and put back, so that the navigator's own Add New runs between the two.
             n.AddNewItem = Nothing
-            AddHandler addNewItem.Click, Sub(sender, e) AddNewRow(n.BindingSource)
+            AddHandler addNewItem.Click, Sub(sender, e) LayAsideBlankRows(n.BindingSource)
+            n.AddNewItem = addNewItem
+            AddHandler addNewItem.Click, Sub(sender, e) MoveOntoAddedRow(n.BindingSource)
         Next
     End Sub
 
-    Private Sub AddNewRow(source As BindingSource)
-        Dim grids = Form1.Controls.OfType(Of DataGridView)().Where(Function(g) g.DataSource Is source AndAlso g.AllowUserToAddRows).ToList()
-        grids.ForEach(Sub(g) g.AllowUserToAddRows = False)
-        source.AddNew()
+    Private Sub LayAsideBlankRows(source As BindingSource)
+        _laidAside.Clear()
+        _laidAside.AddRange(Form1.Controls.OfType(Of DataGridView)().Where(Function(g) g.DataSource Is source AndAlso g.AllowUserToAddRows))
+        _laidAside.ForEach(Sub(g) g.AllowUserToAddRows = False)
+    End Sub
+
+    Private Sub MoveOntoAddedRow(source As BindingSource)
         source.Position = source.Count - 1
-        grids.ForEach(Sub(g) g.AllowUserToAddRows = True)
+        _laidAside.ForEach(Sub(g) g.AllowUserToAddRows = True)
+        _laidAside.Clear()
     End Sub
 End Module

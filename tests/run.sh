@@ -13,7 +13,8 @@ set +e
 HOME=$home DOTNET_CLI_HOME=${DOTNET_CLI_HOME:-$HOME} NUGET_PACKAGES=${NUGET_PACKAGES:-$HOME/.nuget/packages} \
     MONO_IOMAP=all PATH="$root/stubs/bin:$PATH" \
     xvfb-run -a -s "-screen 0 1024x768x24" \
-    dotnet test tests/ObvaBex.Tests --no-build --logger "trx;LogFileName=results.trx" --results-directory "$results" "$@"
+    dotnet test tests/ObvaBex.Tests --no-build --blame-hang-timeout 120s --blame-hang-dump-type none \
+        --logger "trx;LogFileName=results.trx" --results-directory "$results" "$@"
 rc=$?
 set -e
 python3 - "$results/results.trx" <<'PY'

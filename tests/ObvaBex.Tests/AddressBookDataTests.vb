@@ -4,14 +4,15 @@ Imports Xunit
 Public Class AddressBookDataTests
 
     ''' <summary>
-    ''' A buddy added the way the list navigator adds one is written by DoSaveDatabase and read
+    ''' A buddy added with the list navigator's Add New is written by DoSaveDatabase and read
     ''' back by a fresh DoConnectDatabase; editing it afterwards updates that stored row.
     ''' </summary>
     <Fact>
     Public Sub NewBuddyIsSavedAndAnEditUpdatesItAfterReconnect()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            Dim buddy = CType(BuddyDetailsBindingSource.AddNew(), System.Data.DataRowView)
+            BuddyListBindingNavigator.AddNewItem.PerformClick()
+            Dim buddy = CType(BuddyDetailsBindingSource.Current, System.Data.DataRowView)
             buddy("BuddyFirstName") = "Ann"
             buddy("BuddyLastName") = "Diver"
             buddy("BuddyFirstAndLastName") = "Ann Diver"
@@ -51,7 +52,8 @@ Public Class AddressBookDataTests
         Dim f As Form1 = TestHost.StartForm()
         Try
             f.KitTypeComboBox.Text = "Mask"
-            Dim item = CType(KitDetailsBindingSource.AddNew(), System.Data.DataRowView)
+            KitDetailsBindingNavigator.AddNewItem.PerformClick()
+            Dim item = CType(KitDetailsBindingSource.Current, System.Data.DataRowView)
             item("KitIDNumber") = 7
             item("KitMake") = "Acme"
             item("KitTypeAndNumber") = "Mask  007"
