@@ -588,11 +588,11 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' Each suit slot has its own type text in the form "Suit(...)". A suit counts only in
+            ' Each suit slot has its own type text in the form "Suit (...)", as DoLoadDefaultKit names it. A suit counts only in
             ' the slot whose text matches its stored type. A suit entered in a different suit slot
             ' adds nothing.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitSwim").Value = True Then
-                If aKitType = "Suit(Swim)" Then
+                If aKitType = "Suit (Swim)" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitSwim").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value
@@ -613,9 +613,9 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' The type text is "Suit(Half Wet)", with a space, while the column reads HalfWet.
+            ' The type text is "Suit (Half Wet)", with a space, while the column reads HalfWet.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitHalfWet").Value = True Then
-                If aKitType = "Suit(Half Wet)" Then
+                If aKitType = "Suit (Half Wet)" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitHalfWet").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value
@@ -636,9 +636,9 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' The type text is "Suit(Full Wet)", with a space, while the column reads FullWet.
+            ' The type text is "Suit (Full Wet)", with a space, while the column reads FullWet.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitFullWet").Value = True Then
-                If aKitType = "Suit(Full Wet)" Then
+                If aKitType = "Suit (Full Wet)" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitFullWet").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value
@@ -659,9 +659,9 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' The type text is "Suit(Semi-Dry)", with a hyphen, while the column reads SemiDry.
+            ' The type text is "Suit (Semi-Dry)", with a hyphen, while the column reads SemiDry.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitSemiDry").Value = True Then
-                If aKitType = "Suit(Semi-Dry)" Then
+                If aKitType = "Suit (Semi-Dry)" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitSemiDry").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value
@@ -682,9 +682,9 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' The type text is "Suit(Dry)", matched only against the DiveKitDry columns.
+            ' The type text is "Suit (Dry)", matched only against the DiveKitDry columns.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitDry").Value = True Then
-                If aKitType = "Suit(Dry)" Then
+                If aKitType = "Suit (Dry)" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitDry").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value
@@ -850,10 +850,10 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' Two slots accept "Torch". A torch's hours come from both Torch01 and Torch02, and
+            ' Two slots accept "Flashlight", the type DoLoadDefaultKit names. A torch's hours come from both Torch01 and Torch02, and
             ' one number entered in both on the same dive adds that dive twice.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitTorch01").Value = True Then
-                If aKitType = "Torch" Then
+                If aKitType = "Flashlight" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitTorch01").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value
@@ -876,7 +876,7 @@ Partial Module Calcs
             End If
             ' Second torch slot, tested against "Torch" on its own.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitTorch02").Value = True Then
-                If aKitType = "Torch" Then
+                If aKitType = "Flashlight" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitTorch02").Value = aKitIDNumber Then
                         aDiveBottomDateTime1 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime01").Value
                         aDiveBottomDateTime2 = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileBottomTime02").Value

@@ -206,6 +206,9 @@ Partial Public Class Form1
     Private Sub GetLastDiveInfoCheckBox_CheckedChanged(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles GetLastDiveInfoCheckBox.CheckedChanged
         If GetLastDiveInfoCheckBox.Focused Then
+            Calcs.DoEnableStartPG()
+            aDatabaseHasChanged = True
+            aLogFileChanged = True
         End If
     End Sub
 
