@@ -874,7 +874,7 @@ Partial Module Calcs
                     End If
                 End If
             End If
-            ' Second torch slot, tested against "Torch" on its own.
+            ' Second torch slot, tested against "Flashlight" on its own.
             If DiveKitDataGridView.CurrentRow.Cells("DiveKitTorch02").Value = True Then
                 If aKitType = "Flashlight" Then
                     If DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitTorch02").Value = aKitIDNumber Then
