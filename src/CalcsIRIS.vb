@@ -109,6 +109,8 @@ Module CalcsIRIS
         Form1.ImportStartBARLabel1.DataBindings.Item("Text").FormatString = "0.0"
         Form1.ImportEndBARLabel1.DataBindings.Item("Text").FormatString = "0.0"
         Form1.ImportFO2_Label1.DataBindings.Item("Text").FormatString = "0"
+        ' Mono shows the values as they were when added; this shows them again in their formats.
+        DIVEBindingSource.ResetCurrentItem()
 
     End Sub
 

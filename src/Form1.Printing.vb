@@ -176,14 +176,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The named cells of each row of a grid, the new-row line left out.
+    ''' The named columns of each record a grid lists, read from its binding source: Mono's grid
+    ''' can keep a blank row left over from Add New.
     ''' </summary>
     Private Function GridRows(ByVal aGrid As DataGridView, ByVal ParamArray aCells() As String) As List(Of String())
         Dim aRows As New List(Of String())
-        For Each aGridRow As DataGridViewRow In aGrid.Rows
-            If Not aGridRow.IsNewRow Then
-                aRows.Add(aCells.Select(Function(aCell) aGridRow.Cells(aCell).Value.ToString).ToArray)
-            End If
+        For Each aRecord As DataRowView In CType(aGrid.DataSource, BindingSource)
+            aRows.Add(aCells.Select(Function(aCell) aRecord(aCell).ToString).ToArray)
         Next
         Return aRows
     End Function

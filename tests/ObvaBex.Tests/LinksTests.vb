@@ -38,8 +38,11 @@ Public Class LinksTests
         button.PerformClick()
     End Sub
 
-    Private Shared Sub AddRecord(source As BindingSource, ParamArray nameValues() As Object)
-        Dim row = CType(source.AddNew(), DataRowView)
+    ' Added with the navigator's Add New button, as the program adds records.
+    Private Shared Sub AddRecord(navigator As BindingNavigator, ParamArray nameValues() As Object)
+        Dim source As BindingSource = navigator.BindingSource
+        navigator.AddNewItem.PerformClick()
+        Dim row = CType(source.Current, DataRowView)
         For i As Integer = 0 To nameValues.Length - 1 Step 2
             row(CStr(nameValues(i))) = nameValues(i + 1)
         Next
@@ -55,11 +58,11 @@ Public Class LinksTests
     Public Sub ButtonsHandTheRecordsLinksToBrowserAndMailHandler()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            AddRecord(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Ann Diver", "BuddyHouseNumber", "1", "BuddyStreet", "High Street",
+            AddRecord(BuddyListBindingNavigator, "BuddyFirstAndLastName", "Ann Diver", "BuddyHouseNumber", "1", "BuddyStreet", "High Street",
                       "BuddyTown", "Poole", "BuddyCountry", "UK", "BuddyEmail", "ann@example.org", "BuddyWebPage", "http://ann.example.org/")
-            AddRecord(ClubDetailsBindingSource, "ClubName", "Poole Divers", "ClubTown", "Poole", "ClubPostCode", "BH15 1AA",
+            AddRecord(ClubListBindingNavigator, "ClubName", "Poole Divers", "ClubTown", "Poole", "ClubPostCode", "BH15 1AA",
                       "ClubEmail", "club@example.org", "ClubWebPage", "http://club.example.org/")
-            AddRecord(SiteDetailsBindingSource, "SiteName", "Old Harry", "SiteTown", "Studland", "SiteNorthan", 50.64!, "SiteEastern", -1.92!,
+            AddRecord(SiteListBindingNavigator, "SiteName", "Old Harry", "SiteTown", "Studland", "SiteNorthan", 50.64!, "SiteEastern", -1.92!,
                       "SiteEmail", "site@example.org", "SiteWebPage", "http://site.example.org/")
             f.SataliteViewCheckBox.Checked = True
 
@@ -88,7 +91,7 @@ Public Class LinksTests
     Public Sub EmptyAddressOpensNothingAndSaysSo()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            AddRecord(ClubDetailsBindingSource, "ClubName", "No Links Club")
+            AddRecord(ClubListBindingNavigator, "ClubName", "No Links Club")
             TestHost.MessageBoxTexts.Clear()
 
             Click(f.ClubMailToButton)

@@ -65,6 +65,10 @@ Public Class ModulesTests
     Public Sub IRISProfileReaderFillsDepthAndTimeArrays()
         Dim f As Form1 = TestHost.StartForm()
         Try
+            ' The make and model as DoLoadSettings shows them: Mares "Computer" (index 3) has the
+            ' model ID 1 of the sample file's FILE row and 16-character samples.
+            f.DiveComputerMakesComboBox.Text = "Mares"
+            f.DiveComputerModelComboBox.Text = "Computer"
             aImportFileName = VendorFiles.IRIS(IO.Path.GetTempPath())
             aComputerMake = "Mares"
             Calcs.ImportLogData()

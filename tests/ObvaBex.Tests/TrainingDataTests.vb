@@ -11,11 +11,22 @@ Public Class TrainingDataTests
     Public Sub TrainingTickIsSavedForTheChosenOrganisation()
         Dim f As Form1 = TestHost.StartForm()
         Try
+            f.Activate()
+            If Not f.TrainingPanel.Visible Then f.TrainingPannelButton.Focus() : f.TrainingPannelButton.PerformClick()
             f.SetOrganizationTrainingComboBox.SelectedIndex = f.SetOrganizationTrainingComboBox.FindStringExact("PADI")
+            f.SetCategoryTrainingComboBox.SelectedItem = "Recreational"
+            Assert.True(f.RecTrainingPanelPanel.Visible)
+            Assert.True(f.RecQualCheckBox07.Visible)
+            ' As the diver does it: the click focuses the box, and the binding takes the tick when the
+            ' focus moves on to the Save button (Mono's Form.Validate in DoSaveDatabase does nothing).
+            f.RecQualCheckBox07.Focus()
+            Assert.True(f.RecQualCheckBox07.Focused)
             f.RecQualCheckBox07.Checked = True
             TestHost.MessageBoxTexts.Clear()
 
-            Calcs.DoSaveDatabase()
+            f.SaveDatabaseButton.Focus()
+            Assert.True(f.SaveDatabaseButton.Focused)
+            f.SaveDatabaseButton.PerformClick()
             Calcs.DoConnectDatabase()
 
             Assert.Empty(TestHost.MessageBoxTexts)

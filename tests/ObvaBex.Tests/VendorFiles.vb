@@ -30,10 +30,12 @@ Friend Module VendorFiles
         Return Build(IO.Path.Combine(dir, "SmartTRAK.mdb"), New Global.ObvaBex.SmartTRAKDataSet,
             Sub(db)
                 For d As Integer = 0 To 1
-                    ' Model 18 profile: one leading byte, then a two-byte depth word per sample in
-                    ' units of 2.42875 mm.
+                    ' Model 18 profile: one leading byte, then a two-byte depth word in units of
+                    ' 2.42875 mm for each 20 s of the 42 minutes (the bottom time is counted from them).
                     Dim profile As New List(Of Byte) From {0}
-                    For s As Integer = 0 To Samples.GetUpperBound(0)
+                    For t As Integer = 0 To 42 * 3 - 1
+                        Dim s As Integer = 0
+                        While s < Samples.GetUpperBound(0) AndAlso Samples(s + 1, 0) <= t * 20 : s += 1 : End While
                         Dim raw As Integer = CInt(Samples(s, 1) * 1000 / 2.42875)
                         profile.Add(CByte(raw \ 256))
                         profile.Add(CByte(raw Mod 256))
