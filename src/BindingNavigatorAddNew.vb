@@ -1,10 +1,12 @@
 ''' <summary>
-''' Two faults of Mono's Windows Forms meet in a navigator's Add New button: BindingSource.AddNew
-''' adds the row but leaves the list on the row it was on, so the code's writes to CurrentRow go
-''' to the old row and EndEdit drops the new one; and a grid that shows its blank new-user row
-''' throws from AddNew while its list is empty. Each navigator's Add New button is therefore
-''' handled here: the grids on the list lay their blank row aside while the row is added, and the
-''' list moves onto the new row, which sits last until it is committed.
+''' Two faults of Mono's Windows Forms meet where rows come and go under a grid that shows its blank
+''' new-user row. BindingSource.AddNew adds the row but leaves the list on the row it was on, so
+''' the code's writes to CurrentRow go to the old row and EndEdit drops the new one. And while a
+''' grid's list is empty the grid adds rows of its own: AddNew throws from inside it, and a
+''' DataSet.Clear before a Fill leaves empty new rows pending, which the next save then writes.
+''' So each navigator's Add New button is handled here, and DoConnectDatabase lays the blank rows
+''' aside while it clears and fills: the list moves onto the new row, which sits last until it is
+''' committed.
 ''' </summary>
 Module BindingNavigatorAddNew
     Private ReadOnly _laidAside As New List(Of DataGridView)
@@ -21,15 +23,20 @@ Module BindingNavigatorAddNew
         Next
     End Sub
 
-    Private Sub LayAsideBlankRows(source As BindingSource)
+    ''' <summary>Takes the blank row off Form1's grids on the list, or off all of them.</summary>
+    Sub LayAsideBlankRows(Optional source As BindingSource = Nothing)
         _laidAside.Clear()
-        _laidAside.AddRange(Form1.Controls.OfType(Of DataGridView)().Where(Function(g) g.DataSource Is source AndAlso g.AllowUserToAddRows))
+        _laidAside.AddRange(Form1.Controls.OfType(Of DataGridView)().Where(Function(g) g.AllowUserToAddRows AndAlso (source Is Nothing OrElse g.DataSource Is source)))
         _laidAside.ForEach(Sub(g) g.AllowUserToAddRows = False)
+    End Sub
+
+    Sub PutBackBlankRows()
+        _laidAside.ForEach(Sub(g) g.AllowUserToAddRows = True)
+        _laidAside.Clear()
     End Sub
 
     Private Sub MoveOntoAddedRow(source As BindingSource)
         source.Position = source.Count - 1
-        _laidAside.ForEach(Sub(g) g.AllowUserToAddRows = True)
-        _laidAside.Clear()
+        PutBackBlankRows()
     End Sub
 End Module

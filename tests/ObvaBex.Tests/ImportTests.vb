@@ -11,12 +11,14 @@ Public Class ImportTests
     Private Shared ReadOnly VendorDir As String = Path.Combine(Path.GetTempPath(), "ObvaBexVendorFiles")
 
     ' Mono's file dialog is a modal form: the name is typed into its file name box and Open is
-    ' clicked, which sets FileName and closes it with OK.
+    ' clicked, which sets FileName and closes it with OK. A name that does not exist gets the
+    ' dialog's own message box and the dialog stays open: the user then cancels it.
     Private Shared Sub AnswerFileDialog(dialog As FileDialog, file As String)
         TestHost.OnModal(Function(m As Form)
                              Dim box = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                              CType(box.GetValue(dialog), ComboBox).Text = file
                              m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                             If m.Visible Then m.DialogResult = DialogResult.Cancel
                              Return True
                          End Function)
     End Sub
@@ -77,7 +79,7 @@ Public Class ImportTests
 
             Assert.True(f.ImportButton1.Enabled)
             Assert.Equal("13:15", f.ImportTimeInLabel.Text)
-            Assert.Equal("00:42", f.ImportBottomTimeLabel.Text)
+            Assert.Equal("00:30", f.ImportBottomTimeLabel.Text)
             Assert.InRange(CDbl(f.ImportMaxDepthMLabel.Text), 18.4, 18.7)
             Assert.InRange(CDbl(f.ImportMaxDepthFLabel.Text), 60, 62)
             Assert.InRange(CDbl(f.ImportAirCTempLabel.Text), 23.5, 24.5)
@@ -118,7 +120,7 @@ Public Class ImportTests
             Dim profile = site.GetDiveProfileRows().Single()
             Assert.InRange(CDbl(profile.DiveProfileDepth01), 18.4, 18.7)
             Assert.Equal(New TimeSpan(13, 15, 0), profile.DiveProfileTI.TimeOfDay)
-            Assert.Equal(New TimeSpan(0, 42, 0), profile.DiveProfileBottomTime01.TimeOfDay)
+            Assert.Equal(New TimeSpan(0, 30, 0), profile.DiveProfileBottomTime01.TimeOfDay)
             Assert.InRange(CDbl(profile.DiveProfileMainSP), 199, 207)
             Dim samples = site.GetDiveProfileComputerRows().OrderBy(Function(r) r.DiveProfileComputerTime).ToArray()
             Assert.Equal(4, samples.Length)
@@ -128,8 +130,9 @@ Public Class ImportTests
         End Try
     End Sub
 
-    ''' <summary>A missing file and a file that is no database show the program's message, and the
-    ''' import tab goes on to open a good one.</summary>
+    ''' <summary>A missing file is refused by the file dialog and nothing is opened; a file that is no
+    ''' database, or one of another make, shows the program's message; the import tab goes on to
+    ''' open a good one.</summary>
     <Fact>
     Public Sub MissingOrWrongFileShowsTheLoadingMessageAndTheProgramGoesOn()
         Dim f As Form1 = TestHost.StartForm()
@@ -137,7 +140,13 @@ Public Class ImportTests
             Dim wrong = Path.Combine(VendorDir, "notes.txt")
             Directory.CreateDirectory(VendorDir)
             File.WriteAllText(wrong, "not a database")
-            For Each bad In {Path.Combine(VendorDir, "missing.mdb"), wrong}
+            TestHost.MessageBoxTexts.Clear()
+            ChooseDatabase(f, "Suunto", Path.Combine(VendorDir, "missing.mdb"))
+            Assert.Contains(TestHost.MessageBoxTexts, Function(t) t.Contains("does not exist"))
+            Assert.DoesNotContain(TestHost.MessageBoxTexts, Function(t) t.Contains("Loading Import Database"))
+            Assert.Empty(f.ImportListBox.Items)
+
+            For Each bad In {wrong, VendorFile("Oceanic")}
                 TestHost.MessageBoxTexts.Clear()
                 ChooseDatabase(f, "Suunto", bad)
                 Assert.Contains(TestHost.MessageBoxTexts, Function(t) t.Contains("Error Has Occured Loading Import Database"))

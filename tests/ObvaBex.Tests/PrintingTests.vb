@@ -95,22 +95,31 @@ Public Class PrintingTests
         End Try
     End Sub
 
+    ' Adds a buddy as the program does, through the navigator's Add New, and fills in its fields.
+    Private Shared Sub AddBuddy(ParamArray values() As String)
+        BuddyListBindingNavigator.AddNewItem.PerformClick()
+        Dim buddy = CType(BuddyDetailsBindingSource.Current, DataRowView)
+        For i = 0 To values.Length - 1 Step 2
+            buddy(values(i)) = values(i + 1)
+        Next
+        BuddyDetailsBindingSource.EndEdit()
+    End Sub
+
     <Fact>
     Public Sub BuddyListDrawsEachBuddyAndRunsOntoMorePages()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            BuddyDetailsBindingSource.Filter = Marked
             Dim empty = InkOf(f, f.BuddyListPrintDocument)
-            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789", "BuddyNotes", "printing test")
+            AddBuddy("BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789")
             Dim one = InkOf(f, f.BuddyListPrintDocument)
-            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com", "BuddyNotes", "printing test")
-            AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Bob Bell", "BuddyNotes", "printing test")
+            AddBuddy("BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com")
+            AddBuddy("BuddyFirstAndLastName", "Bob Bell")
             Dim three = InkOf(f, f.BuddyListPrintDocument)
             Assert.True(one > empty)
             Assert.True(three > one)
 
             For i = 1 To 60
-                AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Buddy " & i.ToString("00"), "BuddyNotes", "printing test")
+                AddBuddy("BuddyFirstAndLastName", "Buddy " & i.ToString("00"))
             Next
             Dim pages = Render(f, f.BuddyListPrintDocument)
             Assert.Equal(2, pages.Length)
@@ -233,13 +242,26 @@ Public Class PrintingTests
     Public Sub PreviewsShowTheDocumentOfTheirButton()
         Dim f As Form1 = TestHost.StartForm()
         Try
+            AddBuddy("BuddyFirstAndLastName", "Wim Waterman")
+            Dim pages = 0
+            AddHandler f.BuddyListPrintDocument.PrintPage, Sub(s, e) pages += 1
+            AddHandler f.SiteMapPrintDocument.PrintPage, Sub(s, e) pages += 1
             Dim shown As New List(Of PrintDocument)
             TestHost.OnModal(Function(form)
                                  If TypeOf form IsNot PrintPreviewForm Then Return False
-                                 shown.Add(CType(form, PrintPreviewForm).PrintPreviewControl.Document)
+                                 ' The preview draws its pages when it first paints; a document
+                                 ' counts as shown once its page has been drawn.
+                                 Dim before = pages
+                                 Dim deadline = Now.AddSeconds(20)
+                                 While pages = before AndAlso Now < deadline
+                                     Application.DoEvents()
+                                     Threading.Thread.Sleep(20)
+                                 End While
+                                 If pages > before Then shown.Add(CType(form, PrintPreviewForm).PrintPreviewControl.Document)
                                  form.DialogResult = DialogResult.Cancel
                                  Return True
                              End Function)
+            TestHost.MessageBoxTexts.Clear()
             ClickFocused(f.PreviewBuddyListButton)
             ' The watcher answers a form once; the next preview gets a new default instance.
             ObvaBex.My.MyProject.Forms.PrintPreviewForm = Nothing
@@ -247,6 +269,8 @@ Public Class PrintingTests
             Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             click.Invoke(f.SiteSketchPictureBox, {EventArgs.Empty})
             Assert.Equal({f.BuddyListPrintDocument, f.SiteMapPrintDocument}, shown)
+            ' A page that fails to draw shows its error in a message box.
+            Assert.Empty(TestHost.MessageBoxTexts)
         Finally
             TestHost.OnModal(Nothing)
             TestHost.CloseForm(f)

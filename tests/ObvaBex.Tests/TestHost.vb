@@ -50,7 +50,7 @@ Public Module TestHost
 
     ''' <summary>Closes the program as a user would and leaves nothing of it behind, so that the
     ''' next StartForm is a fresh start: the forms' default instances are dropped and the modules'
-    ''' fields are made anew by running their initializers again.</summary>
+    ''' fields are cleared and made anew by running their initializers again.</summary>
     Public Sub CloseForm(f As Form1)
         f.Close()
         Dim forms = ObvaBex.My.MyProject.Forms
@@ -58,6 +58,9 @@ Public Module TestHost
             p.SetValue(forms, Nothing)
         Next
         For Each t In GetType(Form1).Assembly.GetTypes().Where(Function(x) x.IsDefined(GetType(Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute), False))
+            For Each field In t.GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Where(Function(x) Not x.IsLiteral AndAlso Not x.IsInitOnly)
+                field.SetValue(Nothing, If(field.FieldType.IsValueType, Activator.CreateInstance(field.FieldType), Nothing))
+            Next
             t.TypeInitializer?.Invoke(Nothing, Nothing)
         Next
         _form = Nothing

@@ -8,7 +8,7 @@ Imports Mono.Data.Sqlite
 Friend Module VendorFiles
 
     ' Profile samples shared by every make: seconds, depth (m), temperature (C).
-    Private ReadOnly Samples(,) As Double = {{60, 5, 22}, {600, 18.5, 18}, {1800, 12, 19}, {2520, 0, 22}}
+    Private ReadOnly Samples(,) As Double = {{60, 5, 22}, {600, 18.5, 18}, {1200, 12, 19}, {1800, 0, 22}}
     Private ReadOnly DiveStart As New Date(2010, 3, 9, 10, 15, 0)
 
     Friend Function Suunto(dir As String) As String
@@ -17,7 +17,7 @@ Friend Module VendorFiles
                 Add(db, "Items", "Type", 0, "UserID", 1, "Name", "Test Diver")
                 For d As Integer = 0 To 1
                     Add(db, "Items", "ItemID", 10 + d, "Type", 33, "UserID", 1, "Name", "Dive", "StartTime", DiveStart.AddHours(3 * d),
-                        "EndTime", DiveStart.AddHours(3 * d).AddMinutes(42), "Distance", 2520, "d_custom1", 5400, "d_custom9", 18.5,
+                        "EndTime", DiveStart.AddHours(3 * d).AddMinutes(30), "Distance", 1800, "d_custom1", 5400, "d_custom9", 18.5,
                         "d_custom13", 200, "d_custom14", 60, "i_custom8", 21, "i_custom11", 101 + d, "i_custom13", 24, "i_custom14", 18, "i_custom15", 22)
                     For s As Integer = 0 To Samples.GetUpperBound(0)
                         Add(db, "TrackPoints", "ItemID", 10 + d, "Seconds", Samples(s, 0), "Depth", Samples(s, 1), "Temperature", Samples(s, 2) * 10000)
@@ -31,9 +31,9 @@ Friend Module VendorFiles
             Sub(db)
                 For d As Integer = 0 To 1
                     ' Model 18 profile: one leading byte, then a two-byte depth word in units of
-                    ' 2.42875 mm for each 20 s of the 42 minutes (the bottom time is counted from them).
+                    ' 2.42875 mm for each 20 s of the 30 minutes (the bottom time is counted from them).
                     Dim profile As New List(Of Byte) From {0}
-                    For t As Integer = 0 To 42 * 3 - 1
+                    For t As Integer = 0 To 30 * 3 - 1
                         Dim s As Integer = 0
                         While s < Samples.GetUpperBound(0) AndAlso Samples(s + 1, 0) <= t * 20 : s += 1 : End While
                         Dim raw As Integer = CInt(Samples(s, 1) * 1000 / 2.42875)
@@ -42,7 +42,7 @@ Friend Module VendorFiles
                     Next
                     Dim start As Date = DiveStart.AddHours(3 * d)
                     Add(db, "Dives", "DiveNumber", 201 + d, "Date", start.Date, "Immersion", start, "Intvl", New Date(1899, 12, 30, 1, 30, 0),
-                        "DiveTime", New Date(1899, 12, 30, 0, 42, 0), "OutTime", start.AddMinutes(42), "MaxDepth", 18.5, "AirTemperature", 24,
+                        "DiveTime", New Date(1899, 12, 30, 0, 30, 0), "OutTime", start.AddMinutes(30), "MaxDepth", 18.5, "AirTemperature", 24,
                         "MinWaterTemperature", 18, "MaxWaterTemperature", 22, "PStart", 200, "PEnd", 60, "PStart2", 0, "PEnd2", 0, "PStart3", 0,
                         "PEnd3", 0, "O2Fraction", 21, "O2Fraction2", 21, "O2Fraction3", 21, "DiveComputerType", 18, "Profile", profile.ToArray())
                 Next
@@ -60,7 +60,7 @@ Friend Module VendorFiles
                     For s As Integer = 0 To Samples.GetUpperBound(0)
                         sample &= CInt(Samples(s, 1) * 10).ToString("0000") & New String("0"c, 12)
                     Next
-                    Dim values As New List(Of Object) From {"FILE_ID", 1, "SAMPLE", sample, "DATETIME", DiveStart.AddHours(3 * d), "DIVE_TIME", 42,
+                    Dim values As New List(Of Object) From {"FILE_ID", 1, "SAMPLE", sample, "DATETIME", DiveStart.AddHours(3 * d), "DIVE_TIME", 30,
                         "MAX_DEPTH", 18.5, "MIN_TEMP", 18, "AIR_TEMPERATURE", "24", "START_TANK_PRESSURE", 200, "STOP_TANK_PRESSURE", 60,
                         "MIX_NITROX", 21, "ACTIVITY", 0, "WEATHER", 0, "WETSUIT", 0, "IS_SIMUL", False}
                     For t As Integer = 1 To 11
@@ -76,7 +76,7 @@ Friend Module VendorFiles
             Sub(db)
                 For d As Integer = 0 To 1
                     Add(db, "DIVEDATA", "LIFETIMEDIVENO", 301 + d, "DIVEDATE", DiveStart.ToString("dd/MM/yyyy"), "DIVETIME", DiveStart.AddHours(3 * d).ToString("HH:mm"),
-                        "AIR", 75, "MINIMUM", 64, "SURFACE", 72, "STIME", "01:30", "BTIME", 42, "MDEPTH", 61, "SPSI", 3000, "EPSI", 900,
+                        "AIR", 75, "MINIMUM", 64, "SURFACE", 72, "STIME", "01:30", "BTIME", 30, "MDEPTH", 61, "SPSI", 3000, "EPSI", 900,
                         "SPSI2", 0, "EPSI2", 0, "SPSI3", 0, "EPSI3", 0, "FO2", 21, "FO2GAS2", 21, "FO2GAS3", 21)
                     For s As Integer = 0 To Samples.GetUpperBound(0)
                         Add(db, "DIVEDETAILS", "SAMPLENO", 10 * d + s, "LIFETIMEDIVENO", 301 + d, "SAMPLETIME", Samples(s, 0), "DEPTH", Samples(s, 1) * 3.2808,
