@@ -355,12 +355,24 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BuddyFields_Changed(sender As Object, e As EventArgs) _
-    Handles BuddyFirstNameTextBox.TextChanged, BuddyLastNameTextBox.TextChanged, BuddyHouseNumberTextBox.TextChanged, BuddyStreetTextBox.TextChanged, _
+    Handles BuddyHouseNumberTextBox.TextChanged, BuddyStreetTextBox.TextChanged, _
             BuddyTownTextBox.TextChanged, BuddyCountyTextBox.TextChanged, BuddyCountryTextBox.TextChanged, BuddyPostCodeTextBox.TextChanged, _
             BuddyAddressTextBox.TextChanged, BuddyPhoneNumberTextBox.TextChanged, BuddyMobileNumberTextBox.TextChanged, BuddyEMailTextBox.TextChanged, _
             BuddyWebPageTextBox.TextChanged, BuddyNotesTextBox.TextChanged, BuddyCertificationTextBox.TextChanged, BuddyClubNameTextBox.TextChanged, _
             BuddyClubAddressTextBox.TextChanged, BuddyClubPhoneNumberTextBox.TextChanged, BuddyClubEMailTextBox.TextChanged, BuddyClubWebPageTextBox.TextChanged
         If DirectCast(sender, Control).Focused Then
+            aDatabaseHasChanged = True
+            aBuddyFileChanged = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The buddy list, the choice dialog and the name label show BuddyFirstAndLastName, which
+    ''' follows the two names as they are typed.
+    ''' </summary>
+    Private Sub BuddyName_Changed(sender As Object, e As EventArgs) Handles BuddyFirstNameTextBox.TextChanged, BuddyLastNameTextBox.TextChanged
+        If DirectCast(sender, Control).Focused Then
+            BuddyDetailsDataGridView.CurrentRow.Cells("BuddyFirstAndLastName").Value = BuddyFirstNameTextBox.Text & " " & BuddyLastNameTextBox.Text
             aDatabaseHasChanged = True
             aBuddyFileChanged = True
         End If

@@ -1193,6 +1193,7 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn65 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn66 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Hood = New System.Windows.Forms.DataGridViewCheckBoxColumn
+        Me.BuddyListToolStrip = New System.Windows.Forms.ToolStrip
         Me.BuddyListBindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton
         Me.BuddyListBindingNavigatorToalNumberOfItems = New System.Windows.Forms.ToolStripLabel
         Me.BuddyListBindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton
@@ -6673,6 +6674,26 @@ Partial Class Form1
         Me.BuddyPanel.Controls.Add(Me.Label26)
         Me.BuddyPanel.Controls.Add(Me.Label28)
         Me.BuddyPanel.Controls.Add(Me.Label29)
+        Me.BuddyPanel.Controls.Add(Me.BuddyListToolStrip)
+        '
+        'BuddyListToolStrip
+        '
+        Me.BuddyListToolStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.BuddyListToolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.BuddyListToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BuddyListBindingNavigatorMoveFirstItem, Me.BuddyListBindingNavigatorMovePreviousItem, Me.BuddyListBindingNavigatorToolStripSeparator1, Me.BuddyListBindingNavigatorCurrentPositionItem, Me.BuddyListBindingNavigatorToalNumberOfItems, Me.BuddyListBindingNavigatorToolStripSeparator2, Me.BuddyListBindingNavigatorMoveNextItem, Me.BuddyListBindingNavigatorMoveLastItem, Me.BuddyListBindingNavigatorToolStripSeparator3, Me.BuddyListBindingNavigatorAddNewItem, Me.BuddyListBindingNavigatorDeleteItem})
+        Me.BuddyListToolStrip.Location = New System.Drawing.Point(8, 512)
+        Me.BuddyListToolStrip.Name = "BuddyListToolStrip"
+        Me.BuddyListToolStrip.Size = New System.Drawing.Size(400, 25)
+        Me.BuddyListToolStrip.Text = "Buddies"
+        'The buddy list's navigator (DiveLogVariables) works through these items.
+        BuddyListBindingNavigator.MoveFirstItem = Me.BuddyListBindingNavigatorMoveFirstItem
+        BuddyListBindingNavigator.MovePreviousItem = Me.BuddyListBindingNavigatorMovePreviousItem
+        BuddyListBindingNavigator.PositionItem = Me.BuddyListBindingNavigatorCurrentPositionItem
+        BuddyListBindingNavigator.CountItem = Me.BuddyListBindingNavigatorToalNumberOfItems
+        BuddyListBindingNavigator.MoveNextItem = Me.BuddyListBindingNavigatorMoveNextItem
+        BuddyListBindingNavigator.MoveLastItem = Me.BuddyListBindingNavigatorMoveLastItem
+        BuddyListBindingNavigator.AddNewItem = Me.BuddyListBindingNavigatorAddNewItem
+        BuddyListBindingNavigator.DeleteItem = Me.BuddyListBindingNavigatorDeleteItem
         Me.BuddyPanel.AutoScroll = True
         Me.BuddyPanel.Location = New System.Drawing.Point(4, 57)
         Me.BuddyPanel.Name = "BuddyPanel"
@@ -12688,6 +12709,7 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents BuddyListToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents SitePanel As System.Windows.Forms.Panel
     Friend WithEvents TrainingPanel As System.Windows.Forms.Panel
     Friend WithEvents EquipmentPanel As System.Windows.Forms.Panel

@@ -3,19 +3,32 @@ Imports Xunit
 
 Public Class AddressBookDataTests
 
+    Private Shared Sub UserFocus(c As Control)
+        c.FindForm().Activate()
+        c.Focus()
+        Assert.True(c.Focused, c.Name)
+    End Sub
+
     ''' <summary>
-    ''' A buddy added with the list navigator's Add New is written by DoSaveDatabase and read
-    ''' back by a fresh DoConnectDatabase; editing it afterwards updates that stored row.
+    ''' A buddy added with the buddy panel's Add New and named in its boxes is listed under its
+    ''' name, written by DoSaveDatabase and read back by a fresh DoConnectDatabase; editing it
+    ''' afterwards updates that stored row.
     ''' </summary>
     <Fact>
     Public Sub NewBuddyIsSavedAndAnEditUpdatesItAfterReconnect()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            BuddyListBindingNavigator.AddNewItem.PerformClick()
+            UserFocus(f.BuddyPannelButton)
+            f.BuddyPannelButton.PerformClick()
+            Assert.True(f.BuddyPanel.Visible)
+            f.BuddyListBindingNavigatorAddNewItem.PerformClick()
+            UserFocus(f.BuddyFirstNameTextBox)
+            f.BuddyFirstNameTextBox.Text = "Ann"
+            UserFocus(f.BuddyLastNameTextBox)
+            f.BuddyLastNameTextBox.Text = "Diver"
+            UserFocus(f.BuddyListBox)
+            Assert.Contains("Ann Diver", f.BuddyListBox.Items.Cast(Of System.Data.DataRowView)().Select(Function(r) CStr(r("BuddyFirstAndLastName"))))
             Dim buddy = CType(BuddyDetailsBindingSource.Current, System.Data.DataRowView)
-            buddy("BuddyFirstName") = "Ann"
-            buddy("BuddyLastName") = "Diver"
-            buddy("BuddyFirstAndLastName") = "Ann Diver"
             buddy("BuddyNorthan") = 51.25!
             TestHost.MessageBoxTexts.Clear()
 

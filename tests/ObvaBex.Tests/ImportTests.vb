@@ -18,7 +18,7 @@ Public Class ImportTests
                              Dim box = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                              CType(box.GetValue(dialog), ComboBox).Text = file
                              m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                             If m.Visible Then m.DialogResult = DialogResult.Cancel
+                             If m.DialogResult = DialogResult.None Then m.DialogResult = DialogResult.Cancel
                              Return True
                          End Function)
     End Sub
@@ -36,6 +36,8 @@ Public Class ImportTests
         f.DiveComputerMakesComboBox.Focus()
         Application.DoEvents()
         f.DiveComputerMakesComboBox.Text = make
+        ' TestHost answers a modal form once and Mono's file dialog shows the same form each time.
+        f.OpenFileDialog = New OpenFileDialog
         AnswerFileDialog(f.OpenFileDialog, file)
         f.DatabaseLocationButton.PerformClick()
     End Sub

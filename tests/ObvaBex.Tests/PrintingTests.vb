@@ -43,18 +43,15 @@ Public Class PrintingTests
         Return Ink(pages(0))
     End Function
 
-    ' Adds a row to the table behind source and makes it the current record.
-    Private Shared Function AddRow(source As BindingSource, ParamArray values() As Object) As DataRow
-        Dim table = CType(source.List, DataView).Table
-        Dim row = table.NewRow()
+    ' Adds a record as the program does, through its navigator's Add New, and fills in its fields.
+    Private Shared Function AddRow(navigator As BindingNavigator, source As BindingSource, ParamArray values() As Object) As DataRow
+        navigator.AddNewItem.PerformClick()
+        Dim record = CType(source.Current, DataRowView)
         For i = 0 To values.Length - 1 Step 2
-            row(CStr(values(i))) = values(i + 1)
+            record(CStr(values(i))) = values(i + 1)
         Next
-        table.Rows.Add(row)
-        ' Mono's bound grid and list box miss a row added to the table until the source resets.
-        source.ResetBindings(False)
-        source.Position = source.Find(CStr(values(0)), values(1))
-        Return row
+        source.EndEdit()
+        Return record.Row
     End Function
 
     ' A user reaches a button by opening its panel; the handlers act only on a focused button.
@@ -75,7 +72,12 @@ Public Class PrintingTests
         Dim f As Form1 = TestHost.StartForm()
         Try
             f.PrintFormCheckBox.Checked = True
-            Assert.True(InkOf(f, f.LogPrintDocument) > 0)
+            f.PrintDataCheckBox.Checked = True
+            f.DiveSiteNameTextBox.Text = ""
+            Dim nameless = InkOf(f, f.LogPrintDocument)
+            Assert.True(nameless > 0)
+            f.DiveSiteNameTextBox.Text = "North Reef Wreck"
+            Assert.True(InkOf(f, f.LogPrintDocument) > nameless)
         Finally
             TestHost.CloseForm(f)
         End Try
@@ -95,31 +97,21 @@ Public Class PrintingTests
         End Try
     End Sub
 
-    ' Adds a buddy as the program does, through the navigator's Add New, and fills in its fields.
-    Private Shared Sub AddBuddy(ParamArray values() As String)
-        BuddyListBindingNavigator.AddNewItem.PerformClick()
-        Dim buddy = CType(BuddyDetailsBindingSource.Current, DataRowView)
-        For i = 0 To values.Length - 1 Step 2
-            buddy(values(i)) = values(i + 1)
-        Next
-        BuddyDetailsBindingSource.EndEdit()
-    End Sub
-
     <Fact>
     Public Sub BuddyListDrawsEachBuddyAndRunsOntoMorePages()
         Dim f As Form1 = TestHost.StartForm()
         Try
             Dim empty = InkOf(f, f.BuddyListPrintDocument)
-            AddBuddy("BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789")
+            AddRow(BuddyListBindingNavigator, BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman", "BuddyPhoneNumber", "0123 456789")
             Dim one = InkOf(f, f.BuddyListPrintDocument)
-            AddBuddy("BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com")
-            AddBuddy("BuddyFirstAndLastName", "Bob Bell")
+            AddRow(BuddyListBindingNavigator, BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Mary Marsh", "BuddyEMail", "mary@example.com")
+            AddRow(BuddyListBindingNavigator, BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Bob Bell")
             Dim three = InkOf(f, f.BuddyListPrintDocument)
             Assert.True(one > empty)
             Assert.True(three > one)
 
             For i = 1 To 60
-                AddBuddy("BuddyFirstAndLastName", "Buddy " & i.ToString("00"))
+                AddRow(BuddyListBindingNavigator, BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Buddy " & i.ToString("00"))
             Next
             Dim pages = Render(f, f.BuddyListPrintDocument)
             Assert.Equal(2, pages.Length)
@@ -135,14 +127,14 @@ Public Class PrintingTests
     Public Sub DetailsSheetsDrawTheCurrentRecord()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            Dim buddy = AddRow(BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
+            Dim buddy = AddRow(BuddyListBindingNavigator, BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
             Dim bare = InkOf(f, f.BuddyDetailsPrintDocument)
             buddy("BuddyStreet") = "Harbour Road"
             buddy("BuddyPhoneNumber") = "0123 456789"
             buddy("BuddyNotes") = "Prefers cold water wreck dives"
             Assert.True(InkOf(f, f.BuddyDetailsPrintDocument) > bare)
 
-            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+            Dim club = AddRow(ClubListBindingNavigator, ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
             bare = InkOf(f, f.ClubDetailsPrintDocument)
             club("ClubTown") = "Plymouth"
             club("ClubDetails") = "Meets every Thursday at the quay"
@@ -163,8 +155,8 @@ Public Class PrintingTests
                 End Using
                 sketch.Save(sketchFile, ImageFormat.Png)
             End Using
-            Dim site = AddRow(SiteDetailsBindingSource, "SiteName", "North Reef")
-            Dim club = AddRow(ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
+            Dim site = AddRow(SiteListBindingNavigator, SiteDetailsBindingSource, "SiteName", "North Reef")
+            Dim club = AddRow(ClubListBindingNavigator, ClubDetailsBindingSource, "ClubName", "Deep Blue Club")
             Dim siteBare = InkOf(f, f.SiteMapPrintDocument)
             Dim clubBare = InkOf(f, f.ClubMapPrintDocument)
             site("SiteSketch") = sketchFile
@@ -184,7 +176,7 @@ Public Class PrintingTests
             f.KitTypeComboBox.Text = "Mask"
             Dim kitBefore = InkOf(f, f.KitListPrintDocument)
             Dim defaultBefore = InkOf(f, f.DefaultKitListPrintDocument)
-            Dim item = AddRow(KitDetailsBindingSource, "DiveKitType", "Mask", "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
+            Dim item = AddRow(KitDetailsBindingNavigator, KitDetailsBindingSource, "DiveKitType", "Mask", "KitTypeAndNumber", "Mask  007", "KitMake", "Wavemaster", "KitModel", "Wide View", "KitPartOfDefaultKit", False)
             Assert.True(InkOf(f, f.KitListPrintDocument) > kitBefore)
             Assert.Equal(defaultBefore, InkOf(f, f.DefaultKitListPrintDocument))
             item("KitPartOfDefaultKit") = True
@@ -242,16 +234,14 @@ Public Class PrintingTests
     Public Sub PreviewsShowTheDocumentOfTheirButton()
         Dim f As Form1 = TestHost.StartForm()
         Try
-            AddBuddy("BuddyFirstAndLastName", "Wim Waterman")
-            Dim pages = 0
+            AddRow(BuddyListBindingNavigator, BuddyDetailsBindingSource, "BuddyFirstAndLastName", "Wim Waterman")
+            Dim pages = 0, before = 0
             AddHandler f.BuddyListPrintDocument.PrintPage, Sub(s, e) pages += 1
             AddHandler f.SiteMapPrintDocument.PrintPage, Sub(s, e) pages += 1
             Dim shown As New List(Of PrintDocument)
             TestHost.OnModal(Function(form)
                                  If TypeOf form IsNot PrintPreviewForm Then Return False
-                                 ' The preview draws its pages when it first paints; a document
-                                 ' counts as shown once its page has been drawn.
-                                 Dim before = pages
+                                 ' A document counts as shown once the preview has drawn its page.
                                  Dim deadline = Now.AddSeconds(20)
                                  While pages = before AndAlso Now < deadline
                                      Application.DoEvents()
@@ -265,6 +255,7 @@ Public Class PrintingTests
             ClickFocused(f.PreviewBuddyListButton)
             ' The watcher answers a form once; the next preview gets a new default instance.
             ObvaBex.My.MyProject.Forms.PrintPreviewForm = Nothing
+            before = pages
             ' A sketch picture is not focusable; a click on it opens the preview all the same.
             Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             click.Invoke(f.SiteSketchPictureBox, {EventArgs.Empty})
