@@ -372,7 +372,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BuddyName_Changed(sender As Object, e As EventArgs) Handles BuddyFirstNameTextBox.TextChanged, BuddyLastNameTextBox.TextChanged
         If DirectCast(sender, Control).Focused Then
-            BuddyDetailsDataGridView.CurrentRow.Cells("BuddyFirstAndLastName").Value = BuddyFirstNameTextBox.Text & " " & BuddyLastNameTextBox.Text
+            CType(BuddyDetailsBindingSource.Current, DataRowView)("BuddyFirstAndLastName") = BuddyFirstNameTextBox.Text & " " & BuddyLastNameTextBox.Text
             aDatabaseHasChanged = True
             aBuddyFileChanged = True
         End If

@@ -87,17 +87,14 @@ Partial Public Class Form1
         End If
     End Sub
 
-    ' Import 2 adds a new log, as NewPDALogButton does for the sync file, and brings the chosen
-    ' dive into it.
+    ' Import 2 adds a new log as the Add New Log button does, with its rules, and brings the
+    ' chosen dive into it.
     Private Sub ImportButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton2.Click
         If ImportButton2.Focused Then
-            DiveSiteBindingNavigator.AddNewItem.PerformClick()
-            DiveSiteBindingSource.EndEdit()
-            DiveKitBindingNavigator.AddNewItem.PerformClick()
-            DiveKitBindingSource.EndEdit()
-            DiveProfileBindingNavigator.AddNewItem.PerformClick()
-            DiveProfileBindingSource.EndEdit()
-            DoImportDive()
+            Dim aLogs As Integer = DiveSiteBindingSource.Count
+            NewLogButton.Focus()
+            NewLogButton.PerformClick()
+            If DiveSiteBindingSource.Count > aLogs Then DoImportDive()
         End If
     End Sub
 
@@ -112,6 +109,9 @@ Partial Public Class Form1
     Private Sub DoImportDive()
 
         DoImportRefresh()
+        Dim aBindings As New List(Of Binding)
+        DoLogBindings(Me, aBindings)
+        Dim aBefore As List(Of Object) = aBindings.ConvertAll(Function(b) CallByName(b.Control, b.PropertyName, CallType.Get))
 
         If aComputerMake = "Oceanic" Or aComputerMake = "Aeris" Or aComputerMake = "Sherwood" Then
             CalcsOceanLog.DoImportValues()
@@ -133,11 +133,25 @@ Partial Public Class Form1
             CalcsSmartTRAK.DoImportComputerProfile()
         End If
 
+        ' .NET's EndEdit takes in the values written into bound controls; Mono's does not.
+        For i As Integer = 0 To aBindings.Count - 1
+            If Not Equals(CallByName(aBindings(i).Control, aBindings(i).PropertyName, CallType.Get), aBefore(i)) Then aBindings(i).WriteValue()
+        Next
         DiveProfileBindingSource.EndEdit()
         DiveSiteBindingSource.EndEdit()
         aDatabaseHasChanged = True
         aLogFileChanged = True
 
+    End Sub
+
+    ' The bindings of the log's own controls, which the importers fill.
+    Private Sub DoLogBindings(ByVal aParent As Control, ByVal aBindings As List(Of Binding))
+        For Each aControl As Control In aParent.Controls
+            For Each aBinding As Binding In aControl.DataBindings
+                If aBinding.DataSource Is DiveSiteBindingSource Or aBinding.DataSource Is DiveProfileBindingSource Or aBinding.DataSource Is DiveKitBindingSource Then aBindings.Add(aBinding)
+            Next
+            DoLogBindings(aControl, aBindings)
+        Next
     End Sub
 
 #End Region

@@ -105,6 +105,8 @@ Public Class ImportTests
         Dim f As Form1 = TestHost.StartForm()
         Try
             Dim log = A_LogACCESSDatabaseDataSet
+            ' The new database's log is numbered 000000, which must be renumbered before a new log.
+            If newLog Then CType(DiveSiteBindingSource.Current, DataRowView)("DiveNumber") = 1
             Dim sites = log.DiveSite.Count
             ChooseDatabase(f, make, VendorFile(make))
             SelectDive(f, 1)

@@ -90,6 +90,8 @@ Friend Module VendorFiles
         Return Build(IO.Path.Combine(dir, "DiveLog.sdf"), New Global.ObvaBex.PDADiveLogDataSet,
             Sub(db)
                 Add(db, "DiveSite", "ID", 1, "DiveID", 1, "DiveDate", DiveStart.Date, "DiveNumber", 1, "DiveSiteName", "PDA Site")
+                Add(db, "DiveKit", "ID", 1, "DiveID", 1)
+                Add(db, "DiveProfile", "ID", 1, "DiveID", 1)
                 Add(db, "DiveProfileComputer", "ID", 1, "DiveID", 1, "ProfileComputerTime", 60, "ProfileComputerDepth", 16.4)
             End Sub)
     End Function
