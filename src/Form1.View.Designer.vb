@@ -398,22 +398,29 @@ Partial Class Form1
         Me.ClearSelectionButton = New System.Windows.Forms.Button
         Me.PrintBuddyListButton = New System.Windows.Forms.Button
         Me.BuddyListPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.BuddyListPrintDocument.OriginAtMargins = True
         Me.PrintBuddyDetailsButton = New System.Windows.Forms.Button
         Me.BuddyDetailsPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.BuddyDetailsPrintDocument.OriginAtMargins = True
         Me.PrintKitDetailsButton = New System.Windows.Forms.Button
         Me.PrintKitListButton = New System.Windows.Forms.Button
         Me.Label43 = New System.Windows.Forms.Label
         Me.DatabaseNameLabel = New System.Windows.Forms.Label
         Me.KitDetailsPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.KitDetailsPrintDocument.OriginAtMargins = True
         Me.TLValComNumericUpDown = New System.Windows.Forms.NumericUpDown
         Me.O2ValComNumericUpDown = New System.Windows.Forms.NumericUpDown
         Me.KitListPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.KitListPrintDocument.OriginAtMargins = True
         Me.DefaultKitListPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.DefaultKitListPrintDocument.OriginAtMargins = True
         Me.PrintDefaultKitListButton = New System.Windows.Forms.Button
         Me.PrintTrainingButton = New System.Windows.Forms.Button
         Me.TrainingPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.TrainingPrintDocument.OriginAtMargins = True
         Me.PrintAllOrgTrainingButton = New System.Windows.Forms.Button
         Me.AllOrgTrainingPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.AllOrgTrainingPrintDocument.OriginAtMargins = True
         Me.Label44 = New System.Windows.Forms.Label
         Me.LockBTButtonPictureBox = New System.Windows.Forms.PictureBox
         Me.ProfileBottomTimeCheckBox = New System.Windows.Forms.CheckBox
@@ -502,9 +509,13 @@ Partial Class Form1
         Me.ClubWebLinkButton = New System.Windows.Forms.Button
         Me.ClubMailToButton = New System.Windows.Forms.Button
         Me.ClubDetailsPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.ClubDetailsPrintDocument.OriginAtMargins = True
         Me.ClubListPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.ClubListPrintDocument.OriginAtMargins = True
         Me.SiteDetailsPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.SiteDetailsPrintDocument.OriginAtMargins = True
         Me.SiteListPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.SiteListPrintDocument.OriginAtMargins = True
         Me.TempTypeLabel3 = New System.Windows.Forms.Label
         Me.TempTypeLabel2 = New System.Windows.Forms.Label
         Me.TempTypeLabel1 = New System.Windows.Forms.Label
@@ -584,6 +595,7 @@ Partial Class Form1
         Me.PrintKitCheckListPreviewButton = New System.Windows.Forms.Button
         Me.PrintKitCheckListButton = New System.Windows.Forms.Button
         Me.PrintKitCheckLitsDocument = New System.Drawing.Printing.PrintDocument
+        Me.PrintKitCheckLitsDocument.OriginAtMargins = True
         Me.SetCategoryTrainingComboBox = New System.Windows.Forms.ComboBox
         Me.Label32 = New System.Windows.Forms.Label
         Me.SetRegistrationPanel = New System.Windows.Forms.Panel
@@ -605,6 +617,7 @@ Partial Class Form1
         Me.Label33 = New System.Windows.Forms.Label
         Me.SiteNotesTextBox = New System.Windows.Forms.TextBox
         Me.FrontPagePrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.FrontPagePrintDocument.OriginAtMargins = True
         Me.LogCoverPreviewButton = New System.Windows.Forms.Button
         Me.LogCoverPrintButton = New System.Windows.Forms.Button
         Me.Label34 = New System.Windows.Forms.Label
@@ -824,6 +837,7 @@ Partial Class Form1
         Me.ENumberTextBox01 = New System.Windows.Forms.TextBox
         Me.Label19 = New System.Windows.Forms.Label
         Me.SiteMapPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.SiteMapPrintDocument.OriginAtMargins = True
         Me.SiteWebLinkButton = New System.Windows.Forms.Button
         Me.SiteMailToButton = New System.Windows.Forms.Button
         Me.BuddyWebLinkButton = New System.Windows.Forms.Button
@@ -918,6 +932,7 @@ Partial Class Form1
         Me.Label41 = New System.Windows.Forms.Label
         Me.Label42 = New System.Windows.Forms.Label
         Me.ClubMapPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.ClubMapPrintDocument.OriginAtMargins = True
         Me.Label45 = New System.Windows.Forms.Label
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
         Me.DiveProfileBindingNavigatorCurrentPositionItem = New System.Windows.Forms.ToolStripTextBox
@@ -1218,6 +1233,7 @@ Partial Class Form1
         Me.DiveKitNumberBindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.LogPrintDocument = New System.Drawing.Printing.PrintDocument
+        Me.LogPrintDocument.OriginAtMargins = True
         Me.SpecDateTimePicker16 = New System.Windows.Forms.DateTimePicker
         Me.SpecCheckBox16 = New System.Windows.Forms.CheckBox
         Me.SpecDateTimePicker14 = New System.Windows.Forms.DateTimePicker
@@ -9616,6 +9632,8 @@ Partial Class Form1
         '
         'PrintDataCheckBox
         '
+        Me.PrintDataCheckBox.Checked = True
+        Me.PrintDataCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
         Me.PrintDataCheckBox.Location = New System.Drawing.Point(119, 3)
         Me.PrintDataCheckBox.Name = "PrintDataCheckBox"
         Me.PrintDataCheckBox.Size = New System.Drawing.Size(96, 22)
@@ -9625,6 +9643,8 @@ Partial Class Form1
         '
         'PrintFormCheckBox
         '
+        Me.PrintFormCheckBox.Checked = True
+        Me.PrintFormCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
         Me.PrintFormCheckBox.Location = New System.Drawing.Point(221, 3)
         Me.PrintFormCheckBox.Name = "PrintFormCheckBox"
         Me.PrintFormCheckBox.Size = New System.Drawing.Size(96, 22)
