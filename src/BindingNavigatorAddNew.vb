@@ -38,5 +38,9 @@ Module BindingNavigatorAddNew
     Private Sub MoveOntoAddedRow(source As BindingSource)
         source.Position = source.Count - 1
         PutBackBlankRows()
+        ' A list that was empty stays at Position 0, so a grid on it is not told to take a current row.
+        For Each g In Form1.Controls.OfType(Of DataGridView)().Where(Function(x) x.DataSource Is source AndAlso x.CurrentRow Is Nothing AndAlso source.Position >= 0 AndAlso x.Rows.Count > source.Position)
+            g.CurrentCell = g.Rows(source.Position).Cells(0)
+        Next
     End Sub
 End Module

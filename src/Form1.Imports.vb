@@ -87,14 +87,28 @@ Partial Public Class Form1
         End If
     End Sub
 
-    ' Import 2 adds a new log as the Add New Log button does, with its rules, and brings the
-    ' chosen dive into it.
+    ' Import 2 adds a new log as NewLogButton does on the site panel, where alone that button is
+    ' enabled, and brings the chosen dive into it.
     Private Sub ImportButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton2.Click
         If ImportButton2.Focused Then
-            Dim aLogs As Integer = DiveSiteBindingSource.Count
-            NewLogButton.Focus()
-            NewLogButton.PerformClick()
-            If DiveSiteBindingSource.Count > aLogs Then DoImportDive()
+            DoCheckForZeroLog()
+            If ZeroLogExists = False Then
+                DoLastLogNumber()
+                Dim aNewLog As DataRow = A_LogACCESSDatabaseDataSet.DiveSite.NewRow()
+                aNewLog("DiveNumber") = aNewDiveNumber
+                aNewLog("DiveDate") = Today
+                aNewLog("DiveSiteNumberAndDate") = Format(aNewDiveNumber, "000000") & "   " & Today
+                A_LogACCESSDatabaseDataSet.DiveSite.Rows.Add(aNewLog)
+                For Each aTable As DataTable In New DataTable() {A_LogACCESSDatabaseDataSet.DiveKit, A_LogACCESSDatabaseDataSet.DiveKitNumber, _
+                                                                 A_LogACCESSDatabaseDataSet.DiveKitLabels, A_LogACCESSDatabaseDataSet.DiveProfile}
+                    Dim aRow As DataRow = aTable.NewRow()
+                    aRow("ID") = aNewLog("ID")
+                    aTable.Rows.Add(aRow)
+                Next
+                DiveSiteBindingSource.Position = DiveSiteBindingSource.Find("ID", aNewLog("ID"))
+                DoLastLogNumber()
+                DoImportDive()
+            End If
         End If
     End Sub
 

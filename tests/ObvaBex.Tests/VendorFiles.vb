@@ -76,7 +76,7 @@ Friend Module VendorFiles
             Sub(db)
                 For d As Integer = 0 To 1
                     Add(db, "DIVEDATA", "LIFETIMEDIVENO", 301 + d, "DIVEDATE", DiveStart.ToString("dd/MM/yyyy"), "DIVETIME", DiveStart.AddHours(3 * d).ToString("HH:mm"),
-                        "AIR", 75, "MINIMUM", 64, "SURFACE", 72, "STIME", "01:30", "BTIME", 30, "MDEPTH", 61, "SPSI", 3000, "EPSI", 900,
+                        "AIR", 76, "MINIMUM", 64, "SURFACE", 72, "STIME", "01:30", "BTIME", 30, "MDEPTH", 61, "SPSI", 3000, "EPSI", 900,
                         "SPSI2", 0, "EPSI2", 0, "SPSI3", 0, "EPSI3", 0, "FO2", 21, "FO2GAS2", 21, "FO2GAS3", 21)
                     For s As Integer = 0 To Samples.GetUpperBound(0)
                         Add(db, "DIVEDETAILS", "SAMPLENO", 10 * d + s, "LIFETIMEDIVENO", 301 + d, "SAMPLETIME", Samples(s, 0), "DEPTH", Samples(s, 1) * 3.2808,
