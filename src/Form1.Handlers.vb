@@ -135,28 +135,38 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub NewLogButton_Click(sender As Object, e As EventArgs) Handles NewLogButton.Click
         If NewLogButton.Focused Then
-            DoCheckForZeroLog()
-            If ZeroLogExists = False Then
-                DoLastLogNumber()
-                Dim aNewLog As DataRow = A_LogACCESSDatabaseDataSet.DiveSite.NewRow()
-                aNewLog("DiveNumber") = aNewDiveNumber
-                aNewLog("DiveDate") = Today
-                aNewLog("DiveSiteNumberAndDate") = Format(aNewDiveNumber, "000000") & "   " & Today
-                A_LogACCESSDatabaseDataSet.DiveSite.Rows.Add(aNewLog)
-                For Each aTable As DataTable In New DataTable() {A_LogACCESSDatabaseDataSet.DiveKit, A_LogACCESSDatabaseDataSet.DiveKitNumber, _
-                                                                 A_LogACCESSDatabaseDataSet.DiveKitLabels, A_LogACCESSDatabaseDataSet.DiveProfile}
-                    Dim aRow As DataRow = aTable.NewRow()
-                    aRow("ID") = aNewLog("ID")
-                    aTable.Rows.Add(aRow)
-                Next
-                DiveSiteBindingSource.Position = DiveSiteBindingSource.Find("ID", aNewLog("ID"))
-                DoLastLogNumber()
+            If DoNewLog() Then
                 DoDiveSiteTab()
                 aDatabaseHasChanged = True
                 aLogFileChanged = True
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' Adds a log numbered after the last one, dated today, with the kit and profile rows every
+    ''' log has, and moves onto it. While a log is still numbered 000000 (DoCheckForZeroLog says
+    ''' so) nothing is added.
+    ''' </summary>
+    Private Function DoNewLog() As Boolean
+        DoCheckForZeroLog()
+        If ZeroLogExists Then Return False
+        DoLastLogNumber()
+        Dim aNewLog As DataRow = A_LogACCESSDatabaseDataSet.DiveSite.NewRow()
+        aNewLog("DiveNumber") = aNewDiveNumber
+        aNewLog("DiveDate") = Today
+        aNewLog("DiveSiteNumberAndDate") = Format(aNewDiveNumber, "000000") & "   " & Today
+        A_LogACCESSDatabaseDataSet.DiveSite.Rows.Add(aNewLog)
+        For Each aTable As DataTable In New DataTable() {A_LogACCESSDatabaseDataSet.DiveKit, A_LogACCESSDatabaseDataSet.DiveKitNumber, _
+                                                         A_LogACCESSDatabaseDataSet.DiveKitLabels, A_LogACCESSDatabaseDataSet.DiveProfile}
+            Dim aRow As DataRow = aTable.NewRow()
+            aRow("ID") = aNewLog("ID")
+            aTable.Rows.Add(aRow)
+        Next
+        DiveSiteBindingSource.Position = DiveSiteBindingSource.Find("ID", aNewLog("ID"))
+        DoLastLogNumber()
+        Return True
+    End Function
 
     Private Sub RemoveLogButton_Click(sender As Object, e As EventArgs) Handles RemoveLogButton.Click
         If RemoveLogButton.Focused Then

@@ -91,24 +91,7 @@ Partial Public Class Form1
     ' enabled, and brings the chosen dive into it.
     Private Sub ImportButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton2.Click
         If ImportButton2.Focused Then
-            DoCheckForZeroLog()
-            If ZeroLogExists = False Then
-                DoLastLogNumber()
-                Dim aNewLog As DataRow = A_LogACCESSDatabaseDataSet.DiveSite.NewRow()
-                aNewLog("DiveNumber") = aNewDiveNumber
-                aNewLog("DiveDate") = Today
-                aNewLog("DiveSiteNumberAndDate") = Format(aNewDiveNumber, "000000") & "   " & Today
-                A_LogACCESSDatabaseDataSet.DiveSite.Rows.Add(aNewLog)
-                For Each aTable As DataTable In New DataTable() {A_LogACCESSDatabaseDataSet.DiveKit, A_LogACCESSDatabaseDataSet.DiveKitNumber, _
-                                                                 A_LogACCESSDatabaseDataSet.DiveKitLabels, A_LogACCESSDatabaseDataSet.DiveProfile}
-                    Dim aRow As DataRow = aTable.NewRow()
-                    aRow("ID") = aNewLog("ID")
-                    aTable.Rows.Add(aRow)
-                Next
-                DiveSiteBindingSource.Position = DiveSiteBindingSource.Find("ID", aNewLog("ID"))
-                DoLastLogNumber()
-                DoImportDive()
-            End If
+            If DoNewLog() Then DoImportDive()
         End If
     End Sub
 
