@@ -159,10 +159,6 @@ Partial Public Class Form1
     ' bind (HH:mm, dd/MM/yyyy, 0.0); each binding added to an import label applies it itself.
     Private Sub Form1_Imports_HandleCreated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
         DoImportLabelBindings(ImportPanel)
-        ' Nor does it format a bound label again when FormatString is set after the binding is
-        ' added, as .NET does; ConnectIRIS_Database re-sorts the dive list before it reads the
-        ' labels, so the re-sort pushes the chosen dive again.
-        AddHandler CalcsIRIS.DIVEDataGridView.Sorted, AddressOf ImportGrid_Sorted
         ' Mono's DataGridView makes no column for a Byte() field; the SmartTRAK decoders read the
         ' Log and Profile cells of the current row.
         For Each aName As String In New String() {"Log", "Profile"}
@@ -170,10 +166,6 @@ Partial Public Class Form1
                 SmartTRAKDataGridView.Columns.Add(New DataGridViewTextBoxColumn With {.Name = aName, .DataPropertyName = aName})
             End If
         Next
-    End Sub
-
-    Private Sub ImportGrid_Sorted(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CalcsIRIS.DIVEBindingSource.ResetCurrentItem()
     End Sub
 
     Private Sub DoImportLabelBindings(ByVal aParent As Control)
