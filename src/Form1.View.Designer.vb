@@ -2707,7 +2707,7 @@ Partial Class Form1
         '
         'ComQualCheckBox01
         '
-        Me.ComQualCheckBox01.Location = New System.Drawing.Point(87, 3)
+        Me.ComQualCheckBox01.Location = New System.Drawing.Point(94, 3)
         Me.ComQualCheckBox01.Name = "ComQualCheckBox01"
         Me.ComQualCheckBox01.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox01.TabIndex = 1
@@ -2716,7 +2716,7 @@ Partial Class Form1
         '
         'ComQualLabel02
         '
-        Me.ComQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.ComQualLabel02.Location = New System.Drawing.Point(3, 28)
         Me.ComQualLabel02.Name = "ComQualLabel02"
         Me.ComQualLabel02.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel02.TabIndex = 2
@@ -2724,7 +2724,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker01
         '
-        Me.ComQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
+        Me.ComQualDateTimePicker01.Location = New System.Drawing.Point(203, 3)
         Me.ComQualDateTimePicker01.Name = "ComQualDateTimePicker01"
         Me.ComQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker01.TabIndex = 3
@@ -2732,7 +2732,7 @@ Partial Class Form1
         '
         'ComQualLabel03
         '
-        Me.ComQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.ComQualLabel03.Location = New System.Drawing.Point(3, 53)
         Me.ComQualLabel03.Name = "ComQualLabel03"
         Me.ComQualLabel03.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel03.TabIndex = 4
@@ -2740,14 +2740,14 @@ Partial Class Form1
         '
         'ComQualTextBox01
         '
-        Me.ComQualTextBox01.Location = New System.Drawing.Point(513, 3)
+        Me.ComQualTextBox01.Location = New System.Drawing.Point(359, 3)
         Me.ComQualTextBox01.Name = "ComQualTextBox01"
         Me.ComQualTextBox01.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox01.TabIndex = 5
         '
         'ComQualLabel04
         '
-        Me.ComQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.ComQualLabel04.Location = New System.Drawing.Point(3, 78)
         Me.ComQualLabel04.Name = "ComQualLabel04"
         Me.ComQualLabel04.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel04.TabIndex = 6
@@ -2755,7 +2755,7 @@ Partial Class Form1
         '
         'ComQualCheckBox02
         '
-        Me.ComQualCheckBox02.Location = New System.Drawing.Point(87, 31)
+        Me.ComQualCheckBox02.Location = New System.Drawing.Point(94, 28)
         Me.ComQualCheckBox02.Name = "ComQualCheckBox02"
         Me.ComQualCheckBox02.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox02.TabIndex = 7
@@ -2764,7 +2764,7 @@ Partial Class Form1
         '
         'ComQualLabel05
         '
-        Me.ComQualLabel05.Location = New System.Drawing.Point(189, 31)
+        Me.ComQualLabel05.Location = New System.Drawing.Point(3, 103)
         Me.ComQualLabel05.Name = "ComQualLabel05"
         Me.ComQualLabel05.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel05.TabIndex = 8
@@ -2772,7 +2772,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker02
         '
-        Me.ComQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.ComQualDateTimePicker02.Location = New System.Drawing.Point(203, 28)
         Me.ComQualDateTimePicker02.Name = "ComQualDateTimePicker02"
         Me.ComQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker02.TabIndex = 9
@@ -2780,7 +2780,7 @@ Partial Class Form1
         '
         'ComQualLabel06
         '
-        Me.ComQualLabel06.Location = New System.Drawing.Point(3, 59)
+        Me.ComQualLabel06.Location = New System.Drawing.Point(3, 128)
         Me.ComQualLabel06.Name = "ComQualLabel06"
         Me.ComQualLabel06.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel06.TabIndex = 10
@@ -2788,14 +2788,14 @@ Partial Class Form1
         '
         'ComQualTextBox02
         '
-        Me.ComQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.ComQualTextBox02.Location = New System.Drawing.Point(359, 28)
         Me.ComQualTextBox02.Name = "ComQualTextBox02"
         Me.ComQualTextBox02.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox02.TabIndex = 11
         '
         'ComQualCheckBox06
         '
-        Me.ComQualCheckBox06.Location = New System.Drawing.Point(223, 59)
+        Me.ComQualCheckBox06.Location = New System.Drawing.Point(94, 128)
         Me.ComQualCheckBox06.Name = "ComQualCheckBox06"
         Me.ComQualCheckBox06.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox06.TabIndex = 12
@@ -2804,7 +2804,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker06
         '
-        Me.ComQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
+        Me.ComQualDateTimePicker06.Location = New System.Drawing.Point(203, 128)
         Me.ComQualDateTimePicker06.Name = "ComQualDateTimePicker06"
         Me.ComQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker06.TabIndex = 13
@@ -2812,14 +2812,14 @@ Partial Class Form1
         '
         'ComQualTextBox06
         '
-        Me.ComQualTextBox06.Location = New System.Drawing.Point(481, 59)
+        Me.ComQualTextBox06.Location = New System.Drawing.Point(359, 128)
         Me.ComQualTextBox06.Name = "ComQualTextBox06"
         Me.ComQualTextBox06.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox06.TabIndex = 14
         '
         'ComQualLabel07
         '
-        Me.ComQualLabel07.Location = New System.Drawing.Point(3, 87)
+        Me.ComQualLabel07.Location = New System.Drawing.Point(3, 153)
         Me.ComQualLabel07.Name = "ComQualLabel07"
         Me.ComQualLabel07.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel07.TabIndex = 15
@@ -2827,7 +2827,7 @@ Partial Class Form1
         '
         'ComQualCheckBox03
         '
-        Me.ComQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.ComQualCheckBox03.Location = New System.Drawing.Point(94, 53)
         Me.ComQualCheckBox03.Name = "ComQualCheckBox03"
         Me.ComQualCheckBox03.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox03.TabIndex = 16
@@ -2836,7 +2836,7 @@ Partial Class Form1
         '
         'ComQualCheckBox07
         '
-        Me.ComQualCheckBox07.Location = New System.Drawing.Point(189, 87)
+        Me.ComQualCheckBox07.Location = New System.Drawing.Point(94, 153)
         Me.ComQualCheckBox07.Name = "ComQualCheckBox07"
         Me.ComQualCheckBox07.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox07.TabIndex = 17
@@ -2845,7 +2845,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker07
         '
-        Me.ComQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
+        Me.ComQualDateTimePicker07.Location = New System.Drawing.Point(203, 153)
         Me.ComQualDateTimePicker07.Name = "ComQualDateTimePicker07"
         Me.ComQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker07.TabIndex = 18
@@ -2853,14 +2853,14 @@ Partial Class Form1
         '
         'ComQualTextBox07
         '
-        Me.ComQualTextBox07.Location = New System.Drawing.Point(447, 87)
+        Me.ComQualTextBox07.Location = New System.Drawing.Point(359, 153)
         Me.ComQualTextBox07.Name = "ComQualTextBox07"
         Me.ComQualTextBox07.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox07.TabIndex = 19
         '
         'ComQualLabel08
         '
-        Me.ComQualLabel08.Location = New System.Drawing.Point(3, 115)
+        Me.ComQualLabel08.Location = New System.Drawing.Point(3, 178)
         Me.ComQualLabel08.Name = "ComQualLabel08"
         Me.ComQualLabel08.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel08.TabIndex = 20
@@ -2868,7 +2868,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker03
         '
-        Me.ComQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.ComQualDateTimePicker03.Location = New System.Drawing.Point(203, 53)
         Me.ComQualDateTimePicker03.Name = "ComQualDateTimePicker03"
         Me.ComQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker03.TabIndex = 21
@@ -2876,7 +2876,7 @@ Partial Class Form1
         '
         'ComQualCheckBox08
         '
-        Me.ComQualCheckBox08.Location = New System.Drawing.Point(243, 115)
+        Me.ComQualCheckBox08.Location = New System.Drawing.Point(94, 178)
         Me.ComQualCheckBox08.Name = "ComQualCheckBox08"
         Me.ComQualCheckBox08.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox08.TabIndex = 22
@@ -2885,7 +2885,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker08
         '
-        Me.ComQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
+        Me.ComQualDateTimePicker08.Location = New System.Drawing.Point(203, 178)
         Me.ComQualDateTimePicker08.Name = "ComQualDateTimePicker08"
         Me.ComQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker08.TabIndex = 23
@@ -2893,14 +2893,14 @@ Partial Class Form1
         '
         'ComQualTextBox08
         '
-        Me.ComQualTextBox08.Location = New System.Drawing.Point(501, 115)
+        Me.ComQualTextBox08.Location = New System.Drawing.Point(359, 178)
         Me.ComQualTextBox08.Name = "ComQualTextBox08"
         Me.ComQualTextBox08.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox08.TabIndex = 24
         '
         'ComQualLabel09
         '
-        Me.ComQualLabel09.Location = New System.Drawing.Point(3, 143)
+        Me.ComQualLabel09.Location = New System.Drawing.Point(3, 203)
         Me.ComQualLabel09.Name = "ComQualLabel09"
         Me.ComQualLabel09.Size = New System.Drawing.Size(78, 20)
         Me.ComQualLabel09.TabIndex = 25
@@ -2908,14 +2908,14 @@ Partial Class Form1
         '
         'ComQualTextBox03
         '
-        Me.ComQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.ComQualTextBox03.Location = New System.Drawing.Point(359, 53)
         Me.ComQualTextBox03.Name = "ComQualTextBox03"
         Me.ComQualTextBox03.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox03.TabIndex = 26
         '
         'ComQualCheckBox09
         '
-        Me.ComQualCheckBox09.Location = New System.Drawing.Point(223, 143)
+        Me.ComQualCheckBox09.Location = New System.Drawing.Point(94, 203)
         Me.ComQualCheckBox09.Name = "ComQualCheckBox09"
         Me.ComQualCheckBox09.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox09.TabIndex = 27
@@ -2924,7 +2924,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker09
         '
-        Me.ComQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
+        Me.ComQualDateTimePicker09.Location = New System.Drawing.Point(203, 203)
         Me.ComQualDateTimePicker09.Name = "ComQualDateTimePicker09"
         Me.ComQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker09.TabIndex = 28
@@ -2932,14 +2932,14 @@ Partial Class Form1
         '
         'ComQualTextBox09
         '
-        Me.ComQualTextBox09.Location = New System.Drawing.Point(481, 143)
+        Me.ComQualTextBox09.Location = New System.Drawing.Point(359, 203)
         Me.ComQualTextBox09.Name = "ComQualTextBox09"
         Me.ComQualTextBox09.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox09.TabIndex = 29
         '
         'ComQualLabel10
         '
-        Me.ComQualLabel10.Location = New System.Drawing.Point(3, 171)
+        Me.ComQualLabel10.Location = New System.Drawing.Point(3, 228)
         Me.ComQualLabel10.Name = "ComQualLabel10"
         Me.ComQualLabel10.Size = New System.Drawing.Size(85, 20)
         Me.ComQualLabel10.TabIndex = 30
@@ -2947,7 +2947,7 @@ Partial Class Form1
         '
         'ComQualCheckBox04
         '
-        Me.ComQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.ComQualCheckBox04.Location = New System.Drawing.Point(94, 78)
         Me.ComQualCheckBox04.Name = "ComQualCheckBox04"
         Me.ComQualCheckBox04.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox04.TabIndex = 31
@@ -2956,7 +2956,7 @@ Partial Class Form1
         '
         'ComQualCheckBox10
         '
-        Me.ComQualCheckBox10.Location = New System.Drawing.Point(196, 171)
+        Me.ComQualCheckBox10.Location = New System.Drawing.Point(94, 228)
         Me.ComQualCheckBox10.Name = "ComQualCheckBox10"
         Me.ComQualCheckBox10.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox10.TabIndex = 32
@@ -2965,7 +2965,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker10
         '
-        Me.ComQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
+        Me.ComQualDateTimePicker10.Location = New System.Drawing.Point(203, 228)
         Me.ComQualDateTimePicker10.Name = "ComQualDateTimePicker10"
         Me.ComQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker10.TabIndex = 33
@@ -2973,14 +2973,14 @@ Partial Class Form1
         '
         'ComQualTextBox10
         '
-        Me.ComQualTextBox10.Location = New System.Drawing.Point(461, 171)
+        Me.ComQualTextBox10.Location = New System.Drawing.Point(359, 228)
         Me.ComQualTextBox10.Name = "ComQualTextBox10"
         Me.ComQualTextBox10.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox10.TabIndex = 34
         '
         'ComQualLabel11
         '
-        Me.ComQualLabel11.Location = New System.Drawing.Point(3, 199)
+        Me.ComQualLabel11.Location = New System.Drawing.Point(3, 253)
         Me.ComQualLabel11.Name = "ComQualLabel11"
         Me.ComQualLabel11.Size = New System.Drawing.Size(85, 20)
         Me.ComQualLabel11.TabIndex = 35
@@ -2988,7 +2988,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker04
         '
-        Me.ComQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.ComQualDateTimePicker04.Location = New System.Drawing.Point(203, 78)
         Me.ComQualDateTimePicker04.Name = "ComQualDateTimePicker04"
         Me.ComQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker04.TabIndex = 36
@@ -2996,7 +2996,7 @@ Partial Class Form1
         '
         'ComQualCheckBox11
         '
-        Me.ComQualCheckBox11.Location = New System.Drawing.Point(250, 199)
+        Me.ComQualCheckBox11.Location = New System.Drawing.Point(94, 253)
         Me.ComQualCheckBox11.Name = "ComQualCheckBox11"
         Me.ComQualCheckBox11.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox11.TabIndex = 37
@@ -3005,7 +3005,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker11
         '
-        Me.ComQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
+        Me.ComQualDateTimePicker11.Location = New System.Drawing.Point(203, 253)
         Me.ComQualDateTimePicker11.Name = "ComQualDateTimePicker11"
         Me.ComQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker11.TabIndex = 38
@@ -3013,14 +3013,14 @@ Partial Class Form1
         '
         'ComQualTextBox11
         '
-        Me.ComQualTextBox11.Location = New System.Drawing.Point(515, 199)
+        Me.ComQualTextBox11.Location = New System.Drawing.Point(359, 253)
         Me.ComQualTextBox11.Name = "ComQualTextBox11"
         Me.ComQualTextBox11.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox11.TabIndex = 39
         '
         'ComQualLabel12
         '
-        Me.ComQualLabel12.Location = New System.Drawing.Point(3, 227)
+        Me.ComQualLabel12.Location = New System.Drawing.Point(3, 278)
         Me.ComQualLabel12.Name = "ComQualLabel12"
         Me.ComQualLabel12.Size = New System.Drawing.Size(85, 20)
         Me.ComQualLabel12.TabIndex = 40
@@ -3028,14 +3028,14 @@ Partial Class Form1
         '
         'ComQualTextBox04
         '
-        Me.ComQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.ComQualTextBox04.Location = New System.Drawing.Point(359, 78)
         Me.ComQualTextBox04.Name = "ComQualTextBox04"
         Me.ComQualTextBox04.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox04.TabIndex = 41
         '
         'ComQualCheckBox12
         '
-        Me.ComQualCheckBox12.Location = New System.Drawing.Point(230, 227)
+        Me.ComQualCheckBox12.Location = New System.Drawing.Point(94, 278)
         Me.ComQualCheckBox12.Name = "ComQualCheckBox12"
         Me.ComQualCheckBox12.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox12.TabIndex = 42
@@ -3044,7 +3044,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker12
         '
-        Me.ComQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
+        Me.ComQualDateTimePicker12.Location = New System.Drawing.Point(203, 278)
         Me.ComQualDateTimePicker12.Name = "ComQualDateTimePicker12"
         Me.ComQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker12.TabIndex = 43
@@ -3052,14 +3052,14 @@ Partial Class Form1
         '
         'ComQualTextBox12
         '
-        Me.ComQualTextBox12.Location = New System.Drawing.Point(495, 227)
+        Me.ComQualTextBox12.Location = New System.Drawing.Point(359, 278)
         Me.ComQualTextBox12.Name = "ComQualTextBox12"
         Me.ComQualTextBox12.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox12.TabIndex = 44
         '
         'ComQualLabel13
         '
-        Me.ComQualLabel13.Location = New System.Drawing.Point(3, 255)
+        Me.ComQualLabel13.Location = New System.Drawing.Point(3, 303)
         Me.ComQualLabel13.Name = "ComQualLabel13"
         Me.ComQualLabel13.Size = New System.Drawing.Size(85, 20)
         Me.ComQualLabel13.TabIndex = 45
@@ -3067,7 +3067,7 @@ Partial Class Form1
         '
         'ComQualCheckBox05
         '
-        Me.ComQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.ComQualCheckBox05.Location = New System.Drawing.Point(94, 103)
         Me.ComQualCheckBox05.Name = "ComQualCheckBox05"
         Me.ComQualCheckBox05.Size = New System.Drawing.Size(96, 22)
         Me.ComQualCheckBox05.TabIndex = 46
@@ -3076,7 +3076,7 @@ Partial Class Form1
         '
         'ComQualCheckBox13
         '
-        Me.ComQualCheckBox13.Location = New System.Drawing.Point(196, 255)
+        Me.ComQualCheckBox13.Location = New System.Drawing.Point(94, 303)
         Me.ComQualCheckBox13.Name = "ComQualCheckBox13"
         Me.ComQualCheckBox13.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox13.TabIndex = 47
@@ -3085,7 +3085,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker13
         '
-        Me.ComQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
+        Me.ComQualDateTimePicker13.Location = New System.Drawing.Point(203, 303)
         Me.ComQualDateTimePicker13.Name = "ComQualDateTimePicker13"
         Me.ComQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker13.TabIndex = 48
@@ -3093,14 +3093,14 @@ Partial Class Form1
         '
         'ComQualTextBox13
         '
-        Me.ComQualTextBox13.Location = New System.Drawing.Point(461, 255)
+        Me.ComQualTextBox13.Location = New System.Drawing.Point(359, 303)
         Me.ComQualTextBox13.Name = "ComQualTextBox13"
         Me.ComQualTextBox13.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox13.TabIndex = 49
         '
         'ComQualLabel14
         '
-        Me.ComQualLabel14.Location = New System.Drawing.Point(3, 283)
+        Me.ComQualLabel14.Location = New System.Drawing.Point(3, 328)
         Me.ComQualLabel14.Name = "ComQualLabel14"
         Me.ComQualLabel14.Size = New System.Drawing.Size(85, 20)
         Me.ComQualLabel14.TabIndex = 50
@@ -3108,7 +3108,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker05
         '
-        Me.ComQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.ComQualDateTimePicker05.Location = New System.Drawing.Point(203, 103)
         Me.ComQualDateTimePicker05.Name = "ComQualDateTimePicker05"
         Me.ComQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker05.TabIndex = 51
@@ -3116,7 +3116,7 @@ Partial Class Form1
         '
         'ComQualCheckBox14
         '
-        Me.ComQualCheckBox14.Location = New System.Drawing.Point(250, 283)
+        Me.ComQualCheckBox14.Location = New System.Drawing.Point(94, 328)
         Me.ComQualCheckBox14.Name = "ComQualCheckBox14"
         Me.ComQualCheckBox14.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox14.TabIndex = 52
@@ -3125,7 +3125,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker14
         '
-        Me.ComQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
+        Me.ComQualDateTimePicker14.Location = New System.Drawing.Point(203, 328)
         Me.ComQualDateTimePicker14.Name = "ComQualDateTimePicker14"
         Me.ComQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker14.TabIndex = 53
@@ -3133,14 +3133,14 @@ Partial Class Form1
         '
         'ComQualTextBox14
         '
-        Me.ComQualTextBox14.Location = New System.Drawing.Point(515, 283)
+        Me.ComQualTextBox14.Location = New System.Drawing.Point(359, 328)
         Me.ComQualTextBox14.Name = "ComQualTextBox14"
         Me.ComQualTextBox14.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox14.TabIndex = 54
         '
         'ComQualLabel15
         '
-        Me.ComQualLabel15.Location = New System.Drawing.Point(3, 311)
+        Me.ComQualLabel15.Location = New System.Drawing.Point(3, 353)
         Me.ComQualLabel15.Name = "ComQualLabel15"
         Me.ComQualLabel15.Size = New System.Drawing.Size(85, 20)
         Me.ComQualLabel15.TabIndex = 55
@@ -3148,14 +3148,14 @@ Partial Class Form1
         '
         'ComQualTextBox05
         '
-        Me.ComQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.ComQualTextBox05.Location = New System.Drawing.Point(359, 103)
         Me.ComQualTextBox05.Name = "ComQualTextBox05"
         Me.ComQualTextBox05.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox05.TabIndex = 56
         '
         'ComQualCheckBox15
         '
-        Me.ComQualCheckBox15.Location = New System.Drawing.Point(230, 311)
+        Me.ComQualCheckBox15.Location = New System.Drawing.Point(94, 353)
         Me.ComQualCheckBox15.Name = "ComQualCheckBox15"
         Me.ComQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.ComQualCheckBox15.TabIndex = 57
@@ -3164,7 +3164,7 @@ Partial Class Form1
         '
         'ComQualDateTimePicker15
         '
-        Me.ComQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
+        Me.ComQualDateTimePicker15.Location = New System.Drawing.Point(203, 353)
         Me.ComQualDateTimePicker15.Name = "ComQualDateTimePicker15"
         Me.ComQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.ComQualDateTimePicker15.TabIndex = 58
@@ -3172,7 +3172,7 @@ Partial Class Form1
         '
         'ComQualTextBox15
         '
-        Me.ComQualTextBox15.Location = New System.Drawing.Point(495, 311)
+        Me.ComQualTextBox15.Location = New System.Drawing.Point(359, 353)
         Me.ComQualTextBox15.Name = "ComQualTextBox15"
         Me.ComQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.ComQualTextBox15.TabIndex = 59
@@ -3256,7 +3256,7 @@ Partial Class Form1
         '
         'CavQualCheckBox01
         '
-        Me.CavQualCheckBox01.Location = New System.Drawing.Point(87, 3)
+        Me.CavQualCheckBox01.Location = New System.Drawing.Point(94, 3)
         Me.CavQualCheckBox01.Name = "CavQualCheckBox01"
         Me.CavQualCheckBox01.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox01.TabIndex = 1
@@ -3265,7 +3265,7 @@ Partial Class Form1
         '
         'CavQualLabel02
         '
-        Me.CavQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.CavQualLabel02.Location = New System.Drawing.Point(3, 28)
         Me.CavQualLabel02.Name = "CavQualLabel02"
         Me.CavQualLabel02.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel02.TabIndex = 2
@@ -3273,7 +3273,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker01
         '
-        Me.CavQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
+        Me.CavQualDateTimePicker01.Location = New System.Drawing.Point(203, 3)
         Me.CavQualDateTimePicker01.Name = "CavQualDateTimePicker01"
         Me.CavQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker01.TabIndex = 3
@@ -3281,7 +3281,7 @@ Partial Class Form1
         '
         'CavQualLabel03
         '
-        Me.CavQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.CavQualLabel03.Location = New System.Drawing.Point(3, 53)
         Me.CavQualLabel03.Name = "CavQualLabel03"
         Me.CavQualLabel03.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel03.TabIndex = 4
@@ -3289,14 +3289,14 @@ Partial Class Form1
         '
         'CavQualTextBox01
         '
-        Me.CavQualTextBox01.Location = New System.Drawing.Point(513, 3)
+        Me.CavQualTextBox01.Location = New System.Drawing.Point(359, 3)
         Me.CavQualTextBox01.Name = "CavQualTextBox01"
         Me.CavQualTextBox01.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox01.TabIndex = 5
         '
         'CavQualLabel04
         '
-        Me.CavQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.CavQualLabel04.Location = New System.Drawing.Point(3, 78)
         Me.CavQualLabel04.Name = "CavQualLabel04"
         Me.CavQualLabel04.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel04.TabIndex = 6
@@ -3304,7 +3304,7 @@ Partial Class Form1
         '
         'CavQualCheckBox02
         '
-        Me.CavQualCheckBox02.Location = New System.Drawing.Point(87, 31)
+        Me.CavQualCheckBox02.Location = New System.Drawing.Point(94, 28)
         Me.CavQualCheckBox02.Name = "CavQualCheckBox02"
         Me.CavQualCheckBox02.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox02.TabIndex = 7
@@ -3313,7 +3313,7 @@ Partial Class Form1
         '
         'CavQualLabel05
         '
-        Me.CavQualLabel05.Location = New System.Drawing.Point(189, 31)
+        Me.CavQualLabel05.Location = New System.Drawing.Point(3, 103)
         Me.CavQualLabel05.Name = "CavQualLabel05"
         Me.CavQualLabel05.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel05.TabIndex = 8
@@ -3321,7 +3321,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker02
         '
-        Me.CavQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.CavQualDateTimePicker02.Location = New System.Drawing.Point(203, 28)
         Me.CavQualDateTimePicker02.Name = "CavQualDateTimePicker02"
         Me.CavQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker02.TabIndex = 9
@@ -3329,7 +3329,7 @@ Partial Class Form1
         '
         'CavQualLabel06
         '
-        Me.CavQualLabel06.Location = New System.Drawing.Point(3, 59)
+        Me.CavQualLabel06.Location = New System.Drawing.Point(3, 128)
         Me.CavQualLabel06.Name = "CavQualLabel06"
         Me.CavQualLabel06.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel06.TabIndex = 10
@@ -3337,14 +3337,14 @@ Partial Class Form1
         '
         'CavQualTextBox02
         '
-        Me.CavQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.CavQualTextBox02.Location = New System.Drawing.Point(359, 28)
         Me.CavQualTextBox02.Name = "CavQualTextBox02"
         Me.CavQualTextBox02.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox02.TabIndex = 11
         '
         'CavQualCheckBox06
         '
-        Me.CavQualCheckBox06.Location = New System.Drawing.Point(223, 59)
+        Me.CavQualCheckBox06.Location = New System.Drawing.Point(94, 128)
         Me.CavQualCheckBox06.Name = "CavQualCheckBox06"
         Me.CavQualCheckBox06.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox06.TabIndex = 12
@@ -3353,7 +3353,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker06
         '
-        Me.CavQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
+        Me.CavQualDateTimePicker06.Location = New System.Drawing.Point(203, 128)
         Me.CavQualDateTimePicker06.Name = "CavQualDateTimePicker06"
         Me.CavQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker06.TabIndex = 13
@@ -3361,14 +3361,14 @@ Partial Class Form1
         '
         'CavQualTextBox06
         '
-        Me.CavQualTextBox06.Location = New System.Drawing.Point(481, 59)
+        Me.CavQualTextBox06.Location = New System.Drawing.Point(359, 128)
         Me.CavQualTextBox06.Name = "CavQualTextBox06"
         Me.CavQualTextBox06.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox06.TabIndex = 14
         '
         'CavQualLabel07
         '
-        Me.CavQualLabel07.Location = New System.Drawing.Point(3, 87)
+        Me.CavQualLabel07.Location = New System.Drawing.Point(3, 153)
         Me.CavQualLabel07.Name = "CavQualLabel07"
         Me.CavQualLabel07.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel07.TabIndex = 15
@@ -3376,7 +3376,7 @@ Partial Class Form1
         '
         'CavQualCheckBox03
         '
-        Me.CavQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.CavQualCheckBox03.Location = New System.Drawing.Point(94, 53)
         Me.CavQualCheckBox03.Name = "CavQualCheckBox03"
         Me.CavQualCheckBox03.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox03.TabIndex = 16
@@ -3385,7 +3385,7 @@ Partial Class Form1
         '
         'CavQualCheckBox07
         '
-        Me.CavQualCheckBox07.Location = New System.Drawing.Point(189, 87)
+        Me.CavQualCheckBox07.Location = New System.Drawing.Point(94, 153)
         Me.CavQualCheckBox07.Name = "CavQualCheckBox07"
         Me.CavQualCheckBox07.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox07.TabIndex = 17
@@ -3394,7 +3394,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker07
         '
-        Me.CavQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
+        Me.CavQualDateTimePicker07.Location = New System.Drawing.Point(203, 153)
         Me.CavQualDateTimePicker07.Name = "CavQualDateTimePicker07"
         Me.CavQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker07.TabIndex = 18
@@ -3402,14 +3402,14 @@ Partial Class Form1
         '
         'CavQualTextBox07
         '
-        Me.CavQualTextBox07.Location = New System.Drawing.Point(447, 87)
+        Me.CavQualTextBox07.Location = New System.Drawing.Point(359, 153)
         Me.CavQualTextBox07.Name = "CavQualTextBox07"
         Me.CavQualTextBox07.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox07.TabIndex = 19
         '
         'CavQualLabel08
         '
-        Me.CavQualLabel08.Location = New System.Drawing.Point(3, 115)
+        Me.CavQualLabel08.Location = New System.Drawing.Point(3, 178)
         Me.CavQualLabel08.Name = "CavQualLabel08"
         Me.CavQualLabel08.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel08.TabIndex = 20
@@ -3417,7 +3417,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker03
         '
-        Me.CavQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.CavQualDateTimePicker03.Location = New System.Drawing.Point(203, 53)
         Me.CavQualDateTimePicker03.Name = "CavQualDateTimePicker03"
         Me.CavQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker03.TabIndex = 21
@@ -3425,7 +3425,7 @@ Partial Class Form1
         '
         'CavQualCheckBox08
         '
-        Me.CavQualCheckBox08.Location = New System.Drawing.Point(243, 115)
+        Me.CavQualCheckBox08.Location = New System.Drawing.Point(94, 178)
         Me.CavQualCheckBox08.Name = "CavQualCheckBox08"
         Me.CavQualCheckBox08.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox08.TabIndex = 22
@@ -3434,7 +3434,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker08
         '
-        Me.CavQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
+        Me.CavQualDateTimePicker08.Location = New System.Drawing.Point(203, 178)
         Me.CavQualDateTimePicker08.Name = "CavQualDateTimePicker08"
         Me.CavQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker08.TabIndex = 23
@@ -3442,14 +3442,14 @@ Partial Class Form1
         '
         'CavQualTextBox08
         '
-        Me.CavQualTextBox08.Location = New System.Drawing.Point(501, 115)
+        Me.CavQualTextBox08.Location = New System.Drawing.Point(359, 178)
         Me.CavQualTextBox08.Name = "CavQualTextBox08"
         Me.CavQualTextBox08.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox08.TabIndex = 24
         '
         'CavQualLabel09
         '
-        Me.CavQualLabel09.Location = New System.Drawing.Point(3, 143)
+        Me.CavQualLabel09.Location = New System.Drawing.Point(3, 203)
         Me.CavQualLabel09.Name = "CavQualLabel09"
         Me.CavQualLabel09.Size = New System.Drawing.Size(78, 20)
         Me.CavQualLabel09.TabIndex = 25
@@ -3457,14 +3457,14 @@ Partial Class Form1
         '
         'CavQualTextBox03
         '
-        Me.CavQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.CavQualTextBox03.Location = New System.Drawing.Point(359, 53)
         Me.CavQualTextBox03.Name = "CavQualTextBox03"
         Me.CavQualTextBox03.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox03.TabIndex = 26
         '
         'CavQualCheckBox09
         '
-        Me.CavQualCheckBox09.Location = New System.Drawing.Point(223, 143)
+        Me.CavQualCheckBox09.Location = New System.Drawing.Point(94, 203)
         Me.CavQualCheckBox09.Name = "CavQualCheckBox09"
         Me.CavQualCheckBox09.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox09.TabIndex = 27
@@ -3473,7 +3473,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker09
         '
-        Me.CavQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
+        Me.CavQualDateTimePicker09.Location = New System.Drawing.Point(203, 203)
         Me.CavQualDateTimePicker09.Name = "CavQualDateTimePicker09"
         Me.CavQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker09.TabIndex = 28
@@ -3481,14 +3481,14 @@ Partial Class Form1
         '
         'CavQualTextBox09
         '
-        Me.CavQualTextBox09.Location = New System.Drawing.Point(481, 143)
+        Me.CavQualTextBox09.Location = New System.Drawing.Point(359, 203)
         Me.CavQualTextBox09.Name = "CavQualTextBox09"
         Me.CavQualTextBox09.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox09.TabIndex = 29
         '
         'CavQualLabel10
         '
-        Me.CavQualLabel10.Location = New System.Drawing.Point(3, 171)
+        Me.CavQualLabel10.Location = New System.Drawing.Point(3, 228)
         Me.CavQualLabel10.Name = "CavQualLabel10"
         Me.CavQualLabel10.Size = New System.Drawing.Size(85, 20)
         Me.CavQualLabel10.TabIndex = 30
@@ -3496,7 +3496,7 @@ Partial Class Form1
         '
         'CavQualCheckBox04
         '
-        Me.CavQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.CavQualCheckBox04.Location = New System.Drawing.Point(94, 78)
         Me.CavQualCheckBox04.Name = "CavQualCheckBox04"
         Me.CavQualCheckBox04.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox04.TabIndex = 31
@@ -3505,7 +3505,7 @@ Partial Class Form1
         '
         'CavQualCheckBox10
         '
-        Me.CavQualCheckBox10.Location = New System.Drawing.Point(196, 171)
+        Me.CavQualCheckBox10.Location = New System.Drawing.Point(94, 228)
         Me.CavQualCheckBox10.Name = "CavQualCheckBox10"
         Me.CavQualCheckBox10.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox10.TabIndex = 32
@@ -3514,7 +3514,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker10
         '
-        Me.CavQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
+        Me.CavQualDateTimePicker10.Location = New System.Drawing.Point(203, 228)
         Me.CavQualDateTimePicker10.Name = "CavQualDateTimePicker10"
         Me.CavQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker10.TabIndex = 33
@@ -3522,14 +3522,14 @@ Partial Class Form1
         '
         'CavQualTextBox10
         '
-        Me.CavQualTextBox10.Location = New System.Drawing.Point(461, 171)
+        Me.CavQualTextBox10.Location = New System.Drawing.Point(359, 228)
         Me.CavQualTextBox10.Name = "CavQualTextBox10"
         Me.CavQualTextBox10.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox10.TabIndex = 34
         '
         'CavQualLabel11
         '
-        Me.CavQualLabel11.Location = New System.Drawing.Point(3, 199)
+        Me.CavQualLabel11.Location = New System.Drawing.Point(3, 253)
         Me.CavQualLabel11.Name = "CavQualLabel11"
         Me.CavQualLabel11.Size = New System.Drawing.Size(85, 20)
         Me.CavQualLabel11.TabIndex = 35
@@ -3537,7 +3537,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker04
         '
-        Me.CavQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.CavQualDateTimePicker04.Location = New System.Drawing.Point(203, 78)
         Me.CavQualDateTimePicker04.Name = "CavQualDateTimePicker04"
         Me.CavQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker04.TabIndex = 36
@@ -3545,7 +3545,7 @@ Partial Class Form1
         '
         'CavQualCheckBox11
         '
-        Me.CavQualCheckBox11.Location = New System.Drawing.Point(250, 199)
+        Me.CavQualCheckBox11.Location = New System.Drawing.Point(94, 253)
         Me.CavQualCheckBox11.Name = "CavQualCheckBox11"
         Me.CavQualCheckBox11.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox11.TabIndex = 37
@@ -3554,7 +3554,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker11
         '
-        Me.CavQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
+        Me.CavQualDateTimePicker11.Location = New System.Drawing.Point(203, 253)
         Me.CavQualDateTimePicker11.Name = "CavQualDateTimePicker11"
         Me.CavQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker11.TabIndex = 38
@@ -3562,14 +3562,14 @@ Partial Class Form1
         '
         'CavQualTextBox11
         '
-        Me.CavQualTextBox11.Location = New System.Drawing.Point(515, 199)
+        Me.CavQualTextBox11.Location = New System.Drawing.Point(359, 253)
         Me.CavQualTextBox11.Name = "CavQualTextBox11"
         Me.CavQualTextBox11.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox11.TabIndex = 39
         '
         'CavQualLabel12
         '
-        Me.CavQualLabel12.Location = New System.Drawing.Point(3, 227)
+        Me.CavQualLabel12.Location = New System.Drawing.Point(3, 278)
         Me.CavQualLabel12.Name = "CavQualLabel12"
         Me.CavQualLabel12.Size = New System.Drawing.Size(85, 20)
         Me.CavQualLabel12.TabIndex = 40
@@ -3577,14 +3577,14 @@ Partial Class Form1
         '
         'CavQualTextBox04
         '
-        Me.CavQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.CavQualTextBox04.Location = New System.Drawing.Point(359, 78)
         Me.CavQualTextBox04.Name = "CavQualTextBox04"
         Me.CavQualTextBox04.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox04.TabIndex = 41
         '
         'CavQualCheckBox12
         '
-        Me.CavQualCheckBox12.Location = New System.Drawing.Point(230, 227)
+        Me.CavQualCheckBox12.Location = New System.Drawing.Point(94, 278)
         Me.CavQualCheckBox12.Name = "CavQualCheckBox12"
         Me.CavQualCheckBox12.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox12.TabIndex = 42
@@ -3593,7 +3593,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker12
         '
-        Me.CavQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
+        Me.CavQualDateTimePicker12.Location = New System.Drawing.Point(203, 278)
         Me.CavQualDateTimePicker12.Name = "CavQualDateTimePicker12"
         Me.CavQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker12.TabIndex = 43
@@ -3601,14 +3601,14 @@ Partial Class Form1
         '
         'CavQualTextBox12
         '
-        Me.CavQualTextBox12.Location = New System.Drawing.Point(495, 227)
+        Me.CavQualTextBox12.Location = New System.Drawing.Point(359, 278)
         Me.CavQualTextBox12.Name = "CavQualTextBox12"
         Me.CavQualTextBox12.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox12.TabIndex = 44
         '
         'CavQualLabel13
         '
-        Me.CavQualLabel13.Location = New System.Drawing.Point(3, 255)
+        Me.CavQualLabel13.Location = New System.Drawing.Point(3, 303)
         Me.CavQualLabel13.Name = "CavQualLabel13"
         Me.CavQualLabel13.Size = New System.Drawing.Size(85, 20)
         Me.CavQualLabel13.TabIndex = 45
@@ -3616,7 +3616,7 @@ Partial Class Form1
         '
         'CavQualCheckBox05
         '
-        Me.CavQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.CavQualCheckBox05.Location = New System.Drawing.Point(94, 103)
         Me.CavQualCheckBox05.Name = "CavQualCheckBox05"
         Me.CavQualCheckBox05.Size = New System.Drawing.Size(96, 22)
         Me.CavQualCheckBox05.TabIndex = 46
@@ -3625,7 +3625,7 @@ Partial Class Form1
         '
         'CavQualCheckBox13
         '
-        Me.CavQualCheckBox13.Location = New System.Drawing.Point(196, 255)
+        Me.CavQualCheckBox13.Location = New System.Drawing.Point(94, 303)
         Me.CavQualCheckBox13.Name = "CavQualCheckBox13"
         Me.CavQualCheckBox13.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox13.TabIndex = 47
@@ -3634,7 +3634,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker13
         '
-        Me.CavQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
+        Me.CavQualDateTimePicker13.Location = New System.Drawing.Point(203, 303)
         Me.CavQualDateTimePicker13.Name = "CavQualDateTimePicker13"
         Me.CavQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker13.TabIndex = 48
@@ -3642,14 +3642,14 @@ Partial Class Form1
         '
         'CavQualTextBox13
         '
-        Me.CavQualTextBox13.Location = New System.Drawing.Point(461, 255)
+        Me.CavQualTextBox13.Location = New System.Drawing.Point(359, 303)
         Me.CavQualTextBox13.Name = "CavQualTextBox13"
         Me.CavQualTextBox13.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox13.TabIndex = 49
         '
         'CavQualLabel14
         '
-        Me.CavQualLabel14.Location = New System.Drawing.Point(3, 283)
+        Me.CavQualLabel14.Location = New System.Drawing.Point(3, 328)
         Me.CavQualLabel14.Name = "CavQualLabel14"
         Me.CavQualLabel14.Size = New System.Drawing.Size(85, 20)
         Me.CavQualLabel14.TabIndex = 50
@@ -3657,7 +3657,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker05
         '
-        Me.CavQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.CavQualDateTimePicker05.Location = New System.Drawing.Point(203, 103)
         Me.CavQualDateTimePicker05.Name = "CavQualDateTimePicker05"
         Me.CavQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker05.TabIndex = 51
@@ -3665,7 +3665,7 @@ Partial Class Form1
         '
         'CavQualCheckBox14
         '
-        Me.CavQualCheckBox14.Location = New System.Drawing.Point(250, 283)
+        Me.CavQualCheckBox14.Location = New System.Drawing.Point(94, 328)
         Me.CavQualCheckBox14.Name = "CavQualCheckBox14"
         Me.CavQualCheckBox14.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox14.TabIndex = 52
@@ -3674,7 +3674,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker14
         '
-        Me.CavQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
+        Me.CavQualDateTimePicker14.Location = New System.Drawing.Point(203, 328)
         Me.CavQualDateTimePicker14.Name = "CavQualDateTimePicker14"
         Me.CavQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker14.TabIndex = 53
@@ -3682,14 +3682,14 @@ Partial Class Form1
         '
         'CavQualTextBox14
         '
-        Me.CavQualTextBox14.Location = New System.Drawing.Point(515, 283)
+        Me.CavQualTextBox14.Location = New System.Drawing.Point(359, 328)
         Me.CavQualTextBox14.Name = "CavQualTextBox14"
         Me.CavQualTextBox14.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox14.TabIndex = 54
         '
         'CavQualLabel15
         '
-        Me.CavQualLabel15.Location = New System.Drawing.Point(3, 311)
+        Me.CavQualLabel15.Location = New System.Drawing.Point(3, 353)
         Me.CavQualLabel15.Name = "CavQualLabel15"
         Me.CavQualLabel15.Size = New System.Drawing.Size(85, 20)
         Me.CavQualLabel15.TabIndex = 55
@@ -3697,14 +3697,14 @@ Partial Class Form1
         '
         'CavQualTextBox05
         '
-        Me.CavQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.CavQualTextBox05.Location = New System.Drawing.Point(359, 103)
         Me.CavQualTextBox05.Name = "CavQualTextBox05"
         Me.CavQualTextBox05.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox05.TabIndex = 56
         '
         'CavQualCheckBox15
         '
-        Me.CavQualCheckBox15.Location = New System.Drawing.Point(230, 311)
+        Me.CavQualCheckBox15.Location = New System.Drawing.Point(94, 353)
         Me.CavQualCheckBox15.Name = "CavQualCheckBox15"
         Me.CavQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.CavQualCheckBox15.TabIndex = 57
@@ -3713,7 +3713,7 @@ Partial Class Form1
         '
         'CavQualDateTimePicker15
         '
-        Me.CavQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
+        Me.CavQualDateTimePicker15.Location = New System.Drawing.Point(203, 353)
         Me.CavQualDateTimePicker15.Name = "CavQualDateTimePicker15"
         Me.CavQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.CavQualDateTimePicker15.TabIndex = 58
@@ -3721,7 +3721,7 @@ Partial Class Form1
         '
         'CavQualTextBox15
         '
-        Me.CavQualTextBox15.Location = New System.Drawing.Point(495, 311)
+        Me.CavQualTextBox15.Location = New System.Drawing.Point(359, 353)
         Me.CavQualTextBox15.Name = "CavQualTextBox15"
         Me.CavQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.CavQualTextBox15.TabIndex = 59
@@ -3805,7 +3805,7 @@ Partial Class Form1
         '
         'TecQualCheckBox01
         '
-        Me.TecQualCheckBox01.Location = New System.Drawing.Point(87, 3)
+        Me.TecQualCheckBox01.Location = New System.Drawing.Point(94, 3)
         Me.TecQualCheckBox01.Name = "TecQualCheckBox01"
         Me.TecQualCheckBox01.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox01.TabIndex = 1
@@ -3814,7 +3814,7 @@ Partial Class Form1
         '
         'TecQualLabel02
         '
-        Me.TecQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.TecQualLabel02.Location = New System.Drawing.Point(3, 28)
         Me.TecQualLabel02.Name = "TecQualLabel02"
         Me.TecQualLabel02.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel02.TabIndex = 2
@@ -3822,7 +3822,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker01
         '
-        Me.TecQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
+        Me.TecQualDateTimePicker01.Location = New System.Drawing.Point(203, 3)
         Me.TecQualDateTimePicker01.Name = "TecQualDateTimePicker01"
         Me.TecQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker01.TabIndex = 3
@@ -3830,7 +3830,7 @@ Partial Class Form1
         '
         'TecQualLabel03
         '
-        Me.TecQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.TecQualLabel03.Location = New System.Drawing.Point(3, 53)
         Me.TecQualLabel03.Name = "TecQualLabel03"
         Me.TecQualLabel03.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel03.TabIndex = 4
@@ -3838,14 +3838,14 @@ Partial Class Form1
         '
         'TecQualTextBox01
         '
-        Me.TecQualTextBox01.Location = New System.Drawing.Point(513, 3)
+        Me.TecQualTextBox01.Location = New System.Drawing.Point(359, 3)
         Me.TecQualTextBox01.Name = "TecQualTextBox01"
         Me.TecQualTextBox01.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox01.TabIndex = 5
         '
         'TecQualLabel04
         '
-        Me.TecQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.TecQualLabel04.Location = New System.Drawing.Point(3, 78)
         Me.TecQualLabel04.Name = "TecQualLabel04"
         Me.TecQualLabel04.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel04.TabIndex = 6
@@ -3853,7 +3853,7 @@ Partial Class Form1
         '
         'TecQualCheckBox02
         '
-        Me.TecQualCheckBox02.Location = New System.Drawing.Point(87, 31)
+        Me.TecQualCheckBox02.Location = New System.Drawing.Point(94, 28)
         Me.TecQualCheckBox02.Name = "TecQualCheckBox02"
         Me.TecQualCheckBox02.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox02.TabIndex = 7
@@ -3862,7 +3862,7 @@ Partial Class Form1
         '
         'TecQualLabel05
         '
-        Me.TecQualLabel05.Location = New System.Drawing.Point(189, 31)
+        Me.TecQualLabel05.Location = New System.Drawing.Point(3, 103)
         Me.TecQualLabel05.Name = "TecQualLabel05"
         Me.TecQualLabel05.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel05.TabIndex = 8
@@ -3870,7 +3870,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker02
         '
-        Me.TecQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.TecQualDateTimePicker02.Location = New System.Drawing.Point(203, 28)
         Me.TecQualDateTimePicker02.Name = "TecQualDateTimePicker02"
         Me.TecQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker02.TabIndex = 9
@@ -3878,7 +3878,7 @@ Partial Class Form1
         '
         'TecQualLabel06
         '
-        Me.TecQualLabel06.Location = New System.Drawing.Point(3, 59)
+        Me.TecQualLabel06.Location = New System.Drawing.Point(3, 128)
         Me.TecQualLabel06.Name = "TecQualLabel06"
         Me.TecQualLabel06.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel06.TabIndex = 10
@@ -3886,14 +3886,14 @@ Partial Class Form1
         '
         'TecQualTextBox02
         '
-        Me.TecQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.TecQualTextBox02.Location = New System.Drawing.Point(359, 28)
         Me.TecQualTextBox02.Name = "TecQualTextBox02"
         Me.TecQualTextBox02.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox02.TabIndex = 11
         '
         'TecQualCheckBox06
         '
-        Me.TecQualCheckBox06.Location = New System.Drawing.Point(223, 59)
+        Me.TecQualCheckBox06.Location = New System.Drawing.Point(94, 128)
         Me.TecQualCheckBox06.Name = "TecQualCheckBox06"
         Me.TecQualCheckBox06.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox06.TabIndex = 12
@@ -3902,7 +3902,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker06
         '
-        Me.TecQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
+        Me.TecQualDateTimePicker06.Location = New System.Drawing.Point(203, 128)
         Me.TecQualDateTimePicker06.Name = "TecQualDateTimePicker06"
         Me.TecQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker06.TabIndex = 13
@@ -3910,14 +3910,14 @@ Partial Class Form1
         '
         'TecQualTextBox06
         '
-        Me.TecQualTextBox06.Location = New System.Drawing.Point(481, 59)
+        Me.TecQualTextBox06.Location = New System.Drawing.Point(359, 128)
         Me.TecQualTextBox06.Name = "TecQualTextBox06"
         Me.TecQualTextBox06.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox06.TabIndex = 14
         '
         'TecQualLabel07
         '
-        Me.TecQualLabel07.Location = New System.Drawing.Point(3, 87)
+        Me.TecQualLabel07.Location = New System.Drawing.Point(3, 153)
         Me.TecQualLabel07.Name = "TecQualLabel07"
         Me.TecQualLabel07.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel07.TabIndex = 15
@@ -3925,7 +3925,7 @@ Partial Class Form1
         '
         'TecQualCheckBox03
         '
-        Me.TecQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.TecQualCheckBox03.Location = New System.Drawing.Point(94, 53)
         Me.TecQualCheckBox03.Name = "TecQualCheckBox03"
         Me.TecQualCheckBox03.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox03.TabIndex = 16
@@ -3934,7 +3934,7 @@ Partial Class Form1
         '
         'TecQualCheckBox07
         '
-        Me.TecQualCheckBox07.Location = New System.Drawing.Point(189, 87)
+        Me.TecQualCheckBox07.Location = New System.Drawing.Point(94, 153)
         Me.TecQualCheckBox07.Name = "TecQualCheckBox07"
         Me.TecQualCheckBox07.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox07.TabIndex = 17
@@ -3943,7 +3943,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker07
         '
-        Me.TecQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
+        Me.TecQualDateTimePicker07.Location = New System.Drawing.Point(203, 153)
         Me.TecQualDateTimePicker07.Name = "TecQualDateTimePicker07"
         Me.TecQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker07.TabIndex = 18
@@ -3951,14 +3951,14 @@ Partial Class Form1
         '
         'TecQualTextBox07
         '
-        Me.TecQualTextBox07.Location = New System.Drawing.Point(447, 87)
+        Me.TecQualTextBox07.Location = New System.Drawing.Point(359, 153)
         Me.TecQualTextBox07.Name = "TecQualTextBox07"
         Me.TecQualTextBox07.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox07.TabIndex = 19
         '
         'TecQualLabel08
         '
-        Me.TecQualLabel08.Location = New System.Drawing.Point(3, 115)
+        Me.TecQualLabel08.Location = New System.Drawing.Point(3, 178)
         Me.TecQualLabel08.Name = "TecQualLabel08"
         Me.TecQualLabel08.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel08.TabIndex = 20
@@ -3966,7 +3966,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker03
         '
-        Me.TecQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.TecQualDateTimePicker03.Location = New System.Drawing.Point(203, 53)
         Me.TecQualDateTimePicker03.Name = "TecQualDateTimePicker03"
         Me.TecQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker03.TabIndex = 21
@@ -3974,7 +3974,7 @@ Partial Class Form1
         '
         'TecQualCheckBox08
         '
-        Me.TecQualCheckBox08.Location = New System.Drawing.Point(243, 115)
+        Me.TecQualCheckBox08.Location = New System.Drawing.Point(94, 178)
         Me.TecQualCheckBox08.Name = "TecQualCheckBox08"
         Me.TecQualCheckBox08.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox08.TabIndex = 22
@@ -3983,7 +3983,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker08
         '
-        Me.TecQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
+        Me.TecQualDateTimePicker08.Location = New System.Drawing.Point(203, 178)
         Me.TecQualDateTimePicker08.Name = "TecQualDateTimePicker08"
         Me.TecQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker08.TabIndex = 23
@@ -3991,14 +3991,14 @@ Partial Class Form1
         '
         'TecQualTextBox08
         '
-        Me.TecQualTextBox08.Location = New System.Drawing.Point(501, 115)
+        Me.TecQualTextBox08.Location = New System.Drawing.Point(359, 178)
         Me.TecQualTextBox08.Name = "TecQualTextBox08"
         Me.TecQualTextBox08.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox08.TabIndex = 24
         '
         'TecQualLabel09
         '
-        Me.TecQualLabel09.Location = New System.Drawing.Point(3, 143)
+        Me.TecQualLabel09.Location = New System.Drawing.Point(3, 203)
         Me.TecQualLabel09.Name = "TecQualLabel09"
         Me.TecQualLabel09.Size = New System.Drawing.Size(78, 20)
         Me.TecQualLabel09.TabIndex = 25
@@ -4006,14 +4006,14 @@ Partial Class Form1
         '
         'TecQualTextBox03
         '
-        Me.TecQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.TecQualTextBox03.Location = New System.Drawing.Point(359, 53)
         Me.TecQualTextBox03.Name = "TecQualTextBox03"
         Me.TecQualTextBox03.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox03.TabIndex = 26
         '
         'TecQualCheckBox09
         '
-        Me.TecQualCheckBox09.Location = New System.Drawing.Point(223, 143)
+        Me.TecQualCheckBox09.Location = New System.Drawing.Point(94, 203)
         Me.TecQualCheckBox09.Name = "TecQualCheckBox09"
         Me.TecQualCheckBox09.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox09.TabIndex = 27
@@ -4022,7 +4022,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker09
         '
-        Me.TecQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
+        Me.TecQualDateTimePicker09.Location = New System.Drawing.Point(203, 203)
         Me.TecQualDateTimePicker09.Name = "TecQualDateTimePicker09"
         Me.TecQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker09.TabIndex = 28
@@ -4030,14 +4030,14 @@ Partial Class Form1
         '
         'TecQualTextBox09
         '
-        Me.TecQualTextBox09.Location = New System.Drawing.Point(481, 143)
+        Me.TecQualTextBox09.Location = New System.Drawing.Point(359, 203)
         Me.TecQualTextBox09.Name = "TecQualTextBox09"
         Me.TecQualTextBox09.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox09.TabIndex = 29
         '
         'TecQualLabel10
         '
-        Me.TecQualLabel10.Location = New System.Drawing.Point(3, 171)
+        Me.TecQualLabel10.Location = New System.Drawing.Point(3, 228)
         Me.TecQualLabel10.Name = "TecQualLabel10"
         Me.TecQualLabel10.Size = New System.Drawing.Size(85, 20)
         Me.TecQualLabel10.TabIndex = 30
@@ -4045,7 +4045,7 @@ Partial Class Form1
         '
         'TecQualCheckBox04
         '
-        Me.TecQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.TecQualCheckBox04.Location = New System.Drawing.Point(94, 78)
         Me.TecQualCheckBox04.Name = "TecQualCheckBox04"
         Me.TecQualCheckBox04.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox04.TabIndex = 31
@@ -4054,7 +4054,7 @@ Partial Class Form1
         '
         'TecQualCheckBox10
         '
-        Me.TecQualCheckBox10.Location = New System.Drawing.Point(196, 171)
+        Me.TecQualCheckBox10.Location = New System.Drawing.Point(94, 228)
         Me.TecQualCheckBox10.Name = "TecQualCheckBox10"
         Me.TecQualCheckBox10.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox10.TabIndex = 32
@@ -4063,7 +4063,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker10
         '
-        Me.TecQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
+        Me.TecQualDateTimePicker10.Location = New System.Drawing.Point(203, 228)
         Me.TecQualDateTimePicker10.Name = "TecQualDateTimePicker10"
         Me.TecQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker10.TabIndex = 33
@@ -4071,14 +4071,14 @@ Partial Class Form1
         '
         'TecQualTextBox10
         '
-        Me.TecQualTextBox10.Location = New System.Drawing.Point(461, 171)
+        Me.TecQualTextBox10.Location = New System.Drawing.Point(359, 228)
         Me.TecQualTextBox10.Name = "TecQualTextBox10"
         Me.TecQualTextBox10.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox10.TabIndex = 34
         '
         'TecQualLabel11
         '
-        Me.TecQualLabel11.Location = New System.Drawing.Point(3, 199)
+        Me.TecQualLabel11.Location = New System.Drawing.Point(3, 253)
         Me.TecQualLabel11.Name = "TecQualLabel11"
         Me.TecQualLabel11.Size = New System.Drawing.Size(85, 20)
         Me.TecQualLabel11.TabIndex = 35
@@ -4086,7 +4086,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker04
         '
-        Me.TecQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.TecQualDateTimePicker04.Location = New System.Drawing.Point(203, 78)
         Me.TecQualDateTimePicker04.Name = "TecQualDateTimePicker04"
         Me.TecQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker04.TabIndex = 36
@@ -4094,7 +4094,7 @@ Partial Class Form1
         '
         'TecQualCheckBox11
         '
-        Me.TecQualCheckBox11.Location = New System.Drawing.Point(250, 199)
+        Me.TecQualCheckBox11.Location = New System.Drawing.Point(94, 253)
         Me.TecQualCheckBox11.Name = "TecQualCheckBox11"
         Me.TecQualCheckBox11.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox11.TabIndex = 37
@@ -4103,7 +4103,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker11
         '
-        Me.TecQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
+        Me.TecQualDateTimePicker11.Location = New System.Drawing.Point(203, 253)
         Me.TecQualDateTimePicker11.Name = "TecQualDateTimePicker11"
         Me.TecQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker11.TabIndex = 38
@@ -4111,14 +4111,14 @@ Partial Class Form1
         '
         'TecQualTextBox11
         '
-        Me.TecQualTextBox11.Location = New System.Drawing.Point(515, 199)
+        Me.TecQualTextBox11.Location = New System.Drawing.Point(359, 253)
         Me.TecQualTextBox11.Name = "TecQualTextBox11"
         Me.TecQualTextBox11.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox11.TabIndex = 39
         '
         'TecQualLabel12
         '
-        Me.TecQualLabel12.Location = New System.Drawing.Point(3, 227)
+        Me.TecQualLabel12.Location = New System.Drawing.Point(3, 278)
         Me.TecQualLabel12.Name = "TecQualLabel12"
         Me.TecQualLabel12.Size = New System.Drawing.Size(85, 20)
         Me.TecQualLabel12.TabIndex = 40
@@ -4126,14 +4126,14 @@ Partial Class Form1
         '
         'TecQualTextBox04
         '
-        Me.TecQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.TecQualTextBox04.Location = New System.Drawing.Point(359, 78)
         Me.TecQualTextBox04.Name = "TecQualTextBox04"
         Me.TecQualTextBox04.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox04.TabIndex = 41
         '
         'TecQualCheckBox12
         '
-        Me.TecQualCheckBox12.Location = New System.Drawing.Point(230, 227)
+        Me.TecQualCheckBox12.Location = New System.Drawing.Point(94, 278)
         Me.TecQualCheckBox12.Name = "TecQualCheckBox12"
         Me.TecQualCheckBox12.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox12.TabIndex = 42
@@ -4142,7 +4142,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker12
         '
-        Me.TecQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
+        Me.TecQualDateTimePicker12.Location = New System.Drawing.Point(203, 278)
         Me.TecQualDateTimePicker12.Name = "TecQualDateTimePicker12"
         Me.TecQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker12.TabIndex = 43
@@ -4150,14 +4150,14 @@ Partial Class Form1
         '
         'TecQualTextBox12
         '
-        Me.TecQualTextBox12.Location = New System.Drawing.Point(495, 227)
+        Me.TecQualTextBox12.Location = New System.Drawing.Point(359, 278)
         Me.TecQualTextBox12.Name = "TecQualTextBox12"
         Me.TecQualTextBox12.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox12.TabIndex = 44
         '
         'TecQualLabel13
         '
-        Me.TecQualLabel13.Location = New System.Drawing.Point(3, 255)
+        Me.TecQualLabel13.Location = New System.Drawing.Point(3, 303)
         Me.TecQualLabel13.Name = "TecQualLabel13"
         Me.TecQualLabel13.Size = New System.Drawing.Size(85, 20)
         Me.TecQualLabel13.TabIndex = 45
@@ -4165,7 +4165,7 @@ Partial Class Form1
         '
         'TecQualCheckBox05
         '
-        Me.TecQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.TecQualCheckBox05.Location = New System.Drawing.Point(94, 103)
         Me.TecQualCheckBox05.Name = "TecQualCheckBox05"
         Me.TecQualCheckBox05.Size = New System.Drawing.Size(96, 22)
         Me.TecQualCheckBox05.TabIndex = 46
@@ -4174,7 +4174,7 @@ Partial Class Form1
         '
         'TecQualCheckBox13
         '
-        Me.TecQualCheckBox13.Location = New System.Drawing.Point(196, 255)
+        Me.TecQualCheckBox13.Location = New System.Drawing.Point(94, 303)
         Me.TecQualCheckBox13.Name = "TecQualCheckBox13"
         Me.TecQualCheckBox13.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox13.TabIndex = 47
@@ -4183,7 +4183,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker13
         '
-        Me.TecQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
+        Me.TecQualDateTimePicker13.Location = New System.Drawing.Point(203, 303)
         Me.TecQualDateTimePicker13.Name = "TecQualDateTimePicker13"
         Me.TecQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker13.TabIndex = 48
@@ -4191,14 +4191,14 @@ Partial Class Form1
         '
         'TecQualTextBox13
         '
-        Me.TecQualTextBox13.Location = New System.Drawing.Point(461, 255)
+        Me.TecQualTextBox13.Location = New System.Drawing.Point(359, 303)
         Me.TecQualTextBox13.Name = "TecQualTextBox13"
         Me.TecQualTextBox13.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox13.TabIndex = 49
         '
         'TecQualLabel14
         '
-        Me.TecQualLabel14.Location = New System.Drawing.Point(3, 283)
+        Me.TecQualLabel14.Location = New System.Drawing.Point(3, 328)
         Me.TecQualLabel14.Name = "TecQualLabel14"
         Me.TecQualLabel14.Size = New System.Drawing.Size(85, 20)
         Me.TecQualLabel14.TabIndex = 50
@@ -4206,7 +4206,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker05
         '
-        Me.TecQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.TecQualDateTimePicker05.Location = New System.Drawing.Point(203, 103)
         Me.TecQualDateTimePicker05.Name = "TecQualDateTimePicker05"
         Me.TecQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker05.TabIndex = 51
@@ -4214,7 +4214,7 @@ Partial Class Form1
         '
         'TecQualCheckBox14
         '
-        Me.TecQualCheckBox14.Location = New System.Drawing.Point(250, 283)
+        Me.TecQualCheckBox14.Location = New System.Drawing.Point(94, 328)
         Me.TecQualCheckBox14.Name = "TecQualCheckBox14"
         Me.TecQualCheckBox14.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox14.TabIndex = 52
@@ -4223,7 +4223,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker14
         '
-        Me.TecQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
+        Me.TecQualDateTimePicker14.Location = New System.Drawing.Point(203, 328)
         Me.TecQualDateTimePicker14.Name = "TecQualDateTimePicker14"
         Me.TecQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker14.TabIndex = 53
@@ -4231,14 +4231,14 @@ Partial Class Form1
         '
         'TecQualTextBox14
         '
-        Me.TecQualTextBox14.Location = New System.Drawing.Point(515, 283)
+        Me.TecQualTextBox14.Location = New System.Drawing.Point(359, 328)
         Me.TecQualTextBox14.Name = "TecQualTextBox14"
         Me.TecQualTextBox14.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox14.TabIndex = 54
         '
         'TecQualLabel15
         '
-        Me.TecQualLabel15.Location = New System.Drawing.Point(3, 311)
+        Me.TecQualLabel15.Location = New System.Drawing.Point(3, 353)
         Me.TecQualLabel15.Name = "TecQualLabel15"
         Me.TecQualLabel15.Size = New System.Drawing.Size(85, 20)
         Me.TecQualLabel15.TabIndex = 55
@@ -4246,14 +4246,14 @@ Partial Class Form1
         '
         'TecQualTextBox05
         '
-        Me.TecQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.TecQualTextBox05.Location = New System.Drawing.Point(359, 103)
         Me.TecQualTextBox05.Name = "TecQualTextBox05"
         Me.TecQualTextBox05.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox05.TabIndex = 56
         '
         'TecQualCheckBox15
         '
-        Me.TecQualCheckBox15.Location = New System.Drawing.Point(230, 311)
+        Me.TecQualCheckBox15.Location = New System.Drawing.Point(94, 353)
         Me.TecQualCheckBox15.Name = "TecQualCheckBox15"
         Me.TecQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.TecQualCheckBox15.TabIndex = 57
@@ -4262,7 +4262,7 @@ Partial Class Form1
         '
         'TecQualDateTimePicker15
         '
-        Me.TecQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
+        Me.TecQualDateTimePicker15.Location = New System.Drawing.Point(203, 353)
         Me.TecQualDateTimePicker15.Name = "TecQualDateTimePicker15"
         Me.TecQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.TecQualDateTimePicker15.TabIndex = 58
@@ -4270,7 +4270,7 @@ Partial Class Form1
         '
         'TecQualTextBox15
         '
-        Me.TecQualTextBox15.Location = New System.Drawing.Point(495, 311)
+        Me.TecQualTextBox15.Location = New System.Drawing.Point(359, 353)
         Me.TecQualTextBox15.Name = "TecQualTextBox15"
         Me.TecQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.TecQualTextBox15.TabIndex = 59
@@ -4354,7 +4354,7 @@ Partial Class Form1
         '
         'RecQualCheckBox01
         '
-        Me.RecQualCheckBox01.Location = New System.Drawing.Point(87, 3)
+        Me.RecQualCheckBox01.Location = New System.Drawing.Point(94, 3)
         Me.RecQualCheckBox01.Name = "RecQualCheckBox01"
         Me.RecQualCheckBox01.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox01.TabIndex = 1
@@ -4363,7 +4363,7 @@ Partial Class Form1
         '
         'RecQualLabel02
         '
-        Me.RecQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.RecQualLabel02.Location = New System.Drawing.Point(3, 28)
         Me.RecQualLabel02.Name = "RecQualLabel02"
         Me.RecQualLabel02.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel02.TabIndex = 2
@@ -4371,7 +4371,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker01
         '
-        Me.RecQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
+        Me.RecQualDateTimePicker01.Location = New System.Drawing.Point(203, 3)
         Me.RecQualDateTimePicker01.Name = "RecQualDateTimePicker01"
         Me.RecQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker01.TabIndex = 3
@@ -4379,7 +4379,7 @@ Partial Class Form1
         '
         'RecQualLabel03
         '
-        Me.RecQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.RecQualLabel03.Location = New System.Drawing.Point(3, 53)
         Me.RecQualLabel03.Name = "RecQualLabel03"
         Me.RecQualLabel03.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel03.TabIndex = 4
@@ -4387,14 +4387,14 @@ Partial Class Form1
         '
         'RecQualTextBox01
         '
-        Me.RecQualTextBox01.Location = New System.Drawing.Point(513, 3)
+        Me.RecQualTextBox01.Location = New System.Drawing.Point(359, 3)
         Me.RecQualTextBox01.Name = "RecQualTextBox01"
         Me.RecQualTextBox01.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox01.TabIndex = 5
         '
         'RecQualLabel04
         '
-        Me.RecQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.RecQualLabel04.Location = New System.Drawing.Point(3, 78)
         Me.RecQualLabel04.Name = "RecQualLabel04"
         Me.RecQualLabel04.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel04.TabIndex = 6
@@ -4402,7 +4402,7 @@ Partial Class Form1
         '
         'RecQualCheckBox02
         '
-        Me.RecQualCheckBox02.Location = New System.Drawing.Point(87, 31)
+        Me.RecQualCheckBox02.Location = New System.Drawing.Point(94, 28)
         Me.RecQualCheckBox02.Name = "RecQualCheckBox02"
         Me.RecQualCheckBox02.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox02.TabIndex = 7
@@ -4411,7 +4411,7 @@ Partial Class Form1
         '
         'RecQualLabel05
         '
-        Me.RecQualLabel05.Location = New System.Drawing.Point(189, 31)
+        Me.RecQualLabel05.Location = New System.Drawing.Point(3, 103)
         Me.RecQualLabel05.Name = "RecQualLabel05"
         Me.RecQualLabel05.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel05.TabIndex = 8
@@ -4419,7 +4419,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker02
         '
-        Me.RecQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.RecQualDateTimePicker02.Location = New System.Drawing.Point(203, 28)
         Me.RecQualDateTimePicker02.Name = "RecQualDateTimePicker02"
         Me.RecQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker02.TabIndex = 9
@@ -4427,7 +4427,7 @@ Partial Class Form1
         '
         'RecQualLabel06
         '
-        Me.RecQualLabel06.Location = New System.Drawing.Point(3, 59)
+        Me.RecQualLabel06.Location = New System.Drawing.Point(3, 128)
         Me.RecQualLabel06.Name = "RecQualLabel06"
         Me.RecQualLabel06.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel06.TabIndex = 10
@@ -4435,14 +4435,14 @@ Partial Class Form1
         '
         'RecQualTextBox02
         '
-        Me.RecQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.RecQualTextBox02.Location = New System.Drawing.Point(359, 28)
         Me.RecQualTextBox02.Name = "RecQualTextBox02"
         Me.RecQualTextBox02.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox02.TabIndex = 11
         '
         'RecQualCheckBox06
         '
-        Me.RecQualCheckBox06.Location = New System.Drawing.Point(223, 59)
+        Me.RecQualCheckBox06.Location = New System.Drawing.Point(94, 128)
         Me.RecQualCheckBox06.Name = "RecQualCheckBox06"
         Me.RecQualCheckBox06.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox06.TabIndex = 12
@@ -4451,7 +4451,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker06
         '
-        Me.RecQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
+        Me.RecQualDateTimePicker06.Location = New System.Drawing.Point(203, 128)
         Me.RecQualDateTimePicker06.Name = "RecQualDateTimePicker06"
         Me.RecQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker06.TabIndex = 13
@@ -4459,14 +4459,14 @@ Partial Class Form1
         '
         'RecQualTextBox06
         '
-        Me.RecQualTextBox06.Location = New System.Drawing.Point(481, 59)
+        Me.RecQualTextBox06.Location = New System.Drawing.Point(359, 128)
         Me.RecQualTextBox06.Name = "RecQualTextBox06"
         Me.RecQualTextBox06.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox06.TabIndex = 14
         '
         'RecQualLabel07
         '
-        Me.RecQualLabel07.Location = New System.Drawing.Point(3, 87)
+        Me.RecQualLabel07.Location = New System.Drawing.Point(3, 153)
         Me.RecQualLabel07.Name = "RecQualLabel07"
         Me.RecQualLabel07.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel07.TabIndex = 15
@@ -4474,7 +4474,7 @@ Partial Class Form1
         '
         'RecQualCheckBox03
         '
-        Me.RecQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.RecQualCheckBox03.Location = New System.Drawing.Point(94, 53)
         Me.RecQualCheckBox03.Name = "RecQualCheckBox03"
         Me.RecQualCheckBox03.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox03.TabIndex = 16
@@ -4483,7 +4483,7 @@ Partial Class Form1
         '
         'RecQualCheckBox07
         '
-        Me.RecQualCheckBox07.Location = New System.Drawing.Point(189, 87)
+        Me.RecQualCheckBox07.Location = New System.Drawing.Point(94, 153)
         Me.RecQualCheckBox07.Name = "RecQualCheckBox07"
         Me.RecQualCheckBox07.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox07.TabIndex = 17
@@ -4492,7 +4492,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker07
         '
-        Me.RecQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
+        Me.RecQualDateTimePicker07.Location = New System.Drawing.Point(203, 153)
         Me.RecQualDateTimePicker07.Name = "RecQualDateTimePicker07"
         Me.RecQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker07.TabIndex = 18
@@ -4500,14 +4500,14 @@ Partial Class Form1
         '
         'RecQualTextBox07
         '
-        Me.RecQualTextBox07.Location = New System.Drawing.Point(447, 87)
+        Me.RecQualTextBox07.Location = New System.Drawing.Point(359, 153)
         Me.RecQualTextBox07.Name = "RecQualTextBox07"
         Me.RecQualTextBox07.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox07.TabIndex = 19
         '
         'RecQualLabel08
         '
-        Me.RecQualLabel08.Location = New System.Drawing.Point(3, 115)
+        Me.RecQualLabel08.Location = New System.Drawing.Point(3, 178)
         Me.RecQualLabel08.Name = "RecQualLabel08"
         Me.RecQualLabel08.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel08.TabIndex = 20
@@ -4515,7 +4515,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker03
         '
-        Me.RecQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.RecQualDateTimePicker03.Location = New System.Drawing.Point(203, 53)
         Me.RecQualDateTimePicker03.Name = "RecQualDateTimePicker03"
         Me.RecQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker03.TabIndex = 21
@@ -4523,7 +4523,7 @@ Partial Class Form1
         '
         'RecQualCheckBox08
         '
-        Me.RecQualCheckBox08.Location = New System.Drawing.Point(243, 115)
+        Me.RecQualCheckBox08.Location = New System.Drawing.Point(94, 178)
         Me.RecQualCheckBox08.Name = "RecQualCheckBox08"
         Me.RecQualCheckBox08.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox08.TabIndex = 22
@@ -4532,7 +4532,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker08
         '
-        Me.RecQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
+        Me.RecQualDateTimePicker08.Location = New System.Drawing.Point(203, 178)
         Me.RecQualDateTimePicker08.Name = "RecQualDateTimePicker08"
         Me.RecQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker08.TabIndex = 23
@@ -4540,14 +4540,14 @@ Partial Class Form1
         '
         'RecQualTextBox08
         '
-        Me.RecQualTextBox08.Location = New System.Drawing.Point(501, 115)
+        Me.RecQualTextBox08.Location = New System.Drawing.Point(359, 178)
         Me.RecQualTextBox08.Name = "RecQualTextBox08"
         Me.RecQualTextBox08.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox08.TabIndex = 24
         '
         'RecQualLabel09
         '
-        Me.RecQualLabel09.Location = New System.Drawing.Point(3, 143)
+        Me.RecQualLabel09.Location = New System.Drawing.Point(3, 203)
         Me.RecQualLabel09.Name = "RecQualLabel09"
         Me.RecQualLabel09.Size = New System.Drawing.Size(78, 20)
         Me.RecQualLabel09.TabIndex = 25
@@ -4555,14 +4555,14 @@ Partial Class Form1
         '
         'RecQualTextBox03
         '
-        Me.RecQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.RecQualTextBox03.Location = New System.Drawing.Point(359, 53)
         Me.RecQualTextBox03.Name = "RecQualTextBox03"
         Me.RecQualTextBox03.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox03.TabIndex = 26
         '
         'RecQualCheckBox09
         '
-        Me.RecQualCheckBox09.Location = New System.Drawing.Point(223, 143)
+        Me.RecQualCheckBox09.Location = New System.Drawing.Point(94, 203)
         Me.RecQualCheckBox09.Name = "RecQualCheckBox09"
         Me.RecQualCheckBox09.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox09.TabIndex = 27
@@ -4571,7 +4571,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker09
         '
-        Me.RecQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
+        Me.RecQualDateTimePicker09.Location = New System.Drawing.Point(203, 203)
         Me.RecQualDateTimePicker09.Name = "RecQualDateTimePicker09"
         Me.RecQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker09.TabIndex = 28
@@ -4579,14 +4579,14 @@ Partial Class Form1
         '
         'RecQualTextBox09
         '
-        Me.RecQualTextBox09.Location = New System.Drawing.Point(481, 143)
+        Me.RecQualTextBox09.Location = New System.Drawing.Point(359, 203)
         Me.RecQualTextBox09.Name = "RecQualTextBox09"
         Me.RecQualTextBox09.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox09.TabIndex = 29
         '
         'RecQualLabel10
         '
-        Me.RecQualLabel10.Location = New System.Drawing.Point(3, 171)
+        Me.RecQualLabel10.Location = New System.Drawing.Point(3, 228)
         Me.RecQualLabel10.Name = "RecQualLabel10"
         Me.RecQualLabel10.Size = New System.Drawing.Size(85, 20)
         Me.RecQualLabel10.TabIndex = 30
@@ -4594,7 +4594,7 @@ Partial Class Form1
         '
         'RecQualCheckBox04
         '
-        Me.RecQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.RecQualCheckBox04.Location = New System.Drawing.Point(94, 78)
         Me.RecQualCheckBox04.Name = "RecQualCheckBox04"
         Me.RecQualCheckBox04.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox04.TabIndex = 31
@@ -4603,7 +4603,7 @@ Partial Class Form1
         '
         'RecQualCheckBox10
         '
-        Me.RecQualCheckBox10.Location = New System.Drawing.Point(196, 171)
+        Me.RecQualCheckBox10.Location = New System.Drawing.Point(94, 228)
         Me.RecQualCheckBox10.Name = "RecQualCheckBox10"
         Me.RecQualCheckBox10.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox10.TabIndex = 32
@@ -4612,7 +4612,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker10
         '
-        Me.RecQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
+        Me.RecQualDateTimePicker10.Location = New System.Drawing.Point(203, 228)
         Me.RecQualDateTimePicker10.Name = "RecQualDateTimePicker10"
         Me.RecQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker10.TabIndex = 33
@@ -4620,14 +4620,14 @@ Partial Class Form1
         '
         'RecQualTextBox10
         '
-        Me.RecQualTextBox10.Location = New System.Drawing.Point(461, 171)
+        Me.RecQualTextBox10.Location = New System.Drawing.Point(359, 228)
         Me.RecQualTextBox10.Name = "RecQualTextBox10"
         Me.RecQualTextBox10.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox10.TabIndex = 34
         '
         'RecQualLabel11
         '
-        Me.RecQualLabel11.Location = New System.Drawing.Point(3, 199)
+        Me.RecQualLabel11.Location = New System.Drawing.Point(3, 253)
         Me.RecQualLabel11.Name = "RecQualLabel11"
         Me.RecQualLabel11.Size = New System.Drawing.Size(85, 20)
         Me.RecQualLabel11.TabIndex = 35
@@ -4635,7 +4635,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker04
         '
-        Me.RecQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.RecQualDateTimePicker04.Location = New System.Drawing.Point(203, 78)
         Me.RecQualDateTimePicker04.Name = "RecQualDateTimePicker04"
         Me.RecQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker04.TabIndex = 36
@@ -4643,7 +4643,7 @@ Partial Class Form1
         '
         'RecQualCheckBox11
         '
-        Me.RecQualCheckBox11.Location = New System.Drawing.Point(250, 199)
+        Me.RecQualCheckBox11.Location = New System.Drawing.Point(94, 253)
         Me.RecQualCheckBox11.Name = "RecQualCheckBox11"
         Me.RecQualCheckBox11.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox11.TabIndex = 37
@@ -4652,7 +4652,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker11
         '
-        Me.RecQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
+        Me.RecQualDateTimePicker11.Location = New System.Drawing.Point(203, 253)
         Me.RecQualDateTimePicker11.Name = "RecQualDateTimePicker11"
         Me.RecQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker11.TabIndex = 38
@@ -4660,14 +4660,14 @@ Partial Class Form1
         '
         'RecQualTextBox11
         '
-        Me.RecQualTextBox11.Location = New System.Drawing.Point(515, 199)
+        Me.RecQualTextBox11.Location = New System.Drawing.Point(359, 253)
         Me.RecQualTextBox11.Name = "RecQualTextBox11"
         Me.RecQualTextBox11.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox11.TabIndex = 39
         '
         'RecQualLabel12
         '
-        Me.RecQualLabel12.Location = New System.Drawing.Point(3, 227)
+        Me.RecQualLabel12.Location = New System.Drawing.Point(3, 278)
         Me.RecQualLabel12.Name = "RecQualLabel12"
         Me.RecQualLabel12.Size = New System.Drawing.Size(85, 20)
         Me.RecQualLabel12.TabIndex = 40
@@ -4675,14 +4675,14 @@ Partial Class Form1
         '
         'RecQualTextBox04
         '
-        Me.RecQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.RecQualTextBox04.Location = New System.Drawing.Point(359, 78)
         Me.RecQualTextBox04.Name = "RecQualTextBox04"
         Me.RecQualTextBox04.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox04.TabIndex = 41
         '
         'RecQualCheckBox12
         '
-        Me.RecQualCheckBox12.Location = New System.Drawing.Point(230, 227)
+        Me.RecQualCheckBox12.Location = New System.Drawing.Point(94, 278)
         Me.RecQualCheckBox12.Name = "RecQualCheckBox12"
         Me.RecQualCheckBox12.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox12.TabIndex = 42
@@ -4691,7 +4691,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker12
         '
-        Me.RecQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
+        Me.RecQualDateTimePicker12.Location = New System.Drawing.Point(203, 278)
         Me.RecQualDateTimePicker12.Name = "RecQualDateTimePicker12"
         Me.RecQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker12.TabIndex = 43
@@ -4699,14 +4699,14 @@ Partial Class Form1
         '
         'RecQualTextBox12
         '
-        Me.RecQualTextBox12.Location = New System.Drawing.Point(495, 227)
+        Me.RecQualTextBox12.Location = New System.Drawing.Point(359, 278)
         Me.RecQualTextBox12.Name = "RecQualTextBox12"
         Me.RecQualTextBox12.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox12.TabIndex = 44
         '
         'RecQualLabel13
         '
-        Me.RecQualLabel13.Location = New System.Drawing.Point(3, 255)
+        Me.RecQualLabel13.Location = New System.Drawing.Point(3, 303)
         Me.RecQualLabel13.Name = "RecQualLabel13"
         Me.RecQualLabel13.Size = New System.Drawing.Size(85, 20)
         Me.RecQualLabel13.TabIndex = 45
@@ -4714,7 +4714,7 @@ Partial Class Form1
         '
         'RecQualCheckBox05
         '
-        Me.RecQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.RecQualCheckBox05.Location = New System.Drawing.Point(94, 103)
         Me.RecQualCheckBox05.Name = "RecQualCheckBox05"
         Me.RecQualCheckBox05.Size = New System.Drawing.Size(96, 22)
         Me.RecQualCheckBox05.TabIndex = 46
@@ -4723,7 +4723,7 @@ Partial Class Form1
         '
         'RecQualCheckBox13
         '
-        Me.RecQualCheckBox13.Location = New System.Drawing.Point(196, 255)
+        Me.RecQualCheckBox13.Location = New System.Drawing.Point(94, 303)
         Me.RecQualCheckBox13.Name = "RecQualCheckBox13"
         Me.RecQualCheckBox13.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox13.TabIndex = 47
@@ -4732,7 +4732,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker13
         '
-        Me.RecQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
+        Me.RecQualDateTimePicker13.Location = New System.Drawing.Point(203, 303)
         Me.RecQualDateTimePicker13.Name = "RecQualDateTimePicker13"
         Me.RecQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker13.TabIndex = 48
@@ -4740,14 +4740,14 @@ Partial Class Form1
         '
         'RecQualTextBox13
         '
-        Me.RecQualTextBox13.Location = New System.Drawing.Point(461, 255)
+        Me.RecQualTextBox13.Location = New System.Drawing.Point(359, 303)
         Me.RecQualTextBox13.Name = "RecQualTextBox13"
         Me.RecQualTextBox13.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox13.TabIndex = 49
         '
         'RecQualLabel14
         '
-        Me.RecQualLabel14.Location = New System.Drawing.Point(3, 283)
+        Me.RecQualLabel14.Location = New System.Drawing.Point(3, 328)
         Me.RecQualLabel14.Name = "RecQualLabel14"
         Me.RecQualLabel14.Size = New System.Drawing.Size(85, 20)
         Me.RecQualLabel14.TabIndex = 50
@@ -4755,7 +4755,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker05
         '
-        Me.RecQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.RecQualDateTimePicker05.Location = New System.Drawing.Point(203, 103)
         Me.RecQualDateTimePicker05.Name = "RecQualDateTimePicker05"
         Me.RecQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker05.TabIndex = 51
@@ -4763,7 +4763,7 @@ Partial Class Form1
         '
         'RecQualCheckBox14
         '
-        Me.RecQualCheckBox14.Location = New System.Drawing.Point(250, 283)
+        Me.RecQualCheckBox14.Location = New System.Drawing.Point(94, 328)
         Me.RecQualCheckBox14.Name = "RecQualCheckBox14"
         Me.RecQualCheckBox14.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox14.TabIndex = 52
@@ -4772,7 +4772,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker14
         '
-        Me.RecQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
+        Me.RecQualDateTimePicker14.Location = New System.Drawing.Point(203, 328)
         Me.RecQualDateTimePicker14.Name = "RecQualDateTimePicker14"
         Me.RecQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker14.TabIndex = 53
@@ -4780,14 +4780,14 @@ Partial Class Form1
         '
         'RecQualTextBox14
         '
-        Me.RecQualTextBox14.Location = New System.Drawing.Point(515, 283)
+        Me.RecQualTextBox14.Location = New System.Drawing.Point(359, 328)
         Me.RecQualTextBox14.Name = "RecQualTextBox14"
         Me.RecQualTextBox14.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox14.TabIndex = 54
         '
         'RecQualLabel15
         '
-        Me.RecQualLabel15.Location = New System.Drawing.Point(3, 311)
+        Me.RecQualLabel15.Location = New System.Drawing.Point(3, 353)
         Me.RecQualLabel15.Name = "RecQualLabel15"
         Me.RecQualLabel15.Size = New System.Drawing.Size(85, 20)
         Me.RecQualLabel15.TabIndex = 55
@@ -4795,14 +4795,14 @@ Partial Class Form1
         '
         'RecQualTextBox05
         '
-        Me.RecQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.RecQualTextBox05.Location = New System.Drawing.Point(359, 103)
         Me.RecQualTextBox05.Name = "RecQualTextBox05"
         Me.RecQualTextBox05.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox05.TabIndex = 56
         '
         'RecQualCheckBox15
         '
-        Me.RecQualCheckBox15.Location = New System.Drawing.Point(230, 311)
+        Me.RecQualCheckBox15.Location = New System.Drawing.Point(94, 353)
         Me.RecQualCheckBox15.Name = "RecQualCheckBox15"
         Me.RecQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.RecQualCheckBox15.TabIndex = 57
@@ -4811,7 +4811,7 @@ Partial Class Form1
         '
         'RecQualDateTimePicker15
         '
-        Me.RecQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
+        Me.RecQualDateTimePicker15.Location = New System.Drawing.Point(203, 353)
         Me.RecQualDateTimePicker15.Name = "RecQualDateTimePicker15"
         Me.RecQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.RecQualDateTimePicker15.TabIndex = 58
@@ -4819,7 +4819,7 @@ Partial Class Form1
         '
         'RecQualTextBox15
         '
-        Me.RecQualTextBox15.Location = New System.Drawing.Point(495, 311)
+        Me.RecQualTextBox15.Location = New System.Drawing.Point(359, 353)
         Me.RecQualTextBox15.Name = "RecQualTextBox15"
         Me.RecQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.RecQualTextBox15.TabIndex = 59
@@ -4903,7 +4903,7 @@ Partial Class Form1
         '
         'ProQualCheckBox01
         '
-        Me.ProQualCheckBox01.Location = New System.Drawing.Point(87, 3)
+        Me.ProQualCheckBox01.Location = New System.Drawing.Point(94, 3)
         Me.ProQualCheckBox01.Name = "ProQualCheckBox01"
         Me.ProQualCheckBox01.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox01.TabIndex = 1
@@ -4912,7 +4912,7 @@ Partial Class Form1
         '
         'ProQualLabel02
         '
-        Me.ProQualLabel02.Location = New System.Drawing.Point(189, 3)
+        Me.ProQualLabel02.Location = New System.Drawing.Point(3, 28)
         Me.ProQualLabel02.Name = "ProQualLabel02"
         Me.ProQualLabel02.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel02.TabIndex = 2
@@ -4920,7 +4920,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker01
         '
-        Me.ProQualDateTimePicker01.Location = New System.Drawing.Point(273, 3)
+        Me.ProQualDateTimePicker01.Location = New System.Drawing.Point(203, 3)
         Me.ProQualDateTimePicker01.Name = "ProQualDateTimePicker01"
         Me.ProQualDateTimePicker01.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker01.TabIndex = 3
@@ -4928,7 +4928,7 @@ Partial Class Form1
         '
         'ProQualLabel03
         '
-        Me.ProQualLabel03.Location = New System.Drawing.Point(429, 3)
+        Me.ProQualLabel03.Location = New System.Drawing.Point(3, 53)
         Me.ProQualLabel03.Name = "ProQualLabel03"
         Me.ProQualLabel03.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel03.TabIndex = 4
@@ -4936,14 +4936,14 @@ Partial Class Form1
         '
         'ProQualTextBox01
         '
-        Me.ProQualTextBox01.Location = New System.Drawing.Point(513, 3)
+        Me.ProQualTextBox01.Location = New System.Drawing.Point(359, 3)
         Me.ProQualTextBox01.Name = "ProQualTextBox01"
         Me.ProQualTextBox01.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox01.TabIndex = 5
         '
         'ProQualLabel04
         '
-        Me.ProQualLabel04.Location = New System.Drawing.Point(3, 31)
+        Me.ProQualLabel04.Location = New System.Drawing.Point(3, 78)
         Me.ProQualLabel04.Name = "ProQualLabel04"
         Me.ProQualLabel04.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel04.TabIndex = 6
@@ -4951,7 +4951,7 @@ Partial Class Form1
         '
         'ProQualCheckBox02
         '
-        Me.ProQualCheckBox02.Location = New System.Drawing.Point(87, 31)
+        Me.ProQualCheckBox02.Location = New System.Drawing.Point(94, 28)
         Me.ProQualCheckBox02.Name = "ProQualCheckBox02"
         Me.ProQualCheckBox02.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox02.TabIndex = 7
@@ -4960,7 +4960,7 @@ Partial Class Form1
         '
         'ProQualLabel05
         '
-        Me.ProQualLabel05.Location = New System.Drawing.Point(189, 31)
+        Me.ProQualLabel05.Location = New System.Drawing.Point(3, 103)
         Me.ProQualLabel05.Name = "ProQualLabel05"
         Me.ProQualLabel05.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel05.TabIndex = 8
@@ -4968,7 +4968,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker02
         '
-        Me.ProQualDateTimePicker02.Location = New System.Drawing.Point(273, 31)
+        Me.ProQualDateTimePicker02.Location = New System.Drawing.Point(203, 28)
         Me.ProQualDateTimePicker02.Name = "ProQualDateTimePicker02"
         Me.ProQualDateTimePicker02.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker02.TabIndex = 9
@@ -4976,7 +4976,7 @@ Partial Class Form1
         '
         'ProQualLabel06
         '
-        Me.ProQualLabel06.Location = New System.Drawing.Point(3, 59)
+        Me.ProQualLabel06.Location = New System.Drawing.Point(3, 128)
         Me.ProQualLabel06.Name = "ProQualLabel06"
         Me.ProQualLabel06.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel06.TabIndex = 10
@@ -4984,14 +4984,14 @@ Partial Class Form1
         '
         'ProQualTextBox02
         '
-        Me.ProQualTextBox02.Location = New System.Drawing.Point(87, 59)
+        Me.ProQualTextBox02.Location = New System.Drawing.Point(359, 28)
         Me.ProQualTextBox02.Name = "ProQualTextBox02"
         Me.ProQualTextBox02.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox02.TabIndex = 11
         '
         'ProQualCheckBox06
         '
-        Me.ProQualCheckBox06.Location = New System.Drawing.Point(223, 59)
+        Me.ProQualCheckBox06.Location = New System.Drawing.Point(94, 128)
         Me.ProQualCheckBox06.Name = "ProQualCheckBox06"
         Me.ProQualCheckBox06.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox06.TabIndex = 12
@@ -5000,7 +5000,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker06
         '
-        Me.ProQualDateTimePicker06.Location = New System.Drawing.Point(325, 59)
+        Me.ProQualDateTimePicker06.Location = New System.Drawing.Point(203, 128)
         Me.ProQualDateTimePicker06.Name = "ProQualDateTimePicker06"
         Me.ProQualDateTimePicker06.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker06.TabIndex = 13
@@ -5008,14 +5008,14 @@ Partial Class Form1
         '
         'ProQualTextBox06
         '
-        Me.ProQualTextBox06.Location = New System.Drawing.Point(481, 59)
+        Me.ProQualTextBox06.Location = New System.Drawing.Point(359, 128)
         Me.ProQualTextBox06.Name = "ProQualTextBox06"
         Me.ProQualTextBox06.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox06.TabIndex = 14
         '
         'ProQualLabel07
         '
-        Me.ProQualLabel07.Location = New System.Drawing.Point(3, 87)
+        Me.ProQualLabel07.Location = New System.Drawing.Point(3, 153)
         Me.ProQualLabel07.Name = "ProQualLabel07"
         Me.ProQualLabel07.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel07.TabIndex = 15
@@ -5023,7 +5023,7 @@ Partial Class Form1
         '
         'ProQualCheckBox03
         '
-        Me.ProQualCheckBox03.Location = New System.Drawing.Point(87, 87)
+        Me.ProQualCheckBox03.Location = New System.Drawing.Point(94, 53)
         Me.ProQualCheckBox03.Name = "ProQualCheckBox03"
         Me.ProQualCheckBox03.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox03.TabIndex = 16
@@ -5032,7 +5032,7 @@ Partial Class Form1
         '
         'ProQualCheckBox07
         '
-        Me.ProQualCheckBox07.Location = New System.Drawing.Point(189, 87)
+        Me.ProQualCheckBox07.Location = New System.Drawing.Point(94, 153)
         Me.ProQualCheckBox07.Name = "ProQualCheckBox07"
         Me.ProQualCheckBox07.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox07.TabIndex = 17
@@ -5041,7 +5041,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker07
         '
-        Me.ProQualDateTimePicker07.Location = New System.Drawing.Point(291, 87)
+        Me.ProQualDateTimePicker07.Location = New System.Drawing.Point(203, 153)
         Me.ProQualDateTimePicker07.Name = "ProQualDateTimePicker07"
         Me.ProQualDateTimePicker07.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker07.TabIndex = 18
@@ -5049,14 +5049,14 @@ Partial Class Form1
         '
         'ProQualTextBox07
         '
-        Me.ProQualTextBox07.Location = New System.Drawing.Point(447, 87)
+        Me.ProQualTextBox07.Location = New System.Drawing.Point(359, 153)
         Me.ProQualTextBox07.Name = "ProQualTextBox07"
         Me.ProQualTextBox07.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox07.TabIndex = 19
         '
         'ProQualLabel08
         '
-        Me.ProQualLabel08.Location = New System.Drawing.Point(3, 115)
+        Me.ProQualLabel08.Location = New System.Drawing.Point(3, 178)
         Me.ProQualLabel08.Name = "ProQualLabel08"
         Me.ProQualLabel08.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel08.TabIndex = 20
@@ -5064,7 +5064,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker03
         '
-        Me.ProQualDateTimePicker03.Location = New System.Drawing.Point(87, 115)
+        Me.ProQualDateTimePicker03.Location = New System.Drawing.Point(203, 53)
         Me.ProQualDateTimePicker03.Name = "ProQualDateTimePicker03"
         Me.ProQualDateTimePicker03.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker03.TabIndex = 21
@@ -5072,7 +5072,7 @@ Partial Class Form1
         '
         'ProQualCheckBox08
         '
-        Me.ProQualCheckBox08.Location = New System.Drawing.Point(243, 115)
+        Me.ProQualCheckBox08.Location = New System.Drawing.Point(94, 178)
         Me.ProQualCheckBox08.Name = "ProQualCheckBox08"
         Me.ProQualCheckBox08.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox08.TabIndex = 22
@@ -5081,7 +5081,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker08
         '
-        Me.ProQualDateTimePicker08.Location = New System.Drawing.Point(345, 115)
+        Me.ProQualDateTimePicker08.Location = New System.Drawing.Point(203, 178)
         Me.ProQualDateTimePicker08.Name = "ProQualDateTimePicker08"
         Me.ProQualDateTimePicker08.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker08.TabIndex = 23
@@ -5089,14 +5089,14 @@ Partial Class Form1
         '
         'ProQualTextBox08
         '
-        Me.ProQualTextBox08.Location = New System.Drawing.Point(501, 115)
+        Me.ProQualTextBox08.Location = New System.Drawing.Point(359, 178)
         Me.ProQualTextBox08.Name = "ProQualTextBox08"
         Me.ProQualTextBox08.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox08.TabIndex = 24
         '
         'ProQualLabel09
         '
-        Me.ProQualLabel09.Location = New System.Drawing.Point(3, 143)
+        Me.ProQualLabel09.Location = New System.Drawing.Point(3, 203)
         Me.ProQualLabel09.Name = "ProQualLabel09"
         Me.ProQualLabel09.Size = New System.Drawing.Size(78, 20)
         Me.ProQualLabel09.TabIndex = 25
@@ -5104,14 +5104,14 @@ Partial Class Form1
         '
         'ProQualTextBox03
         '
-        Me.ProQualTextBox03.Location = New System.Drawing.Point(87, 143)
+        Me.ProQualTextBox03.Location = New System.Drawing.Point(359, 53)
         Me.ProQualTextBox03.Name = "ProQualTextBox03"
         Me.ProQualTextBox03.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox03.TabIndex = 26
         '
         'ProQualCheckBox09
         '
-        Me.ProQualCheckBox09.Location = New System.Drawing.Point(223, 143)
+        Me.ProQualCheckBox09.Location = New System.Drawing.Point(94, 203)
         Me.ProQualCheckBox09.Name = "ProQualCheckBox09"
         Me.ProQualCheckBox09.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox09.TabIndex = 27
@@ -5120,7 +5120,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker09
         '
-        Me.ProQualDateTimePicker09.Location = New System.Drawing.Point(325, 143)
+        Me.ProQualDateTimePicker09.Location = New System.Drawing.Point(203, 203)
         Me.ProQualDateTimePicker09.Name = "ProQualDateTimePicker09"
         Me.ProQualDateTimePicker09.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker09.TabIndex = 28
@@ -5128,14 +5128,14 @@ Partial Class Form1
         '
         'ProQualTextBox09
         '
-        Me.ProQualTextBox09.Location = New System.Drawing.Point(481, 143)
+        Me.ProQualTextBox09.Location = New System.Drawing.Point(359, 203)
         Me.ProQualTextBox09.Name = "ProQualTextBox09"
         Me.ProQualTextBox09.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox09.TabIndex = 29
         '
         'ProQualLabel10
         '
-        Me.ProQualLabel10.Location = New System.Drawing.Point(3, 171)
+        Me.ProQualLabel10.Location = New System.Drawing.Point(3, 228)
         Me.ProQualLabel10.Name = "ProQualLabel10"
         Me.ProQualLabel10.Size = New System.Drawing.Size(85, 20)
         Me.ProQualLabel10.TabIndex = 30
@@ -5143,7 +5143,7 @@ Partial Class Form1
         '
         'ProQualCheckBox04
         '
-        Me.ProQualCheckBox04.Location = New System.Drawing.Point(94, 171)
+        Me.ProQualCheckBox04.Location = New System.Drawing.Point(94, 78)
         Me.ProQualCheckBox04.Name = "ProQualCheckBox04"
         Me.ProQualCheckBox04.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox04.TabIndex = 31
@@ -5152,7 +5152,7 @@ Partial Class Form1
         '
         'ProQualCheckBox10
         '
-        Me.ProQualCheckBox10.Location = New System.Drawing.Point(196, 171)
+        Me.ProQualCheckBox10.Location = New System.Drawing.Point(94, 228)
         Me.ProQualCheckBox10.Name = "ProQualCheckBox10"
         Me.ProQualCheckBox10.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox10.TabIndex = 32
@@ -5161,7 +5161,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker10
         '
-        Me.ProQualDateTimePicker10.Location = New System.Drawing.Point(305, 171)
+        Me.ProQualDateTimePicker10.Location = New System.Drawing.Point(203, 228)
         Me.ProQualDateTimePicker10.Name = "ProQualDateTimePicker10"
         Me.ProQualDateTimePicker10.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker10.TabIndex = 33
@@ -5169,14 +5169,14 @@ Partial Class Form1
         '
         'ProQualTextBox10
         '
-        Me.ProQualTextBox10.Location = New System.Drawing.Point(461, 171)
+        Me.ProQualTextBox10.Location = New System.Drawing.Point(359, 228)
         Me.ProQualTextBox10.Name = "ProQualTextBox10"
         Me.ProQualTextBox10.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox10.TabIndex = 34
         '
         'ProQualLabel11
         '
-        Me.ProQualLabel11.Location = New System.Drawing.Point(3, 199)
+        Me.ProQualLabel11.Location = New System.Drawing.Point(3, 253)
         Me.ProQualLabel11.Name = "ProQualLabel11"
         Me.ProQualLabel11.Size = New System.Drawing.Size(85, 20)
         Me.ProQualLabel11.TabIndex = 35
@@ -5184,7 +5184,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker04
         '
-        Me.ProQualDateTimePicker04.Location = New System.Drawing.Point(94, 199)
+        Me.ProQualDateTimePicker04.Location = New System.Drawing.Point(203, 78)
         Me.ProQualDateTimePicker04.Name = "ProQualDateTimePicker04"
         Me.ProQualDateTimePicker04.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker04.TabIndex = 36
@@ -5192,7 +5192,7 @@ Partial Class Form1
         '
         'ProQualCheckBox11
         '
-        Me.ProQualCheckBox11.Location = New System.Drawing.Point(250, 199)
+        Me.ProQualCheckBox11.Location = New System.Drawing.Point(94, 253)
         Me.ProQualCheckBox11.Name = "ProQualCheckBox11"
         Me.ProQualCheckBox11.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox11.TabIndex = 37
@@ -5201,7 +5201,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker11
         '
-        Me.ProQualDateTimePicker11.Location = New System.Drawing.Point(359, 199)
+        Me.ProQualDateTimePicker11.Location = New System.Drawing.Point(203, 253)
         Me.ProQualDateTimePicker11.Name = "ProQualDateTimePicker11"
         Me.ProQualDateTimePicker11.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker11.TabIndex = 38
@@ -5209,14 +5209,14 @@ Partial Class Form1
         '
         'ProQualTextBox11
         '
-        Me.ProQualTextBox11.Location = New System.Drawing.Point(515, 199)
+        Me.ProQualTextBox11.Location = New System.Drawing.Point(359, 253)
         Me.ProQualTextBox11.Name = "ProQualTextBox11"
         Me.ProQualTextBox11.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox11.TabIndex = 39
         '
         'ProQualLabel12
         '
-        Me.ProQualLabel12.Location = New System.Drawing.Point(3, 227)
+        Me.ProQualLabel12.Location = New System.Drawing.Point(3, 278)
         Me.ProQualLabel12.Name = "ProQualLabel12"
         Me.ProQualLabel12.Size = New System.Drawing.Size(85, 20)
         Me.ProQualLabel12.TabIndex = 40
@@ -5224,14 +5224,14 @@ Partial Class Form1
         '
         'ProQualTextBox04
         '
-        Me.ProQualTextBox04.Location = New System.Drawing.Point(94, 227)
+        Me.ProQualTextBox04.Location = New System.Drawing.Point(359, 78)
         Me.ProQualTextBox04.Name = "ProQualTextBox04"
         Me.ProQualTextBox04.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox04.TabIndex = 41
         '
         'ProQualCheckBox12
         '
-        Me.ProQualCheckBox12.Location = New System.Drawing.Point(230, 227)
+        Me.ProQualCheckBox12.Location = New System.Drawing.Point(94, 278)
         Me.ProQualCheckBox12.Name = "ProQualCheckBox12"
         Me.ProQualCheckBox12.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox12.TabIndex = 42
@@ -5240,7 +5240,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker12
         '
-        Me.ProQualDateTimePicker12.Location = New System.Drawing.Point(339, 227)
+        Me.ProQualDateTimePicker12.Location = New System.Drawing.Point(203, 278)
         Me.ProQualDateTimePicker12.Name = "ProQualDateTimePicker12"
         Me.ProQualDateTimePicker12.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker12.TabIndex = 43
@@ -5248,14 +5248,14 @@ Partial Class Form1
         '
         'ProQualTextBox12
         '
-        Me.ProQualTextBox12.Location = New System.Drawing.Point(495, 227)
+        Me.ProQualTextBox12.Location = New System.Drawing.Point(359, 278)
         Me.ProQualTextBox12.Name = "ProQualTextBox12"
         Me.ProQualTextBox12.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox12.TabIndex = 44
         '
         'ProQualLabel13
         '
-        Me.ProQualLabel13.Location = New System.Drawing.Point(3, 255)
+        Me.ProQualLabel13.Location = New System.Drawing.Point(3, 303)
         Me.ProQualLabel13.Name = "ProQualLabel13"
         Me.ProQualLabel13.Size = New System.Drawing.Size(85, 20)
         Me.ProQualLabel13.TabIndex = 45
@@ -5263,7 +5263,7 @@ Partial Class Form1
         '
         'ProQualCheckBox05
         '
-        Me.ProQualCheckBox05.Location = New System.Drawing.Point(94, 255)
+        Me.ProQualCheckBox05.Location = New System.Drawing.Point(94, 103)
         Me.ProQualCheckBox05.Name = "ProQualCheckBox05"
         Me.ProQualCheckBox05.Size = New System.Drawing.Size(96, 22)
         Me.ProQualCheckBox05.TabIndex = 46
@@ -5272,7 +5272,7 @@ Partial Class Form1
         '
         'ProQualCheckBox13
         '
-        Me.ProQualCheckBox13.Location = New System.Drawing.Point(196, 255)
+        Me.ProQualCheckBox13.Location = New System.Drawing.Point(94, 303)
         Me.ProQualCheckBox13.Name = "ProQualCheckBox13"
         Me.ProQualCheckBox13.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox13.TabIndex = 47
@@ -5281,7 +5281,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker13
         '
-        Me.ProQualDateTimePicker13.Location = New System.Drawing.Point(305, 255)
+        Me.ProQualDateTimePicker13.Location = New System.Drawing.Point(203, 303)
         Me.ProQualDateTimePicker13.Name = "ProQualDateTimePicker13"
         Me.ProQualDateTimePicker13.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker13.TabIndex = 48
@@ -5289,14 +5289,14 @@ Partial Class Form1
         '
         'ProQualTextBox13
         '
-        Me.ProQualTextBox13.Location = New System.Drawing.Point(461, 255)
+        Me.ProQualTextBox13.Location = New System.Drawing.Point(359, 303)
         Me.ProQualTextBox13.Name = "ProQualTextBox13"
         Me.ProQualTextBox13.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox13.TabIndex = 49
         '
         'ProQualLabel14
         '
-        Me.ProQualLabel14.Location = New System.Drawing.Point(3, 283)
+        Me.ProQualLabel14.Location = New System.Drawing.Point(3, 328)
         Me.ProQualLabel14.Name = "ProQualLabel14"
         Me.ProQualLabel14.Size = New System.Drawing.Size(85, 20)
         Me.ProQualLabel14.TabIndex = 50
@@ -5304,7 +5304,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker05
         '
-        Me.ProQualDateTimePicker05.Location = New System.Drawing.Point(94, 283)
+        Me.ProQualDateTimePicker05.Location = New System.Drawing.Point(203, 103)
         Me.ProQualDateTimePicker05.Name = "ProQualDateTimePicker05"
         Me.ProQualDateTimePicker05.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker05.TabIndex = 51
@@ -5312,7 +5312,7 @@ Partial Class Form1
         '
         'ProQualCheckBox14
         '
-        Me.ProQualCheckBox14.Location = New System.Drawing.Point(250, 283)
+        Me.ProQualCheckBox14.Location = New System.Drawing.Point(94, 328)
         Me.ProQualCheckBox14.Name = "ProQualCheckBox14"
         Me.ProQualCheckBox14.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox14.TabIndex = 52
@@ -5321,7 +5321,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker14
         '
-        Me.ProQualDateTimePicker14.Location = New System.Drawing.Point(359, 283)
+        Me.ProQualDateTimePicker14.Location = New System.Drawing.Point(203, 328)
         Me.ProQualDateTimePicker14.Name = "ProQualDateTimePicker14"
         Me.ProQualDateTimePicker14.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker14.TabIndex = 53
@@ -5329,14 +5329,14 @@ Partial Class Form1
         '
         'ProQualTextBox14
         '
-        Me.ProQualTextBox14.Location = New System.Drawing.Point(515, 283)
+        Me.ProQualTextBox14.Location = New System.Drawing.Point(359, 328)
         Me.ProQualTextBox14.Name = "ProQualTextBox14"
         Me.ProQualTextBox14.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox14.TabIndex = 54
         '
         'ProQualLabel15
         '
-        Me.ProQualLabel15.Location = New System.Drawing.Point(3, 311)
+        Me.ProQualLabel15.Location = New System.Drawing.Point(3, 353)
         Me.ProQualLabel15.Name = "ProQualLabel15"
         Me.ProQualLabel15.Size = New System.Drawing.Size(85, 20)
         Me.ProQualLabel15.TabIndex = 55
@@ -5344,14 +5344,14 @@ Partial Class Form1
         '
         'ProQualTextBox05
         '
-        Me.ProQualTextBox05.Location = New System.Drawing.Point(94, 311)
+        Me.ProQualTextBox05.Location = New System.Drawing.Point(359, 103)
         Me.ProQualTextBox05.Name = "ProQualTextBox05"
         Me.ProQualTextBox05.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox05.TabIndex = 56
         '
         'ProQualCheckBox15
         '
-        Me.ProQualCheckBox15.Location = New System.Drawing.Point(230, 311)
+        Me.ProQualCheckBox15.Location = New System.Drawing.Point(94, 353)
         Me.ProQualCheckBox15.Name = "ProQualCheckBox15"
         Me.ProQualCheckBox15.Size = New System.Drawing.Size(103, 22)
         Me.ProQualCheckBox15.TabIndex = 57
@@ -5360,7 +5360,7 @@ Partial Class Form1
         '
         'ProQualDateTimePicker15
         '
-        Me.ProQualDateTimePicker15.Location = New System.Drawing.Point(339, 311)
+        Me.ProQualDateTimePicker15.Location = New System.Drawing.Point(203, 353)
         Me.ProQualDateTimePicker15.Name = "ProQualDateTimePicker15"
         Me.ProQualDateTimePicker15.Size = New System.Drawing.Size(150, 20)
         Me.ProQualDateTimePicker15.TabIndex = 58
@@ -5368,7 +5368,7 @@ Partial Class Form1
         '
         'ProQualTextBox15
         '
-        Me.ProQualTextBox15.Location = New System.Drawing.Point(495, 311)
+        Me.ProQualTextBox15.Location = New System.Drawing.Point(359, 353)
         Me.ProQualTextBox15.Name = "ProQualTextBox15"
         Me.ProQualTextBox15.Size = New System.Drawing.Size(130, 20)
         Me.ProQualTextBox15.TabIndex = 59
