@@ -6016,7 +6016,7 @@ Partial Class Form1
         '
         'KitIDLabel
         '
-        Me.KitIDLabel.Location = New System.Drawing.Point(3, 29)
+        Me.KitIDLabel.Location = New System.Drawing.Point(119, 29)
         Me.KitIDLabel.Name = "KitIDLabel"
         Me.KitIDLabel.Size = New System.Drawing.Size(50, 20)
         Me.KitIDLabel.TabIndex = 6
@@ -6024,7 +6024,7 @@ Partial Class Form1
         '
         'KitSizeLabel4
         '
-        Me.KitSizeLabel4.Location = New System.Drawing.Point(3, 55)
+        Me.KitSizeLabel4.Location = New System.Drawing.Point(593, 3)
         Me.KitSizeLabel4.Name = "KitSizeLabel4"
         Me.KitSizeLabel4.Size = New System.Drawing.Size(30, 20)
         Me.KitSizeLabel4.TabIndex = 7
@@ -6032,7 +6032,7 @@ Partial Class Form1
         '
         'KitTypeAndIDLabel
         '
-        Me.KitTypeAndIDLabel.Location = New System.Drawing.Point(3, 81)
+        Me.KitTypeAndIDLabel.Location = New System.Drawing.Point(3, 29)
         Me.KitTypeAndIDLabel.Name = "KitTypeAndIDLabel"
         Me.KitTypeAndIDLabel.Size = New System.Drawing.Size(113, 20)
         Me.KitTypeAndIDLabel.TabIndex = 8
@@ -6040,21 +6040,21 @@ Partial Class Form1
         '
         'KitMakeTextBox
         '
-        Me.KitMakeTextBox.Location = New System.Drawing.Point(3, 107)
+        Me.KitMakeTextBox.Location = New System.Drawing.Point(119, 55)
         Me.KitMakeTextBox.Name = "KitMakeTextBox"
         Me.KitMakeTextBox.Size = New System.Drawing.Size(130, 20)
         Me.KitMakeTextBox.TabIndex = 9
         '
         'KitModelTextBox
         '
-        Me.KitModelTextBox.Location = New System.Drawing.Point(139, 107)
+        Me.KitModelTextBox.Location = New System.Drawing.Point(398, 55)
         Me.KitModelTextBox.Name = "KitModelTextBox"
         Me.KitModelTextBox.Size = New System.Drawing.Size(130, 20)
         Me.KitModelTextBox.TabIndex = 10
         '
         'KitNotesTextBox
         '
-        Me.KitNotesTextBox.Location = New System.Drawing.Point(275, 107)
+        Me.KitNotesTextBox.Location = New System.Drawing.Point(398, 133)
         Me.KitNotesTextBox.Name = "KitNotesTextBox"
         Me.KitNotesTextBox.Size = New System.Drawing.Size(260, 60)
         Me.KitNotesTextBox.TabIndex = 11
@@ -6063,7 +6063,7 @@ Partial Class Form1
         '
         'KitPurchasedDateTimePicker
         '
-        Me.KitPurchasedDateTimePicker.Location = New System.Drawing.Point(541, 107)
+        Me.KitPurchasedDateTimePicker.Location = New System.Drawing.Point(119, 107)
         Me.KitPurchasedDateTimePicker.Name = "KitPurchasedDateTimePicker"
         Me.KitPurchasedDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitPurchasedDateTimePicker.TabIndex = 12
@@ -6071,28 +6071,28 @@ Partial Class Form1
         '
         'KitPurchasedFromTextBox
         '
-        Me.KitPurchasedFromTextBox.Location = New System.Drawing.Point(3, 173)
+        Me.KitPurchasedFromTextBox.Location = New System.Drawing.Point(398, 107)
         Me.KitPurchasedFromTextBox.Name = "KitPurchasedFromTextBox"
         Me.KitPurchasedFromTextBox.Size = New System.Drawing.Size(130, 20)
         Me.KitPurchasedFromTextBox.TabIndex = 13
         '
         'KitSerialaNumberTextBox
         '
-        Me.KitSerialaNumberTextBox.Location = New System.Drawing.Point(139, 173)
+        Me.KitSerialaNumberTextBox.Location = New System.Drawing.Point(119, 81)
         Me.KitSerialaNumberTextBox.Name = "KitSerialaNumberTextBox"
         Me.KitSerialaNumberTextBox.Size = New System.Drawing.Size(130, 20)
         Me.KitSerialaNumberTextBox.TabIndex = 14
         '
         'KitServiceTextBox
         '
-        Me.KitServiceTextBox.Location = New System.Drawing.Point(275, 173)
+        Me.KitServiceTextBox.Location = New System.Drawing.Point(119, 133)
         Me.KitServiceTextBox.Name = "KitServiceTextBox"
         Me.KitServiceTextBox.Size = New System.Drawing.Size(130, 20)
         Me.KitServiceTextBox.TabIndex = 15
         '
         'KitTypeTextBox
         '
-        Me.KitTypeTextBox.Location = New System.Drawing.Point(411, 173)
+        Me.KitTypeTextBox.Location = New System.Drawing.Point(398, 81)
         Me.KitTypeTextBox.Name = "KitTypeTextBox"
         Me.KitTypeTextBox.Size = New System.Drawing.Size(130, 20)
         Me.KitTypeTextBox.TabIndex = 16
@@ -6192,7 +6192,7 @@ Partial Class Form1
         '
         'KitTypeComboBox
         '
-        Me.KitTypeComboBox.Location = New System.Drawing.Point(159, 3)
+        Me.KitTypeComboBox.Location = New System.Drawing.Point(159, 26)
         Me.KitTypeComboBox.Name = "KitTypeComboBox"
         Me.KitTypeComboBox.Size = New System.Drawing.Size(130, 21)
         Me.KitTypeComboBox.TabIndex = 1
@@ -6217,11 +6217,11 @@ Partial Class Form1
         '
         'Label113
         '
-        Me.Label113.Location = New System.Drawing.Point(3, 200)
+        Me.Label113.Location = New System.Drawing.Point(159, 3)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(20, 20)
+        Me.Label113.Size = New System.Drawing.Size(130, 20)
         Me.Label113.TabIndex = 4
-        Me.Label113.Text = ""
+        Me.Label113.Text = "Kit Type"
         '
         'EquipmentListEditPanel
         '
@@ -6285,40 +6285,40 @@ Partial Class Form1
         Me.KitHoursPanel.Controls.Add(Me.KitHoursButton)
         Me.KitHoursPanel.Controls.Add(Me.Label149)
         Me.KitHoursPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.KitHoursPanel.Location = New System.Drawing.Point(3, 580)
+        Me.KitHoursPanel.Location = New System.Drawing.Point(3, 690)
         Me.KitHoursPanel.Name = "KitHoursPanel"
-        Me.KitHoursPanel.Size = New System.Drawing.Size(689, 83)
+        Me.KitHoursPanel.Size = New System.Drawing.Size(723, 60)
         Me.KitHoursPanel.TabIndex = 27
         '
         'KitHoursSinceMecInsLabel
         '
-        Me.KitHoursSinceMecInsLabel.Location = New System.Drawing.Point(3, 3)
+        Me.KitHoursSinceMecInsLabel.Location = New System.Drawing.Point(101, 3)
         Me.KitHoursSinceMecInsLabel.Name = "KitHoursSinceMecInsLabel"
-        Me.KitHoursSinceMecInsLabel.Size = New System.Drawing.Size(169, 20)
+        Me.KitHoursSinceMecInsLabel.Size = New System.Drawing.Size(150, 20)
         Me.KitHoursSinceMecInsLabel.TabIndex = 0
         Me.KitHoursSinceMecInsLabel.Text = "Kit Hours Since Mec Ins"
         '
         'KitHoursSinceSerInsLabel
         '
-        Me.KitHoursSinceSerInsLabel.Location = New System.Drawing.Point(178, 3)
+        Me.KitHoursSinceSerInsLabel.Location = New System.Drawing.Point(257, 3)
         Me.KitHoursSinceSerInsLabel.Name = "KitHoursSinceSerInsLabel"
-        Me.KitHoursSinceSerInsLabel.Size = New System.Drawing.Size(169, 20)
+        Me.KitHoursSinceSerInsLabel.Size = New System.Drawing.Size(150, 20)
         Me.KitHoursSinceSerInsLabel.TabIndex = 1
         Me.KitHoursSinceSerInsLabel.Text = "Kit Hours Since Ser Ins"
         '
         'KitHoursSinceVisInsLabel
         '
-        Me.KitHoursSinceVisInsLabel.Location = New System.Drawing.Point(353, 3)
+        Me.KitHoursSinceVisInsLabel.Location = New System.Drawing.Point(413, 3)
         Me.KitHoursSinceVisInsLabel.Name = "KitHoursSinceVisInsLabel"
-        Me.KitHoursSinceVisInsLabel.Size = New System.Drawing.Size(169, 20)
+        Me.KitHoursSinceVisInsLabel.Size = New System.Drawing.Size(150, 20)
         Me.KitHoursSinceVisInsLabel.TabIndex = 2
         Me.KitHoursSinceVisInsLabel.Text = "Kit Hours Since Vis Ins"
         '
         'KitTotalDivedHoursLabel
         '
-        Me.KitTotalDivedHoursLabel.Location = New System.Drawing.Point(528, 3)
+        Me.KitTotalDivedHoursLabel.Location = New System.Drawing.Point(569, 3)
         Me.KitTotalDivedHoursLabel.Name = "KitTotalDivedHoursLabel"
-        Me.KitTotalDivedHoursLabel.Size = New System.Drawing.Size(155, 20)
+        Me.KitTotalDivedHoursLabel.Size = New System.Drawing.Size(150, 20)
         Me.KitTotalDivedHoursLabel.TabIndex = 3
         Me.KitTotalDivedHoursLabel.Text = "Kit Total Dived Hours"
         '
@@ -6333,11 +6333,11 @@ Partial Class Form1
         '
         'Label149
         '
-        Me.Label149.Location = New System.Drawing.Point(3, 60)
+        Me.Label149.Location = New System.Drawing.Point(3, 3)
         Me.Label149.Name = "Label149"
-        Me.Label149.Size = New System.Drawing.Size(20, 20)
+        Me.Label149.Size = New System.Drawing.Size(95, 20)
         Me.Label149.TabIndex = 5
-        Me.Label149.Text = ""
+        Me.Label149.Text = "Dive Hours Since"
         '
         'KitInspectionPanel
         '
@@ -6359,14 +6359,14 @@ Partial Class Form1
         Me.KitInspectionPanel.Controls.Add(Me.Label147)
         Me.KitInspectionPanel.Controls.Add(Me.Label148)
         Me.KitInspectionPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.KitInspectionPanel.Location = New System.Drawing.Point(3, 669)
+        Me.KitInspectionPanel.Location = New System.Drawing.Point(3, 580)
         Me.KitInspectionPanel.Name = "KitInspectionPanel"
-        Me.KitInspectionPanel.Size = New System.Drawing.Size(723, 79)
+        Me.KitInspectionPanel.Size = New System.Drawing.Size(723, 104)
         Me.KitInspectionPanel.TabIndex = 28
         '
         'KitLastMecDateTimePicker
         '
-        Me.KitLastMecDateTimePicker.Location = New System.Drawing.Point(3, 3)
+        Me.KitLastMecDateTimePicker.Location = New System.Drawing.Point(101, 26)
         Me.KitLastMecDateTimePicker.Name = "KitLastMecDateTimePicker"
         Me.KitLastMecDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitLastMecDateTimePicker.TabIndex = 0
@@ -6374,7 +6374,7 @@ Partial Class Form1
         '
         'KitLastSerDateTimePicker
         '
-        Me.KitLastSerDateTimePicker.Location = New System.Drawing.Point(159, 3)
+        Me.KitLastSerDateTimePicker.Location = New System.Drawing.Point(257, 26)
         Me.KitLastSerDateTimePicker.Name = "KitLastSerDateTimePicker"
         Me.KitLastSerDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitLastSerDateTimePicker.TabIndex = 1
@@ -6382,7 +6382,7 @@ Partial Class Form1
         '
         'KitLastVisDateTimePicker
         '
-        Me.KitLastVisDateTimePicker.Location = New System.Drawing.Point(315, 3)
+        Me.KitLastVisDateTimePicker.Location = New System.Drawing.Point(413, 26)
         Me.KitLastVisDateTimePicker.Name = "KitLastVisDateTimePicker"
         Me.KitLastVisDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitLastVisDateTimePicker.TabIndex = 2
@@ -6390,7 +6390,7 @@ Partial Class Form1
         '
         'KitNextMecDateTimePicker
         '
-        Me.KitNextMecDateTimePicker.Location = New System.Drawing.Point(471, 3)
+        Me.KitNextMecDateTimePicker.Location = New System.Drawing.Point(101, 78)
         Me.KitNextMecDateTimePicker.Name = "KitNextMecDateTimePicker"
         Me.KitNextMecDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitNextMecDateTimePicker.TabIndex = 3
@@ -6398,7 +6398,7 @@ Partial Class Form1
         '
         'KitNextSerDateTimePicker
         '
-        Me.KitNextSerDateTimePicker.Location = New System.Drawing.Point(3, 29)
+        Me.KitNextSerDateTimePicker.Location = New System.Drawing.Point(257, 78)
         Me.KitNextSerDateTimePicker.Name = "KitNextSerDateTimePicker"
         Me.KitNextSerDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitNextSerDateTimePicker.TabIndex = 4
@@ -6406,7 +6406,7 @@ Partial Class Form1
         '
         'KitNextVisDateTimePicker
         '
-        Me.KitNextVisDateTimePicker.Location = New System.Drawing.Point(159, 29)
+        Me.KitNextVisDateTimePicker.Location = New System.Drawing.Point(413, 78)
         Me.KitNextVisDateTimePicker.Name = "KitNextVisDateTimePicker"
         Me.KitNextVisDateTimePicker.Size = New System.Drawing.Size(150, 20)
         Me.KitNextVisDateTimePicker.TabIndex = 5
@@ -6414,80 +6414,80 @@ Partial Class Form1
         '
         'KitRecMecComboBox
         '
-        Me.KitRecMecComboBox.Location = New System.Drawing.Point(315, 29)
+        Me.KitRecMecComboBox.Location = New System.Drawing.Point(101, 52)
         Me.KitRecMecComboBox.Name = "KitRecMecComboBox"
         Me.KitRecMecComboBox.Size = New System.Drawing.Size(130, 21)
         Me.KitRecMecComboBox.TabIndex = 6
         '
         'KitRecSerComboBox
         '
-        Me.KitRecSerComboBox.Location = New System.Drawing.Point(451, 29)
+        Me.KitRecSerComboBox.Location = New System.Drawing.Point(257, 52)
         Me.KitRecSerComboBox.Name = "KitRecSerComboBox"
         Me.KitRecSerComboBox.Size = New System.Drawing.Size(130, 21)
         Me.KitRecSerComboBox.TabIndex = 7
         '
         'KitRecVisComboBox
         '
-        Me.KitRecVisComboBox.Location = New System.Drawing.Point(587, 29)
+        Me.KitRecVisComboBox.Location = New System.Drawing.Point(413, 52)
         Me.KitRecVisComboBox.Name = "KitRecVisComboBox"
         Me.KitRecVisComboBox.Size = New System.Drawing.Size(130, 21)
         Me.KitRecVisComboBox.TabIndex = 8
         '
         'Label139
         '
-        Me.Label139.Location = New System.Drawing.Point(3, 56)
+        Me.Label139.Location = New System.Drawing.Point(101, 3)
         Me.Label139.Name = "Label139"
-        Me.Label139.Size = New System.Drawing.Size(20, 20)
+        Me.Label139.Size = New System.Drawing.Size(150, 20)
         Me.Label139.TabIndex = 9
-        Me.Label139.Text = ""
+        Me.Label139.Text = "Mechanical"
         '
         'Label140
         '
-        Me.Label140.Location = New System.Drawing.Point(29, 56)
+        Me.Label140.Location = New System.Drawing.Point(257, 3)
         Me.Label140.Name = "Label140"
-        Me.Label140.Size = New System.Drawing.Size(20, 20)
+        Me.Label140.Size = New System.Drawing.Size(150, 20)
         Me.Label140.TabIndex = 10
-        Me.Label140.Text = ""
+        Me.Label140.Text = "Service"
         '
         'Label141
         '
-        Me.Label141.Location = New System.Drawing.Point(55, 56)
+        Me.Label141.Location = New System.Drawing.Point(413, 3)
         Me.Label141.Name = "Label141"
-        Me.Label141.Size = New System.Drawing.Size(20, 20)
+        Me.Label141.Size = New System.Drawing.Size(150, 20)
         Me.Label141.TabIndex = 11
-        Me.Label141.Text = ""
+        Me.Label141.Text = "Visual"
         '
         'Label142
         '
-        Me.Label142.Location = New System.Drawing.Point(81, 56)
+        Me.Label142.Location = New System.Drawing.Point(3, 26)
         Me.Label142.Name = "Label142"
-        Me.Label142.Size = New System.Drawing.Size(20, 20)
+        Me.Label142.Size = New System.Drawing.Size(95, 20)
         Me.Label142.TabIndex = 12
-        Me.Label142.Text = ""
+        Me.Label142.Text = "Last"
         '
         'Label143
         '
-        Me.Label143.Location = New System.Drawing.Point(107, 56)
+        Me.Label143.Location = New System.Drawing.Point(3, 52)
         Me.Label143.Name = "Label143"
-        Me.Label143.Size = New System.Drawing.Size(20, 20)
+        Me.Label143.Size = New System.Drawing.Size(95, 20)
         Me.Label143.TabIndex = 13
-        Me.Label143.Text = ""
+        Me.Label143.Text = "Interval"
         '
         'Label144
         '
-        Me.Label144.Location = New System.Drawing.Point(133, 56)
+        Me.Label144.Location = New System.Drawing.Point(3, 78)
         Me.Label144.Name = "Label144"
-        Me.Label144.Size = New System.Drawing.Size(20, 20)
+        Me.Label144.Size = New System.Drawing.Size(95, 20)
         Me.Label144.TabIndex = 14
-        Me.Label144.Text = ""
+        Me.Label144.Text = "Next"
         '
         'Label147
         '
-        Me.Label147.Location = New System.Drawing.Point(159, 56)
+        Me.Label147.Location = New System.Drawing.Point(569, 3)
         Me.Label147.Name = "Label147"
-        Me.Label147.Size = New System.Drawing.Size(20, 20)
+        Me.Label147.Size = New System.Drawing.Size(150, 20)
         Me.Label147.TabIndex = 15
-        Me.Label147.Text = ""
+        Me.Label147.Text = "Total Dived Hours"
         '
         'Label148
         '
@@ -6564,67 +6564,67 @@ Partial Class Form1
         '
         'Label114
         '
-        Me.Label114.Location = New System.Drawing.Point(3, 814)
+        Me.Label114.Location = New System.Drawing.Point(3, 55)
         Me.Label114.Name = "Label114"
-        Me.Label114.Size = New System.Drawing.Size(20, 20)
+        Me.Label114.Size = New System.Drawing.Size(110, 20)
         Me.Label114.TabIndex = 30
-        Me.Label114.Text = ""
+        Me.Label114.Text = "Make"
         '
         'Label117
         '
-        Me.Label117.Location = New System.Drawing.Point(29, 814)
+        Me.Label117.Location = New System.Drawing.Point(285, 55)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(20, 20)
+        Me.Label117.Size = New System.Drawing.Size(110, 20)
         Me.Label117.TabIndex = 31
-        Me.Label117.Text = ""
+        Me.Label117.Text = "Model"
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(55, 814)
+        Me.Label119.Location = New System.Drawing.Point(3, 81)
         Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(20, 20)
+        Me.Label119.Size = New System.Drawing.Size(110, 20)
         Me.Label119.TabIndex = 32
-        Me.Label119.Text = ""
+        Me.Label119.Text = "Serial Number"
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(81, 814)
+        Me.Label120.Location = New System.Drawing.Point(285, 81)
         Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(20, 20)
+        Me.Label120.Size = New System.Drawing.Size(110, 20)
         Me.Label120.TabIndex = 33
-        Me.Label120.Text = ""
+        Me.Label120.Text = "Type"
         '
         'Label123
         '
-        Me.Label123.Location = New System.Drawing.Point(107, 814)
+        Me.Label123.Location = New System.Drawing.Point(3, 107)
         Me.Label123.Name = "Label123"
-        Me.Label123.Size = New System.Drawing.Size(20, 20)
+        Me.Label123.Size = New System.Drawing.Size(110, 20)
         Me.Label123.TabIndex = 34
-        Me.Label123.Text = ""
+        Me.Label123.Text = "Date Purchased"
         '
         'Label136
         '
-        Me.Label136.Location = New System.Drawing.Point(133, 814)
+        Me.Label136.Location = New System.Drawing.Point(285, 107)
         Me.Label136.Name = "Label136"
-        Me.Label136.Size = New System.Drawing.Size(20, 20)
+        Me.Label136.Size = New System.Drawing.Size(110, 20)
         Me.Label136.TabIndex = 35
-        Me.Label136.Text = ""
+        Me.Label136.Text = "Purchased From"
         '
         'Label138
         '
-        Me.Label138.Location = New System.Drawing.Point(159, 814)
+        Me.Label138.Location = New System.Drawing.Point(3, 133)
         Me.Label138.Name = "Label138"
-        Me.Label138.Size = New System.Drawing.Size(20, 20)
+        Me.Label138.Size = New System.Drawing.Size(110, 20)
         Me.Label138.TabIndex = 36
-        Me.Label138.Text = ""
+        Me.Label138.Text = "Service Instructions"
         '
         'Label152
         '
-        Me.Label152.Location = New System.Drawing.Point(185, 814)
+        Me.Label152.Location = New System.Drawing.Point(285, 133)
         Me.Label152.Name = "Label152"
-        Me.Label152.Size = New System.Drawing.Size(20, 20)
+        Me.Label152.Size = New System.Drawing.Size(110, 20)
         Me.Label152.TabIndex = 37
-        Me.Label152.Text = ""
+        Me.Label152.Text = "Notes"
         '
         'Label158
         '
