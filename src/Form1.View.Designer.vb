@@ -9886,7 +9886,7 @@ Partial Class Form1
         Me.ImportLabel3.Name = "ImportLabel3"
         Me.ImportLabel3.Size = New System.Drawing.Size(64, 20)
         Me.ImportLabel3.TabIndex = 0
-        Me.ImportLabel3.Text = "Import 3"
+        Me.ImportLabel3.Text = "Dives"
         '
         'ImportListBox
         '
@@ -9908,69 +9908,69 @@ Partial Class Form1
         '
         Me.ImportLabel4.Location = New System.Drawing.Point(3, 195)
         Me.ImportLabel4.Name = "ImportLabel4"
-        Me.ImportLabel4.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel4.Size = New System.Drawing.Size(145, 20)
         Me.ImportLabel4.TabIndex = 3
-        Me.ImportLabel4.Text = "Import 4"
+        Me.ImportLabel4.Text = "Date"
         '
         'ImportLabel5
         '
-        Me.ImportLabel5.Location = New System.Drawing.Point(73, 195)
+        Me.ImportLabel5.Location = New System.Drawing.Point(320, 195)
         Me.ImportLabel5.Name = "ImportLabel5"
-        Me.ImportLabel5.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel5.Size = New System.Drawing.Size(125, 20)
         Me.ImportLabel5.TabIndex = 4
-        Me.ImportLabel5.Text = "Import 5"
+        Me.ImportLabel5.Text = "Time In"
         '
         'ImportLabel6
         '
-        Me.ImportLabel6.Location = New System.Drawing.Point(143, 195)
+        Me.ImportLabel6.Location = New System.Drawing.Point(3, 221)
         Me.ImportLabel6.Name = "ImportLabel6"
-        Me.ImportLabel6.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel6.Size = New System.Drawing.Size(145, 20)
         Me.ImportLabel6.TabIndex = 5
-        Me.ImportLabel6.Text = "Import 6"
+        Me.ImportLabel6.Text = "Time Out"
         '
         'ImportLabel7
         '
-        Me.ImportLabel7.Location = New System.Drawing.Point(213, 195)
+        Me.ImportLabel7.Location = New System.Drawing.Point(320, 221)
         Me.ImportLabel7.Name = "ImportLabel7"
-        Me.ImportLabel7.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel7.Size = New System.Drawing.Size(125, 20)
         Me.ImportLabel7.TabIndex = 6
-        Me.ImportLabel7.Text = "Import 7"
+        Me.ImportLabel7.Text = "Surface Interval"
         '
         'ImportLabel8
         '
-        Me.ImportLabel8.Location = New System.Drawing.Point(283, 195)
+        Me.ImportLabel8.Location = New System.Drawing.Point(3, 247)
         Me.ImportLabel8.Name = "ImportLabel8"
-        Me.ImportLabel8.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel8.Size = New System.Drawing.Size(145, 20)
         Me.ImportLabel8.TabIndex = 7
-        Me.ImportLabel8.Text = "Import 8"
+        Me.ImportLabel8.Text = "Bottom Time"
         '
         'ImportLabel9
         '
-        Me.ImportLabel9.Location = New System.Drawing.Point(353, 195)
+        Me.ImportLabel9.Location = New System.Drawing.Point(320, 247)
         Me.ImportLabel9.Name = "ImportLabel9"
-        Me.ImportLabel9.Size = New System.Drawing.Size(64, 20)
+        Me.ImportLabel9.Size = New System.Drawing.Size(125, 20)
         Me.ImportLabel9.TabIndex = 8
-        Me.ImportLabel9.Text = "Import 9"
+        Me.ImportLabel9.Text = "Max Depth (m / ft)"
         '
         'ImportLabel10
         '
-        Me.ImportLabel10.Location = New System.Drawing.Point(423, 195)
+        Me.ImportLabel10.Location = New System.Drawing.Point(3, 273)
         Me.ImportLabel10.Name = "ImportLabel10"
-        Me.ImportLabel10.Size = New System.Drawing.Size(71, 20)
+        Me.ImportLabel10.Size = New System.Drawing.Size(145, 20)
         Me.ImportLabel10.TabIndex = 9
-        Me.ImportLabel10.Text = "Import 10"
+        Me.ImportLabel10.Text = "Air Temp (C / F)"
         '
         'ImportAirCTempLabel
         '
-        Me.ImportAirCTempLabel.Location = New System.Drawing.Point(3, 221)
+        Me.ImportAirCTempLabel.Location = New System.Drawing.Point(151, 273)
         Me.ImportAirCTempLabel.Name = "ImportAirCTempLabel"
-        Me.ImportAirCTempLabel.Size = New System.Drawing.Size(127, 20)
+        Me.ImportAirCTempLabel.Size = New System.Drawing.Size(40, 20)
         Me.ImportAirCTempLabel.TabIndex = 10
         Me.ImportAirCTempLabel.Text = "Import Air C Temp"
         '
         'ImportAirFTempLabel
         '
-        Me.ImportAirFTempLabel.Location = New System.Drawing.Point(136, 221)
+        Me.ImportAirFTempLabel.Location = New System.Drawing.Point(197, 273)
         Me.ImportAirFTempLabel.Name = "ImportAirFTempLabel"
         Me.ImportAirFTempLabel.Size = New System.Drawing.Size(30, 20)
         Me.ImportAirFTempLabel.TabIndex = 11
@@ -9978,15 +9978,15 @@ Partial Class Form1
         '
         'ImportBottomCTempLabel
         '
-        Me.ImportBottomCTempLabel.Location = New System.Drawing.Point(172, 221)
+        Me.ImportBottomCTempLabel.Location = New System.Drawing.Point(448, 299)
         Me.ImportBottomCTempLabel.Name = "ImportBottomCTempLabel"
-        Me.ImportBottomCTempLabel.Size = New System.Drawing.Size(148, 20)
+        Me.ImportBottomCTempLabel.Size = New System.Drawing.Size(40, 20)
         Me.ImportBottomCTempLabel.TabIndex = 12
         Me.ImportBottomCTempLabel.Text = "Import Bottom C Temp"
         '
         'ImportBottomFTempLabel
         '
-        Me.ImportBottomFTempLabel.Location = New System.Drawing.Point(326, 221)
+        Me.ImportBottomFTempLabel.Location = New System.Drawing.Point(494, 299)
         Me.ImportBottomFTempLabel.Name = "ImportBottomFTempLabel"
         Me.ImportBottomFTempLabel.Size = New System.Drawing.Size(30, 20)
         Me.ImportBottomFTempLabel.TabIndex = 13
@@ -9994,7 +9994,7 @@ Partial Class Form1
         '
         'ImportBottomTimeLabel
         '
-        Me.ImportBottomTimeLabel.Location = New System.Drawing.Point(362, 221)
+        Me.ImportBottomTimeLabel.Location = New System.Drawing.Point(151, 247)
         Me.ImportBottomTimeLabel.Name = "ImportBottomTimeLabel"
         Me.ImportBottomTimeLabel.Size = New System.Drawing.Size(43, 20)
         Me.ImportBottomTimeLabel.TabIndex = 14
@@ -10002,15 +10002,15 @@ Partial Class Form1
         '
         'ImportBottomTimeLabelVal
         '
-        Me.ImportBottomTimeLabelVal.Location = New System.Drawing.Point(411, 221)
+        Me.ImportBottomTimeLabelVal.Location = New System.Drawing.Point(200, 247)
         Me.ImportBottomTimeLabelVal.Name = "ImportBottomTimeLabelVal"
-        Me.ImportBottomTimeLabelVal.Size = New System.Drawing.Size(162, 20)
+        Me.ImportBottomTimeLabelVal.Size = New System.Drawing.Size(60, 20)
         Me.ImportBottomTimeLabelVal.TabIndex = 15
-        Me.ImportBottomTimeLabelVal.Text = "Import Bottom Time Val"
+        Me.ImportBottomTimeLabelVal.Text = ""
         '
         'ImportDateLabel
         '
-        Me.ImportDateLabel.Location = New System.Drawing.Point(3, 247)
+        Me.ImportDateLabel.Location = New System.Drawing.Point(151, 195)
         Me.ImportDateLabel.Name = "ImportDateLabel"
         Me.ImportDateLabel.Size = New System.Drawing.Size(78, 20)
         Me.ImportDateLabel.TabIndex = 16
@@ -10018,63 +10018,63 @@ Partial Class Form1
         '
         'ImportEndBARLabel1
         '
-        Me.ImportEndBARLabel1.Location = New System.Drawing.Point(3, 273)
+        Me.ImportEndBARLabel1.Location = New System.Drawing.Point(151, 351)
         Me.ImportEndBARLabel1.Name = "ImportEndBARLabel1"
-        Me.ImportEndBARLabel1.Size = New System.Drawing.Size(120, 20)
+        Me.ImportEndBARLabel1.Size = New System.Drawing.Size(40, 20)
         Me.ImportEndBARLabel1.TabIndex = 17
         Me.ImportEndBARLabel1.Text = "Import End BAR 1"
         '
         'ImportEndBARLabel2
         '
-        Me.ImportEndBARLabel2.Location = New System.Drawing.Point(129, 273)
+        Me.ImportEndBARLabel2.Location = New System.Drawing.Point(197, 351)
         Me.ImportEndBARLabel2.Name = "ImportEndBARLabel2"
-        Me.ImportEndBARLabel2.Size = New System.Drawing.Size(120, 20)
+        Me.ImportEndBARLabel2.Size = New System.Drawing.Size(40, 20)
         Me.ImportEndBARLabel2.TabIndex = 18
         Me.ImportEndBARLabel2.Text = "Import End BAR 2"
         '
         'ImportEndBARLabel3
         '
-        Me.ImportEndBARLabel3.Location = New System.Drawing.Point(255, 273)
+        Me.ImportEndBARLabel3.Location = New System.Drawing.Point(243, 351)
         Me.ImportEndBARLabel3.Name = "ImportEndBARLabel3"
-        Me.ImportEndBARLabel3.Size = New System.Drawing.Size(120, 20)
+        Me.ImportEndBARLabel3.Size = New System.Drawing.Size(40, 20)
         Me.ImportEndBARLabel3.TabIndex = 19
         Me.ImportEndBARLabel3.Text = "Import End BAR 3"
         '
         'ImportEndBARLabel1Val
         '
-        Me.ImportEndBARLabel1Val.Location = New System.Drawing.Point(3, 299)
+        Me.ImportEndBARLabel1Val.Location = New System.Drawing.Point(415, 351)
         Me.ImportEndBARLabel1Val.Name = "ImportEndBARLabel1Val"
-        Me.ImportEndBARLabel1Val.Size = New System.Drawing.Size(141, 20)
+        Me.ImportEndBARLabel1Val.Size = New System.Drawing.Size(60, 20)
         Me.ImportEndBARLabel1Val.TabIndex = 20
-        Me.ImportEndBARLabel1Val.Text = "Import End BAR 1Val"
+        Me.ImportEndBARLabel1Val.Text = ""
         '
         'ImportEndPSILabel1
         '
-        Me.ImportEndPSILabel1.Location = New System.Drawing.Point(3, 325)
+        Me.ImportEndPSILabel1.Location = New System.Drawing.Point(289, 351)
         Me.ImportEndPSILabel1.Name = "ImportEndPSILabel1"
-        Me.ImportEndPSILabel1.Size = New System.Drawing.Size(30, 20)
+        Me.ImportEndPSILabel1.Size = New System.Drawing.Size(36, 20)
         Me.ImportEndPSILabel1.TabIndex = 21
         Me.ImportEndPSILabel1.Text = "0"
         '
         'ImportEndPSILabel2
         '
-        Me.ImportEndPSILabel2.Location = New System.Drawing.Point(39, 325)
+        Me.ImportEndPSILabel2.Location = New System.Drawing.Point(331, 351)
         Me.ImportEndPSILabel2.Name = "ImportEndPSILabel2"
-        Me.ImportEndPSILabel2.Size = New System.Drawing.Size(30, 20)
+        Me.ImportEndPSILabel2.Size = New System.Drawing.Size(36, 20)
         Me.ImportEndPSILabel2.TabIndex = 22
         Me.ImportEndPSILabel2.Text = "0"
         '
         'ImportEndPSILabel3
         '
-        Me.ImportEndPSILabel3.Location = New System.Drawing.Point(75, 325)
+        Me.ImportEndPSILabel3.Location = New System.Drawing.Point(373, 351)
         Me.ImportEndPSILabel3.Name = "ImportEndPSILabel3"
-        Me.ImportEndPSILabel3.Size = New System.Drawing.Size(30, 20)
+        Me.ImportEndPSILabel3.Size = New System.Drawing.Size(36, 20)
         Me.ImportEndPSILabel3.TabIndex = 23
         Me.ImportEndPSILabel3.Text = "0"
         '
         'ImportFO2_Label1
         '
-        Me.ImportFO2_Label1.Location = New System.Drawing.Point(111, 325)
+        Me.ImportFO2_Label1.Location = New System.Drawing.Point(151, 299)
         Me.ImportFO2_Label1.Name = "ImportFO2_Label1"
         Me.ImportFO2_Label1.Size = New System.Drawing.Size(30, 20)
         Me.ImportFO2_Label1.TabIndex = 24
@@ -10082,7 +10082,7 @@ Partial Class Form1
         '
         'ImportFO2_Label2
         '
-        Me.ImportFO2_Label2.Location = New System.Drawing.Point(147, 325)
+        Me.ImportFO2_Label2.Location = New System.Drawing.Point(187, 299)
         Me.ImportFO2_Label2.Name = "ImportFO2_Label2"
         Me.ImportFO2_Label2.Size = New System.Drawing.Size(30, 20)
         Me.ImportFO2_Label2.TabIndex = 25
@@ -10090,7 +10090,7 @@ Partial Class Form1
         '
         'ImportFO2_Label3
         '
-        Me.ImportFO2_Label3.Location = New System.Drawing.Point(183, 325)
+        Me.ImportFO2_Label3.Location = New System.Drawing.Point(223, 299)
         Me.ImportFO2_Label3.Name = "ImportFO2_Label3"
         Me.ImportFO2_Label3.Size = New System.Drawing.Size(30, 20)
         Me.ImportFO2_Label3.TabIndex = 26
@@ -10098,15 +10098,15 @@ Partial Class Form1
         '
         'ImportFO2_Label1Val
         '
-        Me.ImportFO2_Label1Val.Location = New System.Drawing.Point(3, 351)
+        Me.ImportFO2_Label1Val.Location = New System.Drawing.Point(259, 299)
         Me.ImportFO2_Label1Val.Name = "ImportFO2_Label1Val"
-        Me.ImportFO2_Label1Val.Size = New System.Drawing.Size(113, 20)
+        Me.ImportFO2_Label1Val.Size = New System.Drawing.Size(50, 20)
         Me.ImportFO2_Label1Val.TabIndex = 27
-        Me.ImportFO2_Label1Val.Text = "Import FO2 1Val"
+        Me.ImportFO2_Label1Val.Text = ""
         '
         'ImportMaxDepthFLabel
         '
-        Me.ImportMaxDepthFLabel.Location = New System.Drawing.Point(122, 351)
+        Me.ImportMaxDepthFLabel.Location = New System.Drawing.Point(494, 247)
         Me.ImportMaxDepthFLabel.Name = "ImportMaxDepthFLabel"
         Me.ImportMaxDepthFLabel.Size = New System.Drawing.Size(30, 20)
         Me.ImportMaxDepthFLabel.TabIndex = 28
@@ -10114,15 +10114,15 @@ Partial Class Form1
         '
         'ImportMaxDepthMLabel
         '
-        Me.ImportMaxDepthMLabel.Location = New System.Drawing.Point(158, 351)
+        Me.ImportMaxDepthMLabel.Location = New System.Drawing.Point(448, 247)
         Me.ImportMaxDepthMLabel.Name = "ImportMaxDepthMLabel"
-        Me.ImportMaxDepthMLabel.Size = New System.Drawing.Size(134, 20)
+        Me.ImportMaxDepthMLabel.Size = New System.Drawing.Size(40, 20)
         Me.ImportMaxDepthMLabel.TabIndex = 29
-        Me.ImportMaxDepthMLabel.Text = "Import Max Depth M"
+        Me.ImportMaxDepthMLabel.Text = "0.0"
         '
         'ImportSILabel
         '
-        Me.ImportSILabel.Location = New System.Drawing.Point(298, 351)
+        Me.ImportSILabel.Location = New System.Drawing.Point(448, 221)
         Me.ImportSILabel.Name = "ImportSILabel"
         Me.ImportSILabel.Size = New System.Drawing.Size(43, 20)
         Me.ImportSILabel.TabIndex = 30
@@ -10130,79 +10130,79 @@ Partial Class Form1
         '
         'ImportSILabelVal
         '
-        Me.ImportSILabelVal.Location = New System.Drawing.Point(347, 351)
+        Me.ImportSILabelVal.Location = New System.Drawing.Point(497, 221)
         Me.ImportSILabelVal.Name = "ImportSILabelVal"
-        Me.ImportSILabelVal.Size = New System.Drawing.Size(99, 20)
+        Me.ImportSILabelVal.Size = New System.Drawing.Size(60, 20)
         Me.ImportSILabelVal.TabIndex = 31
-        Me.ImportSILabelVal.Text = "Import SI Val"
+        Me.ImportSILabelVal.Text = ""
         '
         'ImportStartBARLabel1
         '
-        Me.ImportStartBARLabel1.Location = New System.Drawing.Point(3, 377)
+        Me.ImportStartBARLabel1.Location = New System.Drawing.Point(151, 325)
         Me.ImportStartBARLabel1.Name = "ImportStartBARLabel1"
-        Me.ImportStartBARLabel1.Size = New System.Drawing.Size(134, 20)
+        Me.ImportStartBARLabel1.Size = New System.Drawing.Size(40, 20)
         Me.ImportStartBARLabel1.TabIndex = 32
         Me.ImportStartBARLabel1.Text = "Import Start BAR 1"
         '
         'ImportStartBARLabel2
         '
-        Me.ImportStartBARLabel2.Location = New System.Drawing.Point(143, 377)
+        Me.ImportStartBARLabel2.Location = New System.Drawing.Point(197, 325)
         Me.ImportStartBARLabel2.Name = "ImportStartBARLabel2"
-        Me.ImportStartBARLabel2.Size = New System.Drawing.Size(134, 20)
+        Me.ImportStartBARLabel2.Size = New System.Drawing.Size(40, 20)
         Me.ImportStartBARLabel2.TabIndex = 33
         Me.ImportStartBARLabel2.Text = "Import Start BAR 2"
         '
         'ImportStartBARLabel3
         '
-        Me.ImportStartBARLabel3.Location = New System.Drawing.Point(283, 377)
+        Me.ImportStartBARLabel3.Location = New System.Drawing.Point(243, 325)
         Me.ImportStartBARLabel3.Name = "ImportStartBARLabel3"
-        Me.ImportStartBARLabel3.Size = New System.Drawing.Size(134, 20)
+        Me.ImportStartBARLabel3.Size = New System.Drawing.Size(40, 20)
         Me.ImportStartBARLabel3.TabIndex = 34
         Me.ImportStartBARLabel3.Text = "Import Start BAR 3"
         '
         'ImportStartBARLabel1Val
         '
-        Me.ImportStartBARLabel1Val.Location = New System.Drawing.Point(3, 403)
+        Me.ImportStartBARLabel1Val.Location = New System.Drawing.Point(415, 325)
         Me.ImportStartBARLabel1Val.Name = "ImportStartBARLabel1Val"
-        Me.ImportStartBARLabel1Val.Size = New System.Drawing.Size(155, 20)
+        Me.ImportStartBARLabel1Val.Size = New System.Drawing.Size(60, 20)
         Me.ImportStartBARLabel1Val.TabIndex = 35
-        Me.ImportStartBARLabel1Val.Text = "Import Start BAR 1Val"
+        Me.ImportStartBARLabel1Val.Text = ""
         '
         'ImportStartPSILabel1
         '
-        Me.ImportStartPSILabel1.Location = New System.Drawing.Point(3, 429)
+        Me.ImportStartPSILabel1.Location = New System.Drawing.Point(289, 325)
         Me.ImportStartPSILabel1.Name = "ImportStartPSILabel1"
-        Me.ImportStartPSILabel1.Size = New System.Drawing.Size(30, 20)
+        Me.ImportStartPSILabel1.Size = New System.Drawing.Size(36, 20)
         Me.ImportStartPSILabel1.TabIndex = 36
         Me.ImportStartPSILabel1.Text = "0"
         '
         'ImportStartPSILabel2
         '
-        Me.ImportStartPSILabel2.Location = New System.Drawing.Point(39, 429)
+        Me.ImportStartPSILabel2.Location = New System.Drawing.Point(331, 325)
         Me.ImportStartPSILabel2.Name = "ImportStartPSILabel2"
-        Me.ImportStartPSILabel2.Size = New System.Drawing.Size(30, 20)
+        Me.ImportStartPSILabel2.Size = New System.Drawing.Size(36, 20)
         Me.ImportStartPSILabel2.TabIndex = 37
         Me.ImportStartPSILabel2.Text = "0"
         '
         'ImportStartPSILabel3
         '
-        Me.ImportStartPSILabel3.Location = New System.Drawing.Point(75, 429)
+        Me.ImportStartPSILabel3.Location = New System.Drawing.Point(373, 325)
         Me.ImportStartPSILabel3.Name = "ImportStartPSILabel3"
-        Me.ImportStartPSILabel3.Size = New System.Drawing.Size(30, 20)
+        Me.ImportStartPSILabel3.Size = New System.Drawing.Size(36, 20)
         Me.ImportStartPSILabel3.TabIndex = 38
         Me.ImportStartPSILabel3.Text = "0"
         '
         'ImportSurfaceCTempLabel
         '
-        Me.ImportSurfaceCTempLabel.Location = New System.Drawing.Point(3, 455)
+        Me.ImportSurfaceCTempLabel.Location = New System.Drawing.Point(448, 273)
         Me.ImportSurfaceCTempLabel.Name = "ImportSurfaceCTempLabel"
-        Me.ImportSurfaceCTempLabel.Size = New System.Drawing.Size(155, 20)
+        Me.ImportSurfaceCTempLabel.Size = New System.Drawing.Size(40, 20)
         Me.ImportSurfaceCTempLabel.TabIndex = 39
         Me.ImportSurfaceCTempLabel.Text = "Import Surface C Temp"
         '
         'ImportSurfaceFTempLabel
         '
-        Me.ImportSurfaceFTempLabel.Location = New System.Drawing.Point(164, 455)
+        Me.ImportSurfaceFTempLabel.Location = New System.Drawing.Point(494, 273)
         Me.ImportSurfaceFTempLabel.Name = "ImportSurfaceFTempLabel"
         Me.ImportSurfaceFTempLabel.Size = New System.Drawing.Size(30, 20)
         Me.ImportSurfaceFTempLabel.TabIndex = 40
@@ -10210,7 +10210,7 @@ Partial Class Form1
         '
         'ImportTimeInLabel
         '
-        Me.ImportTimeInLabel.Location = New System.Drawing.Point(200, 455)
+        Me.ImportTimeInLabel.Location = New System.Drawing.Point(448, 195)
         Me.ImportTimeInLabel.Name = "ImportTimeInLabel"
         Me.ImportTimeInLabel.Size = New System.Drawing.Size(43, 20)
         Me.ImportTimeInLabel.TabIndex = 41
@@ -10218,7 +10218,7 @@ Partial Class Form1
         '
         'ImportTimeOutLabel
         '
-        Me.ImportTimeOutLabel.Location = New System.Drawing.Point(249, 455)
+        Me.ImportTimeOutLabel.Location = New System.Drawing.Point(151, 221)
         Me.ImportTimeOutLabel.Name = "ImportTimeOutLabel"
         Me.ImportTimeOutLabel.Size = New System.Drawing.Size(43, 20)
         Me.ImportTimeOutLabel.TabIndex = 42
@@ -10802,43 +10802,43 @@ Partial Class Form1
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(3, 889)
+        Me.Label54.Location = New System.Drawing.Point(320, 273)
         Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(20, 20)
+        Me.Label54.Size = New System.Drawing.Size(125, 20)
         Me.Label54.TabIndex = 50
-        Me.Label54.Text = ""
+        Me.Label54.Text = "Surface Temp (C / F)"
         '
         'Label77
         '
-        Me.Label77.Location = New System.Drawing.Point(29, 889)
+        Me.Label77.Location = New System.Drawing.Point(3, 299)
         Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(20, 20)
+        Me.Label77.Size = New System.Drawing.Size(145, 20)
         Me.Label77.TabIndex = 51
-        Me.Label77.Text = ""
+        Me.Label77.Text = "FO2 (%)"
         '
         'Label79
         '
-        Me.Label79.Location = New System.Drawing.Point(55, 889)
+        Me.Label79.Location = New System.Drawing.Point(320, 299)
         Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(20, 20)
+        Me.Label79.Size = New System.Drawing.Size(125, 20)
         Me.Label79.TabIndex = 52
-        Me.Label79.Text = ""
+        Me.Label79.Text = "Bottom Temp (C / F)"
         '
         'Label83
         '
-        Me.Label83.Location = New System.Drawing.Point(81, 889)
+        Me.Label83.Location = New System.Drawing.Point(3, 325)
         Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(20, 20)
+        Me.Label83.Size = New System.Drawing.Size(145, 20)
         Me.Label83.TabIndex = 53
-        Me.Label83.Text = ""
+        Me.Label83.Text = "Start Pressure (bar / psi)"
         '
         'Label90
         '
-        Me.Label90.Location = New System.Drawing.Point(107, 889)
+        Me.Label90.Location = New System.Drawing.Point(3, 351)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(20, 20)
+        Me.Label90.Size = New System.Drawing.Size(145, 20)
         Me.Label90.TabIndex = 54
-        Me.Label90.Text = ""
+        Me.Label90.Text = "End Pressure (bar / psi)"
         '
         'Label92
         '
