@@ -57,6 +57,8 @@ Partial Module Calcs
         BindDiveProfile()
         BindDiveProfileComputer()
         BindDivePhotos()
+        FollowRows(BuddyDetailsBindingSource, ClubDetailsBindingSource, SiteDetailsBindingSource, KitDetailsBindingSource, DiveSiteBindingSource)
+        LoadPicturesAtOnce(Form1.ClubSketchPictureBox, Form1.SiteSketchPictureBox, Form1.BuddyPictureBox)
 
     End Sub
 
