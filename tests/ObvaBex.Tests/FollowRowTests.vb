@@ -1,0 +1,106 @@
+Imports ObvaBex
+Imports Xunit
+
+''' <summary>
+''' The current row of a sorted list, and the pictures a row names, follow that row as the user
+''' edits it: sites sorted by name, club sketches shown from the path in the row.
+''' </summary>
+Public Class FollowRowTests
+
+    Private Shared Sub UserFocus(c As Control)
+        c.FindForm().Activate()
+        c.Focus()
+        Assert.True(c.Focused, c.Name)
+    End Sub
+
+    Private Shared Sub UserType(box As TextBox, text As String, nextControl As Control)
+        UserFocus(box)
+        box.Text = text
+        ' Leaving the box hands its text to the row.
+        UserFocus(nextControl)
+    End Sub
+
+    Private Shared Sub UserChoose(list As ListBox, index As Integer)
+        UserFocus(list)
+        list.SelectedIndex = index
+    End Sub
+
+    Private Shared Sub UserClick(b As Button)
+        UserFocus(b)
+        b.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' A site renamed so that it sorts first stays the one shown: the town typed next is its
+    ''' own, and Remove then takes the site chosen after it. Both are saved as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub RenamedSiteKeepsTheNextEditAndRemoveTakesTheChosenSite()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            UserClick(f.SitePannelButton)
+            For Each site In {"Coral Garden|Sharm", "Reef|Dahab", "Wreck|Hurghada"}
+                UserClick(f.NewSiteButton)
+                UserType(f.SiteNameTextBox, site.Split("|"c)(0), f.SiteTownTextBox)
+                UserType(f.SiteTownTextBox, site.Split("|"c)(1), f.SiteListBox)
+            Next
+
+            UserChoose(f.SiteListBox, 2)
+            Assert.Equal("Wreck", f.SiteNameTextBox.Text)
+            UserType(f.SiteNameTextBox, "Anchor Wreck", f.SiteTownTextBox)
+            Assert.Equal("Anchor Wreck", f.SiteListBox.Text)
+            UserType(f.SiteTownTextBox, "Safaga", f.SiteListBox)
+            UserChoose(f.SiteListBox, 1)
+            Assert.Equal("Coral Garden", f.SiteNameTextBox.Text)
+            UserClick(f.RemoveSiteButton)
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+
+            Assert.Equal({"Anchor Wreck|Safaga", "Reef|Dahab"},
+                         A_SiteACCESSDatabaseDataSet.SiteDetails.Select("", "SiteName").Select(Function(r) r("SiteName") & "|" & r("SiteTown")))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Link To Club Sketch shows the sketch at once; another club shows none, coming back shows it
+    ''' again, and Remove Link takes it away.
+    ''' </summary>
+    <Fact>
+    Public Sub ClubSketchFollowsLinkRowsAndUnlink()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim sketch = Path.Combine(TestHost.DocumentsDir, "sketch.png")
+            Using picture As New Bitmap(20, 10)
+                picture.Save(sketch, Imaging.ImageFormat.Png)
+            End Using
+            UserClick(f.ClubPannelButton)
+            For Each club In {"Alpha Club", "Beta Club"}
+                UserClick(f.NewClubButton)
+                UserType(f.ClubNameTextBox, club, f.ClubListBox)
+            Next
+            UserChoose(f.ClubListBox, 1)
+            f.OpenFileDialog = New OpenFileDialog
+            TestHost.OnModal(Function(m As Form)
+                                 Dim box = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                 CType(box.GetValue(f.OpenFileDialog), ComboBox).Text = sketch
+                                 m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                 Return True
+                             End Function)
+
+            UserClick(f.LinkToClubSketchButton)
+            Assert.Equal(20, If(f.ClubSketchPictureBox.Image?.Width, 0))
+            UserChoose(f.ClubListBox, 0)
+            Assert.Null(f.ClubSketchPictureBox.Image)
+            UserChoose(f.ClubListBox, 1)
+            Assert.Equal(20, If(f.ClubSketchPictureBox.Image?.Width, 0))
+            UserClick(f.RemoveLinkToClubSketchButton)
+            Assert.Null(f.ClubSketchPictureBox.Image)
+            Assert.Equal("", CType(ClubDetailsBindingSource.Current, DataRowView)("ClubSketch"))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+End Class
