@@ -218,6 +218,7 @@ Partial Public Class Form1
             aDatabaseHasChanged = True
             aLogFileChanged = True
             aDiveNumberChanged = True
+            DoSiteNumberAndDate()
         End If
     End Sub
 
@@ -230,7 +231,17 @@ Partial Public Class Form1
             aDatabaseHasChanged = True
             aLogFileChanged = True
             aDiveDateChanged = True
+            DoSiteNumberAndDate()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The list and SiteNumberAndDateLabel show DiveSiteNumberAndDate, built as DoNewLog builds it.
+    ''' </summary>
+    Private Sub DoSiteNumberAndDate()
+        SiteNumberAndDateLabel.Text = Format(Val(DiveNumberTextBox.Text), "000000") & "   " & DiveDateTimePicker.Value.Date
+        CType(DiveSiteBindingSource.Current, DataRowView)("DiveSiteNumberAndDate") = SiteNumberAndDateLabel.Text
+        DiveLogsListBox.Refresh()
     End Sub
 
     Private Sub SataliteViewCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles SataliteViewCheckBox.CheckedChanged
