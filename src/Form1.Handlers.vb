@@ -434,6 +434,15 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The buddy panel's navigator removes the buddy; the removal is a change to be saved, as an
+    ''' edit is.
+    ''' </summary>
+    Private Sub BuddyListBindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BuddyListBindingNavigatorDeleteItem.Click
+        aDatabaseHasChanged = True
+        aBuddyFileChanged = True
+    End Sub
+
     Private Sub RemoveBuddyPhotoButton_Click(sender As Object, e As EventArgs) Handles RemoveBuddyPhotoButton.Click
         If RemoveBuddyPhotoButton.Focused Then
             BuddyDetailsDataGridView.CurrentRow.Cells("BuddyPhoto").Value = ""
