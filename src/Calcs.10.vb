@@ -268,14 +268,15 @@ Partial Module Calcs
     End Sub
 
     ''' <summary>
-    ''' The name is kept in aFirstName and aLastName as well as shown; with both boxes empty the
-    ''' label holds a single space.
+    ''' The name is kept in aFirstName, aLastName and aUserName (drawn on the cover) as well as
+    ''' shown; with both boxes empty the label holds a single space.
     ''' </summary>
     Public Sub DoUserName()
         aFirstName = Form1.SetFirstNameTextBox.Text
         aLastName = Form1.SetLastNameTextBox.Text
 
-        Form1.UserNameTextLabel.Text = aFirstName & " " & aLastName
+        aUserName = aFirstName & " " & aLastName
+        Form1.UserNameTextLabel.Text = aUserName
 
     End Sub
 
