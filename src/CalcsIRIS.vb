@@ -331,9 +331,9 @@ Module CalcsIRIS
         Form1.MainTankUsedPressureLabel.Enabled = True
         Form1.MainTankSACLabel.Enabled = True
 
-        ' The date label is formatted dd/MM/yyyy and converted with the current culture, which
-        ' must read the day first.
-        Form1.DiveDateTimePicker.Value = Form1.ImportDateLabel.Text & " 00:00:00"
+        ' The date label is formatted dd/MM/yyyy and read back in that form, whatever the
+        ' culture's day and month order.
+        Form1.DiveDateTimePicker.Value = Date.ParseExact(Form1.ImportDateLabel.Text, "dd/MM/yyyy", Nothing)
         aDiveNumber = Form1.DiveNumberTextBox.Text
         ' Pads the dive number to six digits: 42 becomes 000042.
         Form1.SiteNumberAndDateLabel.Text = Format(aDiveNumber, "000000") & "   " & Form1.DiveDateTimePicker.Value
@@ -353,10 +353,10 @@ Module CalcsIRIS
             aDeCon2TankFO2 = 21
         End If
         Form1.Decon2FO2ComboBox.Text = aDeCon2TankFO2
-        Form1.SurfaceIntervalDateTimePicker.Value = Form1.ImportDateLabel.Text & " " & Form1.ImportSILabel.Text
-        Form1.TimeInDateTimePicker.Value = Form1.ImportDateLabel.Text & " " & Form1.ImportTimeInLabel.Text
+        Form1.SurfaceIntervalDateTimePicker.Value = Date.ParseExact(Form1.ImportDateLabel.Text & " " & Form1.ImportSILabel.Text, "dd/MM/yyyy HH:mm", Nothing)
+        Form1.TimeInDateTimePicker.Value = Date.ParseExact(Form1.ImportDateLabel.Text & " " & Form1.ImportTimeInLabel.Text, "dd/MM/yyyy HH:mm", Nothing)
         Form1.BottomTimePicker1.Value = "09/03/1960" & " " & Form1.ImportBottomTimeLabel.Text
-        Form1.TimeOutDateTimePicker.Value = Form1.ImportDateLabel.Text & " " & Form1.ImportTimeOutLabel.Text
+        Form1.TimeOutDateTimePicker.Value = Date.ParseExact(Form1.ImportDateLabel.Text & " " & Form1.ImportTimeOutLabel.Text, "dd/MM/yyyy HH:mm", Nothing)
 
         'Import Gas Pressure Values
         If aChosenMesurement = "Metric" Then

@@ -350,9 +350,9 @@ Module CalcsSuunto
         Form1.MainTankUsedPressureLabel.Enabled = True
         Form1.MainTankSACLabel.Enabled = True
         aDateString = Form1.ImportDateLabel.Text
-        ' The label text is in dd/MM/yyyy form, and Convert.ToDateTime parses it with the current
-        ' culture's day and month order.
-        aDiveDate = Convert.ToDateTime(aDateString)
+        ' The label text is in dd/MM/yyyy form, as its binding wrote it, and is read back in that
+        ' form whatever the culture's day and month order.
+        aDiveDate = Date.ParseExact(aDateString, "dd/MM/yyyy", Nothing)
         Form1.DiveDateTimePicker.Value = aDiveDate
         Form1.DiveNumberTextBox.Text = (ItemsDataGridView.CurrentRow.Cells(27).Value)
         aDiveNumber = CInt(Form1.DiveNumberTextBox.Text)
@@ -371,11 +371,11 @@ Module CalcsSuunto
 
         'SI
         aDateString = Form1.ImportDateLabel.Text & " " & Form1.ImportSILabel.Text
-        aDiveDateSurfaceInterval1 = Convert.ToDateTime(aDateString)
+        aDiveDateSurfaceInterval1 = Date.ParseExact(aDateString, "dd/MM/yyyy HH:mm", Nothing)
         Form1.SurfaceIntervalDateTimePicker.Value = aDiveDateSurfaceInterval1
         'TimeIn
         aDateString = Form1.ImportDateLabel.Text & " " & Form1.ImportTimeInLabel.Text
-        aDiveDateTimeIn1 = Convert.ToDateTime(aDateString)
+        aDiveDateTimeIn1 = Date.ParseExact(aDateString, "dd/MM/yyyy HH:mm", Nothing)
         Form1.TimeInDateTimePicker.Value = aDiveDateTimeIn1
         'BottomTime
         aDateString = "09/03/1960" & " " & Form1.ImportBottomTimeLabel.Text
@@ -383,7 +383,7 @@ Module CalcsSuunto
         Form1.BottomTimePicker1.Value = aDiveDateBottomTime1
         'TimeOut
         aDateString = Form1.ImportDateLabel.Text & " " & Form1.ImportTimeOutLabel.Text
-        aDiveDateTimeOut1 = Convert.ToDateTime(aDateString)
+        aDiveDateTimeOut1 = Date.ParseExact(aDateString, "dd/MM/yyyy HH:mm", Nothing)
         Form1.TimeOutDateTimePicker.Value = aDiveDateTimeOut1
 
         ' Only "Metric" or "Imperial" fill the fields below; any other value leaves them
