@@ -114,6 +114,7 @@ Partial Module Calcs
     DoRemoveImportBindings()    'Remove any bindings
 
     'Clear all info fields.
+    Form1.aImportLabelsResetting = True
     Form1.ImportSILabel.Text = "00:00"
     Form1.ImportTimeInLabel.Text = "00:00"
     Form1.ImportBottomTimeLabel.Text = "00:00"
@@ -136,6 +137,7 @@ Partial Module Calcs
     Form1.ImportFO2_Label1.Text = "21"
     Form1.ImportFO2_Label2.Text = "21"
     Form1.ImportFO2_Label3.Text = "21"
+    Form1.aImportLabelsResetting = False
 
     'Clear profile graph
     Form1.ImportProfilePanel.Refresh()

@@ -4,6 +4,9 @@ Partial Public Class Form1
 
     ' Set while one unit label writes its partner, so the partner does not write back.
     Private aImportUnitConverting As Boolean
+    ' Set while the labels take values from code (the designer's, DoImportTabClear's resets): such a
+    ' value reaches the partner as it is, not converted as if it had been read.
+    Friend aImportLabelsResetting As Boolean = True
 
     Private Sub DatabaseLocationButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatabaseLocationButton.Click
 
@@ -158,6 +161,7 @@ Partial Public Class Form1
     ' Mono's Binding does not apply FormatString, which the importers set on the labels they
     ' bind (HH:mm, dd/MM/yyyy, 0.0); each binding added to an import label applies it itself.
     Private Sub Form1_Imports_HandleCreated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
+        aImportLabelsResetting = False
         DoImportLabelBindings(ImportPanel)
         ' Mono's DataGridView makes no column for a Byte() field; the SmartTRAK decoders read the
         ' Log and Profile cells of the current row.
@@ -197,7 +201,7 @@ Partial Public Class Form1
     Private Sub DoImportUnit(ByVal aFrom As Label, ByVal aTo As Label, ByVal aFactor As Double, ByVal aOffset As Double, ByVal aFormat As String)
         If aImportUnitConverting Or Not IsNumeric(aFrom.Text) Then Exit Sub
         aImportUnitConverting = True
-        aTo.Text = Format(CDbl(aFrom.Text) * aFactor + aOffset, aFormat)
+        aTo.Text = If(aImportLabelsResetting, aFrom.Text, Format(CDbl(aFrom.Text) * aFactor + aOffset, aFormat))
         aImportUnitConverting = False
     End Sub
 
