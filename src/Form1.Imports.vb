@@ -163,11 +163,17 @@ Partial Public Class Form1
     Private Sub Form1_Imports_HandleCreated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
         aImportLabelsResetting = False
         DoImportLabelBindings(ImportPanel)
-        ' Mono's DataGridView makes no column for a Byte() field; the SmartTRAK decoders read the
-        ' Log and Profile cells of the current row.
+        RemoveHandler SmartTRAKDataGridView.DataBindingComplete, AddressOf SmartTRAKDataGridView_DataBindingComplete
+        AddHandler SmartTRAKDataGridView.DataBindingComplete, AddressOf SmartTRAKDataGridView_DataBindingComplete
+    End Sub
+
+    ' Mono's DataGridView makes no column for a Byte() field; the SmartTRAK decoders read the
+    ' Log and Profile cells of the current row, and other cells by their place in the Dives table,
+    ' so the two go in at their own places once the grid has made the others.
+    Private Sub SmartTRAKDataGridView_DataBindingComplete(ByVal sender As System.Object, ByVal e As DataGridViewBindingCompleteEventArgs)
         For Each aName As String In New String() {"Log", "Profile"}
             If Not SmartTRAKDataGridView.Columns.Contains(aName) Then
-                SmartTRAKDataGridView.Columns.Add(New DataGridViewTextBoxColumn With {.Name = aName, .DataPropertyName = aName})
+                SmartTRAKDataGridView.Columns.Insert(CalcsSmartTRAK.SmartTRAKDataSet.Dives.Columns(aName).Ordinal, New DataGridViewTextBoxColumn With {.Name = aName, .DataPropertyName = aName})
             End If
         Next
     End Sub
