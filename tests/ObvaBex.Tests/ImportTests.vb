@@ -23,12 +23,12 @@ Public Class ImportTests
                          End Function)
     End Sub
 
-    Private Shared Sub Click(b As Button)
+    Friend Shared Sub Click(b As Button)
         b.Focus()
         b.PerformClick()
     End Sub
 
-    Private Shared Sub ChooseDatabase(f As Form1, make As String, file As String)
+    Friend Shared Sub ChooseDatabase(f As Form1, make As String, file As String)
         aChosenPannelButton = 5
         Calcs.DoPannelButtonClick()
         f.Activate()
@@ -42,12 +42,12 @@ Public Class ImportTests
         f.DatabaseLocationButton.PerformClick()
     End Sub
 
-    Private Shared Sub SelectDive(f As Form1, index As Integer)
+    Friend Shared Sub SelectDive(f As Form1, index As Integer)
         f.ImportListBox.Focus()
         f.ImportListBox.SelectedIndex = index
     End Sub
 
-    Private Shared Function VendorFile(make As String) As String
+    Friend Shared Function VendorFile(make As String) As String
         Directory.CreateDirectory(VendorDir)
         Select Case make
             Case "Suunto" : Return VendorFiles.Suunto(VendorDir)
