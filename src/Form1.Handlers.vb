@@ -160,6 +160,13 @@ Partial Public Class Form1
         For Each aTable As DataTable In New DataTable() {A_LogACCESSDatabaseDataSet.DiveKit, A_LogACCESSDatabaseDataSet.DiveKitNumber, _
                                                          A_LogACCESSDatabaseDataSet.DiveKitLabels, A_LogACCESSDatabaseDataSet.DiveProfile}
             Dim aRow As DataRow = aTable.NewRow()
+            ' The kit boxes take their captions from the labels row; the first log's are copied.
+            If aTable Is A_LogACCESSDatabaseDataSet.DiveKitLabels Then
+                Dim aFirstLabels As DataRow = aTable.Select("", "ID")(0)
+                For aColumn As Integer = 2 To aTable.Columns.Count - 1
+                    aRow(aColumn) = aFirstLabels(aColumn)
+                Next
+            End If
             aRow("ID") = aNewLog("ID")
             aTable.Rows.Add(aRow)
         Next
@@ -218,6 +225,7 @@ Partial Public Class Form1
             aDatabaseHasChanged = True
             aLogFileChanged = True
             aDiveNumberChanged = True
+            DoSiteNumberAndDate()
         End If
     End Sub
 
@@ -230,7 +238,17 @@ Partial Public Class Form1
             aDatabaseHasChanged = True
             aLogFileChanged = True
             aDiveDateChanged = True
+            DoSiteNumberAndDate()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The list and SiteNumberAndDateLabel show DiveSiteNumberAndDate, built as DoNewLog builds it.
+    ''' </summary>
+    Private Sub DoSiteNumberAndDate()
+        SiteNumberAndDateLabel.Text = Format(Val(DiveNumberTextBox.Text), "000000") & "   " & DiveDateTimePicker.Value.Date
+        CType(DiveSiteBindingSource.Current, DataRowView)("DiveSiteNumberAndDate") = SiteNumberAndDateLabel.Text
+        DiveLogsListBox.Refresh()
     End Sub
 
     Private Sub SataliteViewCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles SataliteViewCheckBox.CheckedChanged
@@ -414,6 +432,15 @@ Partial Public Class Form1
                 aBuddyFileChanged = True
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The buddy panel's navigator removes the buddy; the removal is a change to be saved, as an
+    ''' edit is.
+    ''' </summary>
+    Private Sub BuddyListBindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BuddyListBindingNavigatorDeleteItem.Click
+        aDatabaseHasChanged = True
+        aBuddyFileChanged = True
     End Sub
 
     Private Sub RemoveBuddyPhotoButton_Click(sender As Object, e As EventArgs) Handles RemoveBuddyPhotoButton.Click

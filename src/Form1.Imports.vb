@@ -4,6 +4,9 @@ Partial Public Class Form1
 
     ' Set while one unit label writes its partner, so the partner does not write back.
     Private aImportUnitConverting As Boolean
+    ' Set while the labels take values from code (the designer's, DoImportTabClear's resets): such a
+    ' value reaches the partner as it is, not converted as if it had been read.
+    Friend aImportLabelsResetting As Boolean = True
 
     Private Sub DatabaseLocationButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatabaseLocationButton.Click
 
@@ -158,12 +161,19 @@ Partial Public Class Form1
     ' Mono's Binding does not apply FormatString, which the importers set on the labels they
     ' bind (HH:mm, dd/MM/yyyy, 0.0); each binding added to an import label applies it itself.
     Private Sub Form1_Imports_HandleCreated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
+        aImportLabelsResetting = False
         DoImportLabelBindings(ImportPanel)
-        ' Mono's DataGridView makes no column for a Byte() field; the SmartTRAK decoders read the
-        ' Log and Profile cells of the current row.
+        RemoveHandler SmartTRAKDataGridView.DataBindingComplete, AddressOf SmartTRAKDataGridView_DataBindingComplete
+        AddHandler SmartTRAKDataGridView.DataBindingComplete, AddressOf SmartTRAKDataGridView_DataBindingComplete
+    End Sub
+
+    ' Mono's DataGridView makes no column for a Byte() field; the SmartTRAK decoders read the
+    ' Log and Profile cells of the current row, and other cells by their place in the Dives table,
+    ' so the two go in at their own places once the grid has made the others.
+    Private Sub SmartTRAKDataGridView_DataBindingComplete(ByVal sender As System.Object, ByVal e As DataGridViewBindingCompleteEventArgs)
         For Each aName As String In New String() {"Log", "Profile"}
             If Not SmartTRAKDataGridView.Columns.Contains(aName) Then
-                SmartTRAKDataGridView.Columns.Add(New DataGridViewTextBoxColumn With {.Name = aName, .DataPropertyName = aName})
+                SmartTRAKDataGridView.Columns.Insert(CalcsSmartTRAK.SmartTRAKDataSet.Dives.Columns(aName).Ordinal, New DataGridViewTextBoxColumn With {.Name = aName, .DataPropertyName = aName})
             End If
         Next
     End Sub
@@ -197,7 +207,7 @@ Partial Public Class Form1
     Private Sub DoImportUnit(ByVal aFrom As Label, ByVal aTo As Label, ByVal aFactor As Double, ByVal aOffset As Double, ByVal aFormat As String)
         If aImportUnitConverting Or Not IsNumeric(aFrom.Text) Then Exit Sub
         aImportUnitConverting = True
-        aTo.Text = Format(CDbl(aFrom.Text) * aFactor + aOffset, aFormat)
+        aTo.Text = If(aImportLabelsResetting, aFrom.Text, Format(CDbl(aFrom.Text) * aFactor + aOffset, aFormat))
         aImportUnitConverting = False
     End Sub
 
