@@ -37,7 +37,7 @@ Module BindingFollowRow
             source.Position = e.NewIndex
         ElseIf e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = source.Position Then
             For Each b As Binding In source.CurrencyManager.Bindings
-                If e.PropertyDescriptor Is Nothing OrElse b.BindingMemberInfo.BindingField = e.PropertyDescriptor.Name Then b.ReadValue()
+                If e.PropertyDescriptor IsNot Nothing AndAlso b.BindingMemberInfo.BindingField = e.PropertyDescriptor.Name Then b.ReadValue()
             Next
         End If
     End Sub
