@@ -9,7 +9,6 @@ Partial Module Calcs
     ''' </summary>
     Sub DoConnectDatabase()
 
-        LayAsideBlankRows()
 PleaseTryAgain1:
 
         aConnectingDatabaseName = "BuddyDetails"
@@ -281,7 +280,6 @@ PleaseTryAgain4:
         ' "MyDives.mdb" has length 11, so Remove(7) gives "MyDives". A name shorter than four
         ' characters makes Remove throw, which lands in CouldNotConnect6.
         Form1.DatabaseNameLabel.Text = DBName.Remove((DBNamelength) - 4)
-        PutBackBlankRows()
 
         ' Without this exit, a successful load would fall through into the error handlers and
         ' close the form.

@@ -4,7 +4,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
-        MakeAddedRowCurrent(BuddyListBindingNavigator, ClubListBindingNavigator, SiteListBindingNavigator, KitTypeBindingNavigator,
+        LayAsideBlankRows(Me, BuddyListBindingNavigator, ClubListBindingNavigator, SiteListBindingNavigator, KitTypeBindingNavigator,
                             KitDetailsBindingNavigator, DiveSiteBindingNavigator, DiveKitBindingNavigator, DiveKitNumberBindingNavigator,
                             DiveKitLabelsBindingNavigator, DiveProfileBindingNavigator, DiveProfileComputerBindingNavigator, DivePhotosBindingNavigator,
                             CalcsPDA.PDASyncSiteBindingNavigator, CalcsPDA.PDASyncKitBindingNavigator, CalcsPDA.PDASyncProfileBindingNavigator,
