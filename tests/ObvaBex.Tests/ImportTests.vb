@@ -13,7 +13,7 @@ Public Class ImportTests
     ' Mono's file dialog is a modal form: the name is typed into its file name box and Open is
     ' clicked, which sets FileName and closes it with OK. A name that does not exist gets the
     ' dialog's own message box and the dialog stays open: the user then cancels it.
-    Private Shared Sub AnswerFileDialog(dialog As FileDialog, file As String)
+    Friend Shared Sub AnswerFileDialog(dialog As FileDialog, file As String)
         TestHost.OnModal(Function(m As Form)
                              Dim box = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                              CType(box.GetValue(dialog), ComboBox).Text = file
@@ -28,7 +28,7 @@ Public Class ImportTests
         b.PerformClick()
     End Sub
 
-    Private Shared Sub ChooseDatabase(f As Form1, make As String, file As String)
+    Friend Shared Sub ChooseDatabase(f As Form1, make As String, file As String)
         aChosenPannelButton = 5
         Calcs.DoPannelButtonClick()
         f.Activate()
@@ -42,12 +42,12 @@ Public Class ImportTests
         f.DatabaseLocationButton.PerformClick()
     End Sub
 
-    Private Shared Sub SelectDive(f As Form1, index As Integer)
+    Friend Shared Sub SelectDive(f As Form1, index As Integer)
         f.ImportListBox.Focus()
         f.ImportListBox.SelectedIndex = index
     End Sub
 
-    Private Shared Function VendorFile(make As String) As String
+    Friend Shared Function VendorFile(make As String) As String
         Directory.CreateDirectory(VendorDir)
         Select Case make
             Case "Suunto" : Return VendorFiles.Suunto(VendorDir)
