@@ -13,7 +13,7 @@ Public Class ImportTests
     ' Mono's file dialog is a modal form: the name is typed into its file name box and Open is
     ' clicked, which sets FileName and closes it with OK. A name that does not exist gets the
     ' dialog's own message box and the dialog stays open: the user then cancels it.
-    Private Shared Sub AnswerFileDialog(dialog As FileDialog, file As String)
+    Friend Shared Sub AnswerFileDialog(dialog As FileDialog, file As String)
         TestHost.OnModal(Function(m As Form)
                              Dim box = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                              CType(box.GetValue(dialog), ComboBox).Text = file
