@@ -59,6 +59,10 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub PrintDocuments_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles LogPrintDocument.BeginPrint, FrontPagePrintDocument.BeginPrint, BuddyDetailsPrintDocument.BeginPrint, BuddyListPrintDocument.BeginPrint, ClubDetailsPrintDocument.BeginPrint, ClubListPrintDocument.BeginPrint, ClubMapPrintDocument.BeginPrint, SiteDetailsPrintDocument.BeginPrint, SiteListPrintDocument.BeginPrint, SiteMapPrintDocument.BeginPrint, KitDetailsPrintDocument.BeginPrint, KitListPrintDocument.BeginPrint, DefaultKitListPrintDocument.BeginPrint, PrintKitCheckLitsDocument.BeginPrint, TrainingPrintDocument.BeginPrint, AllOrgTrainingPrintDocument.BeginPrint
+        OriginAtMarginsPrintController.Attach(CType(sender, PrintDocument))
+    End Sub
+
     Private Sub LogPrintPreviewControl_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LogPrintPreviewControl.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             LogPrintPreviewControl.Zoom = LogPrintPreviewControl.Zoom + 0.1
