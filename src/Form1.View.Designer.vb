@@ -9756,6 +9756,7 @@ Partial Class Form1
         Me.PrintMarginRadioButton1.Size = New System.Drawing.Size(124, 22)
         Me.PrintMarginRadioButton1.TabIndex = 0
         Me.PrintMarginRadioButton1.Text = "Print Margin 1"
+        Me.PrintMarginRadioButton1.Checked = True
         Me.PrintMarginRadioButton1.UseVisualStyleBackColor = True
         '
         'PrintMarginRadioButton2
