@@ -62,4 +62,20 @@ Module BindingFollowRow
         Next
     End Sub
 
+    ''' <summary>
+    ''' A box whose caller sets a missing file itself (the error image shows, as on .NET) loads on its
+    ''' own; Mono does not count a picture so loaded as the location's, so an empty location would
+    ''' leave it. Each load that ends marks it so.
+    ''' </summary>
+    Sub ClearPicturesOnEmptyLocation(ParamArray boxes() As PictureBox)
+        For Each box In boxes
+            RemoveHandler box.LoadCompleted, AddressOf MarkLoadedFromLocation
+            AddHandler box.LoadCompleted, AddressOf MarkLoadedFromLocation
+        Next
+    End Sub
+
+    Private Sub MarkLoadedFromLocation(sender As Object, e As AsyncCompletedEventArgs)
+        GetType(PictureBox).GetField("image_from_url", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(sender, True)
+    End Sub
+
 End Module

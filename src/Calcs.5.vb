@@ -59,6 +59,7 @@ Partial Module Calcs
         BindDivePhotos()
         FollowRows(BuddyDetailsBindingSource, ClubDetailsBindingSource, SiteDetailsBindingSource, KitDetailsBindingSource, DiveSiteBindingSource)
         LoadPicturesAtOnce(Form1.ClubSketchPictureBox, Form1.SiteSketchPictureBox, Form1.BuddyPictureBox)
+        ClearPicturesOnEmptyLocation(Form1.PhotosPictureBox)
 
     End Sub
 
