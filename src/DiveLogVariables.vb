@@ -159,7 +159,7 @@ Module DiveLogVariables
     ''' The binding sources, grids and navigators here point at whichever control a form last
     ''' stored. After that form closes they still refer to its disposed controls until reassigned.
     ''' </summary>
-    Public BuddyDetailsBindingSource As New BindingSource
+    Public BuddyDetailsBindingSource As New WriteBackBindingSource
     Public SiteBuddyDetailsBindingSource As BindingSource
     Public BuddyDetailsDataGridView As New DataGridView
     Public aPathToBuddyFile As String
@@ -212,7 +212,7 @@ Module DiveLogVariables
     Public ClubTabelAdapterManager As New A_ClubsACCESSDatabaseDataSetTableAdapters.TableAdapterManager
     Public ClubDetailsTableAdapter As New A_ClubsACCESSDatabaseDataSetTableAdapters.ClubDetailsTableAdapter
     Public ClubListBindingNavigator As New BindingNavigator(True)
-    Public ClubDetailsBindingSource As New BindingSource
+    Public ClubDetailsBindingSource As New WriteBackBindingSource
     Public BuddyClubDetailsBindingSource As BindingSource
     Public ClubDetailsDataGridView As New DataGridView
     Public aPathToClubFile As String
@@ -242,7 +242,7 @@ Module DiveLogVariables
     Public SiteTabelAdapterManager As New A_DiveSitesACCESSDataSetTableAdapters.TableAdapterManager
     Public SiteDetailsTableAdapter As New A_DiveSitesACCESSDataSetTableAdapters.SiteDetailsTableAdapter
     Public SiteListBindingNavigator As New BindingNavigator(True)
-    Public SiteDetailsBindingSource As New BindingSource
+    Public SiteDetailsBindingSource As New WriteBackBindingSource
     Public SiteSiteDetailsBindingSource As BindingSource
     Public SiteDetailsDataGridView As New DataGridView
     Public aPathToSiteFile As String
@@ -288,7 +288,7 @@ Module DiveLogVariables
     Public A_TrainingRecordACCESSDatabaseDataSet As New A_TrainingACCESSDatabaseDataSet
     Public A_TrainingRecordACCESSDatabaseTabelAdapterManager As New A_TrainingACCESSDatabaseDataSetTableAdapters.TableAdapterManager
     Public UserDetailsTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.UserDetailsTableAdapter
-    Public UserDetailsBindingSource As New BindingSource
+    Public UserDetailsBindingSource As New WriteBackBindingSource
     Public UserDetailsDataGridView As New DataGridView
 
     Public QualificationTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.BuddyQualTableAdapter
@@ -304,79 +304,79 @@ Module DiveLogVariables
     Public QualificationBindingSourceSite As New BindingSource
 
     Public TrainingCheckBox_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_RecTableAdapter
-    Public TrainingCheckBox_RecBindingSource As New BindingSource
+    Public TrainingCheckBox_RecBindingSource As New WriteBackBindingSource
     Public TrainingCheckBox_RecDataGridView As New DataGridView
     Public TrainingCheckBox_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ProTableAdapter
-    Public TrainingCheckBox_ProBindingSource As New BindingSource
+    Public TrainingCheckBox_ProBindingSource As New WriteBackBindingSource
     Public TrainingCheckBox_ProDataGridView As New DataGridView
     Public TrainingCheckBox_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_TecTableAdapter
-    Public TrainingCheckBox_TecBindingSource As New BindingSource
+    Public TrainingCheckBox_TecBindingSource As New WriteBackBindingSource
     Public TrainingCheckBox_TecDataGridView As New DataGridView
     Public TrainingCheckBox_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_CavTableAdapter
-    Public TrainingCheckBox_CavBindingSource As New BindingSource
+    Public TrainingCheckBox_CavBindingSource As New WriteBackBindingSource
     Public TrainingCheckBox_CavDataGridView As New DataGridView
     Public TrainingCheckBox_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_ComTableAdapter
-    Public TrainingCheckBox_ComBindingSource As New BindingSource
+    Public TrainingCheckBox_ComBindingSource As New WriteBackBindingSource
     Public TrainingCheckBox_ComDataGridView As New DataGridView
     Public TrainingCheckBox_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBox_SpecTableAdapter
-    Public TrainingCheckBox_SpecBindingSource As New BindingSource
+    Public TrainingCheckBox_SpecBindingSource As New WriteBackBindingSource
     Public TrainingCheckBox_SpecDataGridView As New DataGridView
 
     Public TrainingCertificateNumber_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_RecTableAdapter
-    Public TrainingCertificateNumber_RecBindingSource As New BindingSource
+    Public TrainingCertificateNumber_RecBindingSource As New WriteBackBindingSource
     Public TrainingCertificateNumber_RecDataGridView As New DataGridView
     Public TrainingCertificateNumber_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ProTableAdapter
-    Public TrainingCertificateNumber_ProBindingSource As New BindingSource
+    Public TrainingCertificateNumber_ProBindingSource As New WriteBackBindingSource
     Public TrainingCertificateNumber_ProDataGridView As New DataGridView
     Public TrainingCertificateNumber_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_TecTableAdapter
-    Public TrainingCertificateNumber_TecBindingSource As New BindingSource
+    Public TrainingCertificateNumber_TecBindingSource As New WriteBackBindingSource
     Public TrainingCertificateNumber_TecDataGridView As New DataGridView
     Public TrainingCertificateNumber_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_CavTableAdapter
-    Public TrainingCertificateNumber_CavBindingSource As New BindingSource
+    Public TrainingCertificateNumber_CavBindingSource As New WriteBackBindingSource
     Public TrainingCertificateNumber_CavDataGridView As New DataGridView
     Public TrainingCertificateNumber_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_ComTableAdapter
-    Public TrainingCertificateNumber_ComBindingSource As New BindingSource
+    Public TrainingCertificateNumber_ComBindingSource As New WriteBackBindingSource
     Public TrainingCertificateNumber_ComDataGridView As New DataGridView
     Public TrainingCertificateNumber_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCertificateNumber_SpecTableAdapter
-    Public TrainingCertificateNumber_SpecBindingSource As New BindingSource
+    Public TrainingCertificateNumber_SpecBindingSource As New WriteBackBindingSource
     Public TrainingCertificateNumber_SpecDataGridView As DataGridView
 
     Public TrainingCheckBoxLabel_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_RecTableAdapter
-    Public TrainingCheckBoxLabel_RecBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_RecBindingSource As New WriteBackBindingSource
     Public TrainingCheckBoxLabel_RecDataGridView As New DataGridView
     Public TrainingCheckBoxLabel_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ProTableAdapter
-    Public TrainingCheckBoxLabel_ProBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_ProBindingSource As New WriteBackBindingSource
     Public TrainingCheckBoxLabel_ProDataGridView As New DataGridView
     Public TrainingCheckBoxLabel_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_TecTableAdapter
-    Public TrainingCheckBoxLabel_TecBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_TecBindingSource As New WriteBackBindingSource
     Public TrainingCheckBoxLabel_TecDataGridView As New DataGridView
     Public TrainingCheckBoxLabel_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_CavTableAdapter
-    Public TrainingCheckBoxLabel_CavBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_CavBindingSource As New WriteBackBindingSource
     Public TrainingCheckBoxLabel_CavDataGridView As New DataGridView
     Public TrainingCheckBoxLabel_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_ComTableAdapter
-    Public TrainingCheckBoxLabel_ComBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_ComBindingSource As New WriteBackBindingSource
     Public TrainingCheckBoxLabel_ComDataGridView As New DataGridView
     Public TrainingCheckBoxLabel_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingCheckBoxLabel_SpecTableAdapter
-    Public TrainingCheckBoxLabel_SpecBindingSource As New BindingSource
+    Public TrainingCheckBoxLabel_SpecBindingSource As New WriteBackBindingSource
     Public TrainingCheckBoxLabel_SpecDataGridView As New DataGridView
 
     Public TrainingDate_RecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_RecTableAdapter
-    Public TrainingDate_RecBindingSource As New BindingSource
+    Public TrainingDate_RecBindingSource As New WriteBackBindingSource
     Public TrainingDate_RecDataGridView As New DataGridView
     Public TrainingDate_ProTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ProTableAdapter
-    Public TrainingDate_ProBindingSource As New BindingSource
+    Public TrainingDate_ProBindingSource As New WriteBackBindingSource
     Public TrainingDate_ProDataGridView As New DataGridView
     Public TrainingDate_TecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_TecTableAdapter
-    Public TrainingDate_TecBindingSource As New BindingSource
+    Public TrainingDate_TecBindingSource As New WriteBackBindingSource
     Public TrainingDate_TecDataGridView As New DataGridView
     Public TrainingDate_CavTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_CavTableAdapter
-    Public TrainingDate_CavBindingSource As New BindingSource
+    Public TrainingDate_CavBindingSource As New WriteBackBindingSource
     Public TrainingDate_CavDataGridView As New DataGridView
     Public TrainingDate_ComTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_ComTableAdapter
-    Public TrainingDate_ComBindingSource As New BindingSource
+    Public TrainingDate_ComBindingSource As New WriteBackBindingSource
     Public TrainingDate_ComDataGridView As New DataGridView
     Public TrainingDate_SpecTableAdapter As New A_TrainingACCESSDatabaseDataSetTableAdapters.TrainingDate_SpecTableAdapter
-    Public TrainingDate_SpecBindingSource As New BindingSource
+    Public TrainingDate_SpecBindingSource As New WriteBackBindingSource
     Public TrainingDate_SpecDataGridView As New DataGridView
 
     Public aPathToTrainingFile As String
@@ -390,11 +390,11 @@ Module DiveLogVariables
     Public A_KitRecordACCESSDatabaseTabelAdapterManager As New A_DiveKitACCESSDataSetTableAdapters.TableAdapterManager
     Public KitTypeTableAdapter As New A_DiveKitACCESSDataSetTableAdapters.KitTypeTableAdapter
     Public KitTypeBindingNavigator As New BindingNavigator(True)
-    Public KitTypeBindingSource As New BindingSource
+    Public KitTypeBindingSource As New WriteBackBindingSource
     Public KitTypeDataGridView As New DataGridView
     Public KitDetailsTableAdapter As New A_DiveKitACCESSDataSetTableAdapters.KitDetailsTableAdapter
     Public KitDetailsBindingNavigator As New BindingNavigator(True)
-    Public KitDetailsBindingSource As New BindingSource
+    Public KitDetailsBindingSource As New WriteBackBindingSource
     Public KitDetailsDataGridView As New DataGridView
 
     Public aKitIDNumber As Integer
@@ -428,7 +428,7 @@ Module DiveLogVariables
     Public A_LogACCESSTabelAdapterManager As New A_DiveLogACCESSDatabaseDataSetTableAdapters.TableAdapterManager
     Public DiveSiteTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveSiteTableAdapter
     Public DiveSiteBindingNavigator As New BindingNavigator(True)
-    Public DiveSiteBindingSource As New BindingSource
+    Public DiveSiteBindingSource As New WriteBackBindingSource
     Public DiveSiteDataGridView As New DataGridView
     Public aLogFileChanged As Boolean
     Public aDiveNumberChanged As Boolean
@@ -487,15 +487,15 @@ Module DiveLogVariables
     Public aBottomTemperature As Single
     Public DiveKitTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitTableAdapter
     Public DiveKitBindingNavigator As New BindingNavigator(True)
-    Public DiveKitBindingSource As New BindingSource
+    Public DiveKitBindingSource As New WriteBackBindingSource
     Public DiveKitDataGridView As New DataGridView
     Public DiveKitNumberTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitNumberTableAdapter
     Public DiveKitNumberBindingNavigator As New BindingNavigator(True)
-    Public DiveKitNumberBindingSource As New BindingSource
+    Public DiveKitNumberBindingSource As New WriteBackBindingSource
     Public DiveKitNumberDataGridView As New DataGridView
     Public DiveKitLabelsTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveKitLabelsTableAdapter
     Public DiveKitLabelsBindingNavigator As New BindingNavigator(True)
-    Public DiveKitLabelsBindingSource As New BindingSource
+    Public DiveKitLabelsBindingSource As New WriteBackBindingSource
     Public DiveKitLabelsDataGridView As New DataGridView
 
 
@@ -557,7 +557,7 @@ Module DiveLogVariables
     Public aLogKitDataName As String
     Public DiveProfileTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileTableAdapter
     Public DiveProfileBindingNavigator As New BindingNavigator(True)
-    Public DiveProfileBindingSource As New BindingSource
+    Public DiveProfileBindingSource As New WriteBackBindingSource
     Public DiveProfileDataGridView As New DataGridView
     Public aNewDiveProfileComputerRow As A_DiveLogACCESSDatabaseDataSet.DiveProfileComputerRow
     Public aDiveProfileNumber As Integer
@@ -739,7 +739,7 @@ Module DiveLogVariables
 
     Public DiveProfileComputerTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DiveProfileComputerTableAdapter
     Public DiveProfileComputerBindingNavigator As New BindingNavigator(True)
-    Public DiveProfileComputerBindingSource As New BindingSource
+    Public DiveProfileComputerBindingSource As New WriteBackBindingSource
     Public DiveProfileComputerDataGridView As New DataGridView
     Public aDCRowNumber As Integer
     Public aDiveComputerProfileRowCount As Integer
@@ -947,7 +947,7 @@ Module DiveLogVariables
 
     Public DivePhotosTableAdapter As New A_DiveLogACCESSDatabaseDataSetTableAdapters.DivePhotosTableAdapter
     Public DivePhotosBindingNavigator As New BindingNavigator(True)
-    Public DivePhotosBindingSource As New BindingSource
+    Public DivePhotosBindingSource As New WriteBackBindingSource
     Public DivePhotosDataGridView As New DataGridView
     Public aPhotoLinksNumber As Integer
     Public PhotoLinksRowNumber As Integer
