@@ -106,9 +106,6 @@ Partial Public Class Form1
     Private Sub DoImportDive()
 
         DoImportRefresh()
-        Dim aBindings As New List(Of Binding)
-        DoLogBindings(Me, aBindings)
-        Dim aBefore As List(Of Object) = aBindings.ConvertAll(Function(b) CallByName(b.Control, b.PropertyName, CallType.Get))
 
         If aComputerMake = "Oceanic" Or aComputerMake = "Aeris" Or aComputerMake = "Sherwood" Then
             CalcsOceanLog.DoImportValues()
@@ -130,25 +127,12 @@ Partial Public Class Form1
             CalcsSmartTRAK.DoImportComputerProfile()
         End If
 
-        ' .NET's EndEdit takes in the values written into bound controls; Mono's does not.
-        For i As Integer = 0 To aBindings.Count - 1
-            If Not Equals(CallByName(aBindings(i).Control, aBindings(i).PropertyName, CallType.Get), aBefore(i)) Then aBindings(i).WriteValue()
-        Next
+        ' EndEdit takes in the values the importers wrote into bound controls (WriteBackBindingSource).
         DiveProfileBindingSource.EndEdit()
         DiveSiteBindingSource.EndEdit()
         aDatabaseHasChanged = True
         aLogFileChanged = True
 
-    End Sub
-
-    ' The bindings of the log's own controls, which the importers fill.
-    Private Sub DoLogBindings(ByVal aParent As Control, ByVal aBindings As List(Of Binding))
-        For Each aControl As Control In aParent.Controls
-            For Each aBinding As Binding In aControl.DataBindings
-                If aBinding.DataSource Is DiveSiteBindingSource Or aBinding.DataSource Is DiveProfileBindingSource Or aBinding.DataSource Is DiveKitBindingSource Then aBindings.Add(aBinding)
-            Next
-            DoLogBindings(aControl, aBindings)
-        Next
     End Sub
 
 #End Region
