@@ -50,7 +50,7 @@ Public Class WriteBackBindingSource
                 If Position < 0 OrElse Showing() Then Return
                 If Not _changed.ContainsKey(binding) Then _changed.Add(binding, Current)
             End Sub
-        ComponentModel.TypeDescriptor.GetEvents(binding.Control)(binding.PropertyName & "Changed")?.AddEventHandler(binding.Control, changed)
+        ComponentModel.TypeDescriptor.GetEvents(binding.Control).Find(binding.PropertyName & "Changed", True)?.AddEventHandler(binding.Control, changed)
         If TypeOf binding.Control Is UpDownBase Then AddHandler binding.Control.TextChanged, changed
     End Sub
 
