@@ -57,7 +57,7 @@ Partial Module Calcs
         BindDiveProfile()
         BindDiveProfileComputer()
         BindDivePhotos()
-        FollowRows(BuddyDetailsBindingSource, ClubDetailsBindingSource, SiteDetailsBindingSource, KitDetailsBindingSource, DiveSiteBindingSource)
+        FollowRows(BuddyDetailsBindingSource, ClubDetailsBindingSource, SiteDetailsBindingSource, KitDetailsBindingSource, DiveSiteBindingSource, CalcsPDA.PDASyncSiteBindingSource)
         LoadPicturesAtOnce(Form1.ClubSketchPictureBox, Form1.SiteSketchPictureBox, Form1.BuddyPictureBox)
         ClearPicturesOnEmptyLocation(Form1.PhotosPictureBox)
 

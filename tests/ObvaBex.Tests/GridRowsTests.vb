@@ -53,7 +53,7 @@ Public Class GridRowsTests
 
     ''' <summary>
     ''' Export To PDA 3 adds a PDA dive, which sorts first, and exports the log with its samples
-    ''' into it; the sync file holds the two dives it had and the exported one.
+    ''' into it, its name with its number; the sync file holds the two dives it had and the exported one.
     ''' </summary>
     <Fact>
     Public Sub ExportToPda3WritesTheLogIntoANewPdaDive()
@@ -73,11 +73,12 @@ Public Class GridRowsTests
             f.OpenFileDialog = New OpenFileDialog
             ImportTests.AnswerFileDialog(f.OpenFileDialog, handheld)
             UserClick(f.PDA_To_Temp_Button)
+            CType(DiveSiteBindingSource.Current, DataRowView)("DiveSiteName") = "Blue Hole"
             UserClick(f.ExportToPDAButton03)
 
             Using db As New SqliteConnection("Data Source=" & Path.Combine(TestHost.DocumentsDir, "PDA Sync File", "DiveLog.sdf"))
                 db.Open()
-                Using cmd As New SqliteCommand("SELECT COUNT(*) FROM DiveSite UNION ALL SELECT COUNT(*) FROM DiveProfileComputer WHERE ID = (SELECT ID FROM DiveSite WHERE DiveNumber = 102)", db)
+                Using cmd As New SqliteCommand("SELECT COUNT(*) FROM DiveSite UNION ALL SELECT COUNT(*) FROM DiveProfileComputer WHERE ID = (SELECT ID FROM DiveSite WHERE DiveNumber = 102 AND DiveSiteName = 'Blue Hole')", db)
                     Using r = cmd.ExecuteReader()
                         Assert.True(r.Read() AndAlso r.GetInt64(0) = 3 AndAlso r.Read() AndAlso r.GetInt64(0) = 4)
                     End Using
