@@ -3,12 +3,6 @@ Imports Xunit
 
 Public Class AddressBookDataTests
 
-    Private Shared Sub UserFocus(c As Control)
-        c.FindForm().Activate()
-        c.Focus()
-        Assert.True(c.Focused, c.Name)
-    End Sub
-
     ''' <summary>
     ''' A buddy added with the buddy panel's Add New and named in its boxes is listed under its
     ''' name, written by DoSaveDatabase and read back by a fresh DoConnectDatabase; editing it

@@ -7,12 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class FollowRowTests
 
-    Private Shared Sub UserFocus(c As Control)
-        c.FindForm().Activate()
-        c.Focus()
-        Assert.True(c.Focused, c.Name)
-    End Sub
-
     Private Shared Sub UserType(box As TextBox, text As String, nextControl As Control)
         UserFocus(box)
         box.Text = text
@@ -23,11 +17,6 @@ Public Class FollowRowTests
     Private Shared Sub UserChoose(list As ListBox, index As Integer)
         UserFocus(list)
         list.SelectedIndex = index
-    End Sub
-
-    Private Shared Sub UserClick(b As Button)
-        UserFocus(b)
-        b.PerformClick()
     End Sub
 
     ''' <summary>

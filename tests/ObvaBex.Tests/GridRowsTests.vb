@@ -7,13 +7,6 @@ Imports ObvaBex
 ''' </summary>
 Public Class GridRowsTests
 
-    Private Shared Sub UserClick(b As Button)
-        b.FindForm().Activate()
-        Application.DoEvents()
-        b.Focus()
-        b.PerformClick()
-    End Sub
-
     ''' <summary>The log on show, numbered 1, takes the second Suunto dive with its four samples.</summary>
     Private Shared Sub ImportDiveWithSamples(f As Form1)
         CType(DiveSiteBindingSource.Current, DataRowView)("DiveNumber") = 1

@@ -5,13 +5,6 @@ Imports Xunit
 ' focuses the control first, then changes or clicks it (Mono gives focus once the form is activated).
 Public Class HandlersTests
 
-    Private Shared Sub UserClick(b As Button)
-        b.FindForm().Activate()
-        b.Focus()
-        Assert.True(b.Focused, b.Name)
-        b.PerformClick()
-    End Sub
-
     Private Shared Sub UserTick(c As CheckBox)
         c.FindForm().Activate()
         c.Focus()

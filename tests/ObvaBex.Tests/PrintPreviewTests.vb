@@ -8,19 +8,6 @@ Imports Xunit
 ''' </summary>
 Public Class PrintPreviewTests
 
-    ' A user reaches a button by opening its panel; the handlers act only on a focused button.
-    Private Shared Sub ClickFocused(button As Button)
-        Dim c As Control = button
-        While c IsNot Nothing
-            c.Visible = True
-            c = c.Parent
-        End While
-        button.Focus()
-        Application.DoEvents()
-        Assert.True(button.Focused)
-        button.PerformClick()
-    End Sub
-
     ' The control's picture as it paints itself, the preview pages it holds included.
     Private Shared Function Picture(control As Control) As Bitmap
         Dim b As New Bitmap(control.Width, control.Height)

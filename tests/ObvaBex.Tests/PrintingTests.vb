@@ -54,19 +54,6 @@ Public Class PrintingTests
         Return record.Row
     End Function
 
-    ' A user reaches a button by opening its panel; the handlers act only on a focused button.
-    Private Shared Sub ClickFocused(button As Button)
-        Dim c As Control = button
-        While c IsNot Nothing
-            c.Visible = True
-            c = c.Parent
-        End While
-        button.Focus()
-        Application.DoEvents()
-        Assert.True(button.Focused)
-        button.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub LogPageIsDrawnByItsHandler()
         Dim f As Form1 = TestHost.StartForm()

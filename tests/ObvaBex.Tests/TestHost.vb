@@ -66,6 +66,32 @@ Public Module TestHost
         _form = Nothing
     End Sub
 
+    ''' <summary>The user goes into the control: Form1's handlers act only on the focused control
+    ''' (Mono gives focus once the form is activated).</summary>
+    Public Sub UserFocus(c As Control)
+        c.FindForm().Activate()
+        c.Focus()
+        Assert.True(c.Focused, c.Name)
+    End Sub
+
+    Public Sub UserClick(b As ButtonBase)
+        UserFocus(b)
+        CObj(b).PerformClick()
+    End Sub
+
+    ''' <summary>A user reaches a button by opening its panel; the handlers act only on a focused button.</summary>
+    Public Sub ClickFocused(button As Button)
+        Dim c As Control = button
+        While c IsNot Nothing
+            c.Visible = True
+            c = c.Parent
+        End While
+        button.Focus()
+        Application.DoEvents()
+        Assert.True(button.Focused)
+        button.PerformClick()
+    End Sub
+
     ''' <summary>Calls handler for each modal form other than a message box; the handler sets the
     ''' form's fields and closes it (DialogResult), returning True when it did.</summary>
     Public Sub OnModal(handler As Func(Of Form, Boolean))

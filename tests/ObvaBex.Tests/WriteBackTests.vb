@@ -6,14 +6,6 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Class WriteBackTests
 
-    ' Buttons and radio buttons alike.
-    Private Shared Sub UserClick(b As ButtonBase)
-        b.FindForm().Activate()
-        b.Focus()
-        Assert.True(b.Focused, b.Name)
-        CObj(b).PerformClick()
-    End Sub
-
     ' The user types or picks a value: the control has the focus when it changes.
     Private Shared Sub UserSets(c As Control, [property] As String, value As Object)
         c.FindForm().Activate()
