@@ -160,17 +160,12 @@ Partial Public Class Form1
         For Each aTable As DataTable In New DataTable() {A_LogACCESSDatabaseDataSet.DiveKit, A_LogACCESSDatabaseDataSet.DiveKitNumber, _
                                                          A_LogACCESSDatabaseDataSet.DiveKitLabels, A_LogACCESSDatabaseDataSet.DiveProfile}
             Dim aRow As DataRow = aTable.NewRow()
-            ' The kit boxes take their captions from the labels row; the first log's are copied.
-            If aTable Is A_LogACCESSDatabaseDataSet.DiveKitLabels Then
-                Dim aFirstLabels As DataRow = aTable.Select("", "ID")(0)
-                For aColumn As Integer = 2 To aTable.Columns.Count - 1
-                    aRow(aColumn) = aFirstLabels(aColumn)
-                Next
-            End If
             aRow("ID") = aNewLog("ID")
             aTable.Rows.Add(aRow)
         Next
         DiveSiteBindingSource.Position = DiveSiteBindingSource.Find("ID", aNewLog("ID"))
+        ' No kit is loaded yet: the kit boxes take the plain captions that Clear Selection gives.
+        Calcs.DoClearKit()
         DoLastLogNumber()
         Return True
     End Function

@@ -127,6 +127,17 @@ Public Class WriteBackTests
             Assert.Equal("1|1|0|1|7|8", Saved("NewDatabase.Log", "SELECT k.DiveKitHood || '|' || k.DiveKitGloves || '|' || k.DiveKitFullWet || '|' || k.DiveKitSemiDry || '|' ||
                 n.DiveKitHood || '|' || n.DiveKitGloves FROM DiveKit k JOIN DiveKitNumber n ON n.ID = k.ID"))
 
+            ' A new log has no kit loaded: its boxes and its labels row have the plain captions.
+            UserClick(f.SiteButton)
+            A_LogACCESSDatabaseDataSet.DiveSite.Rows(0)("DiveNumber") = 1
+            UserClick(f.NewLogButton)
+            UserClick(f.KitButton)
+            Assert.Equal("Hood", f.HoodCheckBox.Text)
+            Assert.Equal("Hood", f.HoodCheckBox.Text)
+            UserClick(f.SaveDatabaseButton)
+            Assert.Equal("Hood 007|Hood", Saved("NewDatabase.Log", "SELECT group_concat(DiveKitHood, '|') FROM (SELECT DiveKitHood FROM DiveKitLabels ORDER BY ID)"))
+            DiveSiteBindingSource.Position = 0
+
             UserClick(f.ClearSelectionButton)
             UserClick(f.SaveDatabaseButton)
             Assert.Equal("0|0|1", Saved("NewDatabase.Log", "SELECT DiveKitHood || '|' || DiveKitGloves || '|' || DiveKitSwim FROM DiveKit"))
