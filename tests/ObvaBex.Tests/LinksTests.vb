@@ -71,6 +71,7 @@ Public Class LinksTests
                 Click(b)
             Next
 
+            ' Each launch is a process of its own; they may log in any order.
             Assert.Equal({"IExplore.exe http://ann.example.org/",
                           "xdg-open mailto:ann@example.org",
                           "IExplore.exe http://maps.google.com/maps?q=1%2C%20High%20Street%2C%20Poole%2C%20UK",
@@ -80,7 +81,7 @@ Public Class LinksTests
                           "IExplore.exe http://site.example.org/",
                           "xdg-open mailto:site@example.org",
                           "IExplore.exe http://maps.google.com/maps?q=Studland",
-                          "IExplore.exe http://maps.google.com/maps?q=50.64%2C-1.92&t=k"}, Launched(10))
+                          "IExplore.exe http://maps.google.com/maps?q=50.64%2C-1.92&t=k"}.OrderBy(Function(l) l), Launched(10).OrderBy(Function(l) l))
         Finally
             TestHost.CloseForm(f)
         End Try
