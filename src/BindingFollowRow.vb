@@ -36,8 +36,10 @@ Module BindingFollowRow
             ' A new row, once committed, is moved and then added again, which steps the list off it.
             source.Position = e.NewIndex
         ElseIf e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = source.Position Then
+            ' A change of the whole row (an edit committed, with the values written while it was open)
+            ' names no column; .NET then shows the row again in all its controls.
             For Each b As Binding In source.CurrencyManager.Bindings
-                If e.PropertyDescriptor IsNot Nothing AndAlso b.BindingMemberInfo.BindingField = e.PropertyDescriptor.Name Then b.ReadValue()
+                If e.PropertyDescriptor Is Nothing OrElse b.BindingMemberInfo.BindingField = e.PropertyDescriptor.Name Then b.ReadValue()
             Next
         End If
     End Sub

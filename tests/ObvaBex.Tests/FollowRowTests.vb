@@ -92,4 +92,35 @@ Public Class FollowRowTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A sketch linked to a new club after its name and town were typed shows at once (the edit
+    ''' that holds it is committed as a whole), and again after another club.
+    ''' </summary>
+    <Fact>
+    Public Sub SketchLinkedAfterTypingShowsAtOnce()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim sketch = Path.Combine(TestHost.DocumentsDir, "typed.png")
+            Using picture As New Bitmap(80, 60)
+                picture.Save(sketch, Imaging.ImageFormat.Png)
+            End Using
+            UserClick(f.ClubPannelButton)
+            UserClick(f.NewClubButton)
+            UserType(f.ClubNameTextBox, "Plymouth", f.ClubTownTextBox)
+            UserType(f.ClubTownTextBox, "Exeter", f.ClubListBox)
+            f.OpenFileDialog = New OpenFileDialog
+            ImportTests.AnswerFileDialog(f.OpenFileDialog, sketch)
+            UserClick(f.LinkToClubSketchButton)
+            Assert.Equal(sketch, f.ClubSketchPictureBox.ImageLocation)
+            Assert.Equal(80, If(f.ClubSketchPictureBox.Image?.Width, 0))
+            UserClick(f.NewClubButton)
+            Assert.Null(f.ClubSketchPictureBox.Image)
+            UserChoose(f.ClubListBox, 1)
+            Assert.Equal("Plymouth", f.ClubNameTextBox.Text)
+            Assert.Equal(80, If(f.ClubSketchPictureBox.Image?.Width, 0))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
 End Class
