@@ -47,21 +47,37 @@ Public Class WriteBackBindingSource
         AddHandler binding.Format, Sub() WriteBack()
         Dim changed As EventHandler =
             Sub()
-                If Position < 0 OrElse Showing() Then Return
-                If Not _changed.ContainsKey(binding) Then _changed.Add(binding, Current)
+                If Position < 0 Then Return
+                Dim cause = ChangedBy()
+                If cause = "PushData" Then Return
+                ' Mono's combo takes the current item of a list rebuilt under it (the qualifications
+                ' of another organisation, the organisations read again); a DropDown combo on .NET
+                ' keeps the row's text, and no one has edited it.
+                If cause IsNot Nothing Then
+                    binding.ReadValue()
+                ElseIf Not _changed.ContainsKey(binding) Then
+                    _changed.Add(binding, Current)
+                End If
             End Sub
         ComponentModel.TypeDescriptor.GetEvents(binding.Control).Find(binding.PropertyName & "Changed", True)?.AddEventHandler(binding.Control, changed)
         If TypeOf binding.Control Is UpDownBase Then AddHandler binding.Control.TextChanged, changed
+        ' Mono's ComboBox raises no TextChanged when its text turns back to the item it showed last.
+        If TypeOf binding.Control Is ComboBox Then AddHandler CType(binding.Control, ComboBox).SelectedIndexChanged, changed
     End Sub
 
-    ' Whether Mono's Binding.PushData, a few calls up, is setting the control to show the row. The
-    ' frames are looked at one by one, as taking the whole stack each time is slow under Mono.
-    Private Shared Function Showing() As Boolean
+    ' The nearest of Mono's calls, a few up, that make a change no one has edited: Binding.PushData
+    ' setting the control to show the row, or a ListControl following its list (OnItemChanged,
+    ' OnPositionChanged) with none of the program's code between. The frames are looked at one by
+    ' one, as taking the whole stack each time is slow under Mono.
+    Private Shared Function ChangedBy() As String
+        Dim byProgram = False
         For depth As Integer = 1 To 30
             Dim method = New StackFrame(depth).GetMethod()
-            If method?.DeclaringType Is GetType(Binding) AndAlso method.Name = "PushData" Then Return True
+            If method?.DeclaringType Is GetType(Binding) AndAlso method.Name = "PushData" OrElse
+               Not byProgram AndAlso method?.DeclaringType Is GetType(ListControl) AndAlso {"OnItemChanged", "OnPositionChanged"}.Contains(method.Name) Then Return method.Name
+            byProgram = byProgram OrElse method?.DeclaringType?.Assembly Is GetType(Form1).Assembly AndAlso method.DeclaringType.DeclaringType IsNot GetType(WriteBackBindingSource)
         Next
-        Return False
+        Return Nothing
     End Function
 
     ' Changes made on a row that is no longer current are dropped, as the controls show another.

@@ -92,4 +92,41 @@ Public Class FollowRowTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A qualification typed for a buddy (the organisations list only 'None') is the one shown
+    ''' when the buddy file is read again and each buddy is picked, and the one saved.
+    ''' </summary>
+    <Fact>
+    Public Sub TypedQualificationIsShownAndSavedWithItsBuddy()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            UserClick(f.BuddyPannelButton)
+            For Each buddy In {"Adam|Reef|PADI|Rescue Diver", "Zoe|Marsh|BSAC|Sports Diver"}
+                Dim fields = buddy.Split("|"c)
+                f.BuddyListBindingNavigatorAddNewItem.PerformClick()
+                UserType(f.BuddyFirstNameTextBox, fields(0), f.BuddyLastNameTextBox)
+                UserType(f.BuddyLastNameTextBox, fields(1), f.BuddyOganizationComboBox)
+                f.BuddyOganizationComboBox.Text = fields(2)
+                UserFocus(f.BuddyQualificationComboBox)
+                f.BuddyQualificationComboBox.Text = fields(3)
+                UserFocus(f.BuddyListBox)
+            Next
+            ' The file is read again, as Open does, and the organisations with it.
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+            For Each pick In {"Adam Reef|Rescue Diver", "Zoe Marsh|Sports Diver", "Adam Reef|Rescue Diver"}
+                UserChoose(f.BuddyListBox, f.BuddyListBox.FindStringExact(pick.Split("|"c)(0)))
+                Assert.Equal(pick.Split("|"c)(1), f.BuddyQualificationComboBox.Text)
+            Next
+            Calcs.DoSaveDatabase()
+            Calcs.DoConnectDatabase()
+
+            Assert.Equal({"Adam Reef|PADI|Rescue Diver", "Zoe Marsh|BSAC|Sports Diver"},
+                         A_BuddyACCESSDatabaseDataSet.BuddyDetails.Select("", "BuddyFirstAndLastName").Select(
+                             Function(r) r("BuddyFirstAndLastName") & "|" & r("BuddyTrainingOrganization") & "|" & r("BuddyQualififation")))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
 End Class
