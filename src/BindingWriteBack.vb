@@ -6,12 +6,13 @@
 ''' controls (a chosen buddy, Load Kit, the table results, the totals) never reached the rows.
 ''' The binding sources whose edits the program ends are made as this class. It notes each such
 ''' change with the row on show, and writes the changes into that row, in one edit of it as .NET
-''' does, before the edit ends, before the row is shown again, and, for a list under another one,
-''' before the list above moves on. Edits left open on rows that are no longer current are ended
-''' with the current one, so that UpdateAll misses none of them.
+''' does, before the edit ends, before the row is shown again or the list moves off it, and, for
+''' a list under another one, before the list above moves on. Edits left open on rows that are no
+''' longer current are ended with the current one, so that UpdateAll misses none of them.
 ''' </summary>
 Public Class WriteBackBindingSource
     Inherits BindingSource
+    Implements ComponentModel.ICancelAddNew
 
     ' Each binding whose control changed since the binding last showed its value, with the row
     ' that was current then.
@@ -30,6 +31,25 @@ Public Class WriteBackBindingSource
             row.EndEdit()
         Next
     End Sub
+
+    ' Mono's CurrencyManager, ending the current edit before each move of its position, calls
+    ' EndNew with the row being left still current: what changed goes into that row here, left in
+    ' an open edit as Mono ends the row's edit first, and BindingSource's own EndNew, private to
+    ' it, runs after. A row that a sorted list moved off this index (BindingFollowRow) is not the
+    ' one current here, and its changes wait for it.
+    Private Sub EndNew(position As Integer) Implements ComponentModel.ICancelAddNew.EndNew
+        If _changed.Values.Any(Function(row) row Is Current) Then WriteBack()
+        BaseAddNew("EndNew").Invoke(Me, {position})
+    End Sub
+
+    Private Sub CancelNew(position As Integer) Implements ComponentModel.ICancelAddNew.CancelNew
+        BaseAddNew("CancelNew").Invoke(Me, {position})
+    End Sub
+
+    Private Shared Function BaseAddNew(name As String) As Reflection.MethodInfo
+        Dim map = GetType(BindingSource).GetInterfaceMap(GetType(ComponentModel.ICancelAddNew))
+        Return map.TargetMethods(Array.FindIndex(map.InterfaceMethods, Function(m) m.Name = name))
+    End Function
 
     ' The list above raises CurrentItemChanged before this list turns to the rows of its new item.
     Private Sub WriteBackBindingSource_DataSourceChanged(sender As Object, e As EventArgs) Handles Me.DataSourceChanged

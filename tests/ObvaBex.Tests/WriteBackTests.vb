@@ -36,25 +36,28 @@ Public Class WriteBackTests
     End Sub
 
     ' Load Kit needs an item of every kit type; Hood 007, Gloves 008 and the 12 litre Tank 003
-    ' are the default kit. They are saved and the program started again on its files, as a grid
-    ' whose list was empty at the start does not follow its kit type under Mono (another issue).
-    Private Shared Function WithKitItems(f As Form1) As Form1
+    ' are the default kit, with the tanks numbered in moreTanks as default tanks too. They are
+    ' saved and the program started again on its files, as a grid whose list was empty at the
+    ' start does not follow its kit type under Mono (another issue).
+    Private Shared Function WithKitItems(f As Form1, ParamArray moreTanks() As Integer) As Form1
         Dim defaults As New Dictionary(Of String, Integer) From {{"Hood", 7}, {"Gloves", 8}, {"Tank", 3}}
         Dim items = A_KitRecordACCESSDatabaseDataSet.KitDetails
         For Each type As DataRow In A_KitRecordACCESSDatabaseDataSet.KitType.Rows
             Dim isDefault = defaults.ContainsKey(type("DiveKitType"))
             Dim number As Integer = If(isDefault, defaults(type("DiveKitType")), 1)
-            Dim item = items.NewRow()
-            For Each column As DataColumn In items.Columns
-                If column.DataType Is GetType(Date) Then item(column) = Today
+            For Each n In If(type("DiveKitType") = "Tank", {number}.Concat(moreTanks), {number})
+                Dim item = items.NewRow()
+                For Each column As DataColumn In items.Columns
+                    If column.DataType Is GetType(Date) Then item(column) = Today
+                Next
+                item("DiveKitType") = type("DiveKitType")
+                item("KitIDNumber") = n
+                item("KitTypeAndNumber") = type("DiveKitType") & "  " & Format(n, "000")
+                item("KitPartOfDefaultKit") = isDefault
+                item("KitTotalDivedHours3") = 0
+                item("KitSize1") = "12"
+                items.Rows.Add(item)
             Next
-            item("DiveKitType") = type("DiveKitType")
-            item("KitIDNumber") = number
-            item("KitTypeAndNumber") = type("DiveKitType") & "  " & Format(number, "000")
-            item("KitPartOfDefaultKit") = isDefault
-            item("KitTotalDivedHours3") = 0
-            item("KitSize1") = "12"
-            items.Rows.Add(item)
         Next
         UserClick(f.SaveDatabaseButton)
         Return Restart(f)
@@ -253,6 +256,40 @@ Public Class WriteBackTests
             UserClick(f.SaveDatabaseButton)
 
             Assert.Equal("6.4|4.95", Saved("NewDatabase.Log", "SELECT DiveProfileH2LoadingValueComputer || '|' || DiveProfileO2LoadingValueComputer FROM DiveProfile"))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Kit Hours on one tank and then, picked in the list, on another: the hours of the tank left
+    ''' go into it as the list moves on, so both are saved.
+    ''' </summary>
+    <Fact>
+    Public Sub KitHoursOfTheTankLeftAreSaved()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f = WithKitItems(f, 5)
+            A_LogACCESSDatabaseDataSet.DiveSite.Rows(0)("DiveNumber") = 1
+            For Each dive In {New Integer() {40, 3}, New Integer() {50, 3}, New Integer() {65, 5}}
+                UserClick(f.KitButton)
+                UserClick(f.LoadKitButton)
+                CType(DiveKitNumberBindingSource.Current, DataRowView)("DiveKitTank01") = dive(1)
+                UserClick(f.ProfileButton)
+                UserSets(f.BottomTimePicker1, "Value", New Date(1960, 3, 9).AddMinutes(dive(0)))
+                UserClick(f.SiteButton)
+                If dive(0) <> 65 Then UserClick(f.NewLogButton)
+            Next
+            If Not f.EquipmentPanel.Visible Then UserClick(f.EquipmentPannelButton)
+            UserSets(f.KitTypeComboBox, "Text", "Tank")
+            For Each tank In {"Tank  005", "Tank  003"}
+                UserSets(f.KitDetailsListBox, "SelectedIndex", f.KitDetailsListBox.FindStringExact(tank))
+                UserClick(f.KitHoursButton)
+            Next
+            UserClick(f.SaveDatabaseButton)
+
+            Assert.Equal("3 1.5|5 1.1", Saved("DiveKit.tim", "SELECT group_concat(KitIDNumber || ' ' || KitTotalDivedHours1, '|')
+                FROM (SELECT * FROM KitDetails WHERE DiveKitType = 'Tank' ORDER BY KitIDNumber)"))
         Finally
             TestHost.CloseForm(f)
         End Try
