@@ -9,9 +9,6 @@ dotnet build tests/ObvaBex.Tests -v q -clp:ErrorsOnly -nologo
 bash stubs/printer.sh
 home=$(mktemp -d)
 results=$(mktemp -d)
-# The tests' files go to a temporary folder of their own: Mono's file dialog, shown on a crowded
-# /tmp, can take longer than the hang timeout.
-export TMPDIR=$(mktemp -d)
 set +e
 HOME=$home DOTNET_CLI_HOME=${DOTNET_CLI_HOME:-$HOME} NUGET_PACKAGES=${NUGET_PACKAGES:-$HOME/.nuget/packages} \
     MONO_IOMAP=all PATH="$root/stubs/bin:$PATH" \
