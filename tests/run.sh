@@ -9,6 +9,9 @@ dotnet build tests/ObvaBex.Tests -v q -clp:ErrorsOnly -nologo
 bash stubs/printer.sh
 home=$(mktemp -d)
 results=$(mktemp -d)
+# Mono's file dialog slows down on a crowded /tmp until the tests outlast the hang timeout, so the
+# run leaves nothing there.
+trap 'rm -rf "$home" "$results"' EXIT
 set +e
 HOME=$home DOTNET_CLI_HOME=${DOTNET_CLI_HOME:-$HOME} NUGET_PACKAGES=${NUGET_PACKAGES:-$HOME/.nuget/packages} \
     MONO_IOMAP=all PATH="$root/stubs/bin:$PATH" \
