@@ -9,11 +9,12 @@ dotnet build tests/ObvaBex.Tests -v q -clp:ErrorsOnly -nologo
 bash stubs/printer.sh
 home=$(mktemp -d)
 results=$(mktemp -d)
+scratch=$(mktemp -d)
 # Mono's file dialog slows down on a crowded /tmp until the tests outlast the hang timeout, so the
-# run leaves nothing there.
-trap 'rm -rf "$home" "$results"' EXIT
+# run leaves nothing there (the tests' files and the printer's PPD links go to the scratch folder).
+trap 'rm -rf "$home" "$results" "$scratch"' EXIT
 set +e
-HOME=$home DOTNET_CLI_HOME=${DOTNET_CLI_HOME:-$HOME} NUGET_PACKAGES=${NUGET_PACKAGES:-$HOME/.nuget/packages} \
+HOME=$home TMPDIR=$scratch DOTNET_CLI_HOME=${DOTNET_CLI_HOME:-$HOME} NUGET_PACKAGES=${NUGET_PACKAGES:-$HOME/.nuget/packages} \
     MONO_IOMAP=all PATH="$root/stubs/bin:$PATH" \
     xvfb-run -a -s "-screen 0 1024x768x24" \
     dotnet test tests/ObvaBex.Tests --no-build --blame-hang-timeout 120s --blame-hang-dump-type none \
