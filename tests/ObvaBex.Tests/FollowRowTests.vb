@@ -71,13 +71,7 @@ Public Class FollowRowTests
             Next
             UserChoose(f.ClubListBox, 1)
             f.OpenFileDialog = New OpenFileDialog
-            TestHost.OnModal(Function(m As Form)
-                                 Dim box = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                 CType(box.GetValue(f.OpenFileDialog), ComboBox).Text = sketch
-                                 m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                 Return True
-                             End Function)
-
+            ImportTests.AnswerFileDialog(f.OpenFileDialog, sketch)
             UserClick(f.LinkToClubSketchButton)
             Assert.Equal(20, If(f.ClubSketchPictureBox.Image?.Width, 0))
             UserChoose(f.ClubListBox, 0)
