@@ -8,15 +8,20 @@ Public Class CDecomp
             Dim ZipMem As New IO.Compression.GZipStream(toDecompressMem, _
                         System.IO.Compression.CompressionMode.Decompress)
             Dim sizedata(3) As Byte
-            ' The output length comes from four bytes starting five from the end, so input shorter
-            ' than five bytes fails.
-            toDecompressMem.Position = toDecompressMem.Length - 5
+            ' The output length comes from the last four bytes, so input shorter
+            ' than four bytes fails.
+            toDecompressMem.Position = toDecompressMem.Length - 4
             toDecompressMem.Read(sizedata, 0, 4)
             Dim originalsize As Integer = BitConverter.ToInt32(sizedata, 0)
             ' Rewind because the GZip reader shares this stream.
             toDecompressMem.Position = 0
             Dim byteDecompressed(originalsize - 1) As Byte
-            ZipMem.Read(byteDecompressed, 0, originalsize)
+            Dim totalRead As Integer = 0
+            Do While totalRead < originalsize
+                Dim bytesRead As Integer = ZipMem.Read(byteDecompressed, totalRead, originalsize - totalRead)
+                If bytesRead = 0 Then Exit Do
+                totalRead += bytesRead
+            Loop
             ZipMem.Dispose()
             toDecompressMem.Dispose()
             Return byteDecompressed
