@@ -36,7 +36,7 @@ Partial Module Calcs
         ' untick it and does not reset its colours or fonts, so a hidden row keeps its Checked
         ' value. A caption of "0" hides the row. Visual Basic's Or evaluates both sides, but both
         ' are plain property reads, so their order does not matter.
-        If Form1.ComQualCheckBox01.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox01.Text = "0" Or Form1.ComQualCheckBox01.Text = "" Then
             ' All four controls are hidden together, so a row is never left partly shown.
             Form1.ComQualCheckBox01.Visible = False
             Form1.ComQualDateTimePicker01.Visible = False
@@ -70,7 +70,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox02.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel02.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox02.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox02.Text = "0" Or Form1.ComQualCheckBox02.Text = "" Then
             Form1.ComQualCheckBox02.Visible = False
             Form1.ComQualDateTimePicker02.Visible = False
             Form1.ComQualLabel02.Visible = False
@@ -98,7 +98,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox03.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel03.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox03.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox03.Text = "0" Or Form1.ComQualCheckBox03.Text = "" Then
             Form1.ComQualCheckBox03.Visible = False
             Form1.ComQualDateTimePicker03.Visible = False
             Form1.ComQualLabel03.Visible = False
@@ -126,7 +126,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox04.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel04.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox04.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox04.Text = "0" Or Form1.ComQualCheckBox04.Text = "" Then
             Form1.ComQualCheckBox04.Visible = False
             Form1.ComQualDateTimePicker04.Visible = False
             Form1.ComQualLabel04.Visible = False
@@ -154,7 +154,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox05.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel05.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox05.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox05.Text = "0" Or Form1.ComQualCheckBox05.Text = "" Then
             Form1.ComQualCheckBox05.Visible = False
             Form1.ComQualDateTimePicker05.Visible = False
             Form1.ComQualLabel05.Visible = False
@@ -182,7 +182,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox06.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel06.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox06.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox06.Text = "0" Or Form1.ComQualCheckBox06.Text = "" Then
             Form1.ComQualCheckBox06.Visible = False
             Form1.ComQualDateTimePicker06.Visible = False
             Form1.ComQualLabel06.Visible = False
@@ -210,7 +210,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox07.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel07.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox07.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox07.Text = "0" Or Form1.ComQualCheckBox07.Text = "" Then
             Form1.ComQualCheckBox07.Visible = False
             Form1.ComQualDateTimePicker07.Visible = False
             Form1.ComQualLabel07.Visible = False
@@ -238,7 +238,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox08.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel08.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox08.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox08.Text = "0" Or Form1.ComQualCheckBox08.Text = "" Then
             Form1.ComQualCheckBox08.Visible = False
             Form1.ComQualDateTimePicker08.Visible = False
             Form1.ComQualLabel08.Visible = False
@@ -266,7 +266,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox09.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel09.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox09.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox09.Text = "0" Or Form1.ComQualCheckBox09.Text = "" Then
             Form1.ComQualCheckBox09.Visible = False
             Form1.ComQualDateTimePicker09.Visible = False
             Form1.ComQualLabel09.Visible = False
@@ -294,7 +294,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox10.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel10.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox10.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox10.Text = "0" Or Form1.ComQualCheckBox10.Text = "" Then
             Form1.ComQualCheckBox10.Visible = False
             Form1.ComQualDateTimePicker10.Visible = False
             Form1.ComQualLabel10.Visible = False
@@ -322,7 +322,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox11.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel11.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox11.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox11.Text = "0" Or Form1.ComQualCheckBox11.Text = "" Then
             Form1.ComQualCheckBox11.Visible = False
             Form1.ComQualDateTimePicker11.Visible = False
             Form1.ComQualLabel11.Visible = False
@@ -350,7 +350,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox12.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel12.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox12.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox12.Text = "0" Or Form1.ComQualCheckBox12.Text = "" Then
             Form1.ComQualCheckBox12.Visible = False
             Form1.ComQualDateTimePicker12.Visible = False
             Form1.ComQualLabel12.Visible = False
@@ -378,7 +378,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox13.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel13.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox13.Text = "0" Or Form1.ComQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox13.Text = "0" Or Form1.ComQualCheckBox13.Text = "" Then
             Form1.ComQualCheckBox13.Visible = False
             Form1.ComQualDateTimePicker13.Visible = False
             Form1.ComQualLabel13.Visible = False
@@ -406,7 +406,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox14.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel14.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox14.Text = "0" Or Form1.ComQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox14.Text = "0" Or Form1.ComQualCheckBox14.Text = "" Then
             Form1.ComQualCheckBox14.Visible = False
             Form1.ComQualDateTimePicker14.Visible = False
             Form1.ComQualLabel14.Visible = False
@@ -434,7 +434,7 @@ Partial Module Calcs
             Form1.ComQualCheckBox15.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             Form1.ComQualLabel15.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.ComQualCheckBox15.Text = "0" Or Form1.ComQualCheckBox01.Text = "" Then
+        If Form1.ComQualCheckBox15.Text = "0" Or Form1.ComQualCheckBox15.Text = "" Then
             Form1.ComQualCheckBox15.Visible = False
             Form1.ComQualDateTimePicker15.Visible = False
             Form1.ComQualLabel15.Visible = False

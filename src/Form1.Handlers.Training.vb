@@ -153,8 +153,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The first caption comes from the data once it is bound. Every category hides its rows while
-    ''' it is empty, so a new caption reruns all of them.
+    ''' The captions come from the data once it is bound. Each row hides while its own caption is
+    ''' empty, so a new caption reruns every category.
     ''' </summary>
     Private Sub RecQualCheckBox01_TextChanged(sender As Object, e As EventArgs) Handles RecQualCheckBox01.TextChanged
         If RecQualCheckBox01.DataBindings.Count > 0 Then
