@@ -40,7 +40,7 @@ Partial Module Calcs
         End If
         ' A caption of "0" marks an unused slot. Such a row is hidden as a whole, all four
         ' controls together, so no loose date or notes field is left on the page.
-        If Form1.TecQualCheckBox01.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox01.Text = "0" Or Form1.TecQualCheckBox01.Text = "" Then
             Form1.TecQualCheckBox01.Visible = False
             Form1.TecQualDateTimePicker01.Visible = False
             Form1.TecQualLabel01.Visible = False
@@ -76,7 +76,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox02.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox02.Text = "0" Or Form1.TecQualCheckBox02.Text = "" Then
             Form1.TecQualCheckBox02.Visible = False
             Form1.TecQualDateTimePicker02.Visible = False
             Form1.TecQualLabel02.Visible = False
@@ -106,7 +106,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox03.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox03.Text = "0" Or Form1.TecQualCheckBox03.Text = "" Then
             Form1.TecQualCheckBox03.Visible = False
             Form1.TecQualDateTimePicker03.Visible = False
             Form1.TecQualLabel03.Visible = False
@@ -136,7 +136,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox04.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox04.Text = "0" Or Form1.TecQualCheckBox04.Text = "" Then
             Form1.TecQualCheckBox04.Visible = False
             Form1.TecQualDateTimePicker04.Visible = False
             Form1.TecQualLabel04.Visible = False
@@ -166,7 +166,7 @@ Partial Module Calcs
         End If
 
 
-        If Form1.TecQualCheckBox05.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox05.Text = "0" Or Form1.TecQualCheckBox05.Text = "" Then
             Form1.TecQualCheckBox05.Visible = False
             Form1.TecQualDateTimePicker05.Visible = False
             Form1.TecQualLabel05.Visible = False
@@ -196,7 +196,7 @@ Partial Module Calcs
         End If
 
 
-        If Form1.TecQualCheckBox06.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox06.Text = "0" Or Form1.TecQualCheckBox06.Text = "" Then
             Form1.TecQualCheckBox06.Visible = False
             Form1.TecQualDateTimePicker06.Visible = False
             Form1.TecQualLabel06.Visible = False
@@ -225,7 +225,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox07.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox07.Text = "0" Or Form1.TecQualCheckBox07.Text = "" Then
             Form1.TecQualCheckBox07.Visible = False
             Form1.TecQualDateTimePicker07.Visible = False
             Form1.TecQualLabel07.Visible = False
@@ -254,7 +254,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox08.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox08.Text = "0" Or Form1.TecQualCheckBox08.Text = "" Then
             Form1.TecQualCheckBox08.Visible = False
             Form1.TecQualDateTimePicker08.Visible = False
             Form1.TecQualLabel08.Visible = False
@@ -285,7 +285,7 @@ Partial Module Calcs
         End If
 
 
-        If Form1.TecQualCheckBox09.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox09.Text = "0" Or Form1.TecQualCheckBox09.Text = "" Then
             Form1.TecQualCheckBox09.Visible = False
             Form1.TecQualDateTimePicker09.Visible = False
             Form1.TecQualLabel09.Visible = False
@@ -315,7 +315,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox10.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox10.Text = "0" Or Form1.TecQualCheckBox10.Text = "" Then
             Form1.TecQualCheckBox10.Visible = False
             Form1.TecQualDateTimePicker10.Visible = False
             Form1.TecQualLabel10.Visible = False
@@ -345,7 +345,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox11.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox11.Text = "0" Or Form1.TecQualCheckBox11.Text = "" Then
             Form1.TecQualCheckBox11.Visible = False
             Form1.TecQualDateTimePicker11.Visible = False
             Form1.TecQualLabel11.Visible = False
@@ -375,7 +375,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox12.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox12.Text = "0" Or Form1.TecQualCheckBox12.Text = "" Then
             Form1.TecQualCheckBox12.Visible = False
             Form1.TecQualDateTimePicker12.Visible = False
             Form1.TecQualLabel12.Visible = False
@@ -405,7 +405,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox13.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox13.Text = "0" Or Form1.TecQualCheckBox13.Text = "" Then
             Form1.TecQualCheckBox13.Visible = False
             Form1.TecQualDateTimePicker13.Visible = False
             Form1.TecQualLabel13.Visible = False
@@ -435,7 +435,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox14.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox14.Text = "0" Or Form1.TecQualCheckBox14.Text = "" Then
             Form1.TecQualCheckBox14.Visible = False
             Form1.TecQualDateTimePicker14.Visible = False
             Form1.TecQualLabel14.Visible = False
@@ -468,7 +468,7 @@ Partial Module Calcs
 
 
         End If
-        If Form1.TecQualCheckBox15.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.TecQualCheckBox15.Text = "0" Or Form1.TecQualCheckBox15.Text = "" Then
             Form1.TecQualCheckBox15.Visible = False
             Form1.TecQualDateTimePicker15.Visible = False
             Form1.TecQualLabel15.Visible = False
