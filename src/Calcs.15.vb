@@ -81,7 +81,7 @@ Partial Module Calcs
         End If
 
         ' Row 02 visibility. As in every row, all four of its controls are switched together.
-        If Form1.CavQualCheckBox02.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox02.Text = "0" Or Form1.CavQualCheckBox02.Text = "" Then
             Form1.CavQualCheckBox02.Visible = False
             Form1.CavQualDateTimePicker02.Visible = False
             Form1.CavQualLabel02.Visible = False
@@ -109,7 +109,7 @@ Partial Module Calcs
             Form1.CavQualLabel03.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox03.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox03.Text = "0" Or Form1.CavQualCheckBox03.Text = "" Then
             Form1.CavQualCheckBox03.Visible = False
             Form1.CavQualDateTimePicker03.Visible = False
             Form1.CavQualLabel03.Visible = False
@@ -137,7 +137,7 @@ Partial Module Calcs
             Form1.CavQualLabel04.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox04.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox04.Text = "0" Or Form1.CavQualCheckBox04.Text = "" Then
             Form1.CavQualCheckBox04.Visible = False
             Form1.CavQualDateTimePicker04.Visible = False
             Form1.CavQualLabel04.Visible = False
@@ -165,7 +165,7 @@ Partial Module Calcs
             Form1.CavQualLabel05.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox05.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox05.Text = "0" Or Form1.CavQualCheckBox05.Text = "" Then
             Form1.CavQualCheckBox05.Visible = False
             Form1.CavQualDateTimePicker05.Visible = False
             Form1.CavQualLabel05.Visible = False
@@ -193,7 +193,7 @@ Partial Module Calcs
             Form1.CavQualLabel06.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox06.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox06.Text = "0" Or Form1.CavQualCheckBox06.Text = "" Then
             Form1.CavQualCheckBox06.Visible = False
             Form1.CavQualDateTimePicker06.Visible = False
             Form1.CavQualLabel06.Visible = False
@@ -221,7 +221,7 @@ Partial Module Calcs
             Form1.CavQualLabel07.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox07.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox07.Text = "0" Or Form1.CavQualCheckBox07.Text = "" Then
             Form1.CavQualCheckBox07.Visible = False
             Form1.CavQualDateTimePicker07.Visible = False
             Form1.CavQualLabel07.Visible = False
@@ -249,7 +249,7 @@ Partial Module Calcs
             Form1.CavQualLabel08.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox08.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox08.Text = "0" Or Form1.CavQualCheckBox08.Text = "" Then
             Form1.CavQualCheckBox08.Visible = False
             Form1.CavQualDateTimePicker08.Visible = False
             Form1.CavQualLabel08.Visible = False
@@ -277,7 +277,7 @@ Partial Module Calcs
             Form1.CavQualLabel09.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox09.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox09.Text = "0" Or Form1.CavQualCheckBox09.Text = "" Then
             Form1.CavQualCheckBox09.Visible = False
             Form1.CavQualDateTimePicker09.Visible = False
             Form1.CavQualLabel09.Visible = False
@@ -305,7 +305,7 @@ Partial Module Calcs
             Form1.CavQualLabel10.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox10.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox10.Text = "0" Or Form1.CavQualCheckBox10.Text = "" Then
             Form1.CavQualCheckBox10.Visible = False
             Form1.CavQualDateTimePicker10.Visible = False
             Form1.CavQualLabel10.Visible = False
@@ -333,7 +333,7 @@ Partial Module Calcs
             Form1.CavQualLabel11.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox11.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox11.Text = "0" Or Form1.CavQualCheckBox11.Text = "" Then
             Form1.CavQualCheckBox11.Visible = False
             Form1.CavQualDateTimePicker11.Visible = False
             Form1.CavQualLabel11.Visible = False
@@ -361,7 +361,7 @@ Partial Module Calcs
             Form1.CavQualLabel12.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox12.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox12.Text = "0" Or Form1.CavQualCheckBox12.Text = "" Then
             Form1.CavQualCheckBox12.Visible = False
             Form1.CavQualDateTimePicker12.Visible = False
             Form1.CavQualLabel12.Visible = False
@@ -389,7 +389,7 @@ Partial Module Calcs
             Form1.CavQualLabel13.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox13.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox13.Text = "0" Or Form1.CavQualCheckBox13.Text = "" Then
             Form1.CavQualCheckBox13.Visible = False
             Form1.CavQualDateTimePicker13.Visible = False
             Form1.CavQualLabel13.Visible = False
@@ -417,7 +417,7 @@ Partial Module Calcs
             Form1.CavQualLabel14.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
 
-        If Form1.CavQualCheckBox14.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox14.Text = "0" Or Form1.CavQualCheckBox14.Text = "" Then
             Form1.CavQualCheckBox14.Visible = False
             Form1.CavQualDateTimePicker14.Visible = False
             Form1.CavQualLabel14.Visible = False
@@ -448,7 +448,7 @@ Partial Module Calcs
         End If
 
         ' Row 15 visibility, the final step. Nothing after it depends on the state set here.
-        If Form1.CavQualCheckBox15.Text = "0" Or Form1.CavQualCheckBox01.Text = "" Then
+        If Form1.CavQualCheckBox15.Text = "0" Or Form1.CavQualCheckBox15.Text = "" Then
             Form1.CavQualCheckBox15.Visible = False
             Form1.CavQualDateTimePicker15.Visible = False
             Form1.CavQualLabel15.Visible = False
