@@ -246,6 +246,7 @@ Partial Module Calcs
                 .BackWeightPictureBox.Visible = False
                 .WeightsRadioButton2.Enabled = True
             Else
+                .TanksPanel.Enabled = False
                 ' Once WeightsRadioButton1 is set below, the check at 232 gives the same result
                 ' for any state reaching here.
                 If .WeightCheckBox.Checked = True And .WeightsRadioButton1.Checked = True Then
