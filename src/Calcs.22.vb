@@ -433,19 +433,22 @@ Partial Module Calcs
 
             .KitTypeComboBox.Text = "Flashlight"
 
-            ' The type text is the same as for the first torch and row 0 is read again. When that
-            ' row is a default, both torch slots get the same item number and DiveKitTorch01 and
-            ' DiveKitTorch02 hold equal values.
+            ' The type text is the same as for the first torch. Row 0 belongs to the first torch,
+            ' so the scan starts at row 1 and takes the first default found there, which is the
+            ' second default flashlight in dived-hours order.
             KitDetailsDataGridView.Sort(KitDetailsDataGridView.Columns("KitTotalDivedHours3"), System.ComponentModel.ListSortDirection.Descending)
 
-            If KitDetailsDataGridView.Rows(0).Cells("KitPartOfDefaultKit").Value = True Then
-                aDiveKitIDNumber = KitDetailsDataGridView.Rows(0).Cells("KitIDNumber").Value
-                .DiveKitCheckBox5.Checked = True
-                .DiveKitCheckBox5.Text = "Flashlight " & Format(aDiveKitIDNumber, "000")
-                If DiveKitNumberDataGridView.RowCount > 1 Then
-                    DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitTorch02").Value = aDiveKitIDNumber
+            For aRowNumber = 1 To KitDetailsDataGridView.RowCount - 1
+                If Not KitDetailsDataGridView.Rows(aRowNumber).IsNewRow AndAlso KitDetailsDataGridView.Rows(aRowNumber).Cells("KitPartOfDefaultKit").Value = True Then
+                    aDiveKitIDNumber = KitDetailsDataGridView.Rows(aRowNumber).Cells("KitIDNumber").Value
+                    .DiveKitCheckBox5.Checked = True
+                    .DiveKitCheckBox5.Text = "Flashlight " & Format(aDiveKitIDNumber, "000")
+                    If DiveKitNumberDataGridView.RowCount > 1 Then
+                        DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitTorch02").Value = aDiveKitIDNumber
+                    End If
+                    Exit For
                 End If
-            End If
+            Next
 
             '***********************************************************
             'REEL
