@@ -120,7 +120,9 @@ Partial Module Calcs
         Else
             Dim DiveProfileDataFont As New System.Drawing.Font("Arial", 25, FontStyle.Bold, GraphicsUnit.Point)
             formGraphics.DrawString("There is no Dive profile DATA", DiveProfileDataFont, System.Drawing.Brushes.CornflowerBlue, 25, 50)
+            DiveProfileDataFont.Dispose()
         End If
+        formGraphics.Dispose()
 
     End Sub
 
@@ -185,11 +187,11 @@ Partial Module Calcs
         ' midnight moves to the next date.
         aDiveDateTimeOut1 = aDiveTimeIn1 + aDiveBottomTime1
         aDiveTimeIn2 = aDiveDateTimeOut1
-        aDiveBottomDateTime2 = Form1.BottomTimePicker1.Value
+        aDiveBottomDateTime2 = Form1.BottomTimePicker2.Value
         aDiveBottomTime2 = Form1.BottomTimePicker2.Value.TimeOfDay
         aDiveDateTimeOut2 = aDiveTimeIn2 + aDiveBottomTime2
         aDiveTimeIn3 = aDiveDateTimeOut2
-        aDiveBottomDateTime3 = Form1.BottomTimePicker1.Value
+        aDiveBottomDateTime3 = Form1.BottomTimePicker3.Value
         aDiveBottomTime3 = Form1.BottomTimePicker3.Value.TimeOfDay
 
         aDiveSafetyStop3 = Form1.SafetyStopDateTimePicker01.Value.TimeOfDay
