@@ -23,9 +23,9 @@ Partial Module Calcs
 
         'DELETE CURRENT COMPUTER ROW DATA
         DiveLogVariables.aRowCount = CalcsPDA.PDASyncProfileComputerDataGridView.RowCount.ToString
-        ' Deleting runs only when the sync grid shows more than two rows. With two or fewer, the
-        ' old rows stay and the copied samples are added after them.
-        If DiveLogVariables.aRowCount > 2 Then
+        ' Deleting runs only when the sync grid shows more than one row. With one or none, there
+        ' are no old rows and the copied samples are added to an empty grid.
+        If DiveLogVariables.aRowCount > 1 Then
             Form1.FileTransferProgressBar.Value = 100
             DiveLogVariables.aFileTransferValue = 100
             ' The bar steps down from 100 by 95 split over aRowCount, but only aRowCount - 1 steps
