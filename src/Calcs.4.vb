@@ -448,7 +448,12 @@ CouldNotConnect6:
 
         ' Index RowCount - 2 skips that final blank row. For example, four logs give RowCount 5,
         ' so row 3 is read.
-        aLastDiveNumber = CInt(DiveSiteDataGridView.Rows.Item(aCount - 2).Cells("DiveNumber").Value)
+        ' With no logs yet only the blank row is present, so the last dive number is taken as 0.
+        If aCount > 1 Then
+            aLastDiveNumber = CInt(DiveSiteDataGridView.Rows.Item(aCount - 2).Cells("DiveNumber").Value)
+        Else
+            aLastDiveNumber = 0
+        End If
 
         ' Example: if the last log is dive 42, aNewDiveNumber is 43.
         aNewDiveNumber = aLastDiveNumber + 1
