@@ -18,9 +18,9 @@ Partial Module Calcs
             ' The navigator must not be docked. A docked control ignores Location and would snap
             ' to an edge of the form.
             .Dock = DockStyle.None
-            ' The navigator is 25 high and the grid below it starts at Y 975, so the two stack
-            ' with no gap.
-            .Location = New Point(900, 950)
+            ' The navigator is 25 high and the grid below it starts at Y 995, so the two stack
+            ' with no gap, below the kit details grid that ends at Y 970.
+            .Location = New Point(900, 970)
             .Height = 25
             .Width = 300
             .Visible = True
@@ -28,7 +28,7 @@ Partial Module Calcs
 
         With KitTypeDataGridView
             .DataSource = KitTypeBindingSource '---Binds a DataGridView to a Bindingsource or it all gets screwed up.
-            .Location = New Point(900, 975)
+            .Location = New Point(900, 995)
             .Height = 90
             .Width = 500
             .Visible = True
