@@ -163,9 +163,9 @@ Partial Module Calcs
         Form1.LogPrintDocument.DefaultPageSettings = aPageSetupDialog1.PageSettings
         Form1.TextBox1.Text = aPageSetupDialog1.PageSettings.ToString
 
-        ' Far places text at the end of the layout rectangle, which is the right side for
+        ' Near places text at the start of the layout rectangle, which is the left side for
         ' left-to-right text.
-        FormatTextLeft.Alignment = StringAlignment.Far
+        FormatTextLeft.Alignment = StringAlignment.Near
         FormatTextCenter.Alignment = StringAlignment.Center
 
         ' Miter joins keep sharp corners where the wavy path segments meet.
