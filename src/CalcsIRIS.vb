@@ -173,7 +173,9 @@ Module CalcsIRIS
         Else 'there is no profile to show so display message
             Dim strFont As New Font("Arial", 25, FontStyle.Bold, GraphicsUnit.Point) 'set font
             g.DrawString("There is no Dive profile DATA", strFont, Brushes.CornflowerBlue, 25, 50) 'display msg
+            strFont.Dispose()
         End If
+        g.Dispose()
 
 
         'calculate MAX TL value for unknown N2 loadings at the beginning of the dive.
@@ -409,9 +411,9 @@ Module CalcsIRIS
 
     Public Sub DoImportComputerProfile()
         aRowCount = DiveProfileComputerDataGridView.RowCount.ToString
-        ' Deletes RowCount - 1 rows, each the current one; with 2 or fewer rows nothing is
+        ' Deletes RowCount - 1 rows, each the current one; with 1 or fewer rows nothing is
         ' deleted.
-        If aRowCount > 2 Then
+        If aRowCount > 1 Then
             For RowNumber = 0 To aRowCount - 2 'number of entries in the array
                 'clear data in inport computer
                 DiveProfileComputerBindingNavigator.DeleteItem.PerformClick()
