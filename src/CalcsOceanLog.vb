@@ -197,7 +197,9 @@ Module CalcsOceanLog
         Else
             aText = New Font("Arial", 25, FontStyle.Bold, GraphicsUnit.Point)
             aDrawingSurface.DrawString("There is no Dive profile DATA", aText, Brushes.CornflowerBlue, 25, 50)
+            aText.Dispose()
         End If
+        aDrawingSurface.Dispose()
 
         ' aTLValue now holds the last sample, so the bars show end-of-dive loading. For example,
         ' 12 x 1.6 = 19.2 lights boxes 1 to 19. Boxes 1-16 show green, 17-18 orange and 19-20 red.
@@ -518,7 +520,7 @@ Module CalcsOceanLog
 
         aRowCount = DiveProfileComputerDataGridView.RowCount.ToString
 
-        If aRowCount > 2 Then
+        If aRowCount > 1 Then
             ' Each click deletes the current row, and the loop runs once per data row.
             For RowNumber = 0 To aRowCount - 2
                 DiveProfileComputerBindingNavigator.DeleteItem.PerformClick()
