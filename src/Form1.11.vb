@@ -93,13 +93,16 @@ Partial Public Class Form1
         e.Graphics.DrawLine(Pens.Gray, X_Start + (0), Y_Start + aNewCarageReturn - (4), X_Start + (490), Y_Start + aNewCarageReturn - (4))
         ' The last row of the kit type grid is never printed. With one row or none, nothing is
         ' listed under the header.
+        ' The kit type and item on show are put back once the list is drawn.
+        Dim aSavedKitTypeIndex As Integer = KitTypeComboBox.SelectedIndex
+        Dim aSavedKitRowIndex As Integer = KitDetailsBindingSource.Position
         For aRowNumber2 = 0 To aRowCount2 - 2
             ' The detail grid is read right after this selection changes, so RowCount must already
             ' reflect the newly selected kit type.
             KitTypeComboBox.SelectedIndex = aRowNumber2
             aRowCount = KitDetailsDataGridView.RowCount
-            ' Row 0 and the last row of each detail grid are skipped.
-            For aRowNumber = 1 To aRowCount - 2
+            ' The last row of each detail grid is skipped.
+            For aRowNumber = 0 To aRowCount - 2
                 If KitDetailsDataGridView.Rows(aRowNumber).Cells("KitAddToCheckList").Value = True Then
                     ' Y is advanced before drawing, so the first row sits 18 below the header.
                     ' Each cell's lines run from Y - 4 to Y + 14, so they join the previous row
@@ -127,6 +130,8 @@ Partial Public Class Form1
 
             Next
         Next
+        KitTypeComboBox.SelectedIndex = aSavedKitTypeIndex
+        KitDetailsBindingSource.Position = aSavedKitRowIndex
     End Sub
 #End Region
 #Region "PDA I/O Sync"
