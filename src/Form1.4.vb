@@ -71,8 +71,8 @@ Partial Public Class Form1
         ' A window wider than the working area gives a negative X, so it is pinned to the left
         ' edge.
         If Location.X < 0 Then Location = New Point(0, ((Screen.PrimaryScreen.WorkingArea.Height - (Size.Height)) / 2))
-        ' A window taller than the working area is pinned to the top edge, with X centred again.
-        If Location.Y < 0 Then Location = New Point(((Screen.PrimaryScreen.WorkingArea.Width - (Size.Width)) / 2), 0)
+        ' A window taller than the working area is pinned to the top edge, with X kept as set above.
+        If Location.Y < 0 Then Location = New Point(Location.X, 0)
 
         ' Only the log file honours a stored path. The other data files below are always looked
         ' for at the fixed documents path, and their settings are overwritten with it.
@@ -86,7 +86,7 @@ Partial Public Class Form1
 
             ' The copy is made only when the target is missing, so an existing log is never
             ' overwritten.
-            FileCopy(aPathToFile, aDataFileName)
+            If Not My.Computer.FileSystem.FileExists(aDataFileName) Then FileCopy(aPathToFile, aDataFileName)
             My.MySettings.Default.aDataFilePath = aDataFileName
         End If
 
@@ -162,8 +162,8 @@ Partial Public Class Form1
 
         'Determines if the user has imported other log files 
         If My.Computer.FileSystem.FileExists(aImportFileName) = True Then
-            ' This replaces Errhand as the handler, and nothing restores Errhand, so it stays in
-            ' force for the rest of this method, including the panel setup after the import block.
+            ' This replaces Errhand as the handler until the end of the import block, where Errhand
+            ' is restored for the panel setup.
             On Error GoTo Errhand1
             Call ImportLogData()
             GoTo Exit_Errhand1
@@ -174,6 +174,8 @@ Errhand1:
             End If
 Exit_Errhand1:
         End If
+        On Error GoTo -1
+        On Error GoTo Errhand
 
         ' Picks the first panel before DoPannelButtonClick runs.
         aChosenPannelButton = 1
