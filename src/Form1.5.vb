@@ -61,7 +61,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PonyTankEndPressureTextBox_MouseMove(ByVal sender As Object, _
-    ByVal e As System.Windows.Forms.MouseEventArgs) Handles PonyTankEndPressureTextBox.MouseMove
+    ByVal e As System.Windows.Forms.MouseEventArgs) Handles PonyTankEndPressureTextBox.MouseClick
         If PonyTankEndPressureTextBox.Focused Then
             PonyTankEndPressureTextBox.SelectAll()
         End If
