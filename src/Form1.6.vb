@@ -505,15 +505,15 @@ Partial Public Class Form1
                 e.Graphics.DrawString(Format(DiveDateTimePicker.Value, "MM/dd/yyyy"), DiveLogVariables.aBoxFillFont, Brushes.Blue, DiveLogVariables.X_Start + 66, DiveLogVariables.Y_Start + 44)
             End If
             ' Comparing Text with 0 converts the text to a number, so these boxes must hold
-            ' numeric text when printing. The altitude is printed only when a position is given,
+            ' numeric text or be empty when printing. The altitude is printed only when a position is given,
             ' not on its own value.
-            If NorthernTextBox.Text <> 0 Or EasternTextBox.Text <> 0 Then
+            If (NorthernTextBox.Text <> "" AndAlso NorthernTextBox.Text <> 0) Or (EasternTextBox.Text <> "" AndAlso EasternTextBox.Text <> 0) Then
                 e.Graphics.DrawString(NorthernTextBox.Text, DiveLogVariables.aBoxFillFont, Brushes.Blue, DiveLogVariables.X_Start + 226, DiveLogVariables.Y_Start + 44)
             End If
-            If NorthernTextBox.Text <> 0 Or EasternTextBox.Text <> 0 Then
+            If (NorthernTextBox.Text <> "" AndAlso NorthernTextBox.Text <> 0) Or (EasternTextBox.Text <> "" AndAlso EasternTextBox.Text <> 0) Then
                 e.Graphics.DrawString(EasternTextBox.Text, DiveLogVariables.aBoxFillFont, Brushes.Blue, DiveLogVariables.X_Start + 366, DiveLogVariables.Y_Start + 44)
             End If
-            If NorthernTextBox.Text <> 0 Or EasternTextBox.Text <> 0 Then
+            If (NorthernTextBox.Text <> "" AndAlso NorthernTextBox.Text <> 0) Or (EasternTextBox.Text <> "" AndAlso EasternTextBox.Text <> 0) Then
                 e.Graphics.DrawString(AltitudeTextBox.Text, DiveLogVariables.aBoxFillFont, Brushes.Blue, DiveLogVariables.X_Start + 500, DiveLogVariables.Y_Start + 44)
             End If
             e.Graphics.DrawString(DiveNumberTextBox.Text, DiveLogVariables.aBoxFillFont, Brushes.Blue, DiveLogVariables.X_Start + 714, DiveLogVariables.Y_Start + 44)
@@ -1157,7 +1157,7 @@ Partial Public Class Form1
                 e.Graphics.DrawString(DiveLogVariables.DiveKitLabelsDataGridView.CurrentRow.Cells.Item("DiveKit2ndStageRegulator05").Value, DiveLogVariables.aBoxFillFont, Brushes.Blue, 27, -4)
                 e.Graphics.DrawPath(DiveLogVariables.DarkBlue02, DiveLogVariables.PathTick)
             End If
-            e.Graphics.TranslateTransform(-DiveLogVariables.X_Start - 277, -DiveLogVariables.Y_Start - 1058)
+            e.Graphics.TranslateTransform(-DiveLogVariables.X_Start - 277, -DiveLogVariables.Y_Start - 1056)
 
             If WeightCheckBox.Checked = True Then
                 ' The weights serial is printed beside the Weights heading, not inside a box.
