@@ -920,6 +920,7 @@ Partial Module TablesBSAC
 
                     ' A start group of "+" gives 0 for both limits at every depth, with no row
                     ' lookup.
+                    aMaxDepth = 0
                     DiveRNT = 0
                     DiveWStopBTL = 0
                     DiveNStopBTL = 0
@@ -1765,6 +1766,7 @@ Partial Module TablesBSAC
 
                 ElseIf DiveStartPG = "+" Then
 
+                    aMaxDepth = 0
                     DiveRNT = 0
                     DiveWStopBTL = 0
                     DiveNStopBTL = 0
@@ -1785,14 +1787,18 @@ Partial Module TablesBSAC
                     ' aDiveRNT value, added before CalcDivePG runs.
                     DiveBTMinutes = DiveBTMinutes + aDiveRNT1
                 Case 2
-                    aMaxDepth2 = aMaxDepth
-                    aDiveNStopBTL2 = DiveNStopBTL
-                    aDiveWStopBTL2 = DiveWStopBTL
+                    If DiveDepth <> 0 Then
+                        aMaxDepth2 = aMaxDepth
+                        aDiveNStopBTL2 = DiveNStopBTL
+                        aDiveWStopBTL2 = DiveWStopBTL
+                    End If
                     DiveBTMinutes = DiveBTMinutes + aDiveRNT2
                 Case 3
-                    aMaxDepth3 = aMaxDepth
-                    aDiveNStopBTL3 = DiveNStopBTL
-                    aDiveWStopBTL3 = DiveWStopBTL
+                    If DiveDepth <> 0 Then
+                        aMaxDepth3 = aMaxDepth
+                        aDiveNStopBTL3 = DiveNStopBTL
+                        aDiveWStopBTL3 = DiveWStopBTL
+                    End If
                     DiveBTMinutes = DiveBTMinutes + aDiveRNT3
 
             End Select
