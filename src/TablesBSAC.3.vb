@@ -112,7 +112,7 @@ Partial Module TablesBSAC
             End If
             If DiveO2pp > 1.6 Then
             Else
-                MaxO2ppMinutes = ((100 - DiveO2Exp) / 0.8333333333333333) - DiveRNT
+                MaxO2ppMinutes = ((100 - DiveO2Exp) / 2.2222222222222222) - DiveRNT
                 GoTo ExitLoop
             End If
             ' Above 1.6 no time is allowed, so any positive limit for this dive is cut to 0.
