@@ -1454,6 +1454,7 @@ Partial Module TablesBSAC
                 Else
                     DivePG = "G"
                     DiveStop = 2
+                    DiveStop9 = 0
                     Exit Sub
                 End If
 
