@@ -569,6 +569,7 @@ Partial Module TablesBSAC
                 If DiveLogVariables.DiveBTMinutes <= 13 Then
                     DiveLogVariables.DivePG = "G"
                     DiveLogVariables.DiveStop = 2
+                    DiveLogVariables.DiveStop9 = 0
                 ElseIf DiveLogVariables.DiveBTMinutes <= 16 Then
                     DiveLogVariables.DivePG = "G"
                     DiveLogVariables.DiveStop = 3
