@@ -846,12 +846,12 @@ Partial Module TablesBSAC
             End If
             If DiveLogVariables.DiveDepth > 48 Then
             Else
-                ' Unlike the first cell of the neighbouring rows, this cell does not assign
-                ' DiveStop9, so it keeps its prior value.
+                ' Like the first cell of the neighbouring rows, this cell assigns DiveStop9 = 0.
                 If DiveLogVariables.DiveBTMinutes > 8 Then
                 Else
                     DiveLogVariables.DivePG = "G"
                     DiveLogVariables.DiveStop = 2
+                    DiveLogVariables.DiveStop9 = 0
                     Exit Sub
                 End If
                 If DiveLogVariables.DiveBTMinutes > 12 Then
