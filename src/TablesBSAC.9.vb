@@ -160,7 +160,7 @@ Partial Module TablesBSAC
         ElseIf DiveO2pp <= 1.5 Then
             DiveO2Exp = DiveBTMinutes / 1.2
         ElseIf DiveO2pp <= 1.6 Then
-            DiveO2Exp = DiveBTMinutes / 1.2
+            DiveO2Exp = DiveBTMinutes / 0.45
         Else
             DiveO2Exp = 101
         End If
