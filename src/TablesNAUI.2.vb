@@ -1738,49 +1738,49 @@ Partial Module TablesNAUI
                 ElseIf DiveStartPG = "J" Then
 
 
-                    If DiveDepth > 40 Then
+                    If DiveDepth > 0 Then
                         DiveRNT = 116
                         DiveWStopBTL = 34
                         DiveNStopBTL = 14
                     End If
 
-                    If DiveDepth > 50 Then
+                    If DiveDepth > 40 Then
                         DiveRNT = 87
                         DiveWStopBTL = 13
                         DiveNStopBTL = 0
                     End If
 
-                    If DiveDepth > 60 Then
+                    If DiveDepth > 50 Then
                         DiveRNT = 70
                         DiveWStopBTL = 13
                         DiveNStopBTL = 0
                     End If
 
-                    If DiveDepth > 70 Then
+                    If DiveDepth > 60 Then
                         DiveRNT = 57
                         DiveWStopBTL = 13
                         DiveNStopBTL = 0
                     End If
 
-                    If DiveDepth > 80 Then
+                    If DiveDepth > 70 Then
                         DiveRNT = 48
                         DiveWStopBTL = 12
                         DiveNStopBTL = 0
                     End If
 
-                    If DiveDepth > 90 Then
+                    If DiveDepth > 80 Then
                         DiveRNT = 43
                         DiveWStopBTL = 7
                         DiveNStopBTL = 0
                     End If
 
-                    If DiveDepth > 100 Then
+                    If DiveDepth > 90 Then
                         DiveRNT = 38
                         DiveWStopBTL = 2
                         DiveNStopBTL = 0
                     End If
 
-                    If DiveDepth > 110 Then
+                    If DiveDepth > 100 Then
                         DiveRNT = 0
                         DiveWStopBTL = 0
                         DiveNStopBTL = 0
