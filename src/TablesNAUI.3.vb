@@ -108,7 +108,7 @@ Partial Module TablesNAUI
             End If
             If DiveO2pp > 1.6 Then
             Else
-                MaxO2ppMinutes = ((100.0F - DiveO2Exp) / 0.8333333333333333) - DiveRNT
+                MaxO2ppMinutes = ((100.0F - DiveO2Exp) / 2.2222222222222222) - DiveRNT
                 GoTo bn
             End If
             ' A pp above 1.6 matches no bracket, so the allowance is 0. Both bottom-time limits
