@@ -202,9 +202,9 @@ Partial Module TablesNAUI
             DiveO2Exp = DiveBTMinutes * 0.8333333333333333
             Exit Sub
         End If
-        ' The 1.5 and 1.6 bands use the same factor.
+        ' The 1.6 band uses a much higher factor than the 1.5 band.
         If DiveO2pp <= 1.6 Then
-            DiveO2Exp = DiveBTMinutes * 0.8333333333333333
+            DiveO2Exp = DiveBTMinutes * 2.2222222222222222
             Exit Sub
         End If
         ' Above 1.6, the result is a fixed 101 whatever the bottom time.
