@@ -118,7 +118,7 @@ Partial Module TablesNAUI
             If SerfaceTimeTotalMinutes > 54 Then aDiveStartPG1 = "D"
             If SerfaceTimeTotalMinutes > 117 Then aDiveStartPG1 = "C"
             If SerfaceTimeTotalMinutes > 204 Then aDiveStartPG1 = "B"
-            If SerfaceTimeTotalMinutes > 694 Then aDiveStartPG1 = "A"
+            If SerfaceTimeTotalMinutes > 394 Then aDiveStartPG1 = "A"
             If SerfaceTimeTotalMinutes > 1440 Then aDiveStartPG1 = "-"
         ElseIf aLastDivePG = "F" Then
             If SerfaceTimeTotalMinutes >= 0 Then aDiveStartPG1 = "F"
