@@ -115,8 +115,8 @@ Partial Module TablesPADI
             If DiveLogVariables.SerfaceTimeTotalMinutes > 113 Then DiveLogVariables.aDiveStartPG1 = "A"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 294 Then DiveLogVariables.aDiveStartPG1 = "-"
         ElseIf DiveLogVariables.aLastDivePG = "J" Then
-            ' J and K both use 71 as the threshold for "B", so each drops to "B" at the same
-            ' interval of 72 minutes.
+            ' J uses 71 as the threshold for "B", so it drops to "B" at an interval of 72
+            ' minutes.
             If DiveLogVariables.SerfaceTimeTotalMinutes >= 0 Then DiveLogVariables.aDiveStartPG1 = "J"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 5 Then DiveLogVariables.aDiveStartPG1 = "I"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 11 Then DiveLogVariables.aDiveStartPG1 = "H"
@@ -129,7 +129,7 @@ Partial Module TablesPADI
             If DiveLogVariables.SerfaceTimeTotalMinutes > 119 Then DiveLogVariables.aDiveStartPG1 = "A"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 300 Then DiveLogVariables.aDiveStartPG1 = "-"
         ElseIf DiveLogVariables.aLastDivePG = "K" Then
-            ' Example: after group K, 60 minutes passes 54 but not 71, so the start group is "C".
+            ' Example: after group K, 60 minutes passes 54 but not 76, so the start group is "C".
             If DiveLogVariables.SerfaceTimeTotalMinutes >= 0 Then DiveLogVariables.aDiveStartPG1 = "K"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 4 Then DiveLogVariables.aDiveStartPG1 = "J"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 10 Then DiveLogVariables.aDiveStartPG1 = "I"
@@ -139,7 +139,7 @@ Partial Module TablesPADI
             If DiveLogVariables.SerfaceTimeTotalMinutes > 37 Then DiveLogVariables.aDiveStartPG1 = "E"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 45 Then DiveLogVariables.aDiveStartPG1 = "D"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 54 Then DiveLogVariables.aDiveStartPG1 = "C"
-            If DiveLogVariables.SerfaceTimeTotalMinutes > 71 Then DiveLogVariables.aDiveStartPG1 = "B"
+            If DiveLogVariables.SerfaceTimeTotalMinutes > 76 Then DiveLogVariables.aDiveStartPG1 = "B"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 124 Then DiveLogVariables.aDiveStartPG1 = "A"
             If DiveLogVariables.SerfaceTimeTotalMinutes > 305 Then DiveLogVariables.aDiveStartPG1 = "-"
         ElseIf DiveLogVariables.aLastDivePG = "L" Then
