@@ -556,8 +556,8 @@ Partial Module TablesPADI
                     End If
                     If DiveDepth > 10 Then
                         DiveRNT = 35
-                        DiveWStopBTL = 122
-                        DiveNStopBTL = 94
+                        DiveWStopBTL = 112
+                        DiveNStopBTL = 88
                     End If
                     If DiveDepth > 12 Then
                         DiveRNT = 29
@@ -1452,7 +1452,68 @@ Partial Module TablesPADI
                 End If
 
             Else     'Metric = No
-                If DiveStartPG = "A" Then
+                If DiveStartPG = "-" Then
+                    If DiveDepth >= 0 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 205
+                        DiveNStopBTL = 139
+                    End If
+                    If DiveDepth > 35 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 140
+                        DiveNStopBTL = 104
+                    End If
+                    If DiveDepth > 40 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 80
+                        DiveNStopBTL = 60
+                    End If
+                    If DiveDepth > 50 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 55
+                        DiveNStopBTL = 39
+                    End If
+                    If DiveDepth > 60 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 40
+                        DiveNStopBTL = 27
+                    End If
+                    If DiveDepth > 70 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 30
+                        DiveNStopBTL = 21
+                    End If
+                    If DiveDepth > 80 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 25
+                        DiveNStopBTL = 16
+                    End If
+                    If DiveDepth > 90 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 20
+                        DiveNStopBTL = 0
+                    End If
+                    If DiveDepth > 100 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 16
+                        DiveNStopBTL = 0
+                    End If
+                    If DiveDepth > 110 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 13
+                        DiveNStopBTL = 0
+                    End If
+                    If DiveDepth > 120 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 10
+                        DiveNStopBTL = 0
+                    End If
+                    If DiveDepth > 130 Then
+                        DiveRNT = 0
+                        DiveWStopBTL = 0
+                        DiveNStopBTL = 0
+                    End If
+                ElseIf DiveStartPG = "A" Then
                     ' The imperial bands are in feet, with thresholds at 35, 40, 50 and then every
                     ' 10 up to 130. Depth 0 never reaches this point, so ">= 0" covers the same
                     ' depths as "> 0" in the metric table. Group A: the no-stop limit is 0 from
@@ -1649,7 +1710,7 @@ Partial Module TablesPADI
                     ' Group D: the no-stop limit is 0 from over 90 ft, the with-stop limit is 3
                     ' over 120 ft, and all three values are 0 over 130 ft.
                     If DiveDepth >= 0 Then
-                        DiveRNT = 39
+                        DiveRNT = 29
                         DiveWStopBTL = 178
                         DiveNStopBTL = 127
                     End If
