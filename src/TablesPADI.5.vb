@@ -58,7 +58,7 @@ Partial Module TablesPADI
 			ElseIf DiveO2pp <= 1.5 Then 
                 MaxO2ppMinutes = CSng((100 - DiveO2Exp) / 0.8333333333333333 - DiveRNT)
 			ElseIf DiveO2pp <= 1.6 Then 
-                MaxO2ppMinutes = CSng((100 - DiveO2Exp) / 0.8333333333333333 - DiveRNT)
+                MaxO2ppMinutes = CSng((100 - DiveO2Exp) / 2.2222222222222222 - DiveRNT)
 			Else
 				MaxO2ppMinutes = 0
 			End If
