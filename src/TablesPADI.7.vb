@@ -263,7 +263,7 @@ Partial Module TablesPADI
 
         If DiveO2pp > (1.6) Then
         Else
-            DiveO2Exp = DiveBTMinutes * (6 / 7.2)
+            DiveO2Exp = DiveBTMinutes * (6 / 2.7)
             Exit Sub
         End If
 
@@ -508,7 +508,6 @@ Partial Module TablesPADI
             .Items.Add("41")
             .Items.Add("42")
             .Items.Add("43")
-            .Items.Add("21")
             .Items.Add("44")
             .Items.Add("45")
             .Items.Add("46")
@@ -538,7 +537,6 @@ Partial Module TablesPADI
             .Items.Add("41")
             .Items.Add("42")
             .Items.Add("43")
-            .Items.Add("21")
             .Items.Add("44")
             .Items.Add("45")
             .Items.Add("46")
@@ -568,7 +566,6 @@ Partial Module TablesPADI
             .Items.Add("41")
             .Items.Add("42")
             .Items.Add("43")
-            .Items.Add("21")
             .Items.Add("44")
             .Items.Add("45")
             .Items.Add("46")
@@ -599,7 +596,6 @@ Partial Module TablesPADI
             .Items.Add("41")
             .Items.Add("42")
             .Items.Add("43")
-            .Items.Add("21")
             .Items.Add("44")
             .Items.Add("45")
             .Items.Add("46")
