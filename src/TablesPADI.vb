@@ -26,6 +26,7 @@ Partial Module TablesPADI
                 aLastDiveMaxDepth = 0
                 aLastTotalHours = 0
                 aLastTotalMinutes = 0
+                aLastOrganizationUsed = aTableUsed
             End If
 
             Dim TIT As DateTime = Form1.TimeInDateTimePicker.Value
