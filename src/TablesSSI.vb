@@ -33,6 +33,7 @@ Module TablesSSI
                 aLastDiveMaxDepth = 0
                 aLastTotalHours = 0
                 aLastTotalMinutes = 0
+                aLastOrganizationUsed = aTableUsed
             End If
             ' A negative interval means the new dive starts before the last one ended. That falls
             ' outside the 0 to 1 day test below and also skips O2_AfterSI.
@@ -1803,7 +1804,7 @@ SkipDive:
             ElseIf DiveO2pp <= 1.5 Then
                 MaxO2ppMinutes = (100 - DiveO2Exp) / 0.8333333333333333 - DiveRNT
             ElseIf DiveO2pp <= 1.6 Then
-                MaxO2ppMinutes = (100 - DiveO2Exp) / 0.8333333333333333 - DiveRNT
+                MaxO2ppMinutes = (100 - DiveO2Exp) / 2.2222222222222222 - DiveRNT
             Else
                 ' Above 1.6 pp there is no band, so the limit is forced to 0 for both columns.
                 MaxO2ppMinutes = 0
@@ -2827,7 +2828,7 @@ SkipDive:
         ElseIf DiveO2pp <= 1.5 Then
             DiveO2Exp = DiveBTMinutes * 0.8333333333333333
         ElseIf DiveO2pp <= 1.6 Then
-            DiveO2Exp = DiveBTMinutes * 0.8333333333333333
+            DiveO2Exp = DiveBTMinutes * 2.2222222222222222
         Else
             ' Above 1.6 pp the exposure is set to 101 so that one dive alone passes 100 percent.
             ' DoTable_Calculations adds this to the start O2 shown in the end-O2 controls.
