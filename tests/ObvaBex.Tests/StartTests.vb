@@ -59,4 +59,50 @@ Public Class StartTests
             End Try
         End Using
     End Sub
+
+    ' With no stored log path (a fresh HOME holds no settings) the start opens the log already at
+    ' the default place, and does not copy the blank template over the user's dives.
+    <Fact>
+    Public Sub StartWithoutAStoredPathKeepsTheDivesOfTheDefaultLog()
+        Dim home = Path.Combine(Path.GetTempPath(), "obvabex-start-" & Guid.NewGuid().ToString("N"))
+        Dim docs = Path.Combine(home, "My Dive Documents")
+        Directory.CreateDirectory(docs)
+        Dim log = Path.Combine(docs, "NewDatabase.Log")
+        File.Copy(Path.Combine(TestHost.ProgramDir, "NewDatabase"), log)
+        Using cn As New SqliteConnection("Data Source=" & log)
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = "INSERT INTO [DiveSite] ([DiveNumber], [DiveSiteName]) VALUES (?, ?)"
+                cmd.Parameters.AddWithValue(Nothing, 7)
+                cmd.Parameters.AddWithValue(Nothing, "Kept Reef")
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(TestHost.ProgramDir, "ObvaBex.exe") & """") With {
+            .UseShellExecute = False, .WorkingDirectory = TestHost.ProgramDir}
+        start.EnvironmentVariables("HOME") = home
+        start.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p = Process.Start(start)
+            Try
+                ' The site file is the last one the start looks for, after the log.
+                Dim deadline = Date.Now.AddSeconds(60)
+                Do Until File.Exists(Path.Combine(docs, "DiveSites.tim")) OrElse p.HasExited OrElse Date.Now > deadline
+                    Threading.Thread.Sleep(250)
+                Loop
+                Threading.Thread.Sleep(2000)
+                Assert.False(p.HasExited, "the program ended during its start")
+                Using cn As New SqliteConnection("Data Source=" & log)
+                    cn.Open()
+                    Using cmd = cn.CreateCommand()
+                        cmd.CommandText = "SELECT COUNT(*) FROM [DiveSite]"
+                        Assert.Equal(TemplateLogCount() + 1, CInt(cmd.ExecuteScalar()))
+                    End Using
+                End Using
+            Finally
+                If Not p.HasExited Then p.Kill()
+                p.WaitForExit()
+                Directory.Delete(home, True)
+            End Try
+        End Using
+    End Sub
 End Class
