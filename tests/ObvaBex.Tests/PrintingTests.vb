@@ -70,6 +70,22 @@ Public Class PrintingTests
         End Try
     End Sub
 
+    ' An empty northing or easting box counts as no position; the other one still prints it.
+    <Fact>
+    Public Sub LogPageWithAnEmptyPositionBoxPrints()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.PrintDataCheckBox.Checked = True
+            f.NorthernTextBox.Text = ""
+            f.EasternTextBox.Text = ""
+            Dim noPosition = InkOf(f, f.LogPrintDocument)
+            f.EasternTextBox.Text = "12.5"
+            Assert.True(InkOf(f, f.LogPrintDocument) > noPosition)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
     ' The buddy list shows only the rows a test marks as its own.
     Private Const Marked As String = "BuddyNotes = 'printing test'"
 
