@@ -172,7 +172,9 @@ Module CalcsSuunto
         Else
             Dim aFont As New Font("Arial", 25, FontStyle.Bold, GraphicsUnit.Point)
             g.DrawString("There is no Dive profile DATA", aFont, Brushes.CornflowerBlue, 25, 50)
+            aFont.Dispose()
         End If
+        g.Dispose()
         ' Box n lights when the scaled value exceeds n-1. A loading of 7 gives 11.2, which lights
         ' boxes 1 to 12. Boxes 17 and 18 are orange and boxes 19 and 20 are red.
         aTLBGValue = aTLValue * 1.6
@@ -454,7 +456,7 @@ Module CalcsSuunto
     ''' </summary>
     Public Sub DoImportComputerProfile()
         aRowCount = DiveProfileComputerDataGridView.RowCount.ToString
-        If aRowCount > 2 Then
+        If aRowCount > 1 Then
             'Delete the data
             For RowNumber = 0 To aRowCount - 2
                 DiveProfileComputerBindingNavigator.DeleteItem.PerformClick()
