@@ -173,11 +173,14 @@ Module CalcsSmartTRAK
             If aComputerProfileFailed = False Then
                 Dim NoDataFont As New Font("Arial", 25, FontStyle.Bold, GraphicsUnit.Point)
                 ProfileGraphics.DrawString("There is no Dive profile DATA", NoDataFont, Brushes.CornflowerBlue, 25, 50)
+                NoDataFont.Dispose()
             Else
                 Dim FailedFont As New Font("Arial", 25, FontStyle.Bold, GraphicsUnit.Point)
                 ProfileGraphics.DrawString("Importing Dive Profile Data failed." & aNewLine & "I Have No Idea What The format Is", FailedFont, Brushes.CornflowerBlue, 25, 25)
+                FailedFont.Dispose()
             End If
         End If
+        ProfileGraphics.Dispose()
         Form1.Cursor = Cursors.Default
     End Sub
     ''' <summary>
@@ -266,7 +269,7 @@ Module CalcsSmartTRAK
         aRowCount = DiveProfileComputerDataGridView.RowCount.ToString
         ' The navigator's delete button is clicked RowCount - 1 times, which leaves the last grid
         ' row in place.
-        If aRowCount > 2 Then
+        If aRowCount > 1 Then
             For RowNumber = 0 To aRowCount - 2
                 DiveProfileComputerBindingNavigator.DeleteItem.PerformClick()
             Next
