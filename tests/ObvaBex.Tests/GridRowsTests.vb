@@ -45,6 +45,35 @@ Public Class GridRowsTests
     End Sub
 
     ''' <summary>
+    ''' Import 1 over a log holding a single sample: the old sample goes and the dive's samples
+    ''' take its place.
+    ''' </summary>
+    <Theory>
+    <InlineData("Suunto")>
+    <InlineData("UWATEC")>
+    <InlineData("Mares")>
+    <InlineData("Oceanic")>
+    Public Sub ImportOverALogWithOneSampleReplacesIt(make As String)
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            CType(DiveSiteBindingSource.Current, DataRowView)("DiveNumber") = 1
+            DiveProfileComputerBindingNavigator.AddNewItem.PerformClick()
+            CType(DiveProfileComputerBindingSource.Current, DataRowView)("DiveProfileComputerTime") = 7777
+            DiveProfileComputerBindingSource.EndEdit()
+            Assert.Equal(2, DiveProfileComputerDataGridView.RowCount)
+            ImportTests.ChooseDatabase(f, make, ImportTests.VendorFile(make))
+            ImportTests.SelectDive(f, 1)
+            UserClick(f.ImportButton1)
+
+            Dim times = DiveProfileComputerBindingSource.Cast(Of DataRowView)().Select(Function(r) Val(r("DiveProfileComputerTime") & "")).ToArray()
+            Assert.NotEmpty(times)
+            Assert.DoesNotContain(7777.0, times)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Export To PDA 3 adds a PDA dive, which sorts first, and exports the log with its samples
     ''' into it, its name with its number; the sync file holds the two dives it had and the exported one.
     ''' </summary>
@@ -83,6 +112,36 @@ Public Class GridRowsTests
     End Sub
 
     ''' <summary>
+    ''' Export To PDA 1 over the PDA dive, which holds one sample: the file then holds the log's
+    ''' four samples for that dive, not five.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportToPda1ReplacesTheSingleSampleOfThePdaDive()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            ImportDiveWithSamples(f)
+            Dim handheld = VendorFiles.PDA(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ObvaBexGridRows")).FullName)
+            Directory.CreateDirectory(Path.Combine(TestHost.DocumentsDir, "PDA Sync File"))
+            aChosenPannelButton = 6
+            Calcs.DoPannelButtonClick()
+            f.OpenFileDialog = New OpenFileDialog
+            ImportTests.AnswerFileDialog(f.OpenFileDialog, handheld)
+            UserClick(f.PDA_To_Temp_Button)
+            Assert.Equal(2, CalcsPDA.PDASyncProfileComputerDataGridView.RowCount)
+            UserClick(f.ExportToPDAButton01)
+
+            Using db As New SqliteConnection("Data Source=" & Path.Combine(TestHost.DocumentsDir, "PDA Sync File", "DiveLog.sdf"))
+                db.Open()
+                Using cmd As New SqliteCommand("SELECT COUNT(*) FROM DiveProfileComputer WHERE ID = 1", db)
+                    Assert.Equal(4L, CLng(cmd.ExecuteScalar()))
+                End Using
+            End Using
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Load Kit walks every kit type, most with no items: the default mask still reaches the log.
     ''' </summary>
     <Fact>
@@ -108,6 +167,23 @@ Public Class GridRowsTests
             Assert.Equal(7, CInt(A_LogACCESSDatabaseDataSet.DiveKitNumber.Single()("DiveKitMask")))
         Finally
             TestHost.OnModal(Nothing)
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>Removing the only log leaves none; the next new log is dive 1.</summary>
+    <Fact>
+    Public Sub NewLogAfterRemovingTheOnlyLog()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            UserClick(f.SiteButton)
+            UserClick(f.RemoveLogButton)
+            Assert.Equal(0, DiveSiteBindingSource.Count)
+            Assert.Equal("Add New Log  000001", f.NewLogButton.Text)
+            UserClick(f.NewLogButton)
+
+            Assert.Equal(1, CInt(CType(DiveSiteBindingSource.Current, DataRowView)("DiveNumber")))
+        Finally
             TestHost.CloseForm(f)
         End Try
     End Sub
