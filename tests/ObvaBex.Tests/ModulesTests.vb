@@ -92,4 +92,16 @@ Public Class ModulesTests
         End Try
     End Sub
 
+    ''' <summary>CDecomp gives back the bytes of a gzip buffer, its length from the gzip trailer.</summary>
+    <Fact>
+    Public Sub CDecompRestoresAGzipBuffer()
+        Dim data = Enumerable.Range(0, 200000).Select(Function(i) CByte((i * 7 + i \ 300) Mod 251)).ToArray()
+        Dim packed As New IO.MemoryStream
+        Using zip As New IO.Compression.GZipStream(packed, IO.Compression.CompressionMode.Compress)
+            zip.Write(data, 0, data.Length)
+        End Using
+
+        Assert.Equal(data, New CDecomp().DecompressByte(packed.ToArray()))
+    End Sub
+
 End Class
