@@ -25,6 +25,7 @@ Partial Module TablesNAUI
                 aLastDiveMaxDepth = 0
                 aLastTotalHours = 0
                 aLastTotalMinutes = 0
+                aLastOrganizationUsed = aTableUsed
             End If
             Dim aDiveTimeIn As Date = Form1.TimeInDateTimePicker.Value
             aDiveSurfaceInterval1 = aDiveTimeIn.Subtract(aLastDiveTimeOut)
