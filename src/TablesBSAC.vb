@@ -20,12 +20,13 @@ Partial Module TablesBSAC
                 aLastOrganizationUsed = DiveProfileDataGridView.CurrentRow.Cells("DiveProfileTablesUsed").Value
                 DiveSiteBindingNavigator.MoveNextItem.PerformClick()
             Else 'this is the first dive
-                aLastDivePG = "-"
+                aLastDivePG = "A"
                 aLastDiveO2 = 0
                 aLastDiveTimeOut = "09/03/1960 00:00:00"
                 aLastDiveMaxDepth = 0
                 aLastTotalHours = 0
                 aLastTotalMinutes = 0
+                aLastOrganizationUsed = aTableUsed
             End If
 
             aDiveSurfaceInterval1 = Form1.TimeInDateTimePicker.Value.Subtract(aLastDiveTimeOut)
