@@ -51,14 +51,10 @@ Partial Module Calcs
 
         End If
 
-        ' A row is hidden when its checkbox text is exactly "0" or when RecQualCheckBox01 has no
-        ' text at all. The second test is the same for every row, so a blank RecQualCheckBox01
-        ' hides all fifteen rows together, whatever their own text or tick. For example, a row
-        ' whose text is "X" is still hidden while RecQualCheckBox01 is blank. By its own test a
-        ' row is hidden only by the literal "0". An empty checkbox text, or one holding "0 " with
-        ' a trailing space, leaves the row visible. Or evaluates both sides, which is harmless
+        ' A row is hidden when its checkbox text is exactly "0" or empty. Text holding "0 " with
+        ' a trailing space leaves the row visible. Or evaluates both sides, which is harmless
         ' here because both are plain property reads.
-        If Form1.ProQualCheckBox01.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox01.Text = "0" Or Form1.ProQualCheckBox01.Text = "" Then
             ' All four controls of the row are hidden together. Hiding does not change the tick,
             ' so a hidden row keeps its Checked state and its date and note.
             Form1.ProQualCheckBox01.Visible = False
@@ -67,8 +63,7 @@ Partial Module Calcs
             Form1.ProQualTextBox01.Visible = False
         Else
             ' Visible is set back to True explicitly rather than left alone. A row hidden by an
-            ' earlier call therefore comes back as soon as its text is no longer "0" and
-            ' RecQualCheckBox01 is filled in.
+            ' earlier call therefore comes back as soon as its text is no longer "0" or empty.
             Form1.ProQualCheckBox01.Visible = True
             Form1.ProQualDateTimePicker01.Visible = True
             Form1.ProQualLabel01.Visible = True
@@ -98,9 +93,8 @@ Partial Module Calcs
 
         End If
 
-        ' The visibility gate is RecQualCheckBox01 for every row, not a recreational row with the
-        ' same number as this one.
-        If Form1.ProQualCheckBox02.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        ' Each row's visibility is gated on its own text, as for row 01.
+        If Form1.ProQualCheckBox02.Text = "0" Or Form1.ProQualCheckBox02.Text = "" Then
             Form1.ProQualCheckBox02.Visible = False
             Form1.ProQualDateTimePicker02.Visible = False
             Form1.ProQualLabel02.Visible = False
@@ -133,7 +127,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox03.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox03.Text = "0" Or Form1.ProQualCheckBox03.Text = "" Then
             Form1.ProQualCheckBox03.Visible = False
             Form1.ProQualDateTimePicker03.Visible = False
             Form1.ProQualLabel03.Visible = False
@@ -166,7 +160,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox04.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox04.Text = "0" Or Form1.ProQualCheckBox04.Text = "" Then
             Form1.ProQualCheckBox04.Visible = False
             Form1.ProQualDateTimePicker04.Visible = False
             Form1.ProQualLabel04.Visible = False
@@ -199,7 +193,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox05.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox05.Text = "0" Or Form1.ProQualCheckBox05.Text = "" Then
             Form1.ProQualCheckBox05.Visible = False
             Form1.ProQualDateTimePicker05.Visible = False
             Form1.ProQualLabel05.Visible = False
@@ -232,7 +226,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox06.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox06.Text = "0" Or Form1.ProQualCheckBox06.Text = "" Then
             Form1.ProQualCheckBox06.Visible = False
             Form1.ProQualDateTimePicker06.Visible = False
             Form1.ProQualLabel06.Visible = False
@@ -265,7 +259,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox07.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox07.Text = "0" Or Form1.ProQualCheckBox07.Text = "" Then
             Form1.ProQualCheckBox07.Visible = False
             Form1.ProQualDateTimePicker07.Visible = False
             Form1.ProQualLabel07.Visible = False
@@ -298,7 +292,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox08.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox08.Text = "0" Or Form1.ProQualCheckBox08.Text = "" Then
             Form1.ProQualCheckBox08.Visible = False
             Form1.ProQualDateTimePicker08.Visible = False
             Form1.ProQualLabel08.Visible = False
@@ -331,7 +325,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox09.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox09.Text = "0" Or Form1.ProQualCheckBox09.Text = "" Then
             Form1.ProQualCheckBox09.Visible = False
             Form1.ProQualDateTimePicker09.Visible = False
             Form1.ProQualLabel09.Visible = False
@@ -364,7 +358,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox10.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox10.Text = "0" Or Form1.ProQualCheckBox10.Text = "" Then
             Form1.ProQualCheckBox10.Visible = False
             Form1.ProQualDateTimePicker10.Visible = False
             Form1.ProQualLabel10.Visible = False
@@ -397,7 +391,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox11.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox11.Text = "0" Or Form1.ProQualCheckBox11.Text = "" Then
             Form1.ProQualCheckBox11.Visible = False
             Form1.ProQualDateTimePicker11.Visible = False
             Form1.ProQualLabel11.Visible = False
@@ -430,7 +424,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox12.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox12.Text = "0" Or Form1.ProQualCheckBox12.Text = "" Then
             Form1.ProQualCheckBox12.Visible = False
             Form1.ProQualDateTimePicker12.Visible = False
             Form1.ProQualLabel12.Visible = False
@@ -463,7 +457,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox13.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox13.Text = "0" Or Form1.ProQualCheckBox13.Text = "" Then
             Form1.ProQualCheckBox13.Visible = False
             Form1.ProQualDateTimePicker13.Visible = False
             Form1.ProQualLabel13.Visible = False
@@ -496,7 +490,7 @@ Partial Module Calcs
 
         End If
 
-        If Form1.ProQualCheckBox14.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox14.Text = "0" Or Form1.ProQualCheckBox14.Text = "" Then
             Form1.ProQualCheckBox14.Visible = False
             Form1.ProQualDateTimePicker14.Visible = False
             Form1.ProQualLabel14.Visible = False
@@ -532,7 +526,7 @@ Partial Module Calcs
 
         ' Row 15 is the last row handled. Controls numbered beyond 15 are never touched by this
         ' method.
-        If Form1.ProQualCheckBox15.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.ProQualCheckBox15.Text = "0" Or Form1.ProQualCheckBox15.Text = "" Then
             Form1.ProQualCheckBox15.Visible = False
             Form1.ProQualDateTimePicker15.Visible = False
             Form1.ProQualLabel15.Visible = False
