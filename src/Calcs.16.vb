@@ -6,7 +6,7 @@ Partial Module Calcs
     ''' <summary>
     ''' Brings all 26 specialty entries on Form1 in line with their current state. Each entry gets
     ''' two independent passes. Checked drives the picker's Enabled flag, the colour and the font.
-    ''' The entry's own Text together with RecQualCheckBox01.Text drives Visible. The method reads
+    ''' The entry's own Text drives Visible. The method reads
     ''' state only at the moment it runs, so it has to be called again after any change to those
     ''' Checked or Text values. Form1 here is the VB default instance, so only that instance's
     ''' controls are updated.
@@ -30,9 +30,8 @@ Partial Module Calcs
         ' qualification: a checked entry stays checked, with its picker enabled, while hidden.
         ' VB's Or always evaluates both comparisons, which costs nothing here because both are
         ' plain Text reads. The match on "0" is an exact string compare, so "00" or " 0" leaves
-        ' the entry visible. An entry whose own Text is blank also stays visible unless
-        ' RecQualCheckBox01 is blank too.
-        If Form1.SpecCheckBox01.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        ' the entry visible. An entry whose own Text is blank is hidden.
+        If Form1.SpecCheckBox01.Text = "0" Or Form1.SpecCheckBox01.Text = "" Then
             ' The checkbox and its picker are always hidden or shown together, so after this runs
             ' the two never disagree on Visible.
             Form1.SpecCheckBox01.Visible = False
@@ -55,10 +54,8 @@ Partial Module Calcs
             Form1.SpecCheckBox02.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox02.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        ' The gate on RecQualCheckBox01 is the same for every slot. A blank first recreational
-        ' qualification therefore hides all 26 entries at once, whatever their own text or checked
-        ' state.
-        If Form1.SpecCheckBox02.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        ' Every slot is gated on its own text, as slot 01 is.
+        If Form1.SpecCheckBox02.Text = "0" Or Form1.SpecCheckBox02.Text = "" Then
             Form1.SpecCheckBox02.Visible = False
             Form1.SpecDateTimePicker02.Visible = False
         Else
@@ -74,7 +71,7 @@ Partial Module Calcs
             Form1.SpecCheckBox03.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox03.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox03.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox03.Text = "0" Or Form1.SpecCheckBox03.Text = "" Then
             Form1.SpecCheckBox03.Visible = False
             Form1.SpecDateTimePicker03.Visible = False
         Else
@@ -90,7 +87,7 @@ Partial Module Calcs
             Form1.SpecCheckBox04.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox04.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox04.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox04.Text = "0" Or Form1.SpecCheckBox04.Text = "" Then
             Form1.SpecCheckBox04.Visible = False
             Form1.SpecDateTimePicker04.Visible = False
         Else
@@ -106,7 +103,7 @@ Partial Module Calcs
             Form1.SpecCheckBox05.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox05.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox05.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox05.Text = "0" Or Form1.SpecCheckBox05.Text = "" Then
             Form1.SpecCheckBox05.Visible = False
             Form1.SpecDateTimePicker05.Visible = False
         Else
@@ -122,7 +119,7 @@ Partial Module Calcs
             Form1.SpecCheckBox06.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox06.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox06.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox06.Text = "0" Or Form1.SpecCheckBox06.Text = "" Then
             Form1.SpecCheckBox06.Visible = False
             Form1.SpecDateTimePicker06.Visible = False
         Else
@@ -138,7 +135,7 @@ Partial Module Calcs
             Form1.SpecCheckBox07.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox07.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox07.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox07.Text = "0" Or Form1.SpecCheckBox07.Text = "" Then
             Form1.SpecCheckBox07.Visible = False
             Form1.SpecDateTimePicker07.Visible = False
         Else
@@ -154,7 +151,7 @@ Partial Module Calcs
             Form1.SpecCheckBox08.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox08.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox08.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox08.Text = "0" Or Form1.SpecCheckBox08.Text = "" Then
             Form1.SpecCheckBox08.Visible = False
             Form1.SpecDateTimePicker08.Visible = False
         Else
@@ -170,7 +167,7 @@ Partial Module Calcs
             Form1.SpecCheckBox09.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox09.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox09.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox09.Text = "0" Or Form1.SpecCheckBox09.Text = "" Then
             Form1.SpecCheckBox09.Visible = False
             Form1.SpecDateTimePicker09.Visible = False
         Else
@@ -186,7 +183,7 @@ Partial Module Calcs
             Form1.SpecCheckBox10.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox10.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox10.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox10.Text = "0" Or Form1.SpecCheckBox10.Text = "" Then
             Form1.SpecCheckBox10.Visible = False
             Form1.SpecDateTimePicker10.Visible = False
         Else
@@ -202,7 +199,7 @@ Partial Module Calcs
             Form1.SpecCheckBox11.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox11.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox11.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox11.Text = "0" Or Form1.SpecCheckBox11.Text = "" Then
             Form1.SpecCheckBox11.Visible = False
             Form1.SpecDateTimePicker11.Visible = False
         Else
@@ -218,7 +215,7 @@ Partial Module Calcs
             Form1.SpecCheckBox12.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox12.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox12.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox12.Text = "0" Or Form1.SpecCheckBox12.Text = "" Then
             Form1.SpecCheckBox12.Visible = False
             Form1.SpecDateTimePicker12.Visible = False
         Else
@@ -234,7 +231,7 @@ Partial Module Calcs
             Form1.SpecCheckBox13.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox13.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox13.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox13.Text = "0" Or Form1.SpecCheckBox13.Text = "" Then
             Form1.SpecCheckBox13.Visible = False
             Form1.SpecDateTimePicker13.Visible = False
         Else
@@ -250,7 +247,7 @@ Partial Module Calcs
             Form1.SpecCheckBox14.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox14.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox14.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox14.Text = "0" Or Form1.SpecCheckBox14.Text = "" Then
             Form1.SpecCheckBox14.Visible = False
             Form1.SpecDateTimePicker14.Visible = False
         Else
@@ -266,7 +263,7 @@ Partial Module Calcs
             Form1.SpecCheckBox15.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox15.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox15.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox15.Text = "0" Or Form1.SpecCheckBox15.Text = "" Then
             Form1.SpecCheckBox15.Visible = False
             Form1.SpecDateTimePicker15.Visible = False
         Else
@@ -282,7 +279,7 @@ Partial Module Calcs
             Form1.SpecCheckBox16.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox16.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox16.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox16.Text = "0" Or Form1.SpecCheckBox16.Text = "" Then
             Form1.SpecCheckBox16.Visible = False
             Form1.SpecDateTimePicker16.Visible = False
         Else
@@ -298,7 +295,7 @@ Partial Module Calcs
             Form1.SpecCheckBox17.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox17.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox17.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox17.Text = "0" Or Form1.SpecCheckBox17.Text = "" Then
             Form1.SpecCheckBox17.Visible = False
             Form1.SpecDateTimePicker17.Visible = False
         Else
@@ -314,7 +311,7 @@ Partial Module Calcs
             Form1.SpecCheckBox18.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox18.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox18.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox18.Text = "0" Or Form1.SpecCheckBox18.Text = "" Then
             Form1.SpecCheckBox18.Visible = False
             Form1.SpecDateTimePicker18.Visible = False
         Else
@@ -330,7 +327,7 @@ Partial Module Calcs
             Form1.SpecCheckBox19.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox19.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox19.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox19.Text = "0" Or Form1.SpecCheckBox19.Text = "" Then
             Form1.SpecCheckBox19.Visible = False
             Form1.SpecDateTimePicker19.Visible = False
         Else
@@ -346,7 +343,7 @@ Partial Module Calcs
             Form1.SpecCheckBox20.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox20.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox20.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox20.Text = "0" Or Form1.SpecCheckBox20.Text = "" Then
             Form1.SpecCheckBox20.Visible = False
             Form1.SpecDateTimePicker20.Visible = False
         Else
@@ -362,7 +359,7 @@ Partial Module Calcs
             Form1.SpecCheckBox21.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox21.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox21.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox21.Text = "0" Or Form1.SpecCheckBox21.Text = "" Then
             Form1.SpecCheckBox21.Visible = False
             Form1.SpecDateTimePicker21.Visible = False
         Else
@@ -378,7 +375,7 @@ Partial Module Calcs
             Form1.SpecCheckBox22.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox22.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox22.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox22.Text = "0" Or Form1.SpecCheckBox22.Text = "" Then
             Form1.SpecCheckBox22.Visible = False
             Form1.SpecDateTimePicker22.Visible = False
         Else
@@ -394,7 +391,7 @@ Partial Module Calcs
             Form1.SpecCheckBox23.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox23.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox23.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox23.Text = "0" Or Form1.SpecCheckBox23.Text = "" Then
             Form1.SpecCheckBox23.Visible = False
             Form1.SpecDateTimePicker23.Visible = False
         Else
@@ -410,7 +407,7 @@ Partial Module Calcs
             Form1.SpecCheckBox24.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox24.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox24.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox24.Text = "0" Or Form1.SpecCheckBox24.Text = "" Then
             Form1.SpecCheckBox24.Visible = False
             Form1.SpecDateTimePicker24.Visible = False
         Else
@@ -426,7 +423,7 @@ Partial Module Calcs
             Form1.SpecCheckBox25.ForeColor = Color.DarkViolet
             Form1.SpecCheckBox25.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
         End If
-        If Form1.SpecCheckBox25.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox25.Text = "0" Or Form1.SpecCheckBox25.Text = "" Then
             Form1.SpecCheckBox25.Visible = False
             Form1.SpecDateTimePicker25.Visible = False
         Else
@@ -444,7 +441,7 @@ Partial Module Calcs
         End If
         ' Slot 26 is the last one. Nothing loops over the controls, so a 27th specialty needs both
         ' blocks copied with its own SpecCheckBox and SpecDateTimePicker.
-        If Form1.SpecCheckBox26.Text = "0" Or Form1.RecQualCheckBox01.Text = "" Then
+        If Form1.SpecCheckBox26.Text = "0" Or Form1.SpecCheckBox26.Text = "" Then
             Form1.SpecCheckBox26.Visible = False
             Form1.SpecDateTimePicker26.Visible = False
         Else
