@@ -67,4 +67,31 @@ Public Class TrainingDataTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A qualification row is hidden on its own empty caption in the organisation's label table;
+    ''' an empty first recreational caption hides no row of another category.
+    ''' </summary>
+    <Theory>
+    <InlineData("Commercial", "Com", "ComQualCheckBox")>
+    <InlineData("Profesional", "Pro", "ProQualCheckBox")>
+    <InlineData("Tecnical", "Tec", "TecQualCheckBox")>
+    <InlineData("Cave", "Cav", "CavQualCheckBox")>
+    <InlineData("Specialities", "Spec", "SpecCheckBox")>
+    Public Sub QualificationRowIsHiddenOnItsOwnEmptyCaption(category As String, table As String, box As String)
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.Activate()
+            If Not f.TrainingPanel.Visible Then f.TrainingPannelButton.Focus() : f.TrainingPannelButton.PerformClick()
+            f.SetOrganizationTrainingComboBox.SelectedIndex = f.SetOrganizationTrainingComboBox.FindStringExact("PADI")
+            Dim captions = Function(t As String) A_TrainingRecordACCESSDatabaseDataSet.Tables("TrainingCheckBoxLabel_" & t).Select("Organization = 'PADI'")(0)
+            captions("Rec")("Rec001") = ""
+            captions(table)(table & "013") = ""
+            f.SetCategoryTrainingComboBox.SelectedItem = category
+            Assert.True(f.Controls.Find(box & "12", True).Single().Visible)
+            Assert.False(f.Controls.Find(box & "13", True).Single().Visible)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
 End Class
