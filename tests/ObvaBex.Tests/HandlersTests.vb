@@ -142,4 +142,66 @@ Public Class HandlersTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UntickingTheBCDClosesTheTanks()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.BCDCheckBox.Checked = False
+            UserTick(f.BCDCheckBox)
+            Assert.True(f.TanksPanel.Enabled)
+            UserTick(f.BCDCheckBox)
+            Assert.False(f.TanksPanel.Enabled)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Load Kit puts the most dived default flashlight in the first torch slot and the next
+    ''' default one in the second.
+    ''' </summary>
+    <Fact>
+    Public Sub LoadKitFillsEachTorchSlotWithItsOwnDefaultFlashlight()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            For Each id In {3, 8}
+                Dim torch = A_KitRecordACCESSDatabaseDataSet.KitDetails.NewRow()
+                torch("DiveKitType") = "Flashlight"
+                torch("KitIDNumber") = id
+                torch("KitTotalDivedHours3") = 20 - id
+                torch("KitPartOfDefaultKit") = True
+                A_KitRecordACCESSDatabaseDataSet.KitDetails.Rows.Add(torch)
+            Next
+            UserClick(f.LoadKitButton)
+            Assert.Equal("Flashlight 003", f.DiveKitCheckBox4.Text)
+            Assert.Equal("Flashlight 008", f.DiveKitCheckBox5.Text)
+            Assert.Equal(8, CInt(DiveLogVariables.DiveKitNumberDataGridView.CurrentRow.Cells("DiveKitTorch02").Value))
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A click into the pony tank end pressure selects its value, as in the other pressure boxes;
+    ''' moving the pointer over it afterwards leaves the caret where the user put it.
+    ''' </summary>
+    <Fact>
+    Public Sub PonyEndPressureKeepsTheCaretWhenThePointerMoves()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            Dim box = f.PonyTankEndPressureTextBox
+            box.Text = "150"
+            UserFocus(box)
+            Dim raise = Sub(name As String, e As MouseEventArgs) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
+            raise("OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal(3, box.SelectionLength)
+            box.Select(1, 0)
+            raise("OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 6, 5, 0))
+            Assert.Equal(0, box.SelectionLength)
+            Assert.Equal(1, box.SelectionStart)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
 End Class
