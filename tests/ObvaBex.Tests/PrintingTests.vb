@@ -189,6 +189,27 @@ Public Class PrintingTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The check list holds the first item of a kit type when it is ticked for it, and the kit
+    ''' type and item on show are the same after printing as before.
+    ''' </summary>
+    <Fact>
+    Public Sub CheckListHoldsTheFirstItemAndLeavesTheKitOnShow()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.KitTypeComboBox.Text = "Mask"
+            Dim first = AddRow(KitDetailsBindingNavigator, KitDetailsBindingSource, "DiveKitType", "Mask", "KitIDNumber", 3, "KitTypeAndNumber", "Mask  003", "KitMake", "Wavemaster", "KitAddToCheckList", False)
+            Dim shown = AddRow(KitDetailsBindingNavigator, KitDetailsBindingSource, "DiveKitType", "Mask", "KitIDNumber", 5, "KitTypeAndNumber", "Mask  005", "KitAddToCheckList", False)
+            Dim unticked = InkOf(f, f.PrintKitCheckLitsDocument)
+            Assert.Equal("Mask", f.KitTypeComboBox.Text)
+            Assert.Same(shown, CType(KitDetailsBindingSource.Current, DataRowView).Row)
+            first("KitAddToCheckList") = True
+            Assert.True(InkOf(f, f.PrintKitCheckLitsDocument) > unticked)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TrainingPageListsTheTickedQualifications()
         Dim f As Form1 = TestHost.StartForm()
