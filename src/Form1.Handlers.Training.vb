@@ -3,7 +3,7 @@ Partial Public Class Form1
 #Region "Training rows"
 
     ''' <summary>
-    ''' The rows that Form1.8.vb leaves out, in the pattern of its RecQual and ProQual rows: a tick
+    ''' The rows that Form1.Handlers.RecSpecProQual.vb leaves out, in the pattern of its RecQual and ProQual rows: a tick
     ''' reruns the category's qualification change, and every edit flags the training file.
     ''' </summary>
     Private Sub RecQualCheckBox01to06_CheckedChanged(sender As Object, e As EventArgs) _

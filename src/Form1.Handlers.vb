@@ -476,7 +476,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The emergency numbers 02 to 04 join the handlers of Form1.7.vb.
+    ''' The emergency numbers 02 to 04 join the handlers of Form1.SiteDetailsPrintAndFields.vb.
     ''' </summary>
     Private Sub ENumbers_TextChanged(sender As Object, e As EventArgs) _
     Handles ENumberTextBox02.TextChanged, ENumberTextBox03.TextChanged, ENumberTextBox04.TextChanged, ENumberTextTextBox03.TextChanged, ENumberTextTextBox04.TextChanged

@@ -38,7 +38,7 @@ Public Class WriteBackTests
     ' Load Kit needs an item of every kit type; Hood 007, Gloves 008 and the 12 litre Tank 003
     ' are the default kit, with the tanks numbered in moreTanks as default tanks too. They are
     ' saved and the program started again on its files, as a grid whose list was empty at the
-    ' start does not follow its kit type under Mono (another issue).
+    ' start does not follow its kit type under Mono.
     Private Shared Function WithKitItems(f As Form1, ParamArray moreTanks() As Integer) As Form1
         Dim defaults As New Dictionary(Of String, Integer) From {{"Hood", 7}, {"Gloves", 8}, {"Tank", 3}}
         Dim items = A_KitRecordACCESSDatabaseDataSet.KitDetails
