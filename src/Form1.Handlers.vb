@@ -347,7 +347,7 @@ Partial Public Class Form1
                 Dim aNewPhoto As DataRow = A_LogACCESSDatabaseDataSet.DivePhotos.NewRow()
                 aNewPhoto("ID") = DirectCast(DiveSiteBindingSource.Current, DataRowView).Item("ID")
                 aNewPhoto("DivePhotosNumber") = DivePhotosBindingSource.Count + 1
-                aNewPhoto(5) = aPhotoFileName
+                aNewPhoto("DivePhotosPath") = aPhotoFileName
                 A_LogACCESSDatabaseDataSet.DivePhotos.Rows.Add(aNewPhoto)
                 DivePhotosBindingSource.Position = DivePhotosBindingSource.Find("DivePhotosNumber", aNewPhoto("DivePhotosNumber"))
                 DoPhotosTab()
