@@ -60,7 +60,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PonyTankEndPressureTextBox_MouseMove(ByVal sender As Object, _
+    Private Sub PonyTankEndPressureTextBox_MouseClick(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.MouseEventArgs) Handles PonyTankEndPressureTextBox.MouseClick
         If PonyTankEndPressureTextBox.Focused Then
             PonyTankEndPressureTextBox.SelectAll()
