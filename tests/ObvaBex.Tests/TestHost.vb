@@ -79,6 +79,13 @@ Public Module TestHost
         CObj(b).PerformClick()
     End Sub
 
+    ''' <summary>The user types or picks a value: the control has the focus when it changes.</summary>
+    Public Sub UserSets(c As Control, [property] As String, value As Object)
+        c.FindForm().Activate()
+        c.Focus()
+        CallByName(c, [property], CallType.Let, value)
+    End Sub
+
     ''' <summary>A user reaches a button by opening its panel; the handlers act only on a focused button.</summary>
     Public Sub ClickFocused(button As Button)
         Dim c As Control = button

@@ -6,13 +6,6 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Class WriteBackTests
 
-    ' The user types or picks a value: the control has the focus when it changes.
-    Private Shared Sub UserSets(c As Control, [property] As String, value As Object)
-        c.FindForm().Activate()
-        c.Focus()
-        CallByName(c, [property], CallType.Let, value)
-    End Sub
-
     ' A choice dialog answered as the user does: the item is picked in its focused list.
     Private Shared Sub Choose(button As Button, list As Func(Of Form, ComboBox), item As String)
         TestHost.OnModal(Function(d)
