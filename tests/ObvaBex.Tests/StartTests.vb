@@ -29,13 +29,10 @@ Public Class StartTests
         End Try
     End Sub
 
-    ' Form1_Load copies the templates from the program's own folder, so this runs the program itself
-    ' in a home of its own where only the documents folder exists, as after an install.
-    <Fact>
-    Public Sub FirstStartCopiesTheSixTemplatesIntoMyDiveDocuments()
-        Dim home = Path.Combine(Path.GetTempPath(), "obvabex-start-" & Guid.NewGuid().ToString("N"))
+    ' Runs the program itself in a home of its own until its start has made the six data files,
+    ' calls check while it runs, then ends it and removes the home.
+    Private Shared Sub RunProgramIn(home As String, check As Action)
         Dim docs = Path.Combine(home, "My Dive Documents")
-        Directory.CreateDirectory(docs)
         Dim start As New ProcessStartInfo("mono", """" & Path.Combine(TestHost.ProgramDir, "ObvaBex.exe") & """") With {
             .UseShellExecute = False, .WorkingDirectory = TestHost.ProgramDir}
         start.EnvironmentVariables("HOME") = home
@@ -48,16 +45,29 @@ Public Class StartTests
                 Loop
                 Threading.Thread.Sleep(2000)
                 Assert.False(p.HasExited, "the program ended during its start")
-                For Each n In DataFiles
-                    Assert.True(File.Exists(Path.Combine(docs, n)), n)
-                Next
-                Assert.Equal(File.ReadAllBytes(Path.Combine(TestHost.ProgramDir, "DiveTraining")), File.ReadAllBytes(Path.Combine(docs, "DiveTraining.tim")))
+                check()
             Finally
                 If Not p.HasExited Then p.Kill()
                 p.WaitForExit()
                 Directory.Delete(home, True)
             End Try
         End Using
+    End Sub
+
+    ' Form1_Load copies the templates from the program's own folder, so this runs the program itself
+    ' in a home of its own where only the documents folder exists, as after an install.
+    <Fact>
+    Public Sub FirstStartCopiesTheSixTemplatesIntoMyDiveDocuments()
+        Dim home = Path.Combine(Path.GetTempPath(), "obvabex-start-" & Guid.NewGuid().ToString("N"))
+        Dim docs = Path.Combine(home, "My Dive Documents")
+        Directory.CreateDirectory(docs)
+        RunProgramIn(home,
+            Sub()
+                For Each n In DataFiles
+                    Assert.True(File.Exists(Path.Combine(docs, n)), n)
+                Next
+                Assert.Equal(File.ReadAllBytes(Path.Combine(TestHost.ProgramDir, "DiveTraining")), File.ReadAllBytes(Path.Combine(docs, "DiveTraining.tim")))
+            End Sub)
     End Sub
 
     ' With no stored log path (a fresh HOME holds no settings) the start opens the log already at
@@ -78,19 +88,8 @@ Public Class StartTests
                 cmd.ExecuteNonQuery()
             End Using
         End Using
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(TestHost.ProgramDir, "ObvaBex.exe") & """") With {
-            .UseShellExecute = False, .WorkingDirectory = TestHost.ProgramDir}
-        start.EnvironmentVariables("HOME") = home
-        start.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using p = Process.Start(start)
-            Try
-                ' The site file is the last one the start looks for, after the log.
-                Dim deadline = Date.Now.AddSeconds(60)
-                Do Until File.Exists(Path.Combine(docs, "DiveSites.tim")) OrElse p.HasExited OrElse Date.Now > deadline
-                    Threading.Thread.Sleep(250)
-                Loop
-                Threading.Thread.Sleep(2000)
-                Assert.False(p.HasExited, "the program ended during its start")
+        RunProgramIn(home,
+            Sub()
                 Using cn As New SqliteConnection("Data Source=" & log)
                     cn.Open()
                     Using cmd = cn.CreateCommand()
@@ -98,11 +97,6 @@ Public Class StartTests
                         Assert.Equal(TemplateLogCount() + 1, CInt(cmd.ExecuteScalar()))
                     End Using
                 End Using
-            Finally
-                If Not p.HasExited Then p.Kill()
-                p.WaitForExit()
-                Directory.Delete(home, True)
-            End Try
-        End Using
+            End Sub)
     End Sub
 End Class
