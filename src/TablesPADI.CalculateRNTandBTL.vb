@@ -864,7 +864,7 @@ Partial Module TablesPADI
                     If DiveDepth > 14 Then
                         DiveRNT = 37
                         DiveWStopBTL = 35
-                        DiveNStopBTL = 17
+                        DiveNStopBTL = 27
                     End If
                     If DiveDepth > 16 Then
                         DiveRNT = 32
