@@ -12,6 +12,7 @@ Public Class DiveTablesTests
     <InlineData("PADI", "Imperial", "-", 30, 20, "21", False, "0|139|205|C|3")>
     <InlineData("PADI", "Imperial", "D", 30, 10, "21", False, "29|127|178|G|1")>
     <InlineData("NAUI", "Imperial", "J", 30, 5, "21", False, "116|14|34|K|1")>
+    <InlineData("PADI", "Imperial", "-", 75, 15, "21", False, "0|21|30|G|3")>
     <InlineData("PADI", "Metric", "L", 15, 5, "21", False, "37|27|35|N|1")>
     <InlineData("PADI", "Metric", "-", 21, 20, "50", False, "0|45|45|B|44")>
     <InlineData("NAUI", "Metric", "-", 33, 20, "36", False, "0|25|45|F|44")>
