@@ -1848,6 +1848,14 @@ SkipDive:
         ' even after an earlier dive needed one.
         DiveWarning = 0
         DiveStop = 0
+        ' The depth bands below are in metres and read this local copy of DiveDepth. With feet
+        ' chosen, the copy holds the metric band that its feet band stands for in
+        ' CalculateRNTandBTL, so 60 ft is looked up as 18 m.
+        Dim DiveDepth As Single = DiveLogVariables.DiveDepth
+        If aChosenMesurement <> "Metric" Then
+            Dim aFeetBand As Integer = Array.FindIndex({0, 10, 15, 20, 25, 30, 35, 40, 50, 60, 70, 80, 90, 100, 110, 120, 130}, Function(aFeet) DiveDepth <= aFeet)
+            DiveDepth = If(aFeetBand < 0, 41, {0, 3, 4.5, 6, 7.5, 9, 10.5, 12, 15, 18, 21, 24, 27, 30, 34, 37, 40}(aFeetBand))
+        End If
         ' DiveBTMinutes already has the RNT added, so this compares actual bottom time against the
         ' no-stop limit. Example: bottom time 40, RNT 17, limit 33 gives 57 > 50. That is 7
         ' minutes over: warning 2, stop 20, group "+".

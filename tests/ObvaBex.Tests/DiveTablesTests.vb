@@ -5,8 +5,9 @@
 Public Class DiveTablesTests
 
     ''' <summary>Shown as RNT|no-stop limit|with-stop limit|end group|end O2. Rows: a table row or depth
-    ''' band of each kind (no start group in feet, 10-12 m G, 35 ft D, NAUI feet J), the ppO2 band
-    ''' 1.5-1.6 (end O2 and the limit it sets), and the last-dive option on the first entry.</summary>
+    ''' band of each kind (no start group in feet, 10-12 m G, 35 ft D, NAUI feet J, 70-80 ft, 14-16 m L,
+    ''' SSI in feet), the ppO2 band 1.5-1.6 (end O2 and the limit it sets), and the last-dive option on
+    ''' the first entry.</summary>
     <Theory>
     <InlineData("PADI", "Metric", "G", 11, 10, "21", False, "35|88|112|J|1")>
     <InlineData("PADI", "Imperial", "-", 30, 20, "21", False, "0|139|205|C|3")>
@@ -14,6 +15,7 @@ Public Class DiveTablesTests
     <InlineData("NAUI", "Imperial", "J", 30, 5, "21", False, "116|14|34|K|1")>
     <InlineData("PADI", "Imperial", "-", 75, 15, "21", False, "0|21|30|G|3")>
     <InlineData("PADI", "Metric", "L", 15, 5, "21", False, "37|27|35|N|1")>
+    <InlineData("SSI", "Imperial", "-", 60, 20, "21", False, "0|50|0|D|3")>
     <InlineData("PADI", "Metric", "-", 21, 20, "50", False, "0|45|45|B|44")>
     <InlineData("NAUI", "Metric", "-", 33, 20, "36", False, "0|25|45|F|44")>
     <InlineData("PADI", "Metric", "", 9, 20, "21", True, "0|145|219|B|3")>
