@@ -790,7 +790,7 @@ Module DiveLogVariables
     Public DiveNStopBTL As Integer
     Public DiveWStopBTL As Integer
     Public DiveEAD As Single
-    Public DiveFO2 As Single
+    Public DiveFO2 As Double
     Public DiveO2pp As Single
     Public DiveO2Exp As Single
     Public aDiveMaxDepth As Integer

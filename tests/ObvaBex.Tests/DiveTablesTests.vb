@@ -51,12 +51,12 @@ Public Class DiveTablesTests
     ' Each row: tables, oxygen %, the depth and minutes of dives 1 and 2, and per dive the shown
     ' maximum depth or RNT, no-stop limit, with-stop limit and end oxygen. 55% at 18 m lies in the
     ' 1.5 to 1.6 oxygen band (45 minutes at most); 30 m for 60 minutes sends dive 2 off the table
-    ' ("+"); a dive 2 of depth 0 has no limits.
+    ' ("+"); a dive 2 of depth 0 has no limits; 18 m on air is looked up in the 18 m row.
     <Theory>
     <InlineData("BSAC", "55", 18, 9, 0, 0, "51 45 45 20|0 0 0 20")>
     <InlineData("SSI", "55", 18, 9, 0, 0, "0 45 0 20|0 0 0 20")>
     <InlineData("BSAC", "21", 30, 60, 10, 10, "51 20 47 16.66667|0 0 0 18.38889")>
-    <InlineData("BSAC", "21", 18, 20, 0, 0, "51 37 77 2.777778|0 0 0 3")>
+    <InlineData("BSAC", "21", 18, 20, 0, 0, "51 51 101 2.777778|0 0 0 3")>
     Public Sub CalculateShowsEachDivesLimitsAndOxygen(tables As String, oxygen As String, depth1 As Integer, minutes1 As Integer,
                                                       depth2 As Integer, minutes2 As Integer, expected As String)
         Dim f As Form1 = TestHost.StartForm()

@@ -168,13 +168,13 @@ Public Class WriteBackTests
                 If dive(1) = 18 Then UserClick(f.NewLogButton)
             Next
             UserClick(f.ProfileButton)
-            Assert.Equal("P", f.EndPGComboBox1.Text)
+            Assert.Equal("N", f.EndPGComboBox1.Text)
             UserClick(f.SaveDatabaseButton)
 
-            Assert.Equal("PADI|R|32.0|45.0|0.0|40.0|140.0|15.0|10:40", Saved("NewDatabase.Log", "SELECT DiveProfileTablesUsed || '|' || DiveProfileEndPG01 || '|' ||
+            Assert.Equal("PADI|P|41.0|56.0|0.0|40.0|140.0|15.0|10:40", Saved("NewDatabase.Log", "SELECT DiveProfileTablesUsed || '|' || DiveProfileEndPG01 || '|' ||
                 DiveNStopLimit1 || '|' || DiveWStopLimit1 || '|' || DiveProfileTotalDivedHours || '|' || DiveProfileTotalDivedMinutes || '|' || DiveProfileMainUP || '|' ||
                 DiveProfileMainSAC || '|' || strftime('%H:%M', DiveProfileTimeOut) FROM DiveProfile p JOIN DiveSite s ON s.ID = p.ID WHERE DiveNumber = 1"))
-            Assert.Equal("F|P|1.0|10.0|12:10", Saved("NewDatabase.Log", "SELECT DiveProfileStartPG || '|' || DiveProfileEndPG01 || '|' || DiveProfileTotalDivedHours || '|' ||
+            Assert.Equal("E|N|1.0|10.0|12:10", Saved("NewDatabase.Log", "SELECT DiveProfileStartPG || '|' || DiveProfileEndPG01 || '|' || DiveProfileTotalDivedHours || '|' ||
                 DiveProfileTotalDivedMinutes || '|' || strftime('%H:%M', DiveProfileTimeOut) FROM DiveProfile p JOIN DiveSite s ON s.ID = p.ID WHERE DiveNumber = 2"))
         Finally
             TestHost.CloseForm(f)
