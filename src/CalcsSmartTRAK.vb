@@ -930,19 +930,22 @@ Module CalcsSmartTRAK
         ' Any failure while reading or decompressing sets aComputerProfileFailed. If no samples
         ' follow, DoImportProfile then shows the failed-import message instead of the no-data one.
         Try
-            ' Column 35 of the current row is read as a file path. The column is picked by
-            ' position, so this depends on the column order of the Dives table.
-            ByteArry = HuffMan.DecompressByte(System.IO.File.ReadAllBytes(SmartTRAKDataGridView.CurrentRow.Cells(35).Value))
-            System.IO.File.WriteAllBytes(UnCompressedByteArry.ToString, ByteArry)
+            ' Column 35 of the current row (Profile) holds the gzipped samples. The column is picked
+            ' by position, so this depends on the column order of the Dives table. DecompressByte
+            ' gives Nothing for bytes that are no gzip data, which counts as a failure.
+            ByteArry = HuffMan.DecompressByte(SmartTRAKDataGridView.CurrentRow.Cells(35).Value)
+            If ByteArry Is Nothing Then Throw New System.IO.InvalidDataException()
             MsgBox("File decompressed successfully. If You See This Mesage Let Me Know", MsgBoxStyle.OkOnly, "Decompression")
         Catch ex As Exception
             aComputerProfileFailed = True
         End Try
-        If UnCompressedByteArry.Length > 2 Then
+        ' Reset outside the If, so a dive that does not decompress counts no samples, not the
+        ' previous dive's.
+        ProfileSampleCount = 0
+        If ByteArry IsNot Nothing AndAlso ByteArry.Length > 2 Then
             ByteCount = 0
-            ProfileSampleCount = 0
             ThisByteCount = 0
-            For Each TestValue As String In UnCompressedByteArry
+            For Each TestValue As String In ByteArry
                 If ByteCount > 0 Then
                     ' With a limit of 500 instead of 3, this reads consecutive 2-byte depth words.
                     ' It takes a single byte as a temperature only after 500 words have been

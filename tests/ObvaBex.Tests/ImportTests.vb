@@ -95,6 +95,47 @@ Public Class ImportTests
     End Sub
 
     ''' <summary>
+    ''' A model 254 dive keeps its profile gzipped: choosing it reads the samples from the unpacked
+    ''' bytes. A dive whose profile does not unpack then shows the failed import, with none of the
+    ''' previous dive's samples.
+    ''' </summary>
+    <Fact>
+    Public Sub SmartTRAK254ProfileIsReadFromItsUnpackedBytes()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            ChooseDatabase(f, "UWATEC", VendorFile("UWATEC"))
+            Dim dives = CalcsSmartTRAK.SmartTRAKDataSet.Dives
+            ' The second dive gets its profile (a leading byte, then 90 depth words) gzipped; the
+            ' first keeps plain bytes, which are no gzip data.
+            Dim packed As New IO.MemoryStream
+            Using zip As New IO.Compression.GZipStream(packed, IO.Compression.CompressionMode.Compress)
+                zip.Write(dives(1).Profile, 0, dives(1).Profile.Length)
+            End Using
+            dives(1).Profile = packed.ToArray()
+            dives(0).DiveComputerType = 254
+            dives(1).DiveComputerType = 254
+            TestHost.MessageBoxTexts.Clear()
+
+            SelectDive(f, 1)
+
+            Assert.False(aComputerProfileFailed)
+            Assert.Equal(88, TotalProfileSampleCount)
+            Assert.InRange(DepthArray(1) * 2.42875 / 1000, 4.9, 5.1)
+            Assert.InRange(DepthArray(31) * 2.42875 / 1000, 18.4, 18.6)
+            Assert.Equal("00:29", f.ImportBottomTimeLabel.Text)
+
+            SelectDive(f, 0)
+
+            Assert.True(aComputerProfileFailed)
+            Assert.True(TotalProfileSampleCount <= 2, "samples counted: " & TotalProfileSampleCount)
+            Assert.All(DepthArray, Sub(d) Assert.Equal(0.0, d))
+            Assert.Single(TestHost.MessageBoxTexts)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Import 2 adds a new log and fills it from the chosen dive, Import 1 fills the open log; both
     ''' are saved with the computer profile.
     ''' </summary>
