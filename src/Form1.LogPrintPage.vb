@@ -781,11 +781,13 @@ Partial Public Class Form1
                     DiveLogVariables.DevideTimeBy = 460 / (DiveLogVariables.DiveMinutes * 60) * 1.55
                 End If
 
-                If DiveLogVariables.aChosenMesurement = "Metric" Then
+                ' An empty box starts the temperature curve at 0, as on the profile panel.
+                If SurfaceTempTextBox.Text = "" Then
+                    DiveLogVariables.SurfaceTemp = 0
+                ElseIf DiveLogVariables.aChosenMesurement = "Metric" Then
                     ' Only in imperial mode is the surface reading converted to Celsius, so the
                     ' start of the temperature curve matches the converted computer values. 68 °F
-                    ' gives 20, which starts at Y_Start + 480. The text box must hold a number
-                    ' here.
+                    ' gives 20, which starts at Y_Start + 480.
                     DiveLogVariables.SurfaceTemp = SurfaceTempTextBox.Text
                 Else
                     DiveLogVariables.SurfaceTemp = (SurfaceTempTextBox.Text - 32) * 5 / 9

@@ -86,6 +86,25 @@ Public Class PrintingTests
         End Try
     End Sub
 
+    ' A log without a surface temperature prints the computer profile drawn on the profile panel.
+    <Fact>
+    Public Sub LogPageWithAnEmptySurfaceTemperaturePrintsTheProfile()
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            f.PrintDataCheckBox.Checked = True
+            For Each time In {0, 600, 1200}
+                AddRow(DiveProfileComputerBindingNavigator, DiveProfileComputerBindingSource, "DiveProfileComputerTime", time, "DiveProfileComputerDepth", 10, "DiveProfileComputerTemp", 68, "DiveProfileComputerH2", 1, "DiveProfileComputerO2", 1)
+            Next
+            CType(DiveSiteBindingSource.Current, DataRowView)("DiveSiteSurfaceTemp") = DBNull.Value
+            UserClick(f.ProfileButton)
+            Assert.Equal("", f.SurfaceTempTextBox.Text)
+            Assert.Equal(4, DiveLogVariables.aDiveComputerProfileRowCount)
+            Assert.True(InkOf(f, f.LogPrintDocument) > 0)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
     ' The buddy list shows only the rows a test marks as its own.
     Private Const Marked As String = "BuddyNotes = 'printing test'"
 
