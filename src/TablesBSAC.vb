@@ -164,13 +164,15 @@ Partial Module TablesBSAC
 
     ''' <summary>
     ''' Oxygen halves every 90 minutes of surface interval: 40 after 180 minutes is 40 / 2^2 = 10. A
-    ''' negative interval leaves DiveStartO2 as it was. Math.Round rounds halves to even.
+    ''' negative interval gives 0. Math.Round rounds halves to even.
     ''' </summary>
     Public Sub O2_AfterSI()
 
         If SerfaceTimeTotalMinutes >= 0 Then
             aNumberOfHalfLifes = SerfaceTimeTotalMinutes / 90
             DiveStartO2 = Math.Round(aLastDiveO2 / (2 ^ aNumberOfHalfLifes))
+        Else
+            DiveStartO2 = 0
         End If
 
     End Sub

@@ -210,13 +210,15 @@ Partial Module TablesNAUI
 
     ''' <summary>
     ''' O2 halves every 90 minutes of surface interval. For example, 80 after 180 minutes is two
-    ''' half-lives, so 80 / 4 = 20. A negative interval leaves DiveStartO2 unchanged.
+    ''' half-lives, so 80 / 4 = 20. A negative interval gives 0.
     ''' </summary>
     Sub O2_AfterSI()
         If SerfaceTimeTotalMinutes >= 0 Then
             'Calculate after surface Interval
             aNumberOfHalfLifes = SerfaceTimeTotalMinutes / 90.0
             DiveStartO2 = aLastDiveO2 / (2 ^ aNumberOfHalfLifes)
+        Else
+            DiveStartO2 = 0
         End If
     End Sub
 

@@ -8,6 +8,8 @@ Partial Module TablesPADI
 
 			' Halves per 90 minutes; 180 minutes leaves one quarter.
 			DiveStartO2 = (aLastDiveO2 / 2 ^ aNumberOfHalfLifes)
+		Else
+			DiveStartO2 = 0
 		End If
 	End Sub
 

@@ -36,7 +36,7 @@ Module TablesSSI
                 aLastOrganizationUsed = aTableUsed
             End If
             ' A negative interval means the new dive starts before the last one ended. That falls
-            ' outside the 0 to 1 day test below and also skips O2_AfterSI.
+            ' outside the 0 to 1 day test below, and O2_AfterSI gives 0 start O2.
             aDiveSurfaceInterval1 = Form1.TimeInDateTimePicker.Value.Subtract(aLastDiveTimeOut)
             ' Only an interval under a full day can be shown on the picker, which holds a time of
             ' day on a fixed base date. Longer intervals show as zero and start with no oxygen
@@ -381,14 +381,14 @@ Module TablesSSI
     ''' SerfaceTimeTotalMinutes and aLastDiveO2, which DoTable_Calculations sets first.
     ''' </summary>
     Public Sub O2_AfterSI()
-        ' For a negative interval (next dive timed before the last one ended) nothing is assigned.
-        ' DiveStartO2 keeps whatever value it already held.
+        ' A negative interval (next dive timed before the last one ended) gives 0.
         If SerfaceTimeTotalMinutes >= 0 Then
             ' Oxygen load halves every 90 minutes of surface interval. Example: 40 percent after
             ' 180 minutes is 2 half-lives, so 40 / 4 = 10 percent.
             aNumberOfHalfLifes = SerfaceTimeTotalMinutes / 90
             DiveStartO2 = aLastDiveO2 / (2 ^ aNumberOfHalfLifes)
         Else
+            DiveStartO2 = 0
         End If
     End Sub
 

@@ -78,4 +78,39 @@ Public Class DiveTablesTests
         End Try
     End Sub
 
+    ' Dive 2 with the last dive info: a Calculate at 11:00, after dive 1 (10:00 to 10:09), carries its oxygen over;
+    ' then time in moves to 10:00, before dive 1's time out, and the negative interval starts at 0 oxygen.
+    <Theory>
+    <InlineData("BSAC")>
+    <InlineData("NAUI")>
+    <InlineData("PADI")>
+    <InlineData("SSI")>
+    Public Sub TimeInBeforeTheLastTimeOutStartsWithNoOxygen(tables As String)
+        Dim f As Form1 = TestHost.StartForm()
+        Try
+            CType(DiveSiteBindingSource.Current, DataRowView)("DiveNumber") = 1
+            For Each dive In {1, 2}
+                If dive = 2 Then
+                    UserClick(f.SiteButton)
+                    UserClick(f.NewLogButton)
+                End If
+                UserClick(f.ProfileButton)
+                UserSets(f.SetOrganizationProfileComboBox, "Text", tables)
+                UserSets(f.GetLastDiveInfoCheckBox, "Checked", dive = 2)
+                UserSets(f.MainTankFO2ComboBox, "Text", "55")
+                UserSets(f.DepthNumericUpDown1, "Value", 18)
+                UserSets(f.BottomTimePicker1, "Value", New Date(1960, 3, 9, 0, 9, 0))
+                UserSets(f.TimeInDateTimePicker, "Value", New Date(2020, 6, 1, 9 + dive, 0, 0))
+                UserClick(f.CalcPG_Button)
+            Next
+            Assert.NotEqual(0D, f.StartO2NumericUpDown.Value)
+            UserSets(f.TimeInDateTimePicker, "Value", New Date(2020, 6, 1, 10, 0, 0))
+            UserClick(f.CalcPG_Button)
+
+            Assert.Equal(0D, f.StartO2NumericUpDown.Value)
+        Finally
+            TestHost.CloseForm(f)
+        End Try
+    End Sub
+
 End Class
